@@ -1,0 +1,2 @@
+Namespace CustomException
+End Namespace

@@ -1,0 +1,13 @@
+''' <summary>
+''' 電線種別位置指示コントロール行テンプレートオブジェクトクラス
+''' </summary>
+<System.ComponentModel.ToolboxItem(True)> _
+Public Class MrPowerLineSC
+    ''' <summary>
+    ''' コンストラクタ
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class Z01001T_05
+
+End Class

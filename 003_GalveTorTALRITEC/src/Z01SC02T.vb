@@ -1,0 +1,4 @@
+Partial Public Class Z01SC02T
+    Inherits GrapeCity.Win.MultiRow.Template
+
+End Class
