@@ -1,0 +1,17 @@
+#!/usr/bin/env bash
+# 実行に必要なもの（Mono, Xvfb ほか Debian パッケージ）を、無いときだけ入れます。
+set -e
+need=()
+command -v mono >/dev/null || need+=(mono-devel)
+[ -f /usr/lib/mono/4.5/Mono.Data.Sqlite.dll ] || need+=(libmono-sqlite4.0-cil)
+[ -e /usr/lib/libgdiplus.so ] || [ -e /usr/lib/libgdiplus.so.0 ] || ls /usr/lib/*/libgdiplus.so* >/dev/null 2>&1 || need+=(libgdiplus)
+command -v xvfb-run >/dev/null || need+=(xvfb xauth)
+command -v sqlite3 >/dev/null || need+=(sqlite3)
+command -v pdftoppm >/dev/null || need+=(poppler-utils)
+command -v import >/dev/null || need+=(imagemagick)
+fc-list 2>/dev/null | grep -qi 'cjk' || need+=(fonts-noto-cjk)
+if [ ${#need[@]} -gt 0 ]; then
+  SUDO=; [ "$(id -u)" = 0 ] || SUDO=sudo
+  $SUDO env DEBIAN_FRONTEND=noninteractive apt-get update -qq
+  $SUDO env DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends "${need[@]}" >/dev/null
+fi

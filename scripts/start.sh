@@ -1,0 +1,9 @@
+#!/usr/bin/env bash
+# 必要なものを入れ、ビルドして、プログラム（003）を Mono で起動します。画面が無いときは xvfb-run で。
+set -e
+cd "$(dirname "$0")/.."
+scripts/setup.sh
+dotnet build GalveTor.slnx -nologo -v q -clp:NoSummary
+export MONO_IOMAP=all
+exe=003_GalveTorTALRITEC/src/bin/Debug/GalveTorTALRITEC.exe
+if [ -n "$DISPLAY" ]; then exec mono "$exe" "$@"; else exec xvfb-run -a mono "$exe" "$@"; fi
