@@ -1,0 +1,3 @@
+' 代替部品（stand-in）: OleDb の代わり。ここで使う型とメンバーだけを持ちます。
+Namespace OleDb
+End Namespace
