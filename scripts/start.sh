@@ -5,5 +5,5 @@ cd "$(dirname "$0")/.."
 scripts/setup.sh
 dotnet build GalveTor.slnx -nologo -v q -clp:NoSummary
 export MONO_IOMAP=all
-exe=003_GalveTorTALRITEC/src/bin/Debug/GalveTorTALRITEC.exe
+if [ -n "$GT_OUT" ]; then exe=$GT_OUT/bin/GalveTorTALRITEC/Debug/GalveTorTALRITEC.exe; else exe=003_GalveTorTALRITEC/src/bin/Debug/GalveTorTALRITEC.exe; fi
 if [ -n "$DISPLAY" ]; then exec mono "$exe" "$@"; else exec xvfb-run -a mono "$exe" "$@"; fi

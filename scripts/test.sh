@@ -6,6 +6,7 @@ scripts/setup.sh
 dotnet build GalveTor.slnx -nologo -v q -clp:NoSummary
 export MONO_IOMAP=all
 runner=$(ls ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe)
-dlls=$(ls tests/*/bin/Debug/*.Tests.dll)
-mkdir -p tests/TestResults
-xvfb-run -a mono "$runner" $dlls --noheader --work=tests/TestResults "$@"
+if [ -n "$GT_OUT" ]; then dlls=$(ls "$GT_OUT"/bin/*.Tests/Debug/*.Tests.dll); work="$GT_OUT/TestResults"
+else dlls=$(ls tests/*/bin/Debug/*.Tests.dll); work=tests/TestResults; fi
+mkdir -p "$work"
+xvfb-run -a mono "$runner" $dlls --noheader --work="$work" "$@"
