@@ -3,7 +3,7 @@ Imports GalveTor.CustomException
 Imports GalveTor.GsData
 Imports GrapeCity.Win.MultiRow
 Imports GalveTor.Win.Forms
-Imports System.Data.OleDb
+Imports OleDb
 Imports GalveTor.Collections
 
 

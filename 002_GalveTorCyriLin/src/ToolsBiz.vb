@@ -2,7 +2,7 @@ Option Explicit On
 
 Imports System
 Imports System.Data
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Drawing
 
 Imports System.Text

@@ -11,7 +11,7 @@ Imports GalveTor.GsIO
 Imports GalveTor.Share
 Imports GalveTor.Win.Forms
 
-Imports System.Data.OleDb
+Imports OleDb
 
 
 Partial Public Class AppBiz

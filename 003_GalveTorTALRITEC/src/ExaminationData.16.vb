@@ -3,7 +3,7 @@ Imports GrapeCity.ActiveReports.Export.Pdf
 Imports GalveTor.Data
 Imports GalveTor.GsAttribute
 Imports GalveTor.Share
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Linq
 
 Partial Public Class ExaminationData

@@ -1,5 +1,5 @@
 Imports System.IO
-Imports System.Data.OleDb
+Imports OleDb
 Imports System.Text
 Imports GalveTor.Share.Business
 Imports GalveTor.Share

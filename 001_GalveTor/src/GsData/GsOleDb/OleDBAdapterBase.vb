@@ -3,7 +3,7 @@ Imports System.Collections.Generic
 Imports System.Text
 Imports System.Data
 Imports System.Data.Common
-Imports System.Data.OleDb
+Imports OleDb
 Imports GalveTor.GsData.IxneLia
 
 Namespace GsData.GsOleDb
