@@ -1,4 +1,4 @@
-Imports GalveTor.EvmeLio
+Imports GalveTor.GsAttribute
 
 Public Class ToolsEnum
 

@@ -155,6 +155,7 @@ Namespace GsData
 
             <EnumString("E08017", "pdfファイルの保存に失敗しました。{0}上書きするファイルを閉じてください。", "0", "48", "1", "0", "2")> E08017 = 8017
             <EnumString("E08018", "pdfファイルの保存に失敗しました。", "0", "48", "1", "0", "2")> E08018 = 8018
+            <EnumString("E08021", "{0}出力できません。{1}", "0", "48", "1", "0", "2")> E08021 = 8021
 
             ''' <summary>
             ''' Startup and fatal codes use 2 for box, dialog and exit type, where ordinary messages

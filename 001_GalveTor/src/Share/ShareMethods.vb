@@ -1286,6 +1286,12 @@ Namespace Share
                 UnregisterShorcutKeyManagerCommonKeyActionForCardGridExclusive(pGcGrid, mode)
             Next
         End Sub
+        ''' <summary>指定されたグリッドの指定された表示モード用カード表示専用に設定された共通ショートカットキー操作(Enter、Shift+Enter)に対する動作を無効にします。
+        ''' </summary>
+        Public Shared Sub UnregisterShorcutKeyManagerCommonKeyActionForCardGridExclusive(ByVal pGcGrid As GrapeCity.Win.MultiRow.GcMultiRow, ByVal pViewMode As GrapeCity.Win.MultiRow.ViewMode)
+            pGcGrid.ShortcutKeyManager.Unregister(pViewMode, Keys.Enter)
+            pGcGrid.ShortcutKeyManager.Unregister(pViewMode, Keys.Shift Or Keys.Enter)
+        End Sub
         ''' <summary>指定されたグリッドの指定された表示モード用一覧表示専用に設定された共通ショートカットキー操作に対する動作をすべて無効にします。
         ''' </summary>
         Public Shared Sub UnregisterShorcutKeyManagerCommonKeyActionForListGridExclusive(ByVal pGcGrid As GrapeCity.Win.MultiRow.GcMultiRow, ByVal pViewMode As GrapeCity.Win.MultiRow.ViewMode)
@@ -1306,6 +1312,13 @@ Namespace Share
             For mode As GrapeCity.Win.MultiRow.ViewMode = GrapeCity.Win.MultiRow.ViewMode.Default To GrapeCity.Win.MultiRow.ViewMode.Row
                 RegisterShortcutKeyManagerCommonKeyActionForCardGridExclusive(pGcGrid, mode)
             Next
+        End Sub
+        ''' <summary>指定されたグリッドの指定された表示モード用カード表示専用に標準のショートカットキー操作を利用可能にする
+        ''' (Enter:次のセルへ移動、Shift+Enter:前のセルへ移動)
+        ''' </summary>
+        Public Shared Sub RegisterShortcutKeyManagerCommonKeyActionForCardGridExclusive(ByVal pGcGrid As GrapeCity.Win.MultiRow.GcMultiRow, ByVal pViewMode As GrapeCity.Win.MultiRow.ViewMode)
+            pGcGrid.ShortcutKeyManager.Register(pViewMode, Global.GrapeCity.Win.MultiRow.SelectionActions.MoveToNextCell, Keys.Enter)
+            pGcGrid.ShortcutKeyManager.Register(pViewMode, Global.GrapeCity.Win.MultiRow.SelectionActions.MoveToPreviousCell, Keys.Shift Or Keys.Enter)
         End Sub
         ''' <summary>指定されたグリッドの指定された表示モード用一覧表示専用に設定された共通のショートカットキー操作に対する動作を可能にします
         ''' </summary>
@@ -1595,7 +1608,7 @@ Namespace Share
                 End If
             End If
 
-            If (MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.C00401) = Windows.Forms.DialogResult.Yes) Then
+            If (MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.C00401, Nothing) = Windows.Forms.DialogResult.Yes) Then
 
                 System.Diagnostics.Process.Start("EXPLORER.EXE", "/select,""" + saveFilePath + """")
                 System.Windows.Forms.Application.Exit()

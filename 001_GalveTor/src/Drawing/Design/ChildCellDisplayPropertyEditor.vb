@@ -180,9 +180,9 @@ Namespace Drawing.Design
                 ' 履歴があれば、選択させる为
                 Me._SelectedValue = pEditCell.ChildCellDisplayProperty
 
-                ' EditingControl が取得できる場合
-                If pEditCell.EditingControl IsNot Nothing Then
-                    pType = pEditCell.EditingControl.GetType()
+                ' ChildCell が取得できる場合
+                If pEditCell.ChildCell IsNot Nothing Then
+                    pType = pEditCell.ChildCell.GetType()
                     pPropInfos = pType.GetProperties(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public)
 
                     ' 現在の プロパティ名リストを取得し、Nodeをつる为

@@ -191,10 +191,10 @@ Namespace Drawing.Design
                 ' Preloading the current setting lets it be preselected below and kept when
                 ' nothing new is chosen.
                 _SelectedValue = pItem.LinkControlDisplayProperty
-                ' Without DisplayDataInfo the tree stays empty and SelectedValue stays at the
+                ' Without a linked control (d) the tree stays empty and SelectedValue stays at the
                 ' current setting.
-                If pItem.DisplayDataInfo IsNot Nothing Then
-                    objType = pItem.DisplayDataInfo.GetType
+                If pItem.d IsNot Nothing Then
+                    objType = pItem.d.GetType
                     pInfos = objType.GetProperties(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
                     Dim rootNode As TreeNode = CreateTreeNode(pInfos, pItem.LinkControlPropertyNames)
                     Me.Nodes.Add(rootNode)

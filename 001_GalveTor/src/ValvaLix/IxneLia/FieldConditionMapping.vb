@@ -5,7 +5,7 @@ Imports System
 Imports System.ComponentModel
 Imports System.ComponentModel.Design
 
-Namespace ValvaLix.IxneLia
+Namespace GsData.IxneLia
 ''' <summary>
 ''' フィールドと条件式とコントロールの正規化を行うクラスのコレクションアイテムクラスです。
 ''' </summary>

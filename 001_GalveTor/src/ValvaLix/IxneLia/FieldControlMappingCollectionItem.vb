@@ -11,12 +11,12 @@ Imports System.ComponentModel.Design
 Imports System.Drawing.Design
 Imports System.Reflection
 
-Imports GalveTor.EvmeLio
+Imports GalveTor.GsAttribute
 Imports GalveTor.ValvaLix
 Imports GalveTor.ValvaLix.IxneLia
 Imports GalveTor.Share.ShareMethods
 
-Namespace ValvaLix.IxneLia
+Namespace GsData.IxneLia
 ''' <summary>
 ''' フィールドのリストとコントロールを含むリストのアイテムクラス属性を表すクラスです。
 ''' </summary>

@@ -6,9 +6,9 @@ Imports System.ComponentModel
 
 Imports GalveTor.ValvaLix.IxneLia
 
-Imports GalveTor.EvmeLio
+Imports GalveTor.GsAttribute
 Imports GalveTor.ValvaLix
-Namespace ValvaLix.IxneLia
+Namespace GsData.IxneLia
 ''' <summary>
 ''' フィールドのリストと値のリストのアイテムクラス属性を表すクラスです。
 ''' </summary>

@@ -115,6 +115,42 @@ Partial Public Class MessageBoxError
 
 #Region "初期化とオーバーロード"
     ''' <summary>
+    ''' コンストラクタ（通常Exception）
+    ''' </summary>
+    Public Sub New(ByVal pExc As Exception, ByVal pCaption As String, ByVal pMessage As String, ByVal pDialogType As EnumDialogType _
+                   , ByVal pExitType As EnumExitType)
+        Me.New(pExc, Nothing, EnumSupplementType.IsException, pCaption, pMessage, pDialogType, pExitType)
+    End Sub
+
+    ''' <summary>
+    ''' コンストラクタ（UnhandledException）
+    ''' </summary>
+    Public Sub New(ByVal pUnhandledExc As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs, ByVal pCaption As String, ByVal pMessage As String, ByVal pDialogType As EnumDialogType _
+                   , ByVal pExitType As EnumExitType)
+        Me.New(pUnhandledExc.Exception, pUnhandledExc, EnumSupplementType.IsUnhandledExceptionEventArgs, pCaption, pMessage, pDialogType, pExitType)
+    End Sub
+
+    Private Sub New(ByVal pExc As Exception, ByVal pUnhandledExc As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs _
+                    , ByVal pSupplementType As EnumSupplementType, ByVal pCaption As String, ByVal pMessage As String _
+                    , ByVal pDialogType As EnumDialogType, ByVal pExitType As EnumExitType)
+        Me.InitializeComponent()
+        Me.ExceptionData = pExc
+        Me.UnhandledExceptionData = pUnhandledExc
+        Me.SupplementType = pSupplementType
+        Me.MyCaption = pCaption
+        Me.MyMessage = pMessage
+        Me.DialogType = pDialogType
+        Me.ExitType = pExitType
+        Me._IsExceptionDataExist = pExc IsNot Nothing
+        '詳細表示用は全体、基本サイズは詳細テキストボックスより上
+        Me.SizeDetailsOpen = Me.Size
+        Me.SizeDefault = New Size(Me.Width, Me.Height - (Me.ClientSize.Height - Me.DetailsTextBox.Top))
+        AddHandler Me.KeyDown, AddressOf MessageBoxError_KeyDown
+        Me.InitializeSettings()
+        Me.DebugSettings()
+    End Sub
+
+    ''' <summary>
     ''' 初期設定
     ''' </summary>
     ''' <remarks>

@@ -55,7 +55,7 @@ Namespace Win.Forms.GSMultiRow
         <System.ComponentModel.Description("項目の用途を表す名称を取得/設定します。"), _
          System.ComponentModel.Category("MyPropertyHelp"), _
          System.ComponentModel.DefaultValue("")> _
-        Public Property ItemName() As String Implements IHelpMessageCell.ItemName
+        Public Property CellName() As String Implements IHelpMessageCell.ItemName
             Get
                 Return Me._CellName
             End Get
@@ -150,7 +150,7 @@ Namespace Win.Forms.GSMultiRow
             cloneCell = DirectCast(MyBase.Clone, CheckBoxCellEx)
 
             cloneCell.ExplaintText = Me.ExplaintText
-            cloneCell.ItemName = Me.ItemName
+            cloneCell.CellName = Me.CellName
             cloneCell.OverWriteLimitMessage = Me.OverWriteLimitMessage
             ' Copies the reference, so both cells share one target. Assigning through the setter
             ' runs the Row-section check again.

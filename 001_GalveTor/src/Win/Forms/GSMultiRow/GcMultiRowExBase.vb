@@ -303,7 +303,7 @@ Namespace Win.Forms.GSMultiRow
         <Description("項目の用途を表す名称を取得/設定します。"),
             Category("MyPropertyHelp"),
             DefaultValue("")>
-        Public Property ItemName As String Implements GsHelp.IHelpMessage.ItemName
+        Public Property ControlName As String Implements GsHelp.IHelpMessage.ItemName
             Get
                 Return Me._ControlName
             End Get
@@ -1164,7 +1164,7 @@ Namespace Win.Forms.GSMultiRow
                 Dim tNumberCell As Cell = Me.CurrentCell
 
                 If TypeOf (Me.CurrentCell) Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx AndAlso
-                   CType(tNumberCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx).PCheckOrNone = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check And
+                   CType(tNumberCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx).EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check And
                    (Not DirectCast(tNumberCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx).ReadOnly) Then
                     Dim tInputType As Decimal = Nothing
                     ' A formatted value that does not parse as a decimal skips the range check.
@@ -1183,7 +1183,7 @@ Namespace Win.Forms.GSMultiRow
 
                             tInputCheck.InputScopeCheckForFromToType( _
                                                         tNumberCell, _
-                                                        tNumberText.ItemName, _
+                                                        tNumberText.CellName, _
                                                         tInputType, _
                                                         tNumberText.Scope.MinValue, _
                                                         tNumberText.Scope.MaxValue, _
@@ -1312,7 +1312,7 @@ Namespace Win.Forms.GSMultiRow
 
                             tInputCheck.InputScopeCheckForFromToType( _
                                                         tNumberCell, _
-                                                        tNumberText.ItemName, _
+                                                        tNumberText.CellName, _
                                                         tNumberType, _
                                                         tNumberText.Scope.MinValue, _
                                                         tNumberText.Scope.MaxValue, _
@@ -1416,7 +1416,7 @@ Namespace Win.Forms.GSMultiRow
                                 ' even though the exception leaves the block. The catch below
                                 ' shows the message and reopens the editor.
                                 e.Handled = True
-                                Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.Message2002, {Environment.NewLine, tMSG}, Me.CurrentCell)
+                                Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E02002, {Environment.NewLine, tMSG}, Me.CurrentCell)
                             End If
 
                         Else
@@ -2031,7 +2031,7 @@ Namespace Win.Forms.GSMultiRow
 
                     tD = New CellBeforeAfterTextEventArgs( _
                                                            pEventData.CellName, _
-                                                           pCell.ItemName, _
+                                                           pCell.CellName, _
                                                            Me.EditingControl, _
                                                            pCell.ValueBeforeEditing, _
                                                            tValue, _
@@ -2075,7 +2075,7 @@ Namespace Win.Forms.GSMultiRow
                     If tSerching Then
 
                         Dim tEventData As New GcMultiRowExBaseEventArgs( _
-                                                                        pEventData.CellName, pCell.ItemName, Me.EditingControl, pEventData.RowIndex, pEventData.CellIndex _
+                                                                        pEventData.CellName, pCell.CellName, Me.EditingControl, pEventData.RowIndex, pEventData.CellIndex _
                                                                        )
 
                         RaiseEvent GcSearchCellExSearchIsNotMatch(Me, tEventData)
@@ -2101,7 +2101,7 @@ Namespace Win.Forms.GSMultiRow
 
                     tD = New CellBeforeAfterTextEventArgs( _
                                                            pEventData.CellName, _
-                                                           pCell.ItemName, _
+                                                           pCell.CellName, _
                                                            Me.EditingControl, _
                                                            pCell.ValueBeforeEditing, _
                                                            tValue, _
@@ -2181,7 +2181,7 @@ Namespace Win.Forms.GSMultiRow
 
                 tD = New CellBeforeAfterTextEventArgs( _
                                                        pEventData.CellName, _
-                                                       pCell.ItemName, _
+                                                       pCell.CellName, _
                                                        Me.EditingControl, _
                                                        pCell.ValueBeforeEditing, _
                                                        tValue, _
@@ -2249,7 +2249,7 @@ Namespace Win.Forms.GSMultiRow
 
                         Dim tEventData As New GcMultiRowExBaseEventArgs( _
                                                      pEventData.CellName, _
-                                                     pCell.ItemName, _
+                                                     pCell.CellName, _
                                                      Me.EditingControl, _
                                                      pEventData.RowIndex, _
                                                      pEventData.CellIndex _
@@ -2273,7 +2273,7 @@ Namespace Win.Forms.GSMultiRow
 
                 tD = New CellBeforeAfterTextEventArgs( _
                                                        pEventData.CellName, _
-                                                       pCell.ItemName, _
+                                                       pCell.CellName, _
                                                        Me.EditingControl, _
                                                        pCell.ValueBeforeEditing, _
                                                        tValue, _

@@ -72,7 +72,7 @@ Public Property ExplaintText() As String Implements IHelpMessageCell.ExplaintTex
 		<System.ComponentModel.Description("項目の用途を表す名称を取得/設定します。")> _
 		<System.ComponentModel.Category("MyPropertyHelp")> _
 		<System.ComponentModel.DefaultValue("")> _
-Public Property ItemName() As String Implements IHelpMessageCell.ItemName
+Public Property CellName() As String Implements IHelpMessageCell.ItemName
 			Get
 				Return _CellName
 			End Get
@@ -196,7 +196,7 @@ Public Overloads Property Scope() As ValueScope Implements IHelpMessageCell.Scop
 			' TargetCell is the same Cell reference, not a copy.
 			Dim c As PopupCellEx = CType(MyBase.Clone(), PopupCellEx)
 			c.ExplaintText = Me.ExplaintText
-			c.ItemName = Me.ItemName
+			c.CellName = Me.CellName
 			c.OverWriteLimitMessage = Me.OverWriteLimitMessage
 			c.TargetCell = Me.TargetCell
 			c.PopupValueMember2 = Me.PopupValueMember2

@@ -46,7 +46,7 @@ Public Property ExplaintText() As String Implements IHelpMessageCell.ExplaintTex
 		<System.ComponentModel.Description("項目の用途を表す名称を取得/設定します。")> _
 		<System.ComponentModel.Category("MyPropertyHelp")> _
 		<System.ComponentModel.DefaultValue("")> _
-Public Property ItemName() As String Implements IHelpMessageCell.ItemName
+Public Property CellName() As String Implements IHelpMessageCell.ItemName
 			Get
 				Return _CellName
 			End Get
@@ -131,7 +131,7 @@ Public Overloads Property Scope() As ValueScope Implements IHelpMessageCell.Scop
 			' copied here. TargetCell stays the same Cell reference.
 			c = CType(MyBase.Clone(), RadioGroupCellEx)
 			c.ExplaintText = Me.ExplaintText
-			c.ItemName = Me.ItemName
+			c.CellName = Me.CellName
 			c.OverWriteLimitMessage = Me.OverWriteLimitMessage
 			c.TargetCell = Me.TargetCell
 			'#IInputCheck

@@ -796,15 +796,15 @@ Namespace Win.Forms.GsCheck
             If TypeOf pControl Is GalveTor.Win.Forms.ValroRo.GcTextBoxEx Then
                 With DirectCast(pControl, GalveTor.Win.Forms.ValroRo.GcTextBoxEx)
                     '入力チェック
-                    Me.InputNoneCheckOfType(pControl, .ItemName, .Text, EnumInputNoneType.IsInput)
+                    Me.InputNoneCheckOfType(pControl, .ControlName, .Text, EnumInputNoneType.IsInput)
                 End With
             ElseIf TypeOf pControl Is GalveTor.Win.Forms.ValroRo.GcComboBoxEx Then
                 With DirectCast(pControl, GalveTor.Win.Forms.ValroRo.GcComboBoxEx)
                     Select Case .DropDownStyle
                         Case ComboBoxStyle.Simple
-                            Me.InputNoneCheckOfType(pControl, .ItemName, .SelectedText, EnumInputNoneType.IsSelect)
+                            Me.InputNoneCheckOfType(pControl, .ControlName, .SelectedText, EnumInputNoneType.IsSelect)
                         Case ComboBoxStyle.DropDown
-                            Me.InputNoneCheckOfType(pControl, .ItemName, .SelectedText, EnumInputNoneType.IsSelect)
+                            Me.InputNoneCheckOfType(pControl, .ControlName, .SelectedText, EnumInputNoneType.IsSelect)
                         Case ComboBoxStyle.DropDownList
                             ' For DropDownList combos the SelectedValue is judged. Decimal 0, Long
                             ' or Integer ≤ 0, and empty text all count as not selected. IsNumeric
@@ -813,16 +813,16 @@ Namespace Win.Forms.GsCheck
                             ' and a value beyond the Integer range throws OverflowException.
                             If IsNumeric(.SelectedValue) Then
                                 If TypeOf .SelectedValue Is Decimal Then
-                                    Me.InputNoneCheckOfType(pControl, .ItemName, CDec(.SelectedValue), EnumInputNoneType.IsSelect)
+                                    Me.InputNoneCheckOfType(pControl, .ControlName, CDec(.SelectedValue), EnumInputNoneType.IsSelect)
                                 ElseIf TypeOf .SelectedValue Is Long Then
-                                    Me.InputNoneCheckOfType(pControl, .ItemName, CLng(.SelectedValue), EnumInputNoneType.IsSelect)
+                                    Me.InputNoneCheckOfType(pControl, .ControlName, CLng(.SelectedValue), EnumInputNoneType.IsSelect)
                                 Else
-                                    Me.InputNoneCheckOfType(pControl, .ItemName, CInt(.SelectedValue), EnumInputNoneType.IsSelect)
+                                    Me.InputNoneCheckOfType(pControl, .ControlName, CInt(.SelectedValue), EnumInputNoneType.IsSelect)
                                 End If
                             Else
                                 ' Convert.ToString turns Nothing and DBNull into an empty string,
                                 ' so both count as not selected.
-                                Me.InputNoneCheckOfType(pControl, .ItemName, Convert.ToString(.SelectedValue), EnumInputNoneType.IsSelect)
+                                Me.InputNoneCheckOfType(pControl, .ControlName, Convert.ToString(.SelectedValue), EnumInputNoneType.IsSelect)
                             End If
                     End Select
                 End With
@@ -830,20 +830,20 @@ Namespace Win.Forms.GsCheck
                 With DirectCast(pControl, GalveTor.Win.Forms.ValroRo.GcNumberEx)
                     ' A number editor holding exactly 0 counts as missing, so a required numeric
                     ' field cannot hold 0. Negative values pass.
-                    Me.InputNoneCheckOfType(pControl, .ItemName, GalveTor.Share.ConvertSn.ToDecimalEx(.Value), EnumInputNoneType.IsInput)
+                    Me.InputNoneCheckOfType(pControl, .ControlName, GalveTor.Share.ConvertSn.ToDecimalEx(.Value), EnumInputNoneType.IsInput)
                 End With
             ElseIf TypeOf pControl Is GalveTor.Win.Forms.ValroRo.GcDateEx Then
                 With DirectCast(pControl, GalveTor.Win.Forms.ValroRo.GcDateEx)
-                    Me.InputNoneCheckOfType(pControl, .ItemName, .Value, EnumInputNoneType.IsInput)
+                    Me.InputNoneCheckOfType(pControl, .ControlName, .Value, EnumInputNoneType.IsInput)
                 End With
             ElseIf TypeOf pControl Is GalveTor.Win.Forms.ValroRo.GcDateTimeEx Then
                 With DirectCast(pControl, GalveTor.Win.Forms.ValroRo.GcDateTimeEx)
-                    Me.InputNoneCheckOfType(pControl, .ItemName, .Value, EnumInputNoneType.IsInput)
+                    Me.InputNoneCheckOfType(pControl, .ControlName, .Value, EnumInputNoneType.IsInput)
                 End With
             ElseIf TypeOf pControl Is GalveTor.Win.Forms.ValroRo.GcSearchEx Then
                 With DirectCast(pControl, GalveTor.Win.Forms.ValroRo.GcSearchEx)
                     '入力チェック
-                    Me.InputNoneCheckOfType(pControl, .ItemName, .Text, EnumInputNoneType.IsInput)
+                    Me.InputNoneCheckOfType(pControl, .ControlName, .Text, EnumInputNoneType.IsInput)
                 End With
             End If
 
@@ -867,32 +867,32 @@ Namespace Win.Forms.GsCheck
             If TypeOf pCell Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcTextBoxCellEx Then
                 With DirectCast(pCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcTextBoxCellEx)
                     '入力チェック
-                    Me.InputNoneCheckOfType(pCell, .ItemName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), EnumInputNoneType.IsInput)
+                    Me.InputNoneCheckOfType(pCell, .CellName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), EnumInputNoneType.IsInput)
                 End With
             ElseIf TypeOf pCell Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcComboBoxCellEx Then
                 With DirectCast(pCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcComboBoxCellEx)
                     Select Case .DropDownStyle
                         Case GrapeCity.Win.MultiRow.MultiRowComboBoxStyle.DropDown
-                            Me.InputNoneCheckOfType(pCell, .ItemName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), EnumInputNoneType.IsSelect)
+                            Me.InputNoneCheckOfType(pCell, .CellName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), EnumInputNoneType.IsSelect)
                         Case GrapeCity.Win.MultiRow.MultiRowComboBoxStyle.DropDownList
-                            Me.InputNoneCheckOfType(pCell, .ItemName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), EnumInputNoneType.IsSelect)
+                            Me.InputNoneCheckOfType(pCell, .CellName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), EnumInputNoneType.IsSelect)
                     End Select
                 End With
             ElseIf TypeOf pCell Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx Then
                 With DirectCast(pCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx)
-                    Me.InputNoneCheckOfType(pCell, .ItemName, GalveTor.Share.ConvertSn.ToDecimalEx(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), EnumInputNoneType.IsInput)
+                    Me.InputNoneCheckOfType(pCell, .CellName, GalveTor.Share.ConvertSn.ToDecimalEx(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), EnumInputNoneType.IsInput)
                 End With
             ElseIf TypeOf pCell Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcDateTimeCellEx Then
                 With DirectCast(pCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcDateTimeCellEx)
                     ' DirectCast to Date? accepts only Nothing or a boxed Date. Any other Value
                     ' type throws InvalidCastException, which the CheckData callers show as an
                     ' error.
-                    Me.InputNoneCheckOfType(pCell, .ItemName, DirectCast(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value, Date?), EnumInputNoneType.IsInput)
+                    Me.InputNoneCheckOfType(pCell, .CellName, DirectCast(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value, Date?), EnumInputNoneType.IsInput)
                 End With
             ElseIf TypeOf pCell Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcSearchCellEx Then
                 With DirectCast(pCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcSearchCellEx)
                     '入力チェック
-                    Me.InputNoneCheckOfType(pCell, .ItemName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), EnumInputNoneType.IsInput)
+                    Me.InputNoneCheckOfType(pCell, .CellName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), EnumInputNoneType.IsInput)
                 End With
             End If
 
@@ -974,11 +974,11 @@ Namespace Win.Forms.GsCheck
             ' exception.
             Select Case pInputNoneType
                 Case EnumInputNoneType.IsInput
-                    Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E1001, New String() {pName}, pSender)
+                    Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E01001, New String() {pName}, pSender)
                 Case EnumInputNoneType.IsSelect
-                    Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E1004, New String() {pName}, pSender)
+                    Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E01004, New String() {pName}, pSender)
                 Case Else
-                    Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E1001, New String() {pName}, pSender)
+                    Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E01001, New String() {pName}, pSender)
             End Select
 
         End Sub
@@ -1017,14 +1017,14 @@ Namespace Win.Forms.GsCheck
             ' Simple and DropDownList combos get no length check; only DropDown combos do.
             If TypeOf pControl Is GalveTor.Win.Forms.ValroRo.GcTextBoxEx Then
                 With DirectCast(pControl, GalveTor.Win.Forms.ValroRo.GcTextBoxEx)
-                    Me.InputScopeCheckForCharType(pControl, .ItemName, .Text, .MaxLength, .MaxLengthUnit)
+                    Me.InputScopeCheckForCharType(pControl, .ControlName, .Text, .MaxLength, .MaxLengthUnit)
                 End With
             ElseIf TypeOf pControl Is GalveTor.Win.Forms.ValroRo.GcComboBoxEx Then
                 With DirectCast(pControl, GalveTor.Win.Forms.ValroRo.GcComboBoxEx)
                     Select Case .DropDownStyle
                         Case ComboBoxStyle.Simple
                         Case ComboBoxStyle.DropDown
-                            Me.InputScopeCheckForCharType(pControl, .ItemName, .Text, .MaxLength, .MaxLengthUnit)
+                            Me.InputScopeCheckForCharType(pControl, .ControlName, .Text, .MaxLength, .MaxLengthUnit)
                         Case ComboBoxStyle.DropDownList
                     End Select
                 End With
@@ -1036,19 +1036,19 @@ Namespace Win.Forms.GsCheck
                     ' Bounds are shown with the larger of MinDigits and MaxDigits as the number of
                     ' decimals.
                     maxDigit = System.Math.Max(.Fields.DecimalPart.MinDigits, .Fields.DecimalPart.MaxDigits)
-                    Me.InputScopeCheckForFromToType(pControl, .ItemName, GalveTor.Share.ConvertSn.ToDecimalEx(.Value), DecMinScopeValue, DecMaxScopeValue, maxDigit)
+                    Me.InputScopeCheckForFromToType(pControl, .ControlName, GalveTor.Share.ConvertSn.ToDecimalEx(.Value), DecMinScopeValue, DecMaxScopeValue, maxDigit)
                 End With
             ElseIf TypeOf pControl Is GalveTor.Win.Forms.ValroRo.GcDateEx Then
                 With DirectCast(pControl, GalveTor.Win.Forms.ValroRo.GcDateEx)
-                    Me.InputScopeCheckForFromToType(pControl, .ItemName, .Value, .MinDate, .MaxDate, String.Empty)
+                    Me.InputScopeCheckForFromToType(pControl, .ControlName, .Value, .MinDate, .MaxDate, String.Empty)
                 End With
             ElseIf TypeOf pControl Is GalveTor.Win.Forms.ValroRo.GcDateTimeEx Then
                 With DirectCast(pControl, GalveTor.Win.Forms.ValroRo.GcDateTimeEx)
-                    Me.InputScopeCheckForFromToType(pControl, .ItemName, .Value, .MinDate, .MaxDate, String.Empty)
+                    Me.InputScopeCheckForFromToType(pControl, .ControlName, .Value, .MinDate, .MaxDate, String.Empty)
                 End With
             ElseIf TypeOf pControl Is GalveTor.Win.Forms.ValroRo.GcSearchEx Then
                 With DirectCast(pControl, GalveTor.Win.Forms.ValroRo.GcSearchEx)
-                    Me.InputScopeCheckForCharType(pControl, .ItemName, .Text, .MaxLength, .MaxLengthUnit)
+                    Me.InputScopeCheckForCharType(pControl, .ControlName, .Text, .MaxLength, .MaxLengthUnit)
                 End With
             End If
 
@@ -1074,13 +1074,13 @@ Namespace Win.Forms.GsCheck
 
             If TypeOf pCell Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcTextBoxCellEx Then
                 With DirectCast(pCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcTextBoxCellEx)
-                    Me.InputScopeCheckForCharType(pCell, .ItemName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), .MaxLength, .MaxLengthUnit)
+                    Me.InputScopeCheckForCharType(pCell, .CellName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), .MaxLength, .MaxLengthUnit)
                 End With
             ElseIf TypeOf pCell Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcComboBoxCellEx Then
                 With DirectCast(pCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcComboBoxCellEx)
                     Select Case .DropDownStyle
                         Case GrapeCity.Win.MultiRow.MultiRowComboBoxStyle.DropDown
-                            Me.InputScopeCheckForCharType(pCell, .ItemName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), .MaxLength, .MaxLengthUnit)
+                            Me.InputScopeCheckForCharType(pCell, .CellName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), .MaxLength, .MaxLengthUnit)
                         Case GrapeCity.Win.MultiRow.MultiRowComboBoxStyle.DropDownList
                     End Select
                 End With
@@ -1090,15 +1090,15 @@ Namespace Win.Forms.GsCheck
                     DecMinScopeValue = .Scope.MinValue
                     DecMaxScopeValue = .Scope.MaxValue
                     maxDigit = System.Math.Max(.Fields.DecimalPart.MinDigits, .Fields.DecimalPart.MaxDigits)
-                    Me.InputScopeCheckForFromToType(pCell, .ItemName, GalveTor.Share.ConvertSn.ToDecimalEx(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), DecMinScopeValue, DecMaxScopeValue, maxDigit)
+                    Me.InputScopeCheckForFromToType(pCell, .CellName, GalveTor.Share.ConvertSn.ToDecimalEx(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), DecMinScopeValue, DecMaxScopeValue, maxDigit)
                 End With
             ElseIf TypeOf pCell Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcDateTimeCellEx Then
                 With DirectCast(pCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcDateTimeCellEx)
-                    Me.InputScopeCheckForFromToType(pCell, .ItemName, DirectCast(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value, Date?), .MinDate, .MaxDate, String.Empty)
+                    Me.InputScopeCheckForFromToType(pCell, .CellName, DirectCast(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value, Date?), .MinDate, .MaxDate, String.Empty)
                 End With
             ElseIf TypeOf pCell Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcSearchCellEx Then
                 With DirectCast(pCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcSearchCellEx)
-                    Me.InputScopeCheckForCharType(pCell, .ItemName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), .MaxLength, .MaxLengthUnit)
+                    Me.InputScopeCheckForCharType(pCell, .CellName, Convert.ToString(DirectCast(pCell, GrapeCity.Win.MultiRow.Cell).Value), .MaxLength, .MaxLengthUnit)
                 End With
             End If
 
@@ -1137,7 +1137,7 @@ Namespace Win.Forms.GsCheck
 
                 ' A length equal to the limit passes, and one more fails.
                 If pMaxLen < pTxtLen Then
-                    Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E2002, New String() {Environment.NewLine, StrMaxLen}, pSender)
+                    Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E02002, New String() {Environment.NewLine, StrMaxLen}, pSender)
                 End If
             End If
 
@@ -1167,7 +1167,7 @@ Namespace Win.Forms.GsCheck
                 StrMsg = String.Format("【入力範囲：{0} ～ {1}】", StrMinValue, StrMaxValue)
 
                 '範囲外エラー発生
-                Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E2002, New String() {Environment.NewLine, StrMsg}, pSender)
+                Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E02002, New String() {Environment.NewLine, StrMsg}, pSender)
             End If
 
         End Sub
@@ -1199,7 +1199,7 @@ Namespace Win.Forms.GsCheck
                 If (mMinValue > pValue OrElse mMaxValue < pValue) = True Then
                     ' Bounds are formatted with the default date text of the current culture.
                     StrMsg = String.Format("【入力範囲：{0} ～ {1}】", mMinValue, mMaxValue)
-                    Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E2002, New String() {Environment.NewLine, StrMsg}, pSender)
+                    Throw New GalveTor.CustomException.InputErrorException(GalveTor.GsData.MessageEnum.EnumMessage.E02002, New String() {Environment.NewLine, StrMsg}, pSender)
                 End If
             End If
 

@@ -117,7 +117,7 @@ Public Class ButtonExBase
     <Category("MyPropertyHelp") _
     , Description("項目の用途を表す名称を取得/設定します。") _
     , DefaultValue("")> _
-    Public Property ItemName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageControl.ItemName
+    Public Property ControlName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageControl.ItemName
         Get
             Return _ControlName
         End Get
@@ -147,11 +147,11 @@ Public Class ButtonExBase
     ''' </summary>
     <Browsable(False) _
     , EditorBrowsable(ComponentModel.EditorBrowsableState.Never)> _
-    Public Property Scope() As GsHelp.ValueScope Implements GsHelp.IHelpMessageControl.Scope
+    Public Property Scope() As ValueScope Implements GsHelp.IHelpMessageControl.Scope
         Get 'ここには何も記述しないこと
             Return Nothing
         End Get
-        Set(value As GsHelp.ValueScope)
+        Set(value As ValueScope)
             'ここには何も記述しないこと
             'AutoCreateは外部からの命令に依らずに規制下限情報を取得する必要がある為 @Scopeは使用しない
         End Set

@@ -52,7 +52,7 @@ Public Class FunctionKeyProcessConverter
             Dim obj As String = value.ToString
             ' At most two parts, so only the first comma splits key from flag. The text needs a
             ' comma, a FunctionKeysEnum name matched without case, and Boolean text such as True.
-            Dim sa() As String = obj.Split(",", 2)
+            Dim sa() As String = obj.Split(New Char() {","c}, 2)
             Dim inst As New FunctionKeyProcess
             Dim tp As Type = GetType(FunctionKeyProcess.FunctionKeysEnum)
             inst.AutoClickFunctionKeyType = CType([Enum].Parse(tp, sa(0), True), FunctionKeyProcess.FunctionKeysEnum)

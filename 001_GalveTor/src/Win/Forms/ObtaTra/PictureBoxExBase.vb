@@ -192,7 +192,7 @@ Namespace Win.Forms.ObtaTra
         <Description("項目の用途を表す名称を取得/設定します。")> _
         <Category("MyPropertyHelp")> _
         <DefaultValue("")> _
-        Public Property ItemName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageControl.ItemName
+        Public Property ControlName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageControl.ItemName
             Get
                 Return _ControlName
             End Get

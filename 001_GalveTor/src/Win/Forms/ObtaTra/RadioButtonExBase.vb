@@ -45,7 +45,7 @@ Namespace Win.Forms.ObtaTra
         <System.ComponentModel.DefaultValue("")> _
         <System.ComponentModel.Category("MyPropertyHelp")> _
         <Description("項目の用途を表す名称を取得/設定します。")> _
-        Public Property ItemName() As String Implements IHelpMessageControl.ItemName
+        Public Property ControlName() As String Implements IHelpMessageControl.ItemName
             Get
                 Return _ControlName
             End Get

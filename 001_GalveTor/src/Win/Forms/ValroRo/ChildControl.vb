@@ -59,7 +59,7 @@ Namespace Win.Forms.ValroRo
       Get
         Dim retLists As List(Of String) = Nothing
         ' c must be set before this is read; an empty result is returned as Nothing.
-        retLists = Me.c.GetDesignationTypeProperty(ChildControlDisplayPropertyTypes, PROPERTYNAME_BINDING_FLAGS)
+        retLists = ShareMethods.GetDesignationTypeProperty(Me.c, ChildControlDisplayPropertyTypes, PROPERTYNAME_BINDING_FLAGS)
         If retLists.Count = 0 Then
           Return Nothing
         Else

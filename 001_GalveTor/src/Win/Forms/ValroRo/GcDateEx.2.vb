@@ -91,7 +91,7 @@ Public Class GcDateEx
     <System.ComponentModel.DefaultValue(""), _
     System.ComponentModel.Description("項目の用途を表す名称を取得/設定します。"), _
     System.ComponentModel.Category("MyPropertyHelp")> _
-    Public Property ItemName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageControl.ItemName
+    Public Property ControlName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageControl.ItemName
         Get
             Return Me._ControlName
         End Get

@@ -37,7 +37,7 @@ Namespace Win.Forms.ValroRo
         <Description("項目の用途を表す名称を取得/設定します。"),
          Category("MyPropertyHelp"),
          DefaultValue("")>
-        Public Property ItemName As String Implements GsHelp.IHelpMessageControl.ItemName
+        Public Property ControlName As String Implements GsHelp.IHelpMessageControl.ItemName
             Get
                 Return _ControlName
             End Get

@@ -11,7 +11,7 @@ Namespace Win.Forms.ValroRo
 
     ''' <summary>
     ''' Number box that adds help text, a Scope range check on Validating, and common styles applied
-    ''' when PCommonNumberCtrlStyle is set.
+    ''' when EnumCommonStyleSetting is set.
     ''' </summary>
     <LicenseProvider(GetType(LicenseProvider))>
     Public Class GcNumberEx
@@ -44,7 +44,7 @@ Namespace Win.Forms.ValroRo
         <Description("項目の用途を表す名称を取得/設定します。"),
          Category("MyPropertyHelp"),
          DefaultValue("")>
-        Public Property ItemName As String Implements GsHelp.IHelpMessageControl.ItemName
+        Public Property ControlName As String Implements GsHelp.IHelpMessageControl.ItemName
             Get
                 Return _ControlName
             End Get
@@ -111,7 +111,7 @@ Namespace Win.Forms.ValroRo
         <Description("Checkを選択している時、OnValidatingイベントでMinValue～MaxValueをオーバーしている値の場合にメッセージを表示して警告します。ReadOnlyとValueが『0』の時はチェックしていません。(フォーカスが離れられない状態になるため)範囲のチェックはScopeのMinValueとMaxValueを利用しています。少数点以下桁数の設定(Max桁数が適用される)によってメッセージの少数点以下の桁数が変わるので注意して下さい。"),
         Category("CommonCheck"),
         DefaultValue(enumCheckORNone.NoCheck)>
-        Public Property PCheckOrNone As enumCheckORNone Implements ICheckOrNoneCheck.PCheckOrNone
+        Public Property EnumCheckInputDuringMinToMaxOnValidating As enumCheckORNone Implements ICheckOrNoneCheck.PCheckOrNone
             Get
                 Return _EnumCheckInputDuringMinToMaxOnValidating
             End Get
@@ -128,7 +128,7 @@ Namespace Win.Forms.ValroRo
         <Description("技術計算に共通で使用する入力スタイルを共通で設定します。デザイナからの変更にしか対応していません。プログラムから動的に変更すると既存で制御している部分に影響がでる可能性がありますので、デザイナからのみ変更して下さい。『InputCommonStyle、ReadOnlycommonStyle』に変更する際、サイドボタンを追加・設定していると削除されますので注意して下さい。NoneStyle以外では、その他のプロパティ(Font、Style関係、IME等)を変更していますので、固定で設定されているプロパティをデザイナから変更しても設定が反映されない点に注意して下さい。変更スタイルを確認したい場合には、NoneStyle → InputCommonStyle又NoneStyle → ReadOnlycommonStyleは、スタイルを縛られたくない場合、特別な制御が必要な場合には『NoneStyle』を選択して手動でスタイル設定等を行って下さい。"),
          Category("CommonStyleChange"),
          DefaultValue(enumNumberCtrlStyle.NoneStyle)>
-        Public Property PCommonNumberCtrlStyle() As enumNumberCtrlStyle Implements ICommonNumberCellStyle.PCommonNumberCtrlStyle
+        Public Property EnumCommonStyleSetting() As enumNumberCtrlStyle Implements ICommonNumberCellStyle.PCommonNumberCtrlStyle
             Get
                 Return _EnumCommonStyleSetting
             End Get
@@ -247,7 +247,7 @@ Namespace Win.Forms.ValroRo
                 '****************************************
                 'エラーチェック(設定スコープ範囲)
                 '****************************************
-                If PCheckOrNone = enumCheckORNone.Check And Not Me.ReadOnly Then '読取専用の時は以下スルー
+                If EnumCheckInputDuringMinToMaxOnValidating = enumCheckORNone.Check And Not Me.ReadOnly Then '読取専用の時は以下スルー
                     If Not Me.ReadOnly Then
                         Dim iCommonInputCheck As New GsCheck.CommonInputCheck
 
@@ -269,7 +269,7 @@ Namespace Win.Forms.ValroRo
 
                         ' Any exception from the check is handled below: the message is shown,
                         ' Validating is cancelled, and focus comes back with the text selected.
-                        iCommonInputCheck.InputScopeCheckForFromToType(Me, Me.ItemName, iNumValue_Dec, Me.Scope.MinValue, Me.Scope.MaxValue, iDecimalLen)
+                        iCommonInputCheck.InputScopeCheckForFromToType(Me, Me.ControlName, iNumValue_Dec, Me.Scope.MinValue, Me.Scope.MaxValue, iDecimalLen)
 
                     End If
 

@@ -144,7 +144,7 @@ Public Class GcSearch2Ex
                     ' IsNonMatchFocusChange.
                     If FocusChange Then
                         ' イベント引数
-                        Dim idsa As New SearchEventArgs(Me.Name, MyBase.ItemName)
+                        Dim idsa As New SearchEventArgs(Me.Name, MyBase.ControlName)
                         ' イベント発生
                         RaiseEvent SearchIsNotMatch(Me, idsa)
                     End If

@@ -126,7 +126,7 @@ Public Class GcSearchEx
                 ' Enter 時と Validating(又は ValueChanged) 時とで値が異なっている かつ フォーカス変更がキャンセルされた場合
                 If blnIsSearch AndAlso e.Cancel Then
                     ' SearchEventArgs イベント引数
-                    Dim idsa As New SearchEventArgs(Me.Name, MyBase.ItemName)
+                    Dim idsa As New SearchEventArgs(Me.Name, MyBase.ControlName)
                     ' イベント発生
                     RaiseEvent SearchIsNotMatch(Me, idsa)
                 End If

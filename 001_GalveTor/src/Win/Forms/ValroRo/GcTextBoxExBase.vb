@@ -196,7 +196,7 @@ Namespace Win.Forms.ValroRo
         <Category("MyPropertyHelp")>
         <DefaultValue("")>
         <Description("項目の用途を表す名称を取得/設定します。")>
-        Public Property ItemName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageControl.ItemName
+        Public Property ControlName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageControl.ItemName
             Get
                 Return Me._ControlName
             End Get

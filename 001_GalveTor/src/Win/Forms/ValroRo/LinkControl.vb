@@ -58,7 +58,7 @@ Namespace Win.Forms.ValroRo
       Get
         Dim retLists As List(Of String) = Nothing
         ' d must be set before this is read; an empty result is returned as Nothing.
-        retLists = Me.d.GetDesignationTypeProperty(LinkControlDisplayPropertyTypes, PROPERTYNAME_BINDING_FLAGS)
+        retLists = ShareMethods.GetDesignationTypeProperty(Me.d, LinkControlDisplayPropertyTypes, PROPERTYNAME_BINDING_FLAGS)
         If retLists.Count = 0 Then
           Return Nothing
         Else

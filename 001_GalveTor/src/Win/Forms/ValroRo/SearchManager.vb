@@ -59,7 +59,7 @@ Namespace Win.Forms.ValroRo
         Dim retLists As List(Of String) = Nothing
         ' Lists the child's public instance properties typed String or Object; ChildControl must
         ' be set first. An empty list is returned as Nothing.
-        retLists = Me.ChildControl.GetDesignationTypeProperty(ChildControlDisplayPropertyTypes, PROPERTYNAME_BINDING_FLAGS)
+        retLists = ShareMethods.GetDesignationTypeProperty(Me.ChildControl, ChildControlDisplayPropertyTypes, PROPERTYNAME_BINDING_FLAGS)
         If retLists.Count = 0 Then
           Return Nothing
         Else

@@ -404,7 +404,7 @@ Public Class SearchManager2
 
         For Each __LinkControl In pLinkControls
             ' Matches by reference, not by name.
-            If __LinkControl.Control Is pControl Then
+            If __LinkControl.d Is pControl Then
                 RetValue = True
                 Exit For
             End If
@@ -417,7 +417,7 @@ Public Class SearchManager2
         Dim RetValue As Boolean = False
 
         For Each __ChildControl In pChildControls
-            If __ChildControl.ChildControl Is pControl Then
+            If __ChildControl.c Is pControl Then
                 RetValue = True
                 Exit For
             End If

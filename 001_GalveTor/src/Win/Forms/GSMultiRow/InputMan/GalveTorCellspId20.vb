@@ -22,13 +22,13 @@ Namespace Win.Forms.GSMultiRow.InputMan
         <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
         <TypeConverter(GetType(SearchManagerConverter))> _
         <Description("検索連動させる子セル及びそのソースの設定を行います。")> _
-        Public ReadOnly Property ChildValueSearch() As Forms.GSMultiRow.SearchManager
+        Public ReadOnly Property ChildValueSearch() As SearchManager
             Get
                 ' The SearchManager is created on first read, so this getter never returns
                 ' Nothing. Content serialization makes the designer write the members of this one
                 ' instance rather than assign a new one, which lets the property stay read-only.
                 If _ChildValueSearch Is Nothing Then
-                    _ChildValueSearch = New Forms.GSMultiRow.SearchManager
+                    _ChildValueSearch = New SearchManager
                 End If
                 Return _ChildValueSearch
             End Get
@@ -103,7 +103,7 @@ Namespace Win.Forms.GSMultiRow.InputMan
         <Category("MyPropertyHelp")> _
         <Description("項目の用途を表す名称を取得/設定します。")> _
         <DefaultValue("")> _
-        Public Property ItemName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageCell.ItemName
+        Public Property CellName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageCell.ItemName
             Get
                 Return _CellName
             End Get
@@ -197,7 +197,7 @@ Namespace Win.Forms.GSMultiRow.InputMan
             Dim cln As GcSearchCellEx = Nothing
             cln = MyBase.Clone()
             cln.ExplaintText = Me.ExplaintText
-            cln.ItemName = Me.ItemName
+            cln.CellName = Me.CellName
             cln.OverWriteLimitMessage = Me.OverWriteLimitMessage
             cln.TargetCell = Me.TargetCell
             ' Reading ChildValueSearch creates a SearchManager on the original if it has none. The
@@ -308,7 +308,7 @@ Namespace Win.Forms.GSMultiRow.InputMan
         <Category("MyPropertyHelp")> _
         <Description("項目の用途を表す名称を取得/設定します。")> _
         <DefaultValue("")> _
-        Public Property ItemName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageCell.ItemName
+        Public Property CellName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageCell.ItemName
             Get
                 Return _CellName
             End Get
@@ -395,7 +395,7 @@ Namespace Win.Forms.GSMultiRow.InputMan
             Dim cln As GcDateTimeCellEx = Nothing
             cln = MyBase.Clone()
             cln.ExplaintText = Me.ExplaintText
-            cln.ItemName = Me.ItemName
+            cln.CellName = Me.CellName
             cln.OverWriteLimitMessage = Me.OverWriteLimitMessage
             cln.TargetCell = Me.TargetCell
             cln.InputCheckProcess = Me.InputCheckProcess
@@ -468,7 +468,7 @@ Namespace Win.Forms.GSMultiRow.InputMan
         <Category("MyPropertyHelp")> _
         <Description("セルの用途を表す名称を取得/設定します。")> _
         <DefaultValue("")> _
-        Public Property ItemName() As String Implements GsHelp.IHelpMessageCell.ItemName
+        Public Property CellName() As String Implements GsHelp.IHelpMessageCell.ItemName
             Get
                 Return _CellName
             End Get
@@ -553,7 +553,7 @@ Namespace Win.Forms.GSMultiRow.InputMan
                      "ReadOnlyとValueが『0』の時はチェックしていません。(フォーカスが離れられない状態になるため)" & _
                      "範囲のチェックはScopeのMinValueとMaxValueを利用しています。" & _
                      "少数点以下桁数の設定(Max桁数が適用される)によってメッセージの少数点以下の桁数が変わるので注意して下さい。")> _
-        Public Overloads Property PCheckOrNone() As enumCheckORNone Implements ICheckOrNoneCheck.PCheckOrNone
+        Public Overloads Property EnumCheckInputDuringMinToMaxOnValidating() As enumCheckORNone Implements ICheckOrNoneCheck.PCheckOrNone
             Get
                 Return _EnumCheckInputDuringMinToMaxOnValidating
             End Get
@@ -586,7 +586,7 @@ Namespace Win.Forms.GSMultiRow.InputMan
          "デザイナからのみ変更して下さい。『InputCommonStyle、ReadOnlycommonStyle』に変更する際、サイドボタンを追加・設定していると削除されますので注意して下さい。" & _
          "NoneStyle以外では、その他のプロパティ(Font、Style関係、IME等)を変更していますので、既に変更されているプロパティをデザイナから変更しても設定が反映されない点に注意して下さい。" & _
          "スタイルを縛られたくない場合、特別な制御が必要な場合には『NoneStyle』を選択して手動でスタイル設定等を行って下さい。")> _
-        Public Property PCommonNumberCtrlStyle() As enumNumberCtrlStyle Implements ICommonNumberCellStyle.PCommonNumberCtrlStyle
+        Public Property EnumCommonStyleSetting() As enumNumberCtrlStyle Implements ICommonNumberCellStyle.PCommonNumberCtrlStyle
             Get
                 Return _EnumCommonStyleSetting
             End Get
@@ -683,7 +683,7 @@ Namespace Win.Forms.GSMultiRow.InputMan
             Dim cln As GcNumberCellEx = Nothing
             cln = MyBase.Clone()
             cln.ExplaintText = Me.ExplaintText
-            cln.ItemName = Me.ItemName
+            cln.CellName = Me.CellName
             cln.OverWriteLimitMessage = Me.OverWriteLimitMessage
             ' Reading Me.Scope creates a ValueScope on the original if it had none. Both cells
             ' then hold the same instance, so changing the range on one changes it on the other,
@@ -691,14 +691,14 @@ Namespace Win.Forms.GSMultiRow.InputMan
             cln.Scope = Me.Scope
             cln.TargetCell = Me.TargetCell
             cln.InputCheckProcess = Me.InputCheckProcess
-            cln.PCheckOrNone = Me.PCheckOrNone
+            cln.EnumCheckInputDuringMinToMaxOnValidating = Me.EnumCheckInputDuringMinToMaxOnValidating
             cln.EnumCheckPasteValueOverDecimalParts = Me.EnumCheckPasteValueOverDecimalParts
             cln.EnumCheckInputDuringMinToMaxOnDataError = Me.EnumCheckInputDuringMinToMaxOnDataError
             ' Assigning the style runs its setter again. For InputCommonStyle or
             ' ReadOnlycommonStyle, the clone has its side buttons cleared and its font, colours,
             ' ReadOnly and TabStop reset, replacing what MyBase.Clone copied. Keeping this
             ' assignment last means no later line in Clone undoes that.
-            cln.PCommonNumberCtrlStyle = Me.PCommonNumberCtrlStyle
+            cln.EnumCommonStyleSetting = Me.EnumCommonStyleSetting
 
             Return cln
 

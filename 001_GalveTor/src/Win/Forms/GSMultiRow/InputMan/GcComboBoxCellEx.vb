@@ -166,7 +166,7 @@ Namespace Win.Forms.GSMultiRow.InputMan
         <Category("MyPropertyHelp")> _
         <Description("項目の用途を表す名称を取得/設定します。")> _
         <DefaultValue("")> _
-        Public Property ItemName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageCell.ItemName
+        Public Property CellName() As String Implements GalveTor.Win.Forms.GsHelp.IHelpMessageCell.ItemName
             Get
                 Return _CellName
             End Get
@@ -268,7 +268,7 @@ Namespace Win.Forms.GSMultiRow.InputMan
             c = CType(MyBase.Clone, GcComboBoxCellEx)
 
             c.ExplaintText = Me.ExplaintText
-            c.ItemName = Me.ItemName
+            c.CellName = Me.CellName
             c.OverWriteLimitMessage = Me.OverWriteLimitMessage
             c.TargetCell = Me.TargetCell
             c.InputCheckProcess = Me.InputCheckProcess

@@ -100,7 +100,7 @@ Namespace Win.Forms.GSMultiRow.InputMan
         <System.ComponentModel.Category("MyPropertyHelp")> _
         <System.ComponentModel.Description("項目の用途を表す名称を取得/設定します。")> _
         <System.ComponentModel.DefaultValue("")> _
-        Public Property ItemName() As String Implements IHelpMessageCell.ItemName
+        Public Property CellName() As String Implements IHelpMessageCell.ItemName
             Get
                 Return Me._CellName
             End Get
@@ -318,7 +318,7 @@ Namespace Win.Forms.GSMultiRow.InputMan
             cloneCell = DirectCast(MyBase.Clone, GcTextBoxCellEx)
 
             cloneCell.ExplaintText = Me.ExplaintText
-            cloneCell.ItemName = Me.ItemName
+            cloneCell.CellName = Me.CellName
             cloneCell.OverWriteLimitMessage = Me.OverWriteLimitMessage
             ' Copies the reference, so both cells point at the same target cell. Assigning through
             ' the setter runs the Row-section check again.
