@@ -1,4 +1,4 @@
-Imports GalveTor.EvmeLio
+Imports GalveTor.GsAttribute
 Imports GalveTor.Share.ConvertSn
 
 ''' <summary>
