@@ -1,0 +1,89 @@
+' 代替部品（stand-in）: GrapeCity ActiveReports の印刷 (GrapeCity.ActiveReports.Extensibility.Printing.Printer, PrintExtension) の代わり。プロジェクトの呼び出し側から書いたもので、使われる型とメンバーだけを持ちます。
+Imports System.Drawing.Printing
+Imports GrapeCity.ActiveReports.Document
+
+Namespace GrapeCity.ActiveReports.Extensibility.Printing
+
+    ''' <summary>ドキュメントのページを印刷する PrintDocument。用紙はレポートの PageSettings から取ります。</summary>
+    Public Class Printer
+        Inherits PrintDocument
+
+        Private ReadOnly _document As SectionDocument
+        Private _paperSize As PaperSize
+        Private _index, _last As Integer
+
+        Friend Sub New(document As SectionDocument)
+            _document = document
+        End Sub
+
+        Public Property PaperKind As PaperKind
+
+        Public Property PaperSize As PaperSize
+            Get
+                Return _paperSize
+            End Get
+            Set(value As PaperSize)
+                _paperSize = value
+                DefaultPageSettings.PaperSize = value
+            End Set
+        End Property
+
+        ''' <summary>プリンターが使える用紙（プリンターが無ければ空）</summary>
+        Public ReadOnly Property PaperSizes As PrinterSettings.PaperSizeCollection
+            Get
+                If Not PrinterSettings.IsValid Then Return New PrinterSettings.PaperSizeCollection(New PaperSize() {})
+                Return PrinterSettings.PaperSizes
+            End Get
+        End Property
+
+        Public Property PrinterName As String
+            Get
+                Return PrinterSettings.PrinterName
+            End Get
+            Set(value As String)
+                PrinterSettings.PrinterName = value
+            End Set
+        End Property
+
+        Friend Sub SetPaper(settings As SectionReportModel.PageSettings)
+            PaperKind = settings.PaperKind
+            PaperSize = New PaperSize(settings.PaperKind.ToString, CInt(settings.PaperWidth * 100), CInt(settings.PaperHeight * 100)) With {.RawKind = settings.PaperKind}
+            DefaultPageSettings.Landscape = settings.Orientation = Document.Section.PageOrientation.Landscape
+        End Sub
+
+        Protected Overrides Sub OnBeginPrint(e As PrintEventArgs)
+            Dim some = PrinterSettings.PrintRange = PrintRange.SomePages
+            _index = If(some, PrinterSettings.FromPage - 1, 0)
+            _last = If(some, PrinterSettings.ToPage, _document.Pages.Count) - 1
+            MyBase.OnBeginPrint(e)
+        End Sub
+
+        ''' <summary>PrintPage の処理（拡大など）のあとで、そのページを描きます。</summary>
+        Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
+            e.HasMorePages = _index < _last
+            MyBase.OnPrintPage(e)
+            If Not e.Cancel AndAlso _index < _document.Pages.Count Then _document.Pages(_index).Draw(e.Graphics)
+            _index += 1
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace GrapeCity.ActiveReports
+
+    Public Class PrintExtension
+
+        ''' <summary>ドキュメントを印刷します。印刷ダイアログで取り消したときは False。</summary>
+        Public Shared Function Print(doc As SectionDocument, showPrintDialog As Boolean, showPrintProgressDialog As Boolean, usePrintingThread As Boolean) As Boolean
+            If showPrintDialog Then
+                Using dlg As New PrintDialog With {.Document = doc.Printer, .AllowSomePages = True}
+                    If dlg.ShowDialog() <> DialogResult.OK Then Return False
+                End Using
+            End If
+            If Not showPrintProgressDialog Then doc.Printer.PrintController = New StandardPrintController
+            doc.Printer.Print()
+            Return True
+        End Function
+    End Class
+
+End Namespace
