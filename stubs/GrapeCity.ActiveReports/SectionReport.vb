@@ -108,13 +108,14 @@ Namespace GrapeCity.ActiveReports
             sums.ForEach(Sub(t) t.Sum = 0)
             _row = Nothing
             Print(Sections.OfType(Of ReportHeader).FirstOrDefault, x)
-            Dim prev As DataRowView = Nothing
-            For Each row In GetRows()
-                Fields.SetRow(row)
+            Dim rows = GetRows()
+            For i = 0 To rows.Count - 1
+                Dim row = rows(i), prev = If(i = 0, Nothing, rows(i - 1))
+                If row IsNot Nothing Then Fields.SetRow(row)
                 RaiseEvent FetchData(Me, New FetchEventArgs)
-                Dim level = If(prev Is Nothing, 0, heads.FindIndex(Function(h) Not Equals(FieldValue(prev, h.DataField), FieldValue(row, h.DataField))))
+                Dim level = If(i = 0, 0, heads.FindIndex(Function(h) Not Equals(FieldValue(prev, h.DataField), FieldValue(row, h.DataField))))
                 If level >= 0 Then
-                    If prev IsNot Nothing Then CloseGroups(heads, foots, level, x)
+                    If i > 0 Then CloseGroups(heads, foots, level, x)
                     _row = row
                     For Each head In heads.Skip(level)
                         For Each t In sums.Where(Function(s) s.SummaryRunning <> SummaryRunning.All AndAlso s.SummaryGroup = head.Name)
@@ -131,9 +132,8 @@ Namespace GrapeCity.ActiveReports
                     If IsNumeric(v) Then t.Sum += CDec(v)
                 Next
                 Print(Sections.OfType(Of Detail).FirstOrDefault, x)
-                prev = row
             Next
-            If prev IsNot Nothing Then CloseGroups(heads, foots, 0, x)
+            If rows.Count > 0 Then CloseGroups(heads, foots, 0, x)
             Print(Sections.OfType(Of ReportFooter).FirstOrDefault, x)
             If writer.Root Is Me Then writer.Finish()
             RaiseEvent ReportEnd(Me, EventArgs.Empty)
@@ -167,14 +167,15 @@ Namespace GrapeCity.ActiveReports
             Return section.Visible
         End Function
 
-        Private Function GetRows() As IEnumerable(Of DataRowView)
+        ''' <summary>DataSource の行。DataSource が無いときは行の無い 1 回（Detail を 1 度）です。</summary>
+        Private Function GetRows() As List(Of DataRowView)
+            If _dataSource Is Nothing Then Return New List(Of DataRowView) From {Nothing}
             Dim view = If(TryCast(_dataSource, DataView), TryCast(_dataSource, DataTable)?.DefaultView)
-            If view Is Nothing Then Return Enumerable.Empty(Of DataRowView)()
-            Return view.Cast(Of DataRowView).ToList()
+            Return If(view?.Cast(Of DataRowView).ToList(), New List(Of DataRowView))
         End Function
 
         Private Shared Function FieldValue(row As DataRowView, name As String) As Object
-            If String.IsNullOrEmpty(name) OrElse Not row.Row.Table.Columns.Contains(name) Then Return Nothing
+            If row Is Nothing OrElse String.IsNullOrEmpty(name) OrElse Not row.Row.Table.Columns.Contains(name) Then Return Nothing
             Return row(name)
         End Function
 
