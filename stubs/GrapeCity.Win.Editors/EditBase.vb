@@ -79,7 +79,7 @@ Namespace GrapeCity.Win.Editors
 
         Public Overrides Property ForeColor As Color
             Get
-                Return Inner.ForeColor
+                Return MyBase.ForeColor
             End Get
             Set(ByVal value As Color)
                 Inner.ForeColor = value
