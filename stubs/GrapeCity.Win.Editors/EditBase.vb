@@ -101,7 +101,7 @@ Namespace GrapeCity.Win.Editors
             If Inner.Multiline Then
                 Inner.SetBounds(area.X, area.Y, Math.Max(area.Width, 0), area.Height)
             Else
-                Inner.SetBounds(area.X, area.Y + Math.Max((area.Height - Inner.Height) \ 2, 0), Math.Max(area.Width, 0), Inner.Height)
+                Inner.SetBounds(area.X, area.Y + (area.Height - Inner.Height) \ 2, Math.Max(area.Width, 0), Inner.Height)
             End If
         End Sub
 
