@@ -109,12 +109,12 @@ Friend NotInheritable Class MessageData
             Throw New System.InvalidCastException("値は MessageBoxIcon列挙体の要素の一つではありません。")
         End If
 
-        Me._ErrorDialogType = Me.MessageRow.Item("ErrorDialogType")
+        Me._ErrorDialogType = CType(Me.MessageRow.Item("ErrorDialogType"), MessageBoxError.EnumDialogType)
         If [Enum].IsDefined(GetType(Win.Forms.MessageBoxError.EnumDialogType), Me.ErrorDialogType) = False Then
             Throw New System.InvalidCastException("値は EnumDialogType列挙体の要素の一つではありません。")
         End If
 
-        Me._ErrorExitType = Me.MessageRow.Item("ErrorExitType")
+        Me._ErrorExitType = CType(Me.MessageRow.Item("ErrorExitType"), MessageBoxError.EnumExitType)
         If [Enum].IsDefined(GetType(Win.Forms.MessageBoxError.EnumExitType), Me.ErrorExitType) = False Then
             Throw New System.InvalidCastException("値は EnumExitType列挙体の要素の一つではありません。")
         End If
