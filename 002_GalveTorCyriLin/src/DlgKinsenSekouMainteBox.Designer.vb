@@ -7,7 +7,7 @@ Imports GalveTor.Win.Forms
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class DlgKinsenSekouMainteBox
-    Inherits GalveTor.Win.Forms.MainteBoxBaseEx
+    Inherits MainteBoxBaseEx
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _

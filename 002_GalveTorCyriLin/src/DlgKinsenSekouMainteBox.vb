@@ -124,15 +124,15 @@ Public Class DlgKinsenSekouMainteBox
             ' Only insert and update modes ask about unsaved changes. Answering No cancels the
             ' close.
             Select Case ProcMode
-                Case FormsEnum.FormMode.FOR_INSERT _
-                    , FormsEnum.FormMode.FOR_UPDATE
+                Case FormsEnum.FormMode.IsNew _
+                    , FormsEnum.FormMode.IsEdit
                     ' The check set includes the span table, so span edits also raise the
                     ' question. In insert mode the rows stay Added until the first save, so the
                     ' question always appears before then.
                     Dim ds_Change As DataSet = fncReadyDatasetForChangeAndAddCheck()
                     If fncCheckChangeOrAdd(ds_Change) = True Then
                         Dim result As DialogResult = MyMessage.MessageShowForEnum( _
-                            MessageEnum.EnumMessage.C_MSG_CONFIRM_FORM_CLOSE, New String() {vbCrLf})
+                            MessageEnum.EnumMessage.C00208, New String() {vbCrLf})
                         If result = DialogResult.No Then
                             e.Cancel = True
                         End If
@@ -198,7 +198,7 @@ Public Class DlgKinsenSekouMainteBox
             Dim ds_Change As DataSet = fncReadyDatasetForChangeAndAddCheck()
             ' If nothing changed, a message is shown and nothing is saved.
             If fncCheckChangeOrAdd(ds_Change) = False Then                                     '更新していない場合
-                Dim result As DialogResult = MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.C_MSG_NO_DATA_SAVING, Nothing)
+                Dim result As DialogResult = MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.I00006, Nothing)
                 Exit Sub
             End If
             If fncSaveData(True) = False Then Exit Sub
@@ -234,7 +234,7 @@ Public Class DlgKinsenSekouMainteBox
         ' The print path passes False because the user already agreed to save there, so no second
         ' question or success message appears.
         If pFlgConfirm = True Then
-            result = MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.C_MSG_CONFIRM_UPDATE, Nothing)
+            result = MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.C00103, Nothing)
         Else
             result = DialogResult.Yes
         End If
@@ -243,17 +243,17 @@ Public Class DlgKinsenSekouMainteBox
             Call ToolsBiz.DataExecute_DlgKinsenSekou(_Conn, dsSave, CurStDMConst)
 
             If pFlgConfirm = True Then
-                Call MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.C_MSG_SAVE_SUCCESS, Nothing)   '保存完了です。
+                Call MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.I00004, Nothing)   '保存完了です。
             End If
         Else
             Return False
         End If
 
         '初期設定
-        If ProcMode = FormsEnum.FormMode.FOR_INSERT Then
+        If ProcMode = FormsEnum.FormMode.IsNew Then
             ' After the first save the record exists, so later saves run in update mode and the
             ' line name check excludes this record's Key.
-            ProcMode = FormsEnum.FormMode.FOR_UPDATE    '一度保存したら、更新モードに変更する
+            ProcMode = FormsEnum.FormMode.IsEdit    '一度保存したら、更新モードに変更する
         End If
         '更新データの再セットと取得
         Call SetData()
@@ -362,7 +362,7 @@ Public Class DlgKinsenSekouMainteBox
             If fncCheckChangeOrAdd(ds_Change) = True Then                                      '更新していた場合
 
                 Dim Result As DialogResult = MyMessage.MessageShowForEnum( _
-                    MessageEnum.EnumMessage.C_MSG_CONFIRM_SAVE_CHANGE, New String() {vbCrLf})   '変更を保存してください
+                    MessageEnum.EnumMessage.C00209, New String() {vbCrLf})   '変更を保存してください
                 If Result = DialogResult.Yes Then			                                        '選択の先は[ はい ]の場合
                     If fncSaveData(False) = False Then Exit Sub                                 '異常の場合、終了する
                 Else
@@ -475,7 +475,7 @@ Public Class DlgKinsenSekouMainteBox
     Private Sub ButtonFunctionEx1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonFunctionEx1.Click
         Try
             Dim result As DialogResult = MyMessage.MessageShowForEnum( _
-                MessageEnum.EnumMessage.C_MSG_CONFIRM_INSERT_ROW, Nothing)      '行を挿入しますか？
+                MessageEnum.EnumMessage.C00204, Nothing)      '行を挿入しますか？
 
             If result = Windows.Forms.DialogResult.Yes Then					    '選択の先は[ はい ]の場合
 
@@ -501,7 +501,7 @@ Public Class DlgKinsenSekouMainteBox
     Private Sub ButtonFunctionEx2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ButtonFunctionEx2.Click
         Try
             Dim result As DialogResult = MyMessage.MessageShowForEnum( _
-                MessageEnum.EnumMessage.C_MSG_CONFIRM_ADD_ROW, Nothing)         '行を追加しますか？
+                MessageEnum.EnumMessage.C00203, Nothing)         '行を追加しますか？
 
             If result = Windows.Forms.DialogResult.Yes Then					    '選択の先は[ はい ]の場合
                 ' Grid 1 is extended first because the new span row is labelled from the last two
@@ -543,7 +543,7 @@ Public Class DlgKinsenSekouMainteBox
             Dim ds_Change As DataSet = fncReadyDatasetForChangeAndAddCheck()
             If fncCheckChangeOrAdd(ds_Change) = True Then                                      '更新していた場合
                 Dim Result As DialogResult = MyMessage.MessageShowForEnum( _
-                    MessageEnum.EnumMessage.C_MSG_CONF_CANCEL_UPDATE, Nothing)          '編集を取消しますか？
+                    MessageEnum.EnumMessage.C00107, Nothing)          '編集を取消しますか？
                 If Result = Windows.Forms.DialogResult.Yes Then			                        '選択の先は[ はい ]の場合
                     ' Yes reloads everything from the database, dropping all edits in both grids,
                     ' and returns to tower mode.
@@ -557,7 +557,7 @@ Public Class DlgKinsenSekouMainteBox
                 End With
             Else
                 Dim resultNoData As DialogResult = MyMessage.MessageShowForEnum( _
-                    MessageEnum.EnumMessage.C_MSG_NO_DATA_SAVING, Nothing)
+                    MessageEnum.EnumMessage.I00006, Nothing)
             End If
 
         Catch ex As Exception
@@ -702,7 +702,7 @@ Public Class DlgKinsenSekouMainteBox
             pRow.Cells(MrKinsenSekouMainteBox1.GcTextBoxCellExTowerNo.Name), GSMultiRow.InputMan.GcTextBoxCellEx)
         With gct
             If String.IsNullOrEmpty(Convert.ToString(gct.Value)) Then
-                Throw New CustomException.InputErrorException(MessageEnum.EnumMessage.C_MSG_INPUT_DATA_MUST _
+                Throw New CustomException.InputErrorException(MessageEnum.EnumMessage.E01001 _
                               , New String() {"鉄塔番号"}, gct)                    '鉄塔番号 入力してください。
             End If
             Dim rowCurr As Row
@@ -712,7 +712,7 @@ Public Class DlgKinsenSekouMainteBox
                 If rowCurr.Equals(pRow) Then Continue For
                 If Convert.ToString(rowCurr.Cells(MrKinsenSekouMainteBox1.GcTextBoxCellExTowerNo.Name).Value) _
                     = Convert.ToString(gct.Value) Then
-                    Throw New CustomException.InputErrorException(MessageEnum.EnumMessage.C_MSG_DUPLICATE_INPUT_VALUE _
+                    Throw New CustomException.InputErrorException(MessageEnum.EnumMessage.E01003 _
                           , New String() {"鉄塔番号"}, gct)                        '鉄塔番号 同じデータは既に存在するので、重複できません。
                 End If
             Next
@@ -743,7 +743,7 @@ Public Class DlgKinsenSekouMainteBox
                     GcMultiRowEx1.CurrentCellPosition = New CellPosition(rowIndex, cellIndex)
                     '右方向もしくは左方向を0以上にして入力してください
                     Dim result As DialogResult = MyMessage.MessageShowForEnum( _
-                        MessageEnum.EnumMessage.C_MSG_INPUT_DATA_MUST _
+                        MessageEnum.EnumMessage.E01001 _
                        , New String() {DirectCast(row.Cells( _
                      MrKinsenSekouMainteBox1.GcNumberCellHAngleDo.Name), GSMultiRow.InputMan.GcNumberCellEx).CellName})
                     result = DialogResult.OK
@@ -760,7 +760,7 @@ Public Class DlgKinsenSekouMainteBox
                     GcMultiRowEx1.CurrentCellPosition = New CellPosition(rowIndex, cellIndex)
                     '左右方向を入力してください。
                     Dim result As DialogResult = MyMessage.MessageShowForEnum( _
-                        MessageEnum.EnumMessage.C_MSG_MUST_INPUT_VALUE _
+                        MessageEnum.EnumMessage.E01004 _
                         , New String() {DirectCast(row.Cells( _
                      MrKinsenSekouMainteBox1.GcComboBoxCellExLRType.Name), GSMultiRow.InputMan.GcComboBoxCellEx).CellName})
                     result = DialogResult.OK
@@ -792,18 +792,18 @@ Public Class DlgKinsenSekouMainteBox
             ' An empty name throws InputErrorException. The calling button's Catch shows it, which
             ' also stops saving or printing.
             If String.IsNullOrEmpty(.Text) = True Then                                                                      '必須チェック
-                Throw New CustomException.InputErrorException(MessageEnum.EnumMessage.C_MSG_INPUT_DATA_MUST _
+                Throw New CustomException.InputErrorException(MessageEnum.EnumMessage.E01001 _
                      , New String() {.ControlName}, GcTextBoxExLineName)    '線路名　必須入力です。
             End If
             sFind = String.Format("{0}_{1}", CurStDMConst._DM_KINSENSEKOU, CurStDMConst._DT_KINSENSEKOU_MASTER)
             Select Case True
-                Case ProcMode = FormsEnum.FormMode.FOR_INSERT       '追加モード
+                Case ProcMode = FormsEnum.FormMode.IsNew       '追加モード
                     ' Quotes are doubled for the RowFilter expression, so O'Neil is searched as
                     ' 'O''Neil'. In insert mode, any stored line with the same name is a
                     ' duplicate.
                     sFilter = String.Format("LineName = '{0}'" _
                                 , .Text.Replace("'", "''"))
-                Case ProcMode = FormsEnum.FormMode.FOR_UPDATE       '更新モード
+                Case ProcMode = FormsEnum.FormMode.IsEdit       '更新モード
                     ' In update mode the record's own Key is excluded, written unquoted into the
                     ' expression, so keeping the current name is not a duplicate.
                     sFilter = String.Format("Key <> {0} AND LineName = '{1}'" _
@@ -821,7 +821,7 @@ Public Class DlgKinsenSekouMainteBox
 
             If mView.Count > 0 Then                                                                     '重複チェック
                 Dim result As DialogResult = MyMessage.MessageShowForEnum( _
-                     MessageEnum.EnumMessage.C_MSG_DUPLICATE_DATA_EXIST _
+                     MessageEnum.EnumMessage.E01114 _
                      , New String() {"線路名", vbCrLf})                                                     '線路名 同じデータは既に存在するので、重複できません。
                 If result = Windows.Forms.DialogResult.OK Then
                     .Focus()
@@ -853,7 +853,7 @@ Public Class DlgKinsenSekouMainteBox
                 GcMultiRowEx2.CurrentCell = _spanngCell
                 _spanngCell.GcMultiRow.CurrentCellPosition = New CellPosition(_spanngCell.RowIndex, _spanngCell.CellIndex) '2013_0124_01
                 Dim result As DialogResult = MyMessage.MessageShowForEnum( _
-                MessageEnum.EnumMessage.C_MSG_INPUT_DATA_MUST _
+                MessageEnum.EnumMessage.E01001 _
                 , New String() {"径間長 " & _spanngCell.CellName})
                 Return False
             End If
@@ -1014,7 +1014,7 @@ Public Class DlgKinsenSekouMainteBox
     Private Sub RowCopy(ByVal pGrid As GalveTor.Win.Forms.GSMultiRow.GcMultiRowEx)
         If pGrid.DataSource IsNot Nothing Then
             Dim result As DialogResult = MyMessage.MessageShowForEnum( _
-                MessageEnum.EnumMessage.C_MSG_CONFIRM_COPY_ROW, Nothing)
+                MessageEnum.EnumMessage.C00206, Nothing)
             If result = Windows.Forms.DialogResult.Yes Then					'選択の先は[ はい ]の場合
                 ' The copy is appended at the end with TettouNo and NoToNo cleared, so a new tower
                 ' number must be entered before saving. The cursor moves to the new last row.
@@ -1045,12 +1045,12 @@ Public Class DlgKinsenSekouMainteBox
                 ' once two or fewer rows remain.
                 If Me.GcMultiRowEx1.Rows.Count() <= 2 Then
                     Dim result As DialogResult = MyMessage.MessageShowForEnum( _
-                         MessageEnum.EnumMessage.C_MSG_CANNOT_DELETE_LAST _
+                         MessageEnum.EnumMessage.E01201 _
                          , New String() {"鉄塔が２基", "削除"})                '鉄塔が２基です。最後のレコードは削除できません。
                     Exit Sub
                 End If
                 Dim result2 As DialogResult = MyMessage.MessageShowForEnum( _
-               MessageEnum.EnumMessage.C_MSG_CONFIRM_DELETE_ROW, Nothing)
+               MessageEnum.EnumMessage.C00205, Nothing)
                 If result2 = Windows.Forms.DialogResult.Yes Then				                    '選択の先は[ はい ]の場合
                     ' The span index is the tower index minus one, taken before the delete moves
                     ' the current row. Deleting tower 4 removes span row 3. Deleting tower 0 gives
@@ -1136,7 +1136,7 @@ Public Class DlgKinsenSekouMainteBox
         sFind = String.Format("{0}_{1}", CurStDMConst._DM_KINSENSEKOU, CurStDMConst._DT_KINSENSEKOU_MASTER)
         ProDtMaster = Me._CurDataSet.Tables(sFind).Copy
         Select Case True
-            Case ProcMode = FormsEnum.FormMode.FOR_INSERT    '追加モード
+            Case ProcMode = FormsEnum.FormMode.IsNew    '追加モード
                 ' In insert mode with no stored master, the dialog starts with one default row
                 ' carrying ControlCode. Update mode without a master row throws.
                 If ProDtMaster.Rows.Count = 0 Then
@@ -1147,7 +1147,7 @@ Public Class DlgKinsenSekouMainteBox
                 End If
             Case Else
                 If ProDtMaster.Rows.Count = 0 Then                                  'データがない場合
-                    Throw New CustomException.MyException(MessageEnum.EnumMessage.C_MSG_ERR_NODATA_CURREADER, Nothing)
+                    Throw New CustomException.MyException(MessageEnum.EnumMessage.E01112, New String() {"緊線施工", String.Empty})
                 End If
         End Select
 
@@ -1172,7 +1172,7 @@ Public Class DlgKinsenSekouMainteBox
         ProDtTettou.Columns.Add("Height", GetType(Decimal))
         '=================================================
         Select Case True
-            Case ProcMode = FormsEnum.FormMode.FOR_INSERT
+            Case ProcMode = FormsEnum.FormMode.IsNew
                 For i = 0 To ProKisuu - 1
                     dr = ProDtTettou.NewRow()
                     DataRowDefaultValue(dr)
@@ -1181,7 +1181,7 @@ Public Class DlgKinsenSekouMainteBox
                     dr("gaishi") = ToolsEnum.EnumTensionOrSuspenType.IsTension
                     ProDtTettou.Rows.Add(dr)
                 Next
-            Case ProcMode = FormsEnum.FormMode.FOR_UPDATE
+            Case ProcMode = FormsEnum.FormMode.IsEdit
                 If ProDtTettou.Rows.Count = 0 Then
                     dr = ProDtTettou.NewRow()
                     DataRowDefaultValue(dr)
@@ -1281,7 +1281,7 @@ Public Class DlgKinsenSekouMainteBox
     ''' </history>
     Private Sub subAllBindDataDefaultValue()
         Select Case ProcMode
-            Case FormsEnum.FormMode.FOR_INSERT
+            Case FormsEnum.FormMode.IsNew
                 ' SetAdded only works on Unchanged rows, which the AcceptChanges just before
                 ' guarantees. Marking every row Added makes the register step treat them as new
                 ' rows. It also makes fncCheckChangeOrAdd report unsaved changes until the first
@@ -1300,7 +1300,7 @@ Public Class DlgKinsenSekouMainteBox
                     drJudanJouken.SetAdded()
                 Next
                 Exit Select
-            Case FormsEnum.FormMode.FOR_UPDATE      '更新処理
+            Case FormsEnum.FormMode.IsEdit      '更新処理
                 Call subAllBindDataAcceptchanges()
                 Exit Select
         End Select

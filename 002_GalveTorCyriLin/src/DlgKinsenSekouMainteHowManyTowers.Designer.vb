@@ -46,7 +46,7 @@ Partial Class DlgKinsenSekouMainteHowManyTowers
         Me.GcNumberExKisuu.Fields.DecimalPart.MaxDigits = 0
         Me.GcNumberExKisuu.Fields.IntegerPart.MinDigits = 1
         resources.ApplyResources(Me.GcNumberExKisuu, "GcNumberExKisuu")
-        Me.GcNumberExKisuu.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsRequired
+        Me.GcNumberExKisuu.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNoneAndScope
         Me.GcNumberExKisuu.MaxValue = New Decimal(New Integer() {999, 0, 0, 0})
         Me.GcNumberExKisuu.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.GcNumberExKisuu.Name = "GcNumberExKisuu"

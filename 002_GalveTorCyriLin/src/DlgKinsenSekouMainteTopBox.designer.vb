@@ -54,7 +54,7 @@ Partial Class DlgKinsenSekouMainteTopBox
         '
         'FieldConditionMapping1
         '
-        FieldControlMappingCollectionItem1.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.Contains
+        FieldControlMappingCollectionItem1.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.IsKeyWordMatch
         FieldControlMappingCollectionItem1.Control = Me.GcTextBoxExSearchText
         FieldControlMappingCollectionItem1.ControlValuePropertyName = "Text"
         FieldControlMappingCollectionItem1.FieldName = New String() {"LineName"}

@@ -83,7 +83,7 @@ Public Class DlgKinsenSekouMainteTopBox
             Dim result As DialogResult = Nothing
 
             '削除確認メッセージ
-            result = MyMessage.MessageShowForEnum(MessageEnum.EnumMessage._105, Nothing)
+            result = MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.C00105, Nothing)
 
             If result = Windows.Forms.DialogResult.Yes Then
 
@@ -98,7 +98,7 @@ Public Class DlgKinsenSekouMainteTopBox
                 ToolsBiz.DataDelete_KinsensekoMasterAndDetail(Me._Conn, CType(GcMultiRowEx1.SelectedRows(0).DataBoundItem, DataRowView).Row, CurStDMConst)
 
                 '完了メッセージ
-                MyMessage.MessageShowForEnum(MessageEnum.EnumMessage._3, Nothing)
+                MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.I00003, Nothing)
 
                 '再検索（全件）
                 Dim str As String = ToolsBiz.GetSQL_DlgKinsenSekouTop(CurStDMConst, String.Empty)
@@ -164,14 +164,14 @@ Public Class DlgKinsenSekouMainteTopBox
             '未選択の場合
             If Me.GcMultiRowEx1.SelectedRows.Count = 0 Then
                 ' No selected row raises MyException, which the Catch below turns into a message.
-                Throw New MyException(MessageEnum.EnumMessage._1110, Nothing)
+                Throw New MyException(MessageEnum.EnumMessage.E01110, Nothing)
             Else
                 selview = CType(Me.GcMultiRowEx1.SelectedRows(0).DataBoundItem, DataRowView)
             End If
 
 
             ' メンテナンス画面の表示
-            Using frm As DlgKinsenSekouMainteBox = New DlgKinsenSekouMainteBox(selview, Win.Forms.FormsEnum.FormMode.Update, Me.CurStDMConst, 0)
+            Using frm As DlgKinsenSekouMainteBox = New DlgKinsenSekouMainteBox(selview, Win.Forms.FormsEnum.FormMode.IsEdit, Me.CurStDMConst, 0)
                 ' This list is hidden while the edit dialog is open and shown again whatever that
                 ' dialog returns.
                 Me.Hide()
@@ -227,7 +227,7 @@ Public Class DlgKinsenSekouMainteTopBox
             Dim selview As DataRowView = Nothing
             ' Insert mode starts with no row and passes the chosen tower count. Update mode always
             ' passes 0.
-            Using frm As DlgKinsenSekouMainteBox = New DlgKinsenSekouMainteBox(selview, Win.Forms.FormsEnum.FormMode.Insert, Me.CurStDMConst, _intTowerCount)
+            Using frm As DlgKinsenSekouMainteBox = New DlgKinsenSekouMainteBox(selview, Win.Forms.FormsEnum.FormMode.IsNew, Me.CurStDMConst, _intTowerCount)
                 Me.Hide()
                 If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
                     selview = frm.SelectRowView

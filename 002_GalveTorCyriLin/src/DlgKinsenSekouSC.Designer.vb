@@ -92,7 +92,7 @@ Partial Class DlgKinsenSekouSC
         FieldControlMappingCollectionItem1.Control = Me.GcTextBoxExNoText
         FieldControlMappingCollectionItem1.ControlValuePropertyName = "Text"
         FieldControlMappingCollectionItem1.FieldName = New String() {"Key"}
-        FieldControlMappingCollectionItem2.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.PartialMatch
+        FieldControlMappingCollectionItem2.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.IsKeyWordMatch
         FieldControlMappingCollectionItem2.Control = Me.GcTextBoxExNameText
         FieldControlMappingCollectionItem2.ControlValuePropertyName = "Text"
         FieldControlMappingCollectionItem2.FieldName = New String() {"LineName"}

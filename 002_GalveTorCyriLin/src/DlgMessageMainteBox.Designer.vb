@@ -288,7 +288,7 @@ Partial Class DlgMessageMainteBox
         '
         'FieldConditionMapping1
         '
-        FieldControlMappingCollectionItem1.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.Equals
+        FieldControlMappingCollectionItem1.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.IsEqual
         FieldControlMappingCollectionItem1.Control = Me.GcTextBoxExMessageCd
         FieldControlMappingCollectionItem1.ControlValuePropertyName = "Text"
         FieldControlMappingCollectionItem1.FieldName = New String() {"MessageCd"}

@@ -146,7 +146,7 @@ Public Class DlgMessageMainteBox
                     ' Selecting the current row makes sure SelectedRows(0) below has a row.
                     .CurrentRow.Selected = True
 
-                    If GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.MSG_0106, Nothing) = DialogResult.Yes Then
+                    If GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.C00106, Nothing) = DialogResult.Yes Then
                         Dim lSelectedRow As DataRow = DirectCast(.SelectedRows(0).DataBoundItem, DataRowView).Row
                         ' ItemArray copies the values into a new row at the end of the table.
                         Dim lNewRow As DataRow = lSelectedRow.Table.Rows.Add(lSelectedRow.ItemArray)
@@ -176,7 +176,7 @@ Public Class DlgMessageMainteBox
                 If Not .DataSource Is Nothing Then
                     .CurrentRow.Selected = True
 
-                    If GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.MSG_0105, Nothing) = DialogResult.Yes Then
+                    If GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.C00105, Nothing) = DialogResult.Yes Then
                         Dim lSelectedRow As DataRow = DirectCast(.SelectedRows(0).DataBoundItem, DataRowView).Row
                         ' A row added since the last accept is removed outright. Any other row is
                         ' only marked Deleted, and edit cancel can restore it.
@@ -200,7 +200,7 @@ Public Class DlgMessageMainteBox
         Try
             With Me.GcMultiRowEx1
                 If Not .DataSource Is Nothing Then
-                    If GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.MSG_0107, Nothing) = DialogResult.Yes Then
+                    If GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.C00107, Nothing) = DialogResult.Yes Then
                         ' Every row returns to its last accepted state. Added rows go away and
                         ' deleted rows come back, so the filter is cleared and all statuses are
                         ' recomputed.
@@ -231,7 +231,7 @@ Public Class DlgMessageMainteBox
             ' still the one the user made.
             If Me.RadioButtonEx3.Checked Then
                 Dim pValues() As String = {"処理対象"}
-                If Me.GcMultiRowEx1.SelectedRows.Count = 0 Then Throw New MyException(MessageEnum.EnumMessage.MSG_1001, pValues)
+                If Me.GcMultiRowEx1.SelectedRows.Count = 0 Then Throw New MyException(MessageEnum.EnumMessage.E01004, pValues)
             End If
             '全行
             Me.GcTextBoxExMessageCd.Text = String.Empty
@@ -271,7 +271,7 @@ Public Class DlgMessageMainteBox
                 Next lRow
                 lContent = Me.GetEnumMessageValueCodeString(lDrvList)
                 FileIOSn.SaveToTextFile(lContent, lFileDialog.FileName, IO.FileMode.Create)
-                GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.MSG_0004, Nothing)
+                GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.I00004, Nothing)
 
             End If
 
@@ -291,7 +291,7 @@ Public Class DlgMessageMainteBox
         Try
             With Me.GcMultiRowEx1
                 If Not .DataSource Is Nothing Then
-                    Dim lRes As DialogResult = GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.MSG_0103, Nothing)
+                    Dim lRes As DialogResult = GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.C00103, Nothing)
                     If lRes = DialogResult.Yes Then
                         ' Pending cell edits are committed first, so they are part of the table
                         ' that is assigned and written.
@@ -300,7 +300,7 @@ Public Class DlgMessageMainteBox
                         ' catalogue receives every edit, including deleted rows.
                         GsData.MyMessage.MessageTable = Me.EditSource
                         GsData.MyMessage.PutMessageDataToBinary()
-                        GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.MSG_0004, Nothing)
+                        GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.I00004, Nothing)
                     End If
                 End If
             End With
@@ -333,7 +333,7 @@ Public Class DlgMessageMainteBox
                 If lSave2.FileName <> (IO.Path.Combine(Application.StartupPath, IO.Path.Combine("MsgCatalog", "Msg_Table.plcmsg"))) Then
                     GsData.MyMessage.PutMessageDataToBinary(lSave2.FileName)
                 End If
-                GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.MSG_0004, Nothing)
+                GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.I00004, Nothing)
             End If
         End If
 

@@ -210,7 +210,7 @@ Partial Class DlgPowerLineMainteBox
         '
         'FieldConditionMapping1
         '
-        FieldControlMappingCollectionItem1.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.[Like]
+        FieldControlMappingCollectionItem1.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.IsKeyWordMatch
         FieldControlMappingCollectionItem1.Control = Me.GcTextBoxExSearchText
         FieldControlMappingCollectionItem1.ControlValuePropertyName = "Text"
         FieldControlMappingCollectionItem1.FieldName = New String() {"種別+サイズ"}

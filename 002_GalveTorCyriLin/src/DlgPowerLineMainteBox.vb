@@ -76,7 +76,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
             ' Unsaved changes ask for confirmation. Answering No cancels the close, so the edits
             ' stay in the grid.
             If ToolsBiz.fncCheckChangeOrAdd(_CurDataSet) = True Then
-                ReturnValue = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage._108, Nothing)
+                ReturnValue = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage.C00108, Nothing)
                 If ReturnValue = Windows.Forms.DialogResult.No Then
                     e.Cancel = True
                 End If
@@ -134,7 +134,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
                 If .DataSource Is Nothing = False Then
                     'データ変更判定
                     If ToolsBiz.fncCheckChangeOrAdd(_CurDataSet) = False Then
-                        MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage._6, Nothing)
+                        MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage.I00006, Nothing)
                         Return
                     End If
                     '入力データチェック
@@ -143,7 +143,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
                     End If
                     '本当に登録しますか
                     Dim dr As System.Windows.Forms.DialogResult
-                    dr = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage._103, Nothing)
+                    dr = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage.C00103, Nothing)
                     If dr = Windows.Forms.DialogResult.Yes Then
                         'データセットにデータを書き込む
                         ToolsBiz.DataExecute_DlgPowerLine(_Conn, _CurDataSet, Me.CurStDMConst)
@@ -151,7 +151,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
                         ' step throws.
                         TempResult = Windows.Forms.DialogResult.OK
                         '登録完了しました。
-                        MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage._4, Nothing)
+                        MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage.I00004, Nothing)
                         '確定
                         For Each pTable As DataTable In _CurDataSet.Tables
                             ' Marks the written rows as unchanged, so the close prompt and the F8
@@ -205,7 +205,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
     Private Sub ButtonFunctionEx4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFunctionEx4.Click
         Try
             If ToolsBiz.fncCheckChangeOrAdd(_CurDataSet) = False Then
-                MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage._6, Nothing)
+                MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage.I00006, Nothing)
                 Return
             End If
             Me.RejectData(GcMultiRowEx1)
@@ -348,7 +348,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
             Dim ChkString As String = String.Format("{0}{1}", Trim(ChkShubetsu), Trim(ChkSize))
             If CurrentString = ChkString Then
                 ' Pointing the error at the size cell lets the message target that cell.
-                Throw New CustomException.InputErrorException(MessageEnum.EnumMessage._1003, New String() {"種別サイズ"}, TxtSize)
+                Throw New CustomException.InputErrorException(MessageEnum.EnumMessage.E01003, New String() {"種別サイズ"}, TxtSize)
             End If
         Next
     End Sub
@@ -374,7 +374,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
         If Not pGrid.DataSource Is Nothing Then
             ' RowCopy and RowDelete read SelectedRows(0), so the current row is selected first.
             pGrid.CurrentRow.Selected = True
-            Dim Dr As System.Windows.Forms.DialogResult = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage._203, Nothing)
+            Dim Dr As System.Windows.Forms.DialogResult = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage.C00203, Nothing)
             If Dr = Windows.Forms.DialogResult.Yes Then
                 Dim DataView As DataView = CType(pGrid.DataSource, DataView)
                 Dim NewRow As DataRow = DataView.Table.NewRow
@@ -405,7 +405,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
         If Not pGrid.DataSource Is Nothing Then
             pGrid.CurrentRow.Selected = True
 
-            Dim Dr As System.Windows.Forms.DialogResult = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage._206, Nothing)
+            Dim Dr As System.Windows.Forms.DialogResult = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage.C00206, Nothing)
             If Dr = Windows.Forms.DialogResult.Yes Then
                 Dim OldRow As DataRow = CType(pGrid.SelectedRows(0).DataBoundItem, DataRowView).Row
                 ' The copy carries the same type and size, so a save is rejected until one of them
@@ -420,7 +420,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
     Private Sub RowDelete(ByVal pGrid As GalveTor.Win.Forms.GSMultiRow.GcMultiRowEx)
         If Not pGrid.DataSource Is Nothing Then
             pGrid.CurrentRow.Selected = True
-            Dim Dr As System.Windows.Forms.DialogResult = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage._105, Nothing)
+            Dim Dr As System.Windows.Forms.DialogResult = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage.C00105, Nothing)
             If Dr = Windows.Forms.DialogResult.Yes Then
                 Dim DataView As DataRow = CType(pGrid.SelectedRows(0).DataBoundItem, DataRowView).Row
                 ' An Added row is removed at once. Any other row is marked Deleted and hidden
@@ -432,7 +432,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
 
     Private Sub RejectData(ByVal pGrid As GalveTor.Win.Forms.GSMultiRow.GcMultiRowEx)
         If Not pGrid.DataSource Is Nothing Then
-            Dim Dr As System.Windows.Forms.DialogResult = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage._107, Nothing)
+            Dim Dr As System.Windows.Forms.DialogResult = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage.C00107, Nothing)
             If Dr = Windows.Forms.DialogResult.Yes Then
                 ' Rolls back to the last AcceptChanges, which is either the Shown baseline or the
                 ' last save. Added rows, including the placeholder, are removed.

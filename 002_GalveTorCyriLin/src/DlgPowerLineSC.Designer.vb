@@ -80,7 +80,7 @@ Partial Class DlgPowerLineSC
         '
         'FieldConditionMapping1
         '
-        CellControlMappingListItem1.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.部分一致
+        CellControlMappingListItem1.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.IsKeyWordMatch
         CellControlMappingListItem1.Control = Me.GcTextBoxExNameText
         CellControlMappingListItem1.ControlValuePropertyName = "Text"
         CellControlMappingListItem1.FieldName = New String() {"種別+サイズ"}

@@ -59,7 +59,7 @@ Partial Class DlgWireMainteBox
         Me.GcTextBoxExSearchText.Scope = Nothing
         Me.GcTextBoxExSearchText.Size = New System.Drawing.Size(248, 22)
         Me.GcTextBoxExSearchText.TabIndex = 0
-        FieldControlMappingCollectionItem1.Condition = Global.GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.Free
+        FieldControlMappingCollectionItem1.Condition = Global.GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.IsKeyWordMatch
         FieldControlMappingCollectionItem1.Control = Me.GcTextBoxExSearchText
         FieldControlMappingCollectionItem1.ControlValuePropertyName = "Text"
         FieldControlMappingCollectionItem1.FieldName = New String() {"種別+SenshuTypeName"}

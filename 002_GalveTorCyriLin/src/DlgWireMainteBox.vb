@@ -59,7 +59,7 @@ Public Class DlgWireMainteBox
             ' form open.
             If ToolsBiz.fncCheckChangeOrAdd(_CurDataSet) = True Then
 
-                Dim _Result As DialogResult = MyMessage.MessageShowForEnum(EnumMessage.ConfirmCloseWithoutSave, Nothing)
+                Dim _Result As DialogResult = MyMessage.MessageShowForEnum(EnumMessage.C00108, Nothing)
 
                 If _Result = DialogResult.No Then
                     e.Cancel = True
@@ -113,7 +113,7 @@ Public Class DlgWireMainteBox
 
                     ' Saving needs at least one added, changed or deleted row.
                     If ToolsBiz.fncCheckChangeOrAdd(_CurDataSet) = False Then                  '追加、変更、削除がなければ、処理なし
-                        MyMessage.MessageShowForEnum(EnumMessage.InfoNoChangeData, Nothing)
+                        MyMessage.MessageShowForEnum(EnumMessage.I00006, Nothing)
                         Exit Sub
                     End If
 
@@ -121,12 +121,12 @@ Public Class DlgWireMainteBox
                     ' Catch below shows it, and nothing is saved.
                     If InputDataCheck() = False Then Exit Sub
 
-                    Dim _Result As DialogResult = MyMessage.MessageShowForEnum(EnumMessage.ConfirmSave, Nothing)
+                    Dim _Result As DialogResult = MyMessage.MessageShowForEnum(EnumMessage.C00103, Nothing)
                     If _Result = DialogResult.Yes Then
                         ToolsBiz.DataExecute_DlgWire(_Conn, _CurDataSet, Me.CurStDMConst)
 
                         Me.TempResult = DialogResult.OK
-                        MyMessage.MessageShowForEnum(EnumMessage.InfoSaveCompleted, Nothing)
+                        MyMessage.MessageShowForEnum(EnumMessage.I00004, Nothing)
 
                         ' Accepted only after the write, so saved rows no longer count as changes
                         ' and closing does not prompt again.
@@ -158,7 +158,7 @@ Public Class DlgWireMainteBox
 
     Private Sub ButtonFunctionEx1_Click(sender As Object, e As System.EventArgs) Handles ButtonFunctionEx1.Click
         Try
-            Dim _Result As DialogResult = MyMessage.MessageShowForEnum(EnumMessage.ConfirmRowAdd, Nothing)
+            Dim _Result As DialogResult = MyMessage.MessageShowForEnum(EnumMessage.C00203, Nothing)
             If _Result = DialogResult.Yes Then
                 RowAdd(Me.GcMultiRowEx1)
             End If
@@ -188,7 +188,7 @@ Public Class DlgWireMainteBox
         Try
             ' Undo is offered only when some row is added, changed or deleted.
             If ToolsBiz.fncCheckChangeOrAdd(_CurDataSet) = False Then                  '追加、変更、削除がなければ、処理なし
-                MyMessage.MessageShowForEnum(EnumMessage.InfoNoChangeData, Nothing)
+                MyMessage.MessageShowForEnum(EnumMessage.I00006, Nothing)
                 Exit Sub
             End If
 
@@ -329,7 +329,7 @@ Public Class DlgWireMainteBox
                     'null
                     If ShareMethods.NullCheckForObjectValue(_Cell.Value) Then
 
-                        Throw New InputErrorException(EnumMessage.InputErrorNullNumber, Nothing, _Cell)
+                        Throw New InputErrorException(EnumMessage.E02001, Nothing, _Cell)
 
                     End If
 
@@ -342,7 +342,7 @@ Public Class DlgWireMainteBox
                             ' by cell name.
                             _ScopeStr = Me.MrWireMainteBox1.GetInputScope(_Cell.Name)
 
-                            Throw New InputErrorException(EnumMessage.InputErrorOutOfScope, _
+                            Throw New InputErrorException(EnumMessage.E02002, _
                                                            New String() {Environment.NewLine, _ScopeStr}, _
                                                            _Cell)
 
@@ -377,7 +377,7 @@ Public Class DlgWireMainteBox
         '種別
         With _Shubetsu
             If String.IsNullOrEmpty(Trim(Convert.ToString(.Value))) Then
-                Throw New InputErrorException(EnumMessage.InputErrorNoneValue, _
+                Throw New InputErrorException(EnumMessage.E01001, _
                                               New String() {"種別"}, _
                                                _Shubetsu)
             End If
@@ -386,7 +386,7 @@ Public Class DlgWireMainteBox
         '線種
         With _Senshu
             If String.IsNullOrEmpty(Trim(Convert.ToString(.Value))) Then
-                Throw New InputErrorException(EnumMessage.InputErrorNoneValue, _
+                Throw New InputErrorException(EnumMessage.E01001, _
                                               New String() {"線種"}, _
                                               _Senshu)
             End If
@@ -395,7 +395,7 @@ Public Class DlgWireMainteBox
         '径
         With _Keti
             If String.IsNullOrEmpty(Trim(Convert.ToString(.Value))) Then
-                Throw New InputErrorException(EnumMessage.InputErrorNoneValue, _
+                Throw New InputErrorException(EnumMessage.E01001, _
                                               New String() {"径"}, _
                                               _Keti)
             End If
@@ -432,7 +432,7 @@ Public Class DlgWireMainteBox
                                        )
 
             If _NewValue = _OldValue Then
-                Throw New InputErrorException(EnumMessage.InputErrorDuplication, _
+                Throw New InputErrorException(EnumMessage.E01003, _
                                               New String() {"種別,線種,径"}, _
                                               _Keti)
             End If
@@ -510,7 +510,7 @@ Public Class DlgWireMainteBox
             ' Selecting the current row makes it SelectedRows(0) below.
             pGrid.CurrentRow.Selected = True
 
-            Dim _Result As DialogResult = MyMessage.MessageShowForEnum(EnumMessage.ConfirmRowCopy, Nothing)
+            Dim _Result As DialogResult = MyMessage.MessageShowForEnum(EnumMessage.C00206, Nothing)
 
             If _Result = DialogResult.Yes Then
                 Dim _Source As DataRow = CType(pGrid.SelectedRows(0).DataBoundItem, DataRowView).Row
@@ -533,7 +533,7 @@ Public Class DlgWireMainteBox
 
             pGrid.CurrentRow.Selected = True
 
-            Dim _Result As DialogResult = MyMessage.MessageShowForEnum(EnumMessage.ConfirmDelete, Nothing)
+            Dim _Result As DialogResult = MyMessage.MessageShowForEnum(EnumMessage.C00105, Nothing)
 
             If _Result = DialogResult.Yes Then
                 Dim _Row As DataRow = CType(pGrid.SelectedRows(0).DataBoundItem, DataRowView).Row
@@ -551,7 +551,7 @@ Public Class DlgWireMainteBox
     ''' <remarks></remarks>
     Private Sub RejectData(ByVal pGrid As Win.Forms.GSMultiRow.GcMultiRowEx)
         If pGrid.DataSource Is Nothing = False Then
-            Dim _Result As DialogResult = MyMessage.MessageShowForEnum(EnumMessage.ConfirmReject, Nothing)
+            Dim _Result As DialogResult = MyMessage.MessageShowForEnum(EnumMessage.C00107, Nothing)
             If _Result = DialogResult.Yes Then
                 ' Reverts the whole table, not just the current row. Added rows disappear, deleted
                 ' rows return, and edited values revert to the last load or save.

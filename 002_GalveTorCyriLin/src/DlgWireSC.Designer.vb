@@ -79,7 +79,7 @@ Partial Class DlgWireSC
         '
         'FieldConditionMapping1
         '
-        FieldControlMappingCollectionItem3.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.ConditionAnd
+        FieldControlMappingCollectionItem3.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.IsKeyWordMatch
         FieldControlMappingCollectionItem3.Control = Me.GcTextBoxExNameText
         FieldControlMappingCollectionItem3.ControlValuePropertyName = "Text"
         FieldControlMappingCollectionItem3.FieldName = New String() {"種別+SenshuText+径"}

@@ -178,13 +178,13 @@ Partial Class MrKinsenSekouMainteBoxKeikan
         Me.GcNumberCellSpan.EnumCheckInputDuringMinToMaxOnDataError = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
         Me.GcNumberCellSpan.EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
         Me.GcNumberCellSpan.EnumCheckPasteValueOverDecimalParts = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
-        Me.GcNumberCellSpan.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.None
+        Me.GcNumberCellSpan.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.NoneStyle
         Me.GcNumberCellSpan.Fields.DecimalPart.MaxDigits = 1
         Me.GcNumberCellSpan.Fields.DecimalPart.MinDigits = 1
         Me.GcNumberCellSpan.Fields.IntegerPart.GroupSeparator = Global.Microsoft.VisualBasic.ChrW(0)
         Me.GcNumberCellSpan.Fields.IntegerPart.MaxDigits = 4
         Me.GcNumberCellSpan.Fields.IntegerPart.MinDigits = 1
-        Me.GcNumberCellSpan.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.Spin
+        Me.GcNumberCellSpan.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNoneAndScope
         Me.GcNumberCellSpan.Location = New System.Drawing.Point(125, 0)
         Me.GcNumberCellSpan.MaxMinBehavior = GrapeCity.Win.Editors.MaxMinBehavior.Keep
         Me.GcNumberCellSpan.MaxValue = New Decimal(New Integer() {9999, 0, 0, 65536})
@@ -211,7 +211,7 @@ Partial Class MrKinsenSekouMainteBoxKeikan
         Me.GcNumberCellHeight.EnumCheckInputDuringMinToMaxOnDataError = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
         Me.GcNumberCellHeight.EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
         Me.GcNumberCellHeight.EnumCheckPasteValueOverDecimalParts = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
-        Me.GcNumberCellHeight.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.None
+        Me.GcNumberCellHeight.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.NoneStyle
         Me.GcNumberCellHeight.Fields.DecimalPart.MaxDigits = 1
         Me.GcNumberCellHeight.Fields.DecimalPart.MinDigits = 1
         Me.GcNumberCellHeight.Fields.IntegerPart.GroupSeparator = Global.Microsoft.VisualBasic.ChrW(0)

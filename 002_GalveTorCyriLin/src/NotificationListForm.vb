@@ -33,12 +33,12 @@ Public NotInheritable Class NotificationListForm
     Private Sub NotificationListForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Try
             If ShareMethods.IsNetworkConnection = False Then
-                Throw New CustomException.MyException(MessageEnum.EnumMessage.GEN_ERR016, {"インターネットに接続できないため、"})
+                Throw New CustomException.MyException(MessageEnum.EnumMessage.E01202, {"インターネットに接続できないため、"})
             End If
             dataList = getNotificationList()
             GcMultiRowEx1.DataSource = dataList
             If dataList.Count <= 0 Then
-                Throw New CustomException.MyException(MessageEnum.EnumMessage.GEN_ERR016, {"表示できる通知がないため、"})
+                Throw New CustomException.MyException(MessageEnum.EnumMessage.E01202, {"表示できる通知がないため、"})
             End If
         Catch ex As Exception
             ' Any failure, including unreadable JSON, closes the window before the message
@@ -77,7 +77,7 @@ Public NotInheritable Class NotificationListForm
             End Using
         Catch ex As System.Net.WebException
             'オフライン
-            Throw New CustomException.MyException(MessageEnum.EnumMessage.GEN_ERR016, {"インターネットに接続できないため、"})
+            Throw New CustomException.MyException(MessageEnum.EnumMessage.E01202, {"インターネットに接続できないため、"})
         End Try
         Return result
     End Function

@@ -204,7 +204,7 @@ Public Class ReportViewer
                         End Select
                         ' Only the folder is reported, not the file name. Any export exception
                         ' skips this message and goes to the Catch below.
-                        Call GalveTor.GsData.MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage.PDFOUTPUTCOMPLETION, New String() {Path.GetDirectoryName(dlgFileSave.FileName) & Environment.NewLine})
+                        Call GalveTor.GsData.MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage.I00081, New String() {Path.GetDirectoryName(dlgFileSave.FileName) & Environment.NewLine})
                     End If
 
             End Select
@@ -243,10 +243,10 @@ Public Class ReportViewer
 
         Catch ex1 As IO.IOException
             ' 呼び出し先のアプリケーションでファイルが作成されている場合、例外が発生…正体はイマイチ不明
-            Throw New MyException(GsData.MessageEnum.EnumMessage.FAILUREPDFOUTPUT, New String() {Environment.NewLine})
+            Throw New MyException(GsData.MessageEnum.EnumMessage.E08017, New String() {Environment.NewLine})
 
         Catch ex2 As GrapeCity.ActiveReports.Export.Pdf.Section.PdfExportException
-            Throw New MyException(GsData.MessageEnum.EnumMessage.MISSPDFOUTPUT, Nothing)
+            Throw New MyException(GsData.MessageEnum.EnumMessage.E08018, Nothing)
 
         End Try
 

@@ -159,7 +159,7 @@ Public Class ReportViewerMixPaperSize
     Private Sub ReportViewerMixPaperSize_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         If Me.Owner IsNot Nothing Then
             ' The window takes the owner's size. MinimumSize still applies.
-            Me.Size = New Drawing.Size(Me.Owner.Size.Width, Me.Owner.Size.Height)
+            Me.Size = New System.Drawing.Size(Me.Owner.Size.Width, Me.Owner.Size.Height)
         End If
     End Sub
 
@@ -279,7 +279,7 @@ Public Class ReportViewerMixPaperSize
 
                             End Select
                             '保存終了
-                            MessageShowForEnum(EnumMessage.InfoCompletePDFOutput, System.IO.Path.GetDirectoryName(dlg.FileName) & Environment.NewLine)
+                            MessageShowForEnum(EnumMessage.I00081, New String() {System.IO.Path.GetDirectoryName(dlg.FileName) & Environment.NewLine})
 
                         Else
                             ' A cancelled save returns before the completion message is shown.
@@ -378,7 +378,7 @@ Public Class ReportViewerMixPaperSize
                     Dim sCancelLineMsg As String = String.Format("{0}以降の出力はキャンセルされます。", Environment.NewLine)
 
                     'エラーメッセージ表示
-                    Throw New MyException(EnumMessage.ErrOutputMsg16, sMsg, sCancelLineMsg)
+                    Throw New MyException(EnumMessage.E08021, New String() {sMsg, sCancelLineMsg})
                 End If
 
                 '帳票作成者は両面印刷を意図しているため、自動で印刷されない場合があります
@@ -942,9 +942,9 @@ Public Class ReportViewerMixPaperSize
         Try
             pGcPDF.Export(Viewer1.Document, pSaveFilePath)
         Catch ex As System.IO.IOException
-            Throw New MyException(EnumMessage.ErrAccessDenied, Environment.NewLine)
+            Throw New MyException(EnumMessage.E08017, New String() {Environment.NewLine})
         Catch ex As PdfExportException
-            Throw New MyException(EnumMessage.ErrOutputMsg19, Nothing)
+            Throw New MyException(EnumMessage.E08018, Nothing)
         End Try
 
     End Sub

@@ -777,7 +777,7 @@ Public Class ToolsBiz
 			Case 0
                 ' 存在しない
                 If (pMessageOnFlg) Then
-                    Select Case GsData.MyMessage.MessageShowForEnum(EnumMessage.ML301Q, System.Environment.NewLine)
+                    Select Case GsData.MyMessage.MessageShowForEnum(EnumMessage.C00301, New String() {System.Environment.NewLine})
                         Case Windows.Forms.DialogResult.Yes
                             _result = EnumDMProcResult.IsNewData
                     End Select
@@ -791,7 +791,7 @@ Public Class ToolsBiz
                     Select Case _iResult
                         Case EnumDMProcResult.IsOverlayData
                             If (pMessageOnFlg) Then
-                                Select Case GsData.MyMessage.MessageShowForEnum(EnumMessage.ML302Q, System.Environment.NewLine)
+                                Select Case GsData.MyMessage.MessageShowForEnum(EnumMessage.C00302, New String() {System.Environment.NewLine})
                                     Case Windows.Forms.DialogResult.Yes
                                         _result = EnumDMProcResult.IsOverlayData
                                 End Select
@@ -1027,7 +1027,7 @@ Public Class ToolsBiz
             Case 0
                 ' 存在しない(メッセージ表示)
                 If (pMessageOnFlg) Then
-                    Select Case GsData.MyMessage.MessageShowForEnum(EnumMessage.ML311Q, System.Environment.NewLine)
+                    Select Case GsData.MyMessage.MessageShowForEnum(EnumMessage.C00311, New String() {System.Environment.NewLine})
                         Case Windows.Forms.DialogResult.Yes
                             _result = EnumDMProcResult.IsNewData
                     End Select
@@ -1042,7 +1042,7 @@ Public Class ToolsBiz
                     Select Case _iResult
                         Case EnumDMProcResult.IsOverlayData
                             If (pMessageOnFlg) Then
-                                Select Case GsData.MyMessage.MessageShowForEnum(EnumMessage.ML312Q, System.Environment.NewLine)
+                                Select Case GsData.MyMessage.MessageShowForEnum(EnumMessage.C00312, New String() {System.Environment.NewLine})
                                     Case Windows.Forms.DialogResult.Yes
                                         _result = EnumDMProcResult.IsOverlayData
                                 End Select

@@ -119,8 +119,8 @@ Public Class ToolsData
       dr("qf_CGS") = vAttr(3)
       ' The SI columns are derived from the CGS values, so a changed figure belongs in the enum
       ' attribute, not in this table.
-      dr("q_SI") = TaniTrans(vAttr(2), EnumTaniTransType.kgf_m3toN_m3, 2) 'q
-      dr("qf_SI") = TaniTrans(vAttr(3), EnumTaniTransType.kgf_m3toN_m3, 2) 'qf
+      dr("q_SI") = TaniTrans(vAttr(2), EnumTaniTransType.kgf_cm3_To_N_mm3, 2) 'q
+      dr("qf_SI") = TaniTrans(vAttr(3), EnumTaniTransType.kgf_cm3_To_N_mm3, 2) 'qf
 
       dt.Rows.Add(dr)
     Next
@@ -192,9 +192,9 @@ Public Class ToolsData
       dr("Mage_CGS") = vAttr(0)
       dr("Sendan_CGS") = vAttr(1)
       dr("Shiatsu_CGS") = vAttr(2)
-      dr("Mage_SI") = TaniTrans(vAttr(0), EnumTaniTransType.kgf_mm2toN_m2, 2) 'Mage
-      dr("Sendan_SI") = TaniTrans(vAttr(1), EnumTaniTransType.kgf_mm2toN_m2, 2) 'Sendan
-      dr("Shiatsu_SI") = TaniTrans(vAttr(2), EnumTaniTransType.kgf_mm2toN_m2, 2) 'Shiatsu
+      dr("Mage_SI") = TaniTrans(vAttr(0), EnumTaniTransType.kgf_cm2_To_N_mm2, 2) 'Mage
+      dr("Sendan_SI") = TaniTrans(vAttr(1), EnumTaniTransType.kgf_cm2_To_N_mm2, 2) 'Sendan
+      dr("Shiatsu_SI") = TaniTrans(vAttr(2), EnumTaniTransType.kgf_cm2_To_N_mm2, 2) 'Shiatsu
 
       dt.Rows.Add(dr)
     Next
