@@ -220,6 +220,12 @@ Partial Public Class AppBiz
     IsDoubleKaiseki = 2
   End Enum
 
+  ''' <summary>反力符号区分をあらわす列挙型です。</summary>
+  Friend Enum EnumHanryokuFugouType As Integer
+    IsP = 1
+    IsN = 2
+  End Enum
+
   Friend Enum EnumShoriMode As Integer
     IsNone = 0
     IsHeaderInputMode = 1
@@ -264,7 +270,7 @@ Partial Public Class AppBiz
       ' Graphics.FromImage throws for indexed pixel formats, so the source must not use one.
       g = Graphics.FromImage(result)
 
-      g.InterpolationMode = Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
+      g.InterpolationMode = System.Drawing.Drawing2D.InterpolationMode.HighQualityBicubic
       'スムージングモードを指定する
       g.SmoothingMode = System.Drawing.Drawing2D.SmoothingMode.HighQuality
 

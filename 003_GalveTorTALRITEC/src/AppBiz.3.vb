@@ -631,7 +631,7 @@ Partial Public Class AppBiz
         ' width 0.6, allowance sum 0.2 and three divisions give (5.0 − 0.3 − 0.2) / 3 = 1.5.
         If pDivCount > 0 Then
             rtnValue = Decimal.Divide(pArmLength - (pPanelWidth / 2D) - pSumAw, pDivCount)
-            rtnValue = MathSn.Round(rtnValue, 3, MathSn.EnumRoundType.Alternate)
+            rtnValue = MathSn.Round(rtnValue, 3, MathSn.EnumRoundType.IsToEven)
         End If
         Return rtnValue
     End Function

@@ -267,21 +267,21 @@ Partial Public Class AppBiz
         Dim _DT As New DataTable("DT_InputBaseData")
 
         _DT.Columns.Add("DataNo", GetType(Integer)).DefaultValue = 0            '連番
-        _DT.Columns.Add("ArmPositionType", GetType(Integer)).DefaultValue = CInt(EnumArmPositionType.IsKuchiganeArm)
+        _DT.Columns.Add("ArmPositionType", GetType(Integer)).DefaultValue = CInt(EnumArmPositionType.IsHonsen)
         _DT.Columns.Add("ArmPositionName", GetType(String)).DefaultValue = String.Empty
-        _DT.Columns.Add("LRType", GetType(Integer)).DefaultValue = CInt(EnumLRType.IsLType)
+        _DT.Columns.Add("LRType", GetType(Integer)).DefaultValue = CInt(EnumPointLRType.IsL)
         _DT.Columns.Add("LRName", GetType(String)).DefaultValue = String.Empty
         _DT.Columns.Add("Chushaku", GetType(String)).DefaultValue = "新規検討データ"
         _DT.Columns.Add("PanelNo", GetType(String)).DefaultValue = String.Empty
         _DT.Columns.Add("PanelWidth_Bu", GetType(Decimal)).DefaultValue = Decimal.Zero
         _DT.Columns.Add("PanelWidth_Bd", GetType(Decimal)).DefaultValue = Decimal.Zero
         _DT.Columns.Add("PanelHeight_H", GetType(Decimal)).DefaultValue = Decimal.Zero
-        _DT.Columns.Add("ArmType", GetType(Integer)).DefaultValue = CInt(EnumKTNConst.TenpinKaku)
-        _DT.Columns.Add("KType", GetType(Integer)).DefaultValue = CInt(EnumKTNConst.HeikouHenzai)
-        _DT.Columns.Add("KSuiheiType", GetType(Integer)).DefaultValue = CInt(EnumKTNConst.Chakudo)
+        _DT.Columns.Add("ArmType", GetType(Integer)).DefaultValue = CInt(EnumArmTypeC.IsGasshou)
+        _DT.Columns.Add("KType", GetType(Integer)).DefaultValue = CInt(EnumKType.IsSingleWarlen)
+        _DT.Columns.Add("KSuiheiType", GetType(Integer)).DefaultValue = CInt(EnumKSuiheiType.IsSuiheiExists)
         _DT.Columns.Add("ArmLength_L", GetType(Decimal)).DefaultValue = Decimal.Zero
 
-        _DT.Columns.Add("VGaishiType", GetType(Integer)).DefaultValue = CInt(EnumKTNConst.Chakudo)
+        _DT.Columns.Add("VGaishiType", GetType(Integer)).DefaultValue = CInt(EnumVGaishiType.IsKensui)
 
         _DT.Columns.Add("VHeight_Vh", GetType(Decimal)).DefaultValue = Decimal.Zero
         _DT.Columns.Add("ArmTopWidth_Ad", GetType(Decimal)).DefaultValue = Decimal.Zero
@@ -292,7 +292,7 @@ Partial Public Class AppBiz
         _DT.Columns.Add("DivCount", GetType(Integer)).DefaultValue = 2
 
         '「VGaishiType」は廃止 → 「DivInputHouhouKb」に流用することとした
-        _DT.Columns.Add("DivInputHouhouKb", GetType(Integer)).DefaultValue = CInt(AppBiz.EnumDivInputHouhou.DivLengthMode)
+        _DT.Columns.Add("DivInputHouhouKb", GetType(Integer)).DefaultValue = CInt(AppBiz.EnumDivideInputType.IsCalculation)
 
         '金車金物の項目追加
         _DT.Columns.Add("KinshaKanaguType", GetType(Integer)).DefaultValue = 0
@@ -326,7 +326,7 @@ Partial Public Class AppBiz
                 pInputData.CurrentDataNo = CInt(_DR("DataNo"))
                 _DT.Rows.Add(_DR)
 
-            Case FormsEnum.FormMode.IsClone
+            Case FormsEnum.FormMode.IsCopy
                 '複製追加モード（複数）
 
                 _sRowFilter = String.Format("DataNo = {0}", pInputData.CurrentDataNo)
@@ -387,7 +387,7 @@ Partial Public Class AppBiz
                     _DT.Rows.Add(_DR)
                 Next
 
-            Case FormsEnum.FormMode.IsClone
+            Case FormsEnum.FormMode.IsCopy
                 '複製追加モード（複数）
 
                 _sRowFilter = String.Format("DataNo = {0}", pCopyDataNo)
@@ -472,7 +472,7 @@ Partial Public Class AppBiz
             Case FormsEnum.FormMode.IsNew
                 Return
 
-            Case FormsEnum.FormMode.IsClone
+            Case FormsEnum.FormMode.IsCopy
                 '複製追加モード（複数）
 
                 '基本作成パターン：データ項目の転記
@@ -605,10 +605,10 @@ Partial Public Class AppBiz
         _DR("DataNo") = pInputData.CurrentDataNo
         _DR("PointFBType") = CInt(EnumPointFBType.IsNone)
         _DR("PointFBTypeName") = _DataTypeName
-        _DR("PointLRType") = CInt(EnumLRType.IsNone)
+        _DR("PointLRType") = CInt(EnumPointLRType.IsNone)
         _DR("PointNo") = 0
         _DR("PointName") = _ID_Name
-        _DR("PointType") = CInt(EnumLoadPointType.IsVbashouPoint)
+        _DR("PointType") = CInt(EnumLoadPointType.IsVKajuPoint)
         _DR("LoadSelectedFlg") = True
         _DR("LoadPointFlg") = True
         _DR("X") = 0                            'その他「荷重を求める」に必要なパラメータ

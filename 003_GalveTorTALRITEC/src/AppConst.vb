@@ -55,9 +55,9 @@ Public Class AppConst
   Friend Const DEFAULT_DIVIDE_COUNT As Integer = 2
 
   ''' <summary>既定の山形鋼寸法区分</summary>
-  Friend Const DEFAULT_ANGLE_SIZE_KB As ToolsEnum.EnumInchOrMiliSizeType = ToolsEnum.EnumInchOrMiliSizeType.IsMili
+  Friend Const DEFAULT_ANGLE_SIZE_KB As ToolsEnum.EnumInchOrMiliSizeType = ToolsEnum.EnumInchOrMiliSizeType.IsMiliSize
 
-  Friend Const DEFAULT_BOLT_ZAISHITSU_KB As ToolsEnum.EnumZaishitsuType = ToolsEnum.EnumZaishitsuType.IsM12T
+  Friend Const DEFAULT_BOLT_ZAISHITSU_KB As ToolsEnum.EnumZaishitsuType = ToolsEnum.EnumZaishitsuType.IsKyoudoKb
 
   ''' <summary>既定のクラス図データ名</summary>
   Friend Const DEFAULT_CLASS_PROJECT_NAME As String = "新規データファイル"

@@ -63,7 +63,7 @@ Partial Public Class ExaminationData
                                 ' every column whose name contains the prefix, not just this
                                 ' column.
                                 maxOuryokuK = GetMaxOuryokuK(pDvTaniK(0), prename)
-                                pRw(col.ColumnName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                                pRw(col.ColumnName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                             End If
                         Case Else
 
@@ -77,7 +77,7 @@ Partial Public Class ExaminationData
                             pDvTaniK.RowFilter = filter
                             If pDvTaniK.Count > 0 Then
                                 maxOuryokuK = GetMaxOuryokuK(pDvTaniK(0), prename)
-                                pRw(col.ColumnName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                                pRw(col.ColumnName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                             End If
                         Case Else
                             divNo = CInt(preNames(1))
@@ -90,7 +90,7 @@ Partial Public Class ExaminationData
                                 ' sibling columns. CDec throws on DBNull, so the cell must hold a
                                 ' number.
                                 maxOuryokuK = CDec(pDvTaniK(0)(col.ColumnName))
-                                pRw(col.ColumnName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                                pRw(col.ColumnName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                             End If
                     End Select
 
@@ -102,7 +102,7 @@ Partial Public Class ExaminationData
                             pDvTaniK.RowFilter = filter
                             If pDvTaniK.Count > 0 Then
                                 maxOuryokuK = GetMaxOuryokuK(pDvTaniK(0), prename)
-                                pRw(col.ColumnName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                                pRw(col.ColumnName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                             End If
                         Case Else
                             divNo = CInt(preNames(1))
@@ -110,7 +110,7 @@ Partial Public Class ExaminationData
                             pDvTaniK.RowFilter = filter
                             If pDvTaniK.Count > 0 Then
                                 maxOuryokuK = CDec(pDvTaniK(0)(col.ColumnName))
-                                pRw(col.ColumnName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                                pRw(col.ColumnName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                             End If
 
                     End Select
@@ -169,12 +169,12 @@ Partial Public Class ExaminationData
                         ' unchanged.
                         If pDvTaniK.Count > 0 Then
                             maxOuryokuK = CDec(pDvTaniK(0)(String.Format("{0}_{1}", prename, suffixName)))
-                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                         End If
                     Case Else
                         If pDvTaniK.Count > 0 Then
                             maxOuryokuK = CDec(pDvTaniK(0)(String.Format("{0}_{1}", prename, suffixName)))
-                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                         End If
                 End Select
                 ' The filter is cleared after every output row, so the view is unfiltered when the
@@ -194,12 +194,12 @@ Partial Public Class ExaminationData
                     Case 1, 2
                         If pDvTaniK.Count > 0 Then
                             maxOuryokuK = CDec(pDvTaniK(0)(String.Format("{0}_{1}", prename, suffixName)))
-                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                         End If
                     Case Else
                         If pDvTaniK.Count > 0 Then
                             maxOuryokuK = CDec(pDvTaniK(0)(String.Format("{0}_{1}", prename, suffixName)))
-                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                         End If
                 End Select
 
@@ -218,12 +218,12 @@ Partial Public Class ExaminationData
                     Case 1, 2
                         If pDvTaniK.Count > 0 Then
                             maxOuryokuK = CDec(pDvTaniK(0)(String.Format("{0}_{1}", prename, suffixName)))
-                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                         End If
                     Case Else
                         If pDvTaniK.Count > 0 Then
                             maxOuryokuK = CDec(pDvTaniK(0)(String.Format("{0}_{1}", prename, suffixName)))
-                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                         End If
                 End Select
 
@@ -276,12 +276,12 @@ Partial Public Class ExaminationData
                             ' The load table must have a column named prefix_suffix for every
                             ' suffix that occurs. A missing one throws when the cell is read.
                             maxOuryokuK = CDec(pDvTaniK(0)(String.Format("{0}_{1}", prename, suffixName)))
-                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                         End If
                     Case Else
                         If pDvTaniK.Count > 0 Then
                             maxOuryokuK = CDec(pDvTaniK(0)(String.Format("{0}_{1}", prename, suffixName)))
-                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                         End If
                 End Select
                 pDvTaniK.RowFilter = String.Empty
@@ -305,12 +305,12 @@ Partial Public Class ExaminationData
 
                         If pDvTaniK.Count > 0 Then
                             maxOuryokuK = CDec(pDvTaniK(0)(String.Format("{0}_{1}", prename, suffixName)))
-                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                         End If
                     Case Else
                         If pDvTaniK.Count > 0 Then
                             maxOuryokuK = CDec(pDvTaniK(0)(String.Format("{0}_{1}", prename, suffixName)))
-                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                         End If
                 End Select
 
@@ -333,12 +333,12 @@ Partial Public Class ExaminationData
                         End If
                         If pDvTaniK.Count > 0 Then
                             maxOuryokuK = CDec(pDvTaniK(0)(String.Format("{0}_{1}", prename, suffixName)))
-                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                         End If
                     Case Else
                         If pDvTaniK.Count > 0 Then
                             maxOuryokuK = CDec(pDvTaniK(0)(String.Format("{0}_{1}", prename, suffixName)))
-                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.Round)
+                            dr(pColName) = MathSn.Round(maxOuryokuK, 2, MathSn.EnumRoundType.IsAwayFromZero)
                         End If
                 End Select
 

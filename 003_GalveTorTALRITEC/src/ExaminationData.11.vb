@@ -484,7 +484,7 @@ Partial Public Class ExaminationData
         ' When BuzaiRv is zero, Buzai_Lk_r is not written and keeps whatever value it already had.
         If CDec(pRvBuzai("BuzaiRv")) <> Decimal.Zero Then
             ' Buzai_Lk_r
-            pRw.Item("Buzai_Lk_r") = MathSn.Round(Lk / CDec(pRvBuzai("BuzaiRv")), 0, MathSn.EnumRoundType.IsRound)
+            pRw.Item("Buzai_Lk_r") = MathSn.Round(Lk / CDec(pRvBuzai("BuzaiRv")), 0, MathSn.EnumRoundType.IsAwayFromZero)
         End If
 
         ' Buzai_r
@@ -502,7 +502,7 @@ Partial Public Class ExaminationData
             ' This must stay after the ry calculation.
             If pBuzaiCategory = AppBiz.EnumBuzaiCategoryKbType.IsShuZai Then
                 ' Buzai_Lk_r
-                pRw.Item("Buzai_Lk_r") = MathSn.Round(Lk / CDec(pRvBuzai("BuzaiRxy")), 0, MathSn.EnumRoundType.IsRound)    '0802 UP
+                pRw.Item("Buzai_Lk_r") = MathSn.Round(Lk / CDec(pRvBuzai("BuzaiRxy")), 0, MathSn.EnumRoundType.IsAwayFromZero)    '0802 UP
 
                 ' 座屈半径を出力する
                 If pRw.Table.Columns.Contains("Buzai_r") Then
@@ -619,7 +619,7 @@ Partial Public Class ExaminationData
 
 
         ' Buzai_Omega
-        pRw.Item("Buzai_Omega") = MathSn.Round(omega, 2, MathSn.EnumRoundType.IsRound)
+        pRw.Item("Buzai_Omega") = MathSn.Round(omega, 2, MathSn.EnumRoundType.IsAwayFromZero)
 
     End Sub
 
@@ -720,9 +720,9 @@ Partial Public Class ExaminationData
                         OuryokudoC = ConvertSn.ToDecimalEx(pRw.Item("Buzai_Sigma_Ca"))
                         OuryokudoT = ConvertSn.ToDecimalEx(pRw.Item("Buzai_Sigma_t"))
 
-                        OuryokudoC = ConvertSn.TaniTrans(OuryokudoC, ConvertSn.EnumTaniTransType.N_mm2toN_cm2)
+                        OuryokudoC = ConvertSn.TaniTrans(OuryokudoC, ConvertSn.EnumTaniTransType.N_mm2_To_N_cm2)
 
-                        OuryokudoT = ConvertSn.TaniTrans(OuryokudoT, ConvertSn.EnumTaniTransType.N_mm2toN_cm2)
+                        OuryokudoT = ConvertSn.TaniTrans(OuryokudoT, ConvertSn.EnumTaniTransType.N_mm2_To_N_cm2)
 
                         ' Converts from N/mm² to N/cm², divides by 1000 and rounds down to 1
                         ' decimal.

@@ -379,14 +379,14 @@ Partial Public Class ExaminationData
       lSigma_ka = ConvertSn.ToDecimalEx(lRvZaishitsu("OurikiShiatsu110_Buzai"))         '支圧の場合
 
       'せん断
-      lBuzaiOuryoku_Sendan = MathSn.Round((lSigma_ka * lBoltShiatsuKei * lBuzaiAtsumi) * 0.001D, 2, MathSn.EnumRoundType.Floor)  '材料を切り捨てとする　2011.11.18(木)
+      lBuzaiOuryoku_Sendan = MathSn.Round((lSigma_ka * lBoltShiatsuKei * lBuzaiAtsumi) * 0.001D, 2, MathSn.EnumRoundType.IsRoundDown)  '材料を切り捨てとする　2011.11.18(木)
 
       '支圧検討の場合で、ボルトシンボル単位がfiの時だけ有効断面積を使用する"
-      If lBoltZaishitsuKb = GalveTor.CyriLin.ToolsEnum.EnumZaishitsuType.GclsBolt Then
-        ' For GclsBolt, the effective diameter BoltYukouKei replaces BoltShiatsuKei, and the
+      If lBoltZaishitsuKb = GalveTor.CyriLin.ToolsEnum.EnumZaishitsuType.IsKyoudoKb Then
+        ' For IsKyoudoKb bolts, the effective diameter BoltYukouKei replaces BoltShiatsuKei, and the
         ' value set just above is discarded. Example: 300 × 16 × 6 × 0.001 = 28.8, floored to 2
         ' decimals.
-        lBuzaiOuryoku_Sendan = MathSn.Round((lSigma_ka * lBoltYukouKei * lBuzaiAtsumi) * 0.001D, 2, MathSn.EnumRoundType.Floor) '材料を切り捨てとする　2011.11.18(木)
+        lBuzaiOuryoku_Sendan = MathSn.Round((lSigma_ka * lBoltYukouKei * lBuzaiAtsumi) * 0.001D, 2, MathSn.EnumRoundType.IsRoundDown) '材料を切り捨てとする　2011.11.18(木)
       End If
 
     End If
@@ -408,18 +408,18 @@ Partial Public Class ExaminationData
 
       ' ボルト支圧
       ' 支圧ならば1.1Fc
-      lBuzaiOuryoku_Shiatsu = MathSn.Round((lShiatsuKei * lBoltShiatsuKei * lBuzaiAtsumi) * 0.001D, 2, MathSn.EnumRoundType.Floor)  '材料を切り捨てとする　2011.11.18(木)
+      lBuzaiOuryoku_Shiatsu = MathSn.Round((lShiatsuKei * lBoltShiatsuKei * lBuzaiAtsumi) * 0.001D, 2, MathSn.EnumRoundType.IsRoundDown)  '材料を切り捨てとする　2011.11.18(木)
 
       ' 支圧検討の場合で、ボルトシンボル単位がfiの時だけ有効断面積を使用する"
-      If lBoltZaishitsuKb = GalveTor.CyriLin.ToolsEnum.EnumZaishitsuType.GclsBolt Then
-        lBuzaiOuryoku_Shiatsu = MathSn.Round((lShiatsuKei * lBoltYukouKei * lBuzaiAtsumi) * 0.001D, 2, MathSn.EnumRoundType.Floor) '材料を切り捨てとする　2011.11.18(木)
+      If lBoltZaishitsuKb = GalveTor.CyriLin.ToolsEnum.EnumZaishitsuType.IsKyoudoKb Then
+        lBuzaiOuryoku_Shiatsu = MathSn.Round((lShiatsuKei * lBoltYukouKei * lBuzaiAtsumi) * 0.001D, 2, MathSn.EnumRoundType.IsRoundDown) '材料を切り捨てとする　2011.11.18(木)
       End If
 
       ' ボルトせん断
-      lBoltOuryoku_Sendan = MathSn.Round((lSigma_ka * lBoltDanmenseki_Sendan) * 0.001D, 2, MathSn.EnumRoundType.Floor)
+      lBoltOuryoku_Sendan = MathSn.Round((lSigma_ka * lBoltDanmenseki_Sendan) * 0.001D, 2, MathSn.EnumRoundType.IsRoundDown)
 
       ' 2019.1 ボルト引抜き
-      lBoltOuryoku_Tension = MathSn.Round((lTo_ka * lBoltDanmenseki_Tension) * 0.001D, 2, MathSn.EnumRoundType.Floor)
+      lBoltOuryoku_Tension = MathSn.Round((lTo_ka * lBoltDanmenseki_Tension) * 0.001D, 2, MathSn.EnumRoundType.IsRoundDown)
 
     End If
 
@@ -433,10 +433,10 @@ Partial Public Class ExaminationData
     End If
 
     '本数により計算する(1本あたり*本数) 
-    lBoltStrenge_U5 = MathSn.Round((lBoltStrenge_U5 * lBoltHonsuu), 1, MathSn.EnumRoundType.Floor)
+    lBoltStrenge_U5 = MathSn.Round((lBoltStrenge_U5 * lBoltHonsuu), 1, MathSn.EnumRoundType.IsRoundDown)
     ' Floor per bolt first, then multiply. Example: 28.8 per bolt × 4 = 115.2.
-    lBoltOuryoku_Sendan = MathSn.Round((lBoltOuryoku_Sendan * lBoltHonsuu), 1, MathSn.EnumRoundType.Floor)
-    lBoltOuryoku_Tension = MathSn.Round((lBoltOuryoku_Tension * lBoltHonsuu), 1, MathSn.EnumRoundType.Floor)
+    lBoltOuryoku_Sendan = MathSn.Round((lBoltOuryoku_Sendan * lBoltHonsuu), 1, MathSn.EnumRoundType.IsRoundDown)
+    lBoltOuryoku_Tension = MathSn.Round((lBoltOuryoku_Tension * lBoltHonsuu), 1, MathSn.EnumRoundType.IsRoundDown)
 
     'ボルト強度計算後、   最小値を求める　
     lResultArray = New Decimal() {lBoltOuryoku_Sendan, lBoltStrenge_U5, lBoltOuryoku_Tension}
@@ -660,7 +660,7 @@ Partial Public Class ExaminationData
             ' The target table must have a <prefix>_1 to <prefix>_6 column for each K type,
             ' because a DataRow indexer throws on an unknown column name. If no target row has
             ' that DivNo, the value is dropped.
-            lRws(0)(String.Format("{0}_{1}", lTemplate, lDivNo)) = MathSn.Round(lValue, 2, MathSn.EnumRoundType.Round)
+            lRws(0)(String.Format("{0}_{1}", lTemplate, lDivNo)) = MathSn.Round(lValue, 2, MathSn.EnumRoundType.IsAwayFromZero)
           End If
 
         Case EnumStringAttribute.GetValue(AppBiz.EnumOuryokuKType.IsAV, 0)
@@ -668,7 +668,7 @@ Partial Public Class ExaminationData
           lRws = pDt.Select(String.Format("DivNo = '{0}'", lDivNoInt))
           lValue = pRvTaniK(lCol.ColumnName)
           If lRws.Length > 0 Then
-            lRws(0)(String.Format("{0}_{1}", lTemplate, lDivNo)) = MathSn.Round(lValue, 2, MathSn.EnumRoundType.Round)
+            lRws(0)(String.Format("{0}_{1}", lTemplate, lDivNo)) = MathSn.Round(lValue, 2, MathSn.EnumRoundType.IsAwayFromZero)
           End If
         Case EnumStringAttribute.GetValue(AppBiz.EnumOuryokuKType.IsAH, 0)
           lDivNoInt = CInt(lArr(1))
@@ -676,7 +676,7 @@ Partial Public Class ExaminationData
 
           lValue = pRvTaniK(lCol.ColumnName)
           If lRws.Length > 0 Then
-            lRws(0)(String.Format("{0}_{1}", lTemplate, lDivNo)) = MathSn.Round(lValue, 2, MathSn.EnumRoundType.Round)
+            lRws(0)(String.Format("{0}_{1}", lTemplate, lDivNo)) = MathSn.Round(lValue, 2, MathSn.EnumRoundType.IsAwayFromZero)
           End If
       End Select
     Next

@@ -93,7 +93,7 @@ Partial Public Class ExaminationData
         findStr = String.Empty
 
         '荷重ポイントの軸力(Ｆ)データテーブル取得
-        findStr = String.Format("DataNo = {0} AND PointType = {1}", _InputData.CurrentDataNo, CInt(AppBiz.EnumPointType.IsLoad))
+        findStr = String.Format("DataNo = {0} AND PointType = {1}", _InputData.CurrentDataNo, CInt(AppBiz.EnumLoadPointType.IsJointMiddlePoint))
         ' Sorting by X sets the order used for pairing adjacent rows and for the running
         ' sigma-M total. ToTable gives a detached copy.
         dtJikuryoku = New DataView(_InputData.InputLoadPointDataTable, findStr, "X", DataViewRowState.CurrentRows).ToTable
@@ -163,16 +163,16 @@ Partial Public Class ExaminationData
                 decKaziku = ConvertSn.ToDecimalEx(pBzRows(0)("DivLength_LS_P_Cm"))
                 ' The value in cm is multiplied by 100 and rounded up to a whole number, for
                 ' example 1.234 becomes 123.4 and then 124.
-                pNewRow("DivLength_LS_P") = MathSn.Round(decKaziku * 100, 0, MathSn.EnumRoundType.IsRoundCeiling)
+                pNewRow("DivLength_LS_P") = MathSn.Round(decKaziku * 100, 0, MathSn.EnumRoundType.IsRoundUp)
 
                 decKaziku = ConvertSn.ToDecimalEx(pBzRows(0)("DivLength_LS_V_Cm"))
-                pNewRow("DivLength_LS_V") = MathSn.Round(decKaziku * 100, 0, MathSn.EnumRoundType.IsRoundCeiling)
+                pNewRow("DivLength_LS_V") = MathSn.Round(decKaziku * 100, 0, MathSn.EnumRoundType.IsRoundUp)
 
                 decKaziku = ConvertSn.ToDecimalEx(pBzRows(0)("DivLength_ML_P_Cm"))
-                pNewRow("DivLength_ML_P") = MathSn.Round(decKaziku * 100, 0, MathSn.EnumRoundType.IsRoundCeiling)
+                pNewRow("DivLength_ML_P") = MathSn.Round(decKaziku * 100, 0, MathSn.EnumRoundType.IsRoundUp)
 
                 decKaziku = ConvertSn.ToDecimalEx(pBzRows(0)("DivLength_ML_V_Cm"))
-                pNewRow("DivLength_ML_V") = MathSn.Round(decKaziku * 100, 0, MathSn.EnumRoundType.IsRoundCeiling)
+                pNewRow("DivLength_ML_V") = MathSn.Round(decKaziku * 100, 0, MathSn.EnumRoundType.IsRoundUp)
 
                 'Ｋ値を結果から取得する
                 '前弦と後弦それぞれ設定する
@@ -540,8 +540,8 @@ Partial Public Class ExaminationData
                     (P_F_S * DividingLength_Ap_F_S * DividingLength_Ac_B) / DividingLength_LS_F_S +
                  (P_F_B * DividingLength_Ap_B * DividingLength_Ac_B) / DividingLength_LS_F_S
 
-                pRow_S("M_Mp") = MathSn.Round(mp, 3, MathSn.EnumRoundType.IsRoundDo)
-                pRow_B("M_Mp") = MathSn.Round(mp2, 3, MathSn.EnumRoundType.IsRoundDo)
+                pRow_S("M_Mp") = MathSn.Round(mp, 3, MathSn.EnumRoundType.IsRoundUp)
+                pRow_B("M_Mp") = MathSn.Round(mp2, 3, MathSn.EnumRoundType.IsRoundUp)
 
 
 
@@ -566,8 +566,8 @@ Partial Public Class ExaminationData
                  (V_F_S * DividingLength_Ap_F_S * DividingLength_Ac_B) / DividingLength_LS_F_S +
                  (V_F_B * DividingLength_Ap_B * DividingLength_Ac_B) / DividingLength_LS_F_S
 
-                pRow_S("M_Mv") = MathSn.Round(mv, 3, MathSn.EnumRoundType.IsRoundDo)
-                pRow_B("M_Mv") = MathSn.Round(mv2, 3, MathSn.EnumRoundType.IsRoundDo)
+                pRow_S("M_Mv") = MathSn.Round(mv, 3, MathSn.EnumRoundType.IsRoundUp)
+                pRow_B("M_Mv") = MathSn.Round(mv2, 3, MathSn.EnumRoundType.IsRoundUp)
 
                 'ねじり判定に使う
                 pRow_S("NejiriFlg") = neji_S
@@ -577,8 +577,8 @@ Partial Public Class ExaminationData
                 pJhm = H_F_S * Gamma_S + H_F_B * Gamma_B
                 pJhm2 = H_F_S * Gamma_S + H_F_B * Gamma_B
 
-                pRow_S("M_Mh") = MathSn.Round(pJhm, 3, MathSn.EnumRoundType.IsRoundDo)
-                pRow_B("M_Mh") = MathSn.Round(pJhm2, 3, MathSn.EnumRoundType.IsRoundDo)
+                pRow_S("M_Mh") = MathSn.Round(pJhm, 3, MathSn.EnumRoundType.IsRoundUp)
+                pRow_B("M_Mh") = MathSn.Round(pJhm2, 3, MathSn.EnumRoundType.IsRoundUp)
 
                 'ねじり応力度計算に使用 
                 B_Gamma_P = P_F_S * B_P_S + P_F_B * B_P_B
@@ -589,16 +589,16 @@ Partial Public Class ExaminationData
 
                 If neji_S = True Then
                     'ねじり応力度計算に使用 
-                    pRow_S("NejiriSendan_Mqp") = MathSn.Round(B_Gamma_P, 3, MathSn.EnumRoundType.IsRoundDo)
-                    pRow_S("NejiriSendan_Mqv") = MathSn.Round(B_Gamma_V, 3, MathSn.EnumRoundType.IsRoundDo)
+                    pRow_S("NejiriSendan_Mqp") = MathSn.Round(B_Gamma_P, 3, MathSn.EnumRoundType.IsRoundUp)
+                    pRow_S("NejiriSendan_Mqv") = MathSn.Round(B_Gamma_V, 3, MathSn.EnumRoundType.IsRoundUp)
                     pRow_S("Tau_Alpha") = Gamma
 
                 End If
 
                 If neji_B = True Then
                     'ねじり応力度計算に使用 
-                    pRow_B("NejiriSendan_Mqp") = MathSn.Round(B_Gamma_P, 3, MathSn.EnumRoundType.IsRoundDo)
-                    pRow_B("NejiriSendan_Mqv") = MathSn.Round(B_Gamma_V, 3, MathSn.EnumRoundType.IsRoundDo)
+                    pRow_B("NejiriSendan_Mqp") = MathSn.Round(B_Gamma_P, 3, MathSn.EnumRoundType.IsRoundUp)
+                    pRow_B("NejiriSendan_Mqv") = MathSn.Round(B_Gamma_V, 3, MathSn.EnumRoundType.IsRoundUp)
                     pRow_B("Tau_Alpha") = Gamma
                 End If
 
@@ -639,7 +639,7 @@ Partial Public Class ExaminationData
 
                 mp = (P_F_S * DividingLength_Ac_F_S * DividingLength_Ap_F_S) / DividingLength_LS_F_S
 
-                pRow_S("M_Mp") = MathSn.Round(mp, 3, MathSn.EnumRoundType.IsRoundDo)
+                pRow_S("M_Mp") = MathSn.Round(mp, 3, MathSn.EnumRoundType.IsRoundUp)
 
                 DividingLength_LS_F_S = pRow_S("DivLength_LS_V")
                 DividingLength_ML_F_S = pRow_S("DivLength_ML_V")
@@ -649,13 +649,13 @@ Partial Public Class ExaminationData
 
                 mv = (V_F_S * DividingLength_Ac_F_S * DividingLength_Ap_F_S) / DividingLength_LS_F_S
 
-                pRow_S("M_Mv") = MathSn.Round(mv, 3, MathSn.EnumRoundType.IsRoundDo)
+                pRow_S("M_Mv") = MathSn.Round(mv, 3, MathSn.EnumRoundType.IsRoundUp)
 
                 pRow_S("NejiriFlg") = neji_S
 
                 pJhm = H_F_S * Gamma_S
                 ' In the single-row branch only this row's own load terms are used.
-                pRow_S("M_Mh") = MathSn.Round(pJhm, 3, MathSn.EnumRoundType.IsRoundCeiling)
+                pRow_S("M_Mh") = MathSn.Round(pJhm, 3, MathSn.EnumRoundType.IsRoundUp)
 
                 B_Gamma_V = V_F_S * nejiHalf
 
@@ -666,8 +666,8 @@ Partial Public Class ExaminationData
 
 
                 If neji_S = True Then
-                    pRow_S("NejiriSendan_Mqv") = MathSn.Round(B_Gamma_V, 3, MathSn.EnumRoundType.IsRoundDo)
-                    pRow_S("NejiriSendan_Mqp") = MathSn.Round(B_Gamma_P, 3, MathSn.EnumRoundType.IsRoundDo)
+                    pRow_S("NejiriSendan_Mqv") = MathSn.Round(B_Gamma_V, 3, MathSn.EnumRoundType.IsRoundUp)
+                    pRow_S("NejiriSendan_Mqp") = MathSn.Round(B_Gamma_P, 3, MathSn.EnumRoundType.IsRoundUp)
                     pRow_S("Tau_Alpha") = Gamma
 
                 End If

@@ -63,15 +63,15 @@ Partial Public Class ExaminationData
             If danmenseki <> 0 Then
                 sgmC123 = (h_FCutSec1 * a_ClosedCase) / danmenseki
             End If
-            dataRw("Sigma_1") = MathSn.Round(sgmC123, 1, MathSn.EnumRoundType.RoundOff)
+            dataRw("Sigma_1") = MathSn.Round(sgmC123, 1, MathSn.EnumRoundType.IsAwayFromZero)
             If z_2 <> 0 Then
                 sgmC232 = P_FCutSec2 / z_2
             End If
-            dataRw("Sigma_2") = MathSn.Round(sgmC232, 1, MathSn.EnumRoundType.RoundOff)
+            dataRw("Sigma_2") = MathSn.Round(sgmC232, 1, MathSn.EnumRoundType.IsAwayFromZero)
             If j_FCutSec2 <> 0 Then
                 w_1 = P_FCutSec1 / j_FCutSec2
             End If
-            dataRw("Sigma_3") = MathSn.Round(w_1, 1, MathSn.EnumRoundType.RoundOff)
+            dataRw("Sigma_3") = MathSn.Round(w_1, 1, MathSn.EnumRoundType.IsAwayFromZero)
             ' Combined compression stress is sqrt((Sigma_1 + Sigma_3)^2 + 3·Tau^2). For
             ' example, 30, 10 and Tau 10 give sqrt(1600 + 300) ≈ 43.59. This is computed in
             ' Double and converted back to Decimal, and it is stored unrounded.
@@ -89,7 +89,7 @@ Partial Public Class ExaminationData
             If sgmC > 0 Then
                 ' The ratio is rounded down to four places so the stored factor is never above
                 ' the true ratio. It is then shown with two decimals at 94.
-                safeRate = MathSn.Round(caC / sgmC, 4, MathSn.EnumRoundType.RoundDown)
+                safeRate = MathSn.Round(caC / sgmC, 4, MathSn.EnumRoundType.IsRoundDown)
             End If
             dataRw("Safe_C") = safeRate
             dataRw("DisplaySafe_C") = safeRate.ToString("F2")
@@ -97,7 +97,7 @@ Partial Public Class ExaminationData
             safeRate = 0
             ' The tension sum can be zero or negative. In that case the factor stays 0.
             If sgmT > 0 Then
-                safeRate = MathSn.Round(caT / sgmT, 4, MathSn.EnumRoundType.RoundDown)
+                safeRate = MathSn.Round(caT / sgmT, 4, MathSn.EnumRoundType.IsRoundDown)
             End If
             dataRw("Safe_T") = safeRate
             dataRw("DisplaySafe_T") = safeRate.ToString("F2")
@@ -180,7 +180,7 @@ Partial Public Class ExaminationData
                 Case EnumStringAttribute.GetValue(AppBiz.EnumKajuShubetsuType.IsHFC, 0)
                     buzaiKey = buf(1)
                     w_siji = CDec(pKajuSummaryRw(clm.ColumnName))
-                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
+                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
                     ' Every case follows the same rule. The load coefficient is rounded to two
                     ' places and stored in K_<column>. It is multiplied by the stress
                     ' coefficient in <kind>_<buzaiKey> of the same member row, and the product
@@ -190,91 +190,91 @@ Partial Public Class ExaminationData
                     pRw(String.Format("K_{0}", clm.ColumnName)) = w_siji
                     w_ouryokuk = CDec(pRw(String.Format("{0}_{1}", EnumStringAttribute.GetValue(AppBiz.EnumOuryokuKType.IsAH, 0), buzaiKey)))
                     w_kekka = w_siji * w_ouryokuk
-                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.RoundOff)
+                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.IsAwayFromZero)
 
                 Case EnumStringAttribute.GetValue(AppBiz.EnumKajuShubetsuType.IsHFT, 0)
                     buzaiKey = buf(1)
                     w_siji = CDec(pKajuSummaryRw(clm.ColumnName))
-                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
+                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
                     pRw(String.Format("K_{0}", clm.ColumnName)) = w_siji
                     w_ouryokuk = CDec(pRw(String.Format("{0}_{1}", EnumStringAttribute.GetValue(AppBiz.EnumOuryokuKType.IsAH, 0), buzaiKey)))
                     w_kekka = w_siji * w_ouryokuk
-                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.RoundOff)
+                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.IsAwayFromZero)
 
                 Case EnumStringAttribute.GetValue(AppBiz.EnumKajuShubetsuType.IsHBC, 0)
                     buzaiKey = buf(1)
                     w_siji = CDec(pKajuSummaryRw(clm.ColumnName))
-                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
+                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
                     pRw(String.Format("K_{0}", clm.ColumnName)) = w_siji
                     w_ouryokuk = CDec(pRw(String.Format("{0}_{1}", EnumStringAttribute.GetValue(AppBiz.EnumOuryokuKType.IsAH, 0), buzaiKey)))
                     w_kekka = w_siji * w_ouryokuk
-                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.RoundOff)
+                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.IsAwayFromZero)
 
                 Case EnumStringAttribute.GetValue(AppBiz.EnumKajuShubetsuType.IsHBT, 0)
                     buzaiKey = buf(1)
                     w_siji = CDec(pKajuSummaryRw(clm.ColumnName))
-                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
+                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
                     pRw(String.Format("K_{0}", clm.ColumnName)) = w_siji
                     w_ouryokuk = CDec(pRw(String.Format("{0}_{1}", EnumStringAttribute.GetValue(AppBiz.EnumOuryokuKType.IsAH, 0), buzaiKey)))
                     w_kekka = w_siji * w_ouryokuk
-                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.RoundOff)
+                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.IsAwayFromZero)
 
                 Case EnumStringAttribute.GetValue(AppBiz.EnumKajuShubetsuType.IsPF, 0)
                     buzaiKey = buf(1)
                     w_siji = CDec(pKajuSummaryRw(clm.ColumnName))
-                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
+                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
                     pRw(String.Format("K_{0}", clm.ColumnName)) = w_siji
                     ' The two P kinds use the AP stress coefficient, while the H kinds above
                     ' use AH.
                     w_ouryokuk = CDec(pRw(String.Format("{0}_{1}", EnumStringAttribute.GetValue(AppBiz.EnumOuryokuKType.IsAP, 0), buzaiKey)))
                     w_kekka = w_siji * w_ouryokuk
-                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.RoundOff)
+                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.IsAwayFromZero)
 
                 Case EnumStringAttribute.GetValue(AppBiz.EnumKajuShubetsuType.IsPB, 0)
                     buzaiKey = buf(1)
                     w_siji = CDec(pKajuSummaryRw(clm.ColumnName))
-                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
+                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
                     pRw(String.Format("K_{0}", clm.ColumnName)) = w_siji
                     w_ouryokuk = CDec(pRw(String.Format("{0}_{1}", EnumStringAttribute.GetValue(AppBiz.EnumOuryokuKType.IsAP, 0), buzaiKey)))
                     w_kekka = w_siji * w_ouryokuk
-                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.RoundOff)
+                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.IsAwayFromZero)
 
                 Case EnumStringAttribute.GetValue(AppBiz.EnumKajuShubetsuType.IsVFU, 0)
                     buzaiKey = buf(1)
                     w_siji = CDec(pKajuSummaryRw(clm.ColumnName))
-                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
+                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
                     pRw(String.Format("K_{0}", clm.ColumnName)) = w_siji
                     ' The four V kinds use the AV stress coefficient.
                     w_ouryokuk = CDec(pRw(String.Format("{0}_{1}", EnumStringAttribute.GetValue(AppBiz.EnumOuryokuKType.IsAV, 0), buzaiKey)))
                     w_kekka = w_siji * w_ouryokuk
-                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.RoundOff)
+                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.IsAwayFromZero)
 
                 Case EnumStringAttribute.GetValue(AppBiz.EnumKajuShubetsuType.IsVFD, 0)
                     buzaiKey = buf(1)
                     w_siji = CDec(pKajuSummaryRw(clm.ColumnName))
-                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
-                    pRw(String.Format("K_{0}", clm.ColumnName)) = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
+                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
+                    pRw(String.Format("K_{0}", clm.ColumnName)) = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
                     w_ouryokuk = CDec(pRw(String.Format("{0}_{1}", EnumStringAttribute.GetValue(AppBiz.EnumOuryokuKType.IsAV, 0), buzaiKey)))
                     w_kekka = w_siji * w_ouryokuk
-                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.RoundOff)
+                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.IsAwayFromZero)
 
                 Case EnumStringAttribute.GetValue(AppBiz.EnumKajuShubetsuType.IsVBU, 0)
                     buzaiKey = buf(1)
                     w_siji = CDec(pKajuSummaryRw(clm.ColumnName))
-                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
-                    pRw(String.Format("K_{0}", clm.ColumnName)) = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
+                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
+                    pRw(String.Format("K_{0}", clm.ColumnName)) = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
                     w_ouryokuk = CDec(pRw(String.Format("{0}_{1}", EnumStringAttribute.GetValue(AppBiz.EnumOuryokuKType.IsAV, 0), buzaiKey)))
                     w_kekka = w_siji * w_ouryokuk
-                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.RoundOff)
+                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.IsAwayFromZero)
 
                 Case EnumStringAttribute.GetValue(AppBiz.EnumKajuShubetsuType.IsVBD, 0)
                     buzaiKey = buf(1)
                     w_siji = CDec(pKajuSummaryRw(clm.ColumnName))
-                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
-                    pRw(String.Format("K_{0}", clm.ColumnName)) = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.RoundOff)
+                    w_siji = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
+                    pRw(String.Format("K_{0}", clm.ColumnName)) = MathSn.Round(w_siji, 2, MathSn.EnumRoundType.IsAwayFromZero)
                     w_ouryokuk = CDec(pRw(String.Format("{0}_{1}", EnumStringAttribute.GetValue(AppBiz.EnumOuryokuKType.IsAV, 0), buzaiKey)))
                     w_kekka = w_siji * w_ouryokuk
-                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.RoundOff)
+                    pRw(String.Format("{0}_{1}", key, buzaiKey)) = MathSn.Round(w_kekka, 1, MathSn.EnumRoundType.IsAwayFromZero)
 
             End Select
         Next

@@ -51,8 +51,8 @@ Partial Public Class ExaminationData
                                     ' HanryokuK is split evenly between this column and the
                                     ' matching back/front column, each rounded to 3 places, e.g.
                                     ' 3.000 puts 1.500 in both.
-                                    R(colName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsShRoundUP)
-                                    R(tColName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsShRoundUP)
+                                    R(colName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsRoundUp)
+                                    R(tColName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsRoundUp)
                                 Else
                                     R(colName) = R("HanryokuK")
                                 End If
@@ -63,9 +63,9 @@ Partial Public Class ExaminationData
                             If ARType = EnumArmTypeC.IsGasshou Then
                                 If jointName = "1" AndAlso Not jointName = pointName Then
                                     Dim tDec As Decimal = CType(R("HanryokuK"), Decimal)
-                                    R(colName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsShRoundUP)
+                                    R(colName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsRoundUp)
                                     Dim tColName As String = String.Format("{0}_{1}", EnumStringAttribute.GetValue(EnumKajuShubetsuType.IsVFD, 0), R("JointPointName"))
-                                    R(tColName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsShRoundUP)
+                                    R(tColName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsRoundUp)
                                 Else
                                     R(colName) = R("HanryokuK")
                                 End If
@@ -77,8 +77,8 @@ Partial Public Class ExaminationData
                                 If jointName = "1" AndAlso Not jointName = pointName Then
                                     Dim tDec As Decimal = CType(R("HanryokuK"), Decimal)
                                     Dim tColName As String = String.Format("{0}_{1}", EnumStringAttribute.GetValue(EnumKajuShubetsuType.IsVBU, 0), R("JointPointName"))
-                                    R(colName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsShRoundUP)
-                                    R(tColName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsShRoundUP)
+                                    R(colName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsRoundUp)
+                                    R(tColName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsRoundUp)
                                 Else
                                     R(colName) = R("HanryokuK")
                                 End If
@@ -90,8 +90,8 @@ Partial Public Class ExaminationData
                                 If jointName = "1" AndAlso Not jointName = pointName Then
                                     Dim tDec As Decimal = CType(R("HanryokuK"), Decimal)
                                     Dim tColName As String = String.Format("{0}_{1}", EnumStringAttribute.GetValue(EnumKajuShubetsuType.IsVFU, 0), R("JointPointName"))
-                                    R(colName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsShRoundUP)
-                                    R(tColName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsShRoundUP)
+                                    R(colName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsRoundUp)
+                                    R(tColName) = MathSn.Round((tDec / 2), 3, MathSn.EnumRoundType.IsRoundUp)
                                 Else
                                     R(colName) = R("HanryokuK")
                                 End If

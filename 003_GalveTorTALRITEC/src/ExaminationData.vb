@@ -178,9 +178,9 @@ Partial Public Class ExaminationData
         If positiontype = EnumArmPositionType.IsHonsen Then
 
             Select Case armtype
-                Case EnumArmTypeC.IsType3
+                Case EnumArmTypeC.Is2ten
                     divCount = divCount + 1
-                Case EnumArmTypeC.IsType4
+                Case EnumArmTypeC.Is3ten
                     divCount = divCount + 2
             End Select
         End If
@@ -289,8 +289,8 @@ Partial Public Class ExaminationData
         End Select
 
         ' With pW 10, Ls 4 and ML 1, IsP gives 7.5 and IsN gives 2.5. The result is rounded to
-        ' three places in MathSn's IsCeiling mode.
-        re = MathSn.Round(re, 3, MathSn.EnumRoundType.IsCeiling)
+        ' three places in MathSn's IsRoundUp mode.
+        re = MathSn.Round(re, 3, MathSn.EnumRoundType.IsRoundUp)
         Return re
     End Function
 
@@ -375,17 +375,17 @@ Partial Public Class ExaminationData
                 Select Case armtype
                     ' Under IsChisen, only EnumArmTypeGW Type1 and Type2 are calculated; other
                     ' types leave the tables as they were.
-                    Case EnumArmTypeGW.IsType1, EnumArmTypeGW.IsType2
+                    Case EnumArmTypeGW.IsGasshou, EnumArmTypeGW.IsHaneagari
                         CalcTaniOuryoku_K_TypeGw(pDivCount, curBaseRow, divView, CType(armtype, EnumArmTypeGW))
                 End Select
             Case EnumArmPositionType.IsHonsen
                 Select Case armtype
-                    Case EnumArmTypeC.IsType1
+                    Case EnumArmTypeC.IsGasshou
                         CalcTaniOuryoku_K_Type1(pDivCount, curBaseRow, divView, vgaishitype)
                     ' Types 2, 3 and 4 share CalcTaniOuryoku_K_Type2, with the arm type passed in.
-                    Case EnumArmTypeC.IsType2, EnumArmTypeC.IsType3
+                    Case EnumArmTypeC.IsHako, EnumArmTypeC.Is2ten
                         CalcTaniOuryoku_K_Type2(pDivCount, curBaseRow, divView, CType(armtype, EnumArmTypeC))
-                    Case EnumArmTypeC.IsType4
+                    Case EnumArmTypeC.Is3ten
                         CalcTaniOuryoku_K_Type2(pDivCount, curBaseRow, divView, CType(armtype, EnumArmTypeC))
                 End Select
         End Select

@@ -130,7 +130,7 @@ Partial Public Class ExaminationData
 
                         ' 部材長(Ls)取得
                         If i <= CInt(vPointName) Then
-                            pDIV_LengthLS = MathSn.Round(CType(pDvBuzaiLen.Item(0)(vSectionName), Decimal), 3, MathSn.EnumRoundType.usenety) '荷重振分けの部材長をセット
+                            pDIV_LengthLS = MathSn.Round(CType(pDvBuzaiLen.Item(0)(vSectionName), Decimal), 3, MathSn.EnumRoundType.IsAwayFromZero) '荷重振分けの部材長をセット
                         End If
 
                         ' PointNo(P) = True の区間の部材長(Ls)を累積
@@ -142,7 +142,7 @@ Partial Public Class ExaminationData
                             PDIV_LengthLStotal = PDIV_LengthLStotal + pDIV_LengthLS
                             ' This is a sum of per-section values each rounded to 2 places, so it
                             ' can differ from PDIV_LengthLStotal rounded once.
-                            PDIV_LengthLShukuSum = PDIV_LengthLShukuSum + MathSn.Round(pDIV_LengthLS, 2, MathSn.EnumRoundType.usenety)
+                            PDIV_LengthLShukuSum = PDIV_LengthLShukuSum + MathSn.Round(pDIV_LengthLS, 2, MathSn.EnumRoundType.IsAwayFromZero)
 
                             vSectionNameKeep = i
                         ElseIf CInt(vPointName) = i Then
@@ -173,9 +173,9 @@ Partial Public Class ExaminationData
                     End If
 
                     pdr.Item("DivLength_LS_P") = pDIV_LengthLS                            '部材長(Ls)
-                    pdr.Item("DivLength_LS_P_Cm") = MathSn.Round(pDIV_LengthLS, 2, MathSn.EnumRoundType.usenety)    '部材長(Ls)
+                    pdr.Item("DivLength_LS_P_Cm") = MathSn.Round(pDIV_LengthLS, 2, MathSn.EnumRoundType.IsAwayFromZero)    '部材長(Ls)
                     pdr.Item("DivLength_ML_P") = dvRow("DivLength_ML")                     '部材長(ML)
-                    pdr.Item("DivLength_ML_P_Cm") = MathSn.Round(CType(pdr.Item("DivLength_ML_P"), Decimal), 2, MathSn.EnumRoundType.usenety) '部材長(ML)cm
+                    pdr.Item("DivLength_ML_P_Cm") = MathSn.Round(CType(pdr.Item("DivLength_ML_P"), Decimal), 2, MathSn.EnumRoundType.IsAwayFromZero) '部材長(ML)cm
 
                     'PointNo(P) = TRUE用
                     If Not vFlgContinue Then
@@ -183,9 +183,9 @@ Partial Public Class ExaminationData
                         pdr.Item("JointPointName_R2_V") = CInt(vPointName) + 1               '部材
 
                         pdr.Item("DivLength_LS_V") = pDIV_LengthLS                            '部材長(Ls)
-                        pdr.Item("DivLength_LS_V_Cm") = MathSn.Round(pDIV_LengthLS, 2, MathSn.EnumRoundType.usenety)    '部材長(Ls)
+                        pdr.Item("DivLength_LS_V_Cm") = MathSn.Round(pDIV_LengthLS, 2, MathSn.EnumRoundType.IsAwayFromZero)    '部材長(Ls)
                         pdr.Item("DivLength_ML_V") = dvRow("DivLength_ML")                     '部材長(ML)
-                        pdr.Item("DivLength_ML_V_Cm") = MathSn.Round(CType(dvRow("DivLength_ML"), Decimal), 2, MathSn.EnumRoundType.usenety) '部材長(ML)cm
+                        pdr.Item("DivLength_ML_V_Cm") = MathSn.Round(CType(dvRow("DivLength_ML"), Decimal), 2, MathSn.EnumRoundType.IsAwayFromZero) '部材長(ML)cm
                     Else
                         ' The V span is widened around the point: R1 is one below it (never below
                         ' 1), and R2 is past the last flagged section. Example: point 3 with last
@@ -197,7 +197,7 @@ Partial Public Class ExaminationData
                         pdr.Item("DivLength_LS_V_Cm") = PDIV_LengthLShukuSum
                         If CInt(vPointName) = 1 Then
                             pdr.Item("DivLength_ML_V") = dvRow("DivLength_ML")                     '部材長(ML)
-                            pdr.Item("DivLength_ML_V_Cm") = MathSn.Round(CType(dvRow("DivLength_ML"), Decimal), 2, MathSn.EnumRoundType.usenety) '部材長(ML)
+                            pdr.Item("DivLength_ML_V_Cm") = MathSn.Round(CType(dvRow("DivLength_ML"), Decimal), 2, MathSn.EnumRoundType.IsAwayFromZero) '部材長(ML)
                         Else
                             ' Extends the ML arm by the extra accumulated span. Example: ML 2.0,
                             ' LS_V 3.5, LS_P 1.5 gives 2.0 + (3.5 - 1.5) = 4.0.

@@ -288,21 +288,21 @@ Public Class Z01000F
                 If RowEx Is Nothing Then
 
                     '削除対象が選択されないか、該当データ無しの場合
-                    Throw New MyException(EnumMessage.M1111, "削除対象")
+                    Throw New MyException(EnumMessage.E01111, New String() {"削除対象"})
 
                 End If
 
                 '選択されたデータの検討Noが読込中の場合、エラー
                 If _InputData.CurrentDataNo = ConvertSn.ToInt32Ex(RowEx("DataNo")) Then
                     ' The dataset currently loaded is never deleted from here.
-                    Throw New MyException(EnumMessage.M1113, Nothing)
+                    Throw New MyException(EnumMessage.E01113, Nothing)
                 End If
 
 
                 Dim CheckResult As DialogResult
 
                 '確認ダイアログの表示
-                CheckResult = MyMessage.MessageShowForEnum(EnumMessage.M105, Nothing)
+                CheckResult = MyMessage.MessageShowForEnum(EnumMessage.C00105, Nothing)
 
                 ' Only an explicit No stops the deletion. Any other answer goes on to delete.
                 If CheckResult = Windows.Forms.DialogResult.No Then
@@ -344,11 +344,11 @@ Public Class Z01000F
             ' With a limit of 10, 9 rows allow one more and 10 rows refuse.
             If Me.GcMultiRowEx1.Rows.Count >= My.MySettings.Default.Z1_MAX_EXAM_DATA_COUNT Then
                 '検討データ登録数を超える場合
-                Throw New MyException(EnumMessage.M1201, "データ登録数制限", "新しく検討データを追加することは")
+                Throw New MyException(EnumMessage.E01201, New String() {"データ登録数制限", "新しく検討データを追加することは"})
             End If
 
             'モード：新規
-            Me._ResultMode = FormMode.Regist
+            Me._ResultMode = FormMode.IsNew
 
             '登録可能な検討データNoをセット
             Me._ResultDataNo = _InputData.GetNextDataNo
@@ -384,7 +384,7 @@ Public Class Z01000F
                 ' selected.
                 If Me.GcMultiRowEx1.Rows.Count >= My.MySettings.Default.Z1_MAX_EXAM_DATA_COUNT Then
                     '検討データ登録数を超える場合
-                    Throw New MyException(EnumMessage.M1201, "データ登録数制限", "新しく検討データを追加することは")
+                    Throw New MyException(EnumMessage.E01201, New String() {"データ登録数制限", "新しく検討データを追加することは"})
                 End If
 
                 '選択された検討データを状態を取得する
@@ -403,12 +403,12 @@ Public Class Z01000F
                 If RowEx Is Nothing Then
 
                     '複写対象が選択されないか、該当データ無しの場合
-                    Throw New MyException(EnumMessage.M1111, "複写対象")
+                    Throw New MyException(EnumMessage.E01111, New String() {"複写対象"})
 
                 End If
 
                 'モード：複写
-                Me._ResultMode = FormMode.Copy
+                Me._ResultMode = FormMode.IsCopy
 
                 '複写元となる検討データNoをセット
                 Me._ResultDataNo = CInt(RowEx("DataNo"))
@@ -459,12 +459,12 @@ Public Class Z01000F
                 If RowEx Is Nothing Then
 
                     '呼出対象が選択されないか、該当データ無しの場合
-                    Throw New MyException(EnumMessage.M1111, "呼出対象")
+                    Throw New MyException(EnumMessage.E01111, New String() {"呼出対象"})
 
                 End If
 
                 'モード：呼出
-                Me._ResultMode = FormMode.Show
+                Me._ResultMode = FormMode.IsRead
 
                 '呼出し対象となる検討データNoをセット
                 Me._ResultDataNo = CInt(RowEx("DataNo"))

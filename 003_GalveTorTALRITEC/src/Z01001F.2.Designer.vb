@@ -23,7 +23,7 @@ Partial Class Z01001F
         Me.GcComboBoxExArmType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.GcComboBoxExArmType.Ellipsis = GrapeCity.Win.Editors.EllipsisMode.EllipsisEnd
         Me.GcComboBoxExArmType.ExplaintText = "腕金形状を選択します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "※箱形の場合、先端幅が入力可能となります。"
-        Me.GcComboBoxExArmType.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.Existence
+        Me.GcComboBoxExArmType.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcComboBoxExArmType.ListHeaderPane.Height = 19
         Me.GcComboBoxExArmType.Location = New System.Drawing.Point(110, 23)
         Me.GcComboBoxExArmType.Margin = New System.Windows.Forms.Padding(0)
@@ -46,7 +46,7 @@ Partial Class Z01001F
         Me.GcComboBoxExKType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.GcComboBoxExKType.Ellipsis = GrapeCity.Win.Editors.EllipsisMode.EllipsisEnd
         Me.GcComboBoxExKType.ExplaintText = "腕金平面の結構タイプを選択します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
-        Me.GcComboBoxExKType.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.Existence
+        Me.GcComboBoxExKType.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcComboBoxExKType.ListHeaderPane.Height = 19
         Me.GcComboBoxExKType.Location = New System.Drawing.Point(110, 46)
         Me.GcComboBoxExKType.Margin = New System.Windows.Forms.Padding(0)
@@ -69,7 +69,7 @@ Partial Class Z01001F
         Me.GcNumberExArmLength_L.ContentAlignment = System.Drawing.ContentAlignment.MiddleRight
         Me.GcNumberExArmLength_L.ControlName = "腕金長さ AL"
         Me.GcNumberExArmLength_L.EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
-        Me.GcNumberExArmLength_L.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.Style_3_3
+        Me.GcNumberExArmLength_L.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.InputCommonStyle
         Me.GcNumberExArmLength_L.ExplaintText = "腕金長さ AL [m]の値を入力します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "※参考図を参照。"
         Me.GcNumberExArmLength_L.Fields.DecimalPart.MaxDigits = 3
         Me.GcNumberExArmLength_L.Fields.DecimalPart.MinDigits = 3
@@ -79,7 +79,7 @@ Partial Class Z01001F
         Me.GcNumberExArmLength_L.Fields.IntegerPart.MinDigits = 1
         Me.GcNumberExArmLength_L.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.GcNumberExArmLength_L.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.GcNumberExArmLength_L.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.Limit
+        Me.GcNumberExArmLength_L.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberExArmLength_L.Location = New System.Drawing.Point(110, 69)
         Me.GcNumberExArmLength_L.Margin = New System.Windows.Forms.Padding(0)
         Me.GcNumberExArmLength_L.MaxMinBehavior = GrapeCity.Win.Editors.MaxMinBehavior.Keep
@@ -134,7 +134,7 @@ Partial Class Z01001F
         Me.GcNumberExDivideCount.Fields.IntegerPart.MinDigits = 1
         Me.GcNumberExDivideCount.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!)
         Me.GcNumberExDivideCount.ImeMode = System.Windows.Forms.ImeMode.NoControl
-        Me.GcNumberExDivideCount.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.Limit
+        Me.GcNumberExDivideCount.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberExDivideCount.Location = New System.Drawing.Point(80, 0)
         Me.GcNumberExDivideCount.Margin = New System.Windows.Forms.Padding(0)
         Me.GcNumberExDivideCount.MaxValue = New Decimal(New Integer() {5, 0, 0, 0})
@@ -227,7 +227,7 @@ Partial Class Z01001F
         Me.GcComboBoxExKSuiheiType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.GcComboBoxExKSuiheiType.Ellipsis = GrapeCity.Win.Editors.EllipsisMode.EllipsisEnd
         Me.GcComboBoxExKSuiheiType.ExplaintText = "腕金平面の水平材状態を選択します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
-        Me.GcComboBoxExKSuiheiType.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.Existence
+        Me.GcComboBoxExKSuiheiType.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcComboBoxExKSuiheiType.ListHeaderPane.Height = 19
         Me.GcComboBoxExKSuiheiType.Location = New System.Drawing.Point(110, 69)
         Me.GcComboBoxExKSuiheiType.Margin = New System.Windows.Forms.Padding(0)
@@ -333,7 +333,7 @@ Partial Class Z01001F
         Me.GcComboBoxExVGaishiType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.GcComboBoxExVGaishiType.Ellipsis = GrapeCity.Win.Editors.EllipsisMode.EllipsisEnd
         Me.GcComboBoxExVGaishiType.ExplaintText = "V吊がいしの種類を選択します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
-        Me.GcComboBoxExVGaishiType.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.Existence
+        Me.GcComboBoxExVGaishiType.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcComboBoxExVGaishiType.ListHeaderPane.Height = 19
         Me.GcComboBoxExVGaishiType.Location = New System.Drawing.Point(110, 92)
         Me.GcComboBoxExVGaishiType.Margin = New System.Windows.Forms.Padding(0)

@@ -283,7 +283,7 @@ Partial Class Z01001F
         Me.GcComboBoxExExamArmPositionType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.GcComboBoxExExamArmPositionType.Ellipsis = GrapeCity.Win.Editors.EllipsisMode.EllipsisEnd
         Me.GcComboBoxExExamArmPositionType.ExplaintText = "検討する腕金種別（GW、C）を選択します。"
-        Me.GcComboBoxExExamArmPositionType.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.RequiredInput
+        Me.GcComboBoxExExamArmPositionType.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcComboBoxExExamArmPositionType.ListHeaderPane.Height = 19
         Me.GcComboBoxExExamArmPositionType.Location = New System.Drawing.Point(410, 42)
         Me.GcComboBoxExExamArmPositionType.Margin = New System.Windows.Forms.Padding(0)
@@ -306,7 +306,7 @@ Partial Class Z01001F
         Me.GcComboBoxExExamLRType.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.GcComboBoxExExamLRType.Ellipsis = GrapeCity.Win.Editors.EllipsisMode.EllipsisEnd
         Me.GcComboBoxExExamLRType.ExplaintText = "検討する腕金位置（L、R）を選択します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "※塔体を若番側から見て、左側をL、右側をRとしています。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "※45度、回しアーム等は検討できません。"
-        Me.GcComboBoxExExamLRType.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.RequiredInput
+        Me.GcComboBoxExExamLRType.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcComboBoxExExamLRType.ListHeaderPane.Height = 19
         Me.GcComboBoxExExamLRType.Location = New System.Drawing.Point(410, 63)
         Me.GcComboBoxExExamLRType.Margin = New System.Windows.Forms.Padding(0)
@@ -363,7 +363,7 @@ Partial Class Z01001F
         Me.GcTextBoxExProjectName.DropDown.AllowDrop = False
         Me.GcTextBoxExProjectName.ExplaintText = "件名を入力します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "※保存ファイル名の一部の初期値として使用されます。"
         Me.GcTextBoxExProjectName.ImeMode = System.Windows.Forms.ImeMode.[On]
-        Me.GcTextBoxExProjectName.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.RequiredInput
+        Me.GcTextBoxExProjectName.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcTextBoxExProjectName.Location = New System.Drawing.Point(70, 0)
         Me.GcTextBoxExProjectName.Margin = New System.Windows.Forms.Padding(0)
         Me.GcTextBoxExProjectName.MaxLength = 40
@@ -381,7 +381,7 @@ Partial Class Z01001F
         Me.GcTextBoxExLineName.ControlName = "線路名"
         Me.GcTextBoxExLineName.ExplaintText = "線路名を入力します。"
         Me.GcTextBoxExLineName.ImeMode = System.Windows.Forms.ImeMode.[On]
-        Me.GcTextBoxExLineName.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.RequiredInput
+        Me.GcTextBoxExLineName.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcTextBoxExLineName.Location = New System.Drawing.Point(70, 21)
         Me.GcTextBoxExLineName.Margin = New System.Windows.Forms.Padding(0)
         Me.GcTextBoxExLineName.MaxLength = 40
@@ -398,7 +398,7 @@ Partial Class Z01001F
         Me.GcTextBoxExTowerNo.ControlName = "鉄塔番号"
         Me.GcTextBoxExTowerNo.ExplaintText = "鉄塔番号を入力します。"
         Me.GcTextBoxExTowerNo.ImeMode = System.Windows.Forms.ImeMode.[On]
-        Me.GcTextBoxExTowerNo.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.RequiredInput
+        Me.GcTextBoxExTowerNo.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcTextBoxExTowerNo.Location = New System.Drawing.Point(70, 42)
         Me.GcTextBoxExTowerNo.Margin = New System.Windows.Forms.Padding(0)
         Me.GcTextBoxExTowerNo.MaxLength = 10
@@ -432,7 +432,7 @@ Partial Class Z01001F
         Me.GcComboBoxExDefaultAngleKb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.GcComboBoxExDefaultAngleKb.Ellipsis = GrapeCity.Win.Editors.EllipsisMode.EllipsisEnd
         Me.GcComboBoxExDefaultAngleKb.ExplaintText = "等辺山形鋼のサイズ区分です。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "※選択された区分が初期値となります。"
-        Me.GcComboBoxExDefaultAngleKb.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.RequiredInput
+        Me.GcComboBoxExDefaultAngleKb.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcComboBoxExDefaultAngleKb.ListHeaderPane.Height = 19
         Me.GcComboBoxExDefaultAngleKb.Location = New System.Drawing.Point(220, 42)
         Me.GcComboBoxExDefaultAngleKb.Margin = New System.Windows.Forms.Padding(0)
@@ -455,7 +455,7 @@ Partial Class Z01001F
         Me.GcComboBoxExDefaultBoltKb.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.GcComboBoxExDefaultBoltKb.Ellipsis = GrapeCity.Win.Editors.EllipsisMode.EllipsisEnd
         Me.GcComboBoxExDefaultBoltKb.ExplaintText = "ボルトの材質区分です。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "※選択された区分が初期値となります。"
-        Me.GcComboBoxExDefaultBoltKb.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.RequiredInput
+        Me.GcComboBoxExDefaultBoltKb.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcComboBoxExDefaultBoltKb.ListHeaderPane.Height = 19
         Me.GcComboBoxExDefaultBoltKb.Location = New System.Drawing.Point(220, 63)
         Me.GcComboBoxExDefaultBoltKb.Margin = New System.Windows.Forms.Padding(0)
@@ -496,7 +496,7 @@ Partial Class Z01001F
         Me.GcNumberExPanelWidth_Bu.ContentAlignment = System.Drawing.ContentAlignment.MiddleRight
         Me.GcNumberExPanelWidth_Bu.ControlName = "パネル幅 Bu"
         Me.GcNumberExPanelWidth_Bu.EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
-        Me.GcNumberExPanelWidth_Bu.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.Common
+        Me.GcNumberExPanelWidth_Bu.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.InputCommonStyle
         Me.GcNumberExPanelWidth_Bu.ExplaintText = "パネル幅 Bu [m]の値を入力します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "※参考図を参照。"
         Me.GcNumberExPanelWidth_Bu.Fields.DecimalPart.MaxDigits = 3
         Me.GcNumberExPanelWidth_Bu.Fields.DecimalPart.MinDigits = 3
@@ -506,7 +506,7 @@ Partial Class Z01001F
         Me.GcNumberExPanelWidth_Bu.Fields.IntegerPart.MinDigits = 1
         Me.GcNumberExPanelWidth_Bu.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.GcNumberExPanelWidth_Bu.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.GcNumberExPanelWidth_Bu.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.PositiveNumeric
+        Me.GcNumberExPanelWidth_Bu.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberExPanelWidth_Bu.Location = New System.Drawing.Point(110, 0)
         Me.GcNumberExPanelWidth_Bu.Margin = New System.Windows.Forms.Padding(0)
         Me.GcNumberExPanelWidth_Bu.MaxMinBehavior = GrapeCity.Win.Editors.MaxMinBehavior.Keep
@@ -528,7 +528,7 @@ Partial Class Z01001F
         Me.GcNumberExPanelWidth_Bd.ContentAlignment = System.Drawing.ContentAlignment.MiddleRight
         Me.GcNumberExPanelWidth_Bd.ControlName = "パネル幅 Bd"
         Me.GcNumberExPanelWidth_Bd.EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
-        Me.GcNumberExPanelWidth_Bd.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.Common
+        Me.GcNumberExPanelWidth_Bd.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.InputCommonStyle
         Me.GcNumberExPanelWidth_Bd.ExplaintText = "パネル幅 Bd [m]の値を入力します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "※参考図を参照。"
         Me.GcNumberExPanelWidth_Bd.Fields.DecimalPart.MaxDigits = 3
         Me.GcNumberExPanelWidth_Bd.Fields.DecimalPart.MinDigits = 3
@@ -538,7 +538,7 @@ Partial Class Z01001F
         Me.GcNumberExPanelWidth_Bd.Fields.IntegerPart.MinDigits = 1
         Me.GcNumberExPanelWidth_Bd.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.GcNumberExPanelWidth_Bd.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.GcNumberExPanelWidth_Bd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.PositiveNumeric
+        Me.GcNumberExPanelWidth_Bd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberExPanelWidth_Bd.Location = New System.Drawing.Point(110, 23)
         Me.GcNumberExPanelWidth_Bd.Margin = New System.Windows.Forms.Padding(0)
         Me.GcNumberExPanelWidth_Bd.MaxMinBehavior = GrapeCity.Win.Editors.MaxMinBehavior.Keep
@@ -560,7 +560,7 @@ Partial Class Z01001F
         Me.GcNumberExPanelHeight_H.ContentAlignment = System.Drawing.ContentAlignment.MiddleRight
         Me.GcNumberExPanelHeight_H.ControlName = "パネル高 H"
         Me.GcNumberExPanelHeight_H.EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
-        Me.GcNumberExPanelHeight_H.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.Common
+        Me.GcNumberExPanelHeight_H.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.InputCommonStyle
         Me.GcNumberExPanelHeight_H.ExplaintText = "パネル高さ H [m]の値を入力します。" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "※参考図を参照。"
         Me.GcNumberExPanelHeight_H.Fields.DecimalPart.MaxDigits = 3
         Me.GcNumberExPanelHeight_H.Fields.DecimalPart.MinDigits = 3
@@ -570,7 +570,7 @@ Partial Class Z01001F
         Me.GcNumberExPanelHeight_H.Fields.IntegerPart.MinDigits = 1
         Me.GcNumberExPanelHeight_H.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.GcNumberExPanelHeight_H.ImeMode = System.Windows.Forms.ImeMode.Disable
-        Me.GcNumberExPanelHeight_H.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.PositiveNumeric
+        Me.GcNumberExPanelHeight_H.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberExPanelHeight_H.Location = New System.Drawing.Point(110, 46)
         Me.GcNumberExPanelHeight_H.Margin = New System.Windows.Forms.Padding(0)
         Me.GcNumberExPanelHeight_H.MaxMinBehavior = GrapeCity.Win.Editors.MaxMinBehavior.Keep

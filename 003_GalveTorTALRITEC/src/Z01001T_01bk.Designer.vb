@@ -273,10 +273,10 @@ Partial Class Z01001T_01bk
         '
         Me.GcNumberCellExBuzaiLength_L.AcceptsCrLf = GrapeCity.Win.[Editors].CrLfMode.Cut
         Me.GcNumberCellExBuzaiLength_L.CellName = "分割部材長 L"
-        Me.GcNumberCellExBuzaiLength_L.EnumCheckInputDuringMinToMaxOnDataError = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.NONE
-        Me.GcNumberCellExBuzaiLength_L.EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.NONE
-        Me.GcNumberCellExBuzaiLength_L.EnumCheckPasteValueOverDecimalParts = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.NONE
-        Me.GcNumberCellExBuzaiLength_L.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.EX3ketaMaxMin
+        Me.GcNumberCellExBuzaiLength_L.EnumCheckInputDuringMinToMaxOnDataError = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.NoCheck
+        Me.GcNumberCellExBuzaiLength_L.EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.NoCheck
+        Me.GcNumberCellExBuzaiLength_L.EnumCheckPasteValueOverDecimalParts = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.NoCheck
+        Me.GcNumberCellExBuzaiLength_L.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.InputCommonStyle
         Me.GcNumberCellExBuzaiLength_L.ExplaintText = "腕金平面の1分割の長さを入力します。※参考図を参照。"
         Me.GcNumberCellExBuzaiLength_L.Fields.DecimalPart.MaxDigits = 3
         Me.GcNumberCellExBuzaiLength_L.Fields.DecimalPart.MinDigits = 3
@@ -284,7 +284,7 @@ Partial Class Z01001T_01bk
         Me.GcNumberCellExBuzaiLength_L.Fields.IntegerPart.GroupSizes = New Integer(-1) {}
         Me.GcNumberCellExBuzaiLength_L.Fields.IntegerPart.MaxDigits = 5
         Me.GcNumberCellExBuzaiLength_L.Fields.IntegerPart.MinDigits = 1
-        Me.GcNumberCellExBuzaiLength_L.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.NonParameter
+        Me.GcNumberCellExBuzaiLength_L.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberCellExBuzaiLength_L.Location = New System.Drawing.Point(140, 0)
         Me.GcNumberCellExBuzaiLength_L.MaxMinBehavior = GrapeCity.Win.[Editors].MaxMinBehavior.Keep
         Me.GcNumberCellExBuzaiLength_L.MaxValue = New Decimal(New Integer() {19999, 0, 0, 196608})
@@ -310,7 +310,7 @@ Partial Class Z01001T_01bk
         Me.CheckBoxCellExSokumenZaiFlg.CellName = "側面材ありフラグ"
         Me.CheckBoxCellExSokumenZaiFlg.CheckAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.CheckBoxCellExSokumenZaiFlg.ExplaintText = "部材位置に側面材がない場合、チェックを外します。"
-        Me.CheckBoxCellExSokumenZaiFlg.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.CheckBoxCell
+        Me.CheckBoxCellExSokumenZaiFlg.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsNone
         Me.CheckBoxCellExSokumenZaiFlg.Location = New System.Drawing.Point(230, 0)
         Me.CheckBoxCellExSokumenZaiFlg.Name = "CheckBoxCellExSokumenZaiFlg"
         Me.CheckBoxCellExSokumenZaiFlg.Scope = Nothing

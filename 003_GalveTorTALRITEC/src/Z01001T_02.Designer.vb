@@ -504,7 +504,7 @@ Partial Class Z01001T_02
         Me.GcSearchCellExBuzaiCd.DropDown.AllowDrop = False
         Me.GcSearchCellExBuzaiCd.ExplaintText = "部材の呼出しコードを入力します。※サイドボタンをクリックすると一覧より選択できます。"
         Me.GcSearchCellExBuzaiCd.Format = "A9"
-        Me.GcSearchCellExBuzaiCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.HankakuAlphanumeric
+        Me.GcSearchCellExBuzaiCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcSearchCellExBuzaiCd.IsNonMatchFocusChange = True
         Me.GcSearchCellExBuzaiCd.Location = New System.Drawing.Point(251, 0)
         Me.GcSearchCellExBuzaiCd.MaxLength = 2
@@ -550,7 +550,7 @@ Partial Class Z01001T_02
         Me.GcSearchCellExZaishitsuCd.DropDown.AllowDrop = False
         Me.GcSearchCellExZaishitsuCd.ExplaintText = "部材材質の呼出しコードを入力します。※サイドボタンをクリックすると一覧より選択できます。"
         Me.GcSearchCellExZaishitsuCd.Format = "A9"
-        Me.GcSearchCellExZaishitsuCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.HankakuAlphanumeric
+        Me.GcSearchCellExZaishitsuCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcSearchCellExZaishitsuCd.IsNonMatchFocusChange = True
         Me.GcSearchCellExZaishitsuCd.Location = New System.Drawing.Point(461, 0)
         Me.GcSearchCellExZaishitsuCd.MaxLength = 2
@@ -583,7 +583,7 @@ Partial Class Z01001T_02
         Me.GcSearchCellExBoltCd.DropDown.AllowDrop = False
         Me.GcSearchCellExBoltCd.ExplaintText = "ボルトの呼出しコードを入力します。※サイドボタンをクリックすると一覧より選択できます。"
         Me.GcSearchCellExBoltCd.Format = "A9"
-        Me.GcSearchCellExBoltCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.HankakuAlphanumeric
+        Me.GcSearchCellExBoltCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcSearchCellExBoltCd.IsNonMatchFocusChange = True
         Me.GcSearchCellExBoltCd.Location = New System.Drawing.Point(591, 0)
         Me.GcSearchCellExBoltCd.MaxLength = 2
@@ -605,15 +605,15 @@ Partial Class Z01001T_02
         Me.GcNumberCellExBoltHonsuu.AcceptsCrLf = GrapeCity.Win.Editors.CrLfMode.Cut
         Me.GcNumberCellExBoltHonsuu.CellName = "ボルト本数"
         Me.GcNumberCellExBoltHonsuu.DropDown.AllowDrop = False
-        Me.GcNumberCellExBoltHonsuu.EnumCheckInputDuringMinToMaxOnDataError = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Done
-        Me.GcNumberCellExBoltHonsuu.EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Done
-        Me.GcNumberCellExBoltHonsuu.EnumCheckPasteValueOverDecimalParts = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Done
+        Me.GcNumberCellExBoltHonsuu.EnumCheckInputDuringMinToMaxOnDataError = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
+        Me.GcNumberCellExBoltHonsuu.EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
+        Me.GcNumberCellExBoltHonsuu.EnumCheckPasteValueOverDecimalParts = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
         Me.GcNumberCellExBoltHonsuu.ExplaintText = "部材1本当たりの使用本数を入力します。"
         Me.GcNumberCellExBoltHonsuu.Fields.DecimalPart.MaxDigits = 0
         Me.GcNumberCellExBoltHonsuu.Fields.IntegerPart.GroupSeparator = Global.Microsoft.VisualBasic.ChrW(0)
         Me.GcNumberCellExBoltHonsuu.Fields.IntegerPart.GroupSizes = New Integer(-1) {}
         Me.GcNumberCellExBoltHonsuu.Fields.IntegerPart.MinDigits = 1
-        Me.GcNumberCellExBoltHonsuu.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.HankakuNumberic
+        Me.GcNumberCellExBoltHonsuu.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberCellExBoltHonsuu.Location = New System.Drawing.Point(871, 0)
         Me.GcNumberCellExBoltHonsuu.MaxMinBehavior = GrapeCity.Win.Editors.MaxMinBehavior.Keep
         Me.GcNumberCellExBoltHonsuu.MaxValue = New Decimal(New Integer() {20, 0, 0, 0})
@@ -649,7 +649,7 @@ Partial Class Z01001T_02
         Me.GcSearchCellExBoltZaishitsuCd.DropDown.AllowDrop = False
         Me.GcSearchCellExBoltZaishitsuCd.ExplaintText = "ボルト材質の呼出しコードを入力します。※サイドボタンをクリックすると一覧より選択できます。"
         Me.GcSearchCellExBoltZaishitsuCd.Format = "A9"
-        Me.GcSearchCellExBoltZaishitsuCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.HankakuAlphanumeric
+        Me.GcSearchCellExBoltZaishitsuCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         Me.GcSearchCellExBoltZaishitsuCd.IsNonMatchFocusChange = True
         Me.GcSearchCellExBoltZaishitsuCd.Location = New System.Drawing.Point(741, 0)
         Me.GcSearchCellExBoltZaishitsuCd.MaxLength = 2

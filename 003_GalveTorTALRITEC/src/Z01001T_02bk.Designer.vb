@@ -544,7 +544,7 @@ Partial Class Z01001T_02bk
         GcSearchCellExBuzaiCd.ExplaintText = "部材の呼出しコードを入力します。※サイドボタンをクリックすると一覧より選択できま" & _
             "す。"
         GcSearchCellExBuzaiCd.Format = "A9"
-        GcSearchCellExBuzaiCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsExist
+        GcSearchCellExBuzaiCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         GcSearchCellExBuzaiCd.IsNonMatchFocusChange = True
         GcSearchCellExBuzaiCd.Location = New System.Drawing.Point(251, 0)
         GcSearchCellExBuzaiCd.MaxLength = 2
@@ -611,7 +611,7 @@ Partial Class Z01001T_02bk
         GcSearchCellExZaishitsuCd.ExplaintText = "部材材質の呼出しコードを入力します。※サイドボタンをクリックすると一覧より選択で" & _
             "きます。"
         GcSearchCellExZaishitsuCd.Format = "A9"
-        GcSearchCellExZaishitsuCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsExist
+        GcSearchCellExZaishitsuCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         GcSearchCellExZaishitsuCd.IsNonMatchFocusChange = True
         GcSearchCellExZaishitsuCd.Location = New System.Drawing.Point(461, 0)
         GcSearchCellExZaishitsuCd.MaxLength = 2
@@ -646,7 +646,7 @@ Partial Class Z01001T_02bk
         GcSearchCellExBoltCd.ExplaintText = "ボルトの呼出しコードを入力します。※サイドボタンをクリックすると一覧より選択で" & _
             "きます。"
         GcSearchCellExBoltCd.Format = "A9"
-        GcSearchCellExBoltCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsExist
+        GcSearchCellExBoltCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         GcSearchCellExBoltCd.IsNonMatchFocusChange = True
         GcSearchCellExBoltCd.Location = New System.Drawing.Point(591, 0)
         GcSearchCellExBoltCd.MaxLength = 2
@@ -673,7 +673,7 @@ Partial Class Z01001T_02bk
         GcNumberCellExBoltHonsuu.Fields.DecimalPart.MaxDigits = 0
         GcNumberCellExBoltHonsuu.Fields.IntegerPart.GroupSizes = New Integer(-1) {}
         GcNumberCellExBoltHonsuu.Fields.IntegerPart.MinDigits = 1
-        GcNumberCellExBoltHonsuu.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsScope
+        GcNumberCellExBoltHonsuu.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         GcNumberCellExBoltHonsuu.Location = New System.Drawing.Point(871, 0)
         GcNumberCellExBoltHonsuu.MaxValue = New Decimal(New Integer() {10, 0, 0, 0})
         GcNumberCellExBoltHonsuu.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
@@ -709,7 +709,7 @@ Partial Class Z01001T_02bk
         GcSearchCellExBoltZaishitsuCd.ExplaintText = "ボルト材質の呼出しコードを入力します。※サイドボタンをクリックすると一覧より選択" & _
             "できます。"
         GcSearchCellExBoltZaishitsuCd.Format = "A9"
-        GcSearchCellExBoltZaishitsuCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsExist
+        GcSearchCellExBoltZaishitsuCd.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNone
         GcSearchCellExBoltZaishitsuCd.IsNonMatchFocusChange = True
         GcSearchCellExBoltZaishitsuCd.Location = New System.Drawing.Point(741, 0)
         GcSearchCellExBoltZaishitsuCd.MaxLength = 2

@@ -219,7 +219,7 @@ Partial Class Z01001T_03Nbk
 		Me.GcNumberCellExgSize.AcceptsCrLf = GrapeCity.Win.Editors.CrLfMode.Cut
 		Me.GcNumberCellExgSize.CellName = "水平横荷重_風圧 Hc"
 		Me.GcNumberCellExgSize.DropDown.AllowDrop = False
-		Me.GcNumberCellExgSize.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.non_ima
+		Me.GcNumberCellExgSize.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.ReadOnlycommonStyle
 		Me.GcNumberCellExgSize.ExplaintText = "載荷点に作用する風圧荷重 Hc [kN]の値を入力します。※風圧荷重は常にLR方向作用するもの" & _
 	"として、考慮します。"
 		Me.GcNumberCellExgSize.Fields.DecimalPart.MaxDigits = 2
@@ -227,7 +227,7 @@ Partial Class Z01001T_03Nbk
 		Me.GcNumberCellExgSize.Fields.IntegerPart.GroupSeparator = Global.Microsoft.VisualBasic.ChrW(0)
 		Me.GcNumberCellExgSize.Fields.IntegerPart.GroupSizes = New Integer(-1) {}
 		Me.GcNumberCellExgSize.Fields.IntegerPart.MinDigits = 1
-		Me.GcNumberCellExgSize.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.NumberCheck
+		Me.GcNumberCellExgSize.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
 		Me.GcNumberCellExgSize.Location = New System.Drawing.Point(176, 0)
 		Me.GcNumberCellExgSize.MaxMinBehavior = GrapeCity.Win.Editors.MaxMinBehavior.CancelInput
 		Me.GcNumberCellExgSize.MaxValue = New Decimal(New Integer() {99999, 0, 0, 131072})
@@ -283,7 +283,7 @@ Partial Class Z01001T_03Nbk
 		Me.GcNumberCellExsSize.Fields.DecimalPart.MinDigits = 2
 		Me.GcNumberCellExsSize.Fields.IntegerPart.GroupSizes = New Integer(-1) {}
 		Me.GcNumberCellExsSize.Fields.IntegerPart.MinDigits = 1
-		Me.GcNumberCellExsSize.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.NumberCheck
+		Me.GcNumberCellExsSize.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
 		Me.GcNumberCellExsSize.Location = New System.Drawing.Point(236, 0)
 		Me.GcNumberCellExsSize.MaxValue = New Decimal(New Integer() {99999, 0, 0, 131072})
 		Me.GcNumberCellExsSize.MinValue = New Decimal(New Integer() {0, 0, 0, 0})

@@ -349,7 +349,7 @@ Class Z01001T_03bk
         Me.GcNumberCellExPointMiddleLength_ML.Fields.DecimalPart.MinDigits = 3
         Me.GcNumberCellExPointMiddleLength_ML.Fields.IntegerPart.GroupSizes = New Integer(-1) {}
         Me.GcNumberCellExPointMiddleLength_ML.Fields.IntegerPart.MinDigits = 1
-        Me.GcNumberCellExPointMiddleLength_ML.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.FromtoCheck
+        Me.GcNumberCellExPointMiddleLength_ML.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberCellExPointMiddleLength_ML.Location = New System.Drawing.Point(176, 0)
         Me.GcNumberCellExPointMiddleLength_ML.MaxValue = New Decimal(New Integer() {9999, 0, 0, 196608})
         Me.GcNumberCellExPointMiddleLength_ML.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
@@ -371,14 +371,14 @@ Class Z01001T_03bk
         Me.GcNumberCellExSuiheiKajuX_Hc.AcceptsCrLf = Global.GrapeCity.Win.Editors.CrLfMode.Cut
         Me.GcNumberCellExSuiheiKajuX_Hc.CellName = "水平横荷重_風圧 Hc"
         Me.GcNumberCellExSuiheiKajuX_Hc.DropDown.AllowDrop = False
-        Me.GcNumberCellExSuiheiKajuX_Hc.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.Right
+        Me.GcNumberCellExSuiheiKajuX_Hc.EnumCommonStyleSetting = GalveTor.Win.Forms.ObtaTra.enumNumberCtrlStyle.ReadOnlycommonStyle
         Me.GcNumberCellExSuiheiKajuX_Hc.ExplaintText = "載荷点に作用する風圧荷重 Hc [kN]の値を入力します。※風圧荷重は常にLR方向作用するものとします。"
         Me.GcNumberCellExSuiheiKajuX_Hc.Fields.DecimalPart.MaxDigits = 2
         Me.GcNumberCellExSuiheiKajuX_Hc.Fields.DecimalPart.MinDigits = 2
         Me.GcNumberCellExSuiheiKajuX_Hc.Fields.IntegerPart.GroupSeparator = Global.Microsoft.VisualBasic.ChrW(0)
         Me.GcNumberCellExSuiheiKajuX_Hc.Fields.IntegerPart.GroupSizes = New Integer(-1) {}
         Me.GcNumberCellExSuiheiKajuX_Hc.Fields.IntegerPart.MinDigits = 1
-        Me.GcNumberCellExSuiheiKajuX_Hc.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.Multiple
+        Me.GcNumberCellExSuiheiKajuX_Hc.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberCellExSuiheiKajuX_Hc.Location = New System.Drawing.Point(221, 0)
         Me.GcNumberCellExSuiheiKajuX_Hc.MaxValue = New Decimal(New Integer() {99999, 0, 0, 131072})
         Me.GcNumberCellExSuiheiKajuX_Hc.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
@@ -406,7 +406,7 @@ Class Z01001T_03bk
         Me.GcNumberCellExSuiheiKajuX_Ha.Fields.DecimalPart.MinDigits = 2
         Me.GcNumberCellExSuiheiKajuX_Ha.Fields.IntegerPart.GroupSizes = New Integer(-1) {}
         Me.GcNumberCellExSuiheiKajuX_Ha.Fields.IntegerPart.MinDigits = 1
-        Me.GcNumberCellExSuiheiKajuX_Ha.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.Multiple
+        Me.GcNumberCellExSuiheiKajuX_Ha.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberCellExSuiheiKajuX_Ha.Location = New System.Drawing.Point(271, 0)
         Me.GcNumberCellExSuiheiKajuX_Ha.MaxValue = New Decimal(New Integer() {99999, 0, 0, 131072})
         Me.GcNumberCellExSuiheiKajuX_Ha.MinValue = New Decimal(New Integer() {99999, 0, 0, -2147352576})
@@ -433,7 +433,7 @@ Class Z01001T_03bk
         Me.GcNumberCellExSuiheiKajuY_P.Fields.DecimalPart.MinDigits = 2
         Me.GcNumberCellExSuiheiKajuY_P.Fields.IntegerPart.GroupSizes = New Integer(-1) {}
         Me.GcNumberCellExSuiheiKajuY_P.Fields.IntegerPart.MinDigits = 1
-        Me.GcNumberCellExSuiheiKajuY_P.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.Multiple
+        Me.GcNumberCellExSuiheiKajuY_P.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberCellExSuiheiKajuY_P.Location = New System.Drawing.Point(321, 0)
         Me.GcNumberCellExSuiheiKajuY_P.MaxValue = New Decimal(New Integer() {99999, 0, 0, 131072})
         Me.GcNumberCellExSuiheiKajuY_P.MinValue = New Decimal(New Integer() {99999, 0, 0, -2147352576})
@@ -473,7 +473,7 @@ Class Z01001T_03bk
         Me.GcNumberCellExSuichokuKajuZ_Vc.Fields.DecimalPart.MinDigits = 2
         Me.GcNumberCellExSuichokuKajuZ_Vc.Fields.IntegerPart.GroupSizes = New Integer(-1) {}
         Me.GcNumberCellExSuichokuKajuZ_Vc.Fields.IntegerPart.MinDigits = 1
-        Me.GcNumberCellExSuichokuKajuZ_Vc.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.Multiple
+        Me.GcNumberCellExSuichokuKajuZ_Vc.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberCellExSuichokuKajuZ_Vc.Location = New System.Drawing.Point(371, 0)
         Me.GcNumberCellExSuichokuKajuZ_Vc.MaxValue = New Decimal(New Integer() {99999, 0, 0, 131072})
         Me.GcNumberCellExSuichokuKajuZ_Vc.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
@@ -500,7 +500,7 @@ Class Z01001T_03bk
         Me.GcNumberCellExSuichokuKajuZ_Va.Fields.DecimalPart.MinDigits = 2
         Me.GcNumberCellExSuichokuKajuZ_Va.Fields.IntegerPart.GroupSizes = New Integer(-1) {}
         Me.GcNumberCellExSuichokuKajuZ_Va.Fields.IntegerPart.MinDigits = 1
-        Me.GcNumberCellExSuichokuKajuZ_Va.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.Multiple
+        Me.GcNumberCellExSuichokuKajuZ_Va.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputScope
         Me.GcNumberCellExSuichokuKajuZ_Va.Location = New System.Drawing.Point(421, 0)
         Me.GcNumberCellExSuichokuKajuZ_Va.MaxValue = New Decimal(New Integer() {99999, 0, 0, 131072})
         Me.GcNumberCellExSuichokuKajuZ_Va.MinValue = New Decimal(New Integer() {99999, 0, 0, -2147352576})

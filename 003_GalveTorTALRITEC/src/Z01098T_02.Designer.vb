@@ -1,3 +1,4 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 <System.ComponentModel.ToolboxItem(True)> _
 Partial Class Z01098T_02
     Inherits GrapeCity.Win.MultiRow.Template

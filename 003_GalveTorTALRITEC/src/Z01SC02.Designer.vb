@@ -242,11 +242,11 @@ Partial Class Z01SC02
         FieldControlMappingCollectionItem1.Control = Me.GcComboBoxExSizeType
         FieldControlMappingCollectionItem1.ControlValuePropertyName = "SelectedValue"
         FieldControlMappingCollectionItem1.FieldName = New String() {"BoltType"}
-        FieldControlMappingCollectionItem2.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.expContLike
+        FieldControlMappingCollectionItem2.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.IsKeyWordMatch
         FieldControlMappingCollectionItem2.Control = Me.GcTextBoxExBoltName
         FieldControlMappingCollectionItem2.ControlValuePropertyName = "Text"
         FieldControlMappingCollectionItem2.FieldName = New String() {"BoltName"}
-        FieldControlMappingCollectionItem3.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.expContLikeFront
+        FieldControlMappingCollectionItem3.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.IsBeforeMatch
         FieldControlMappingCollectionItem3.Control = Me.GcTextBoxExNo
         FieldControlMappingCollectionItem3.ControlValuePropertyName = "Text"
         FieldControlMappingCollectionItem3.FieldName = New String() {"strNo"}

@@ -218,11 +218,11 @@ Partial Class Z01SC03
         FieldControlMappingCollectionItem1.Control = Me.GcComboBoxExZaishitsuKb
         FieldControlMappingCollectionItem1.ControlValuePropertyName = "SelectedValue"
         FieldControlMappingCollectionItem1.FieldName = New String() {"ZaishitsuKb"}
-        FieldControlMappingCollectionItem2.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.[Like]
+        FieldControlMappingCollectionItem2.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.IsKeyWordMatch
         FieldControlMappingCollectionItem2.Control = Me.GcTextBoxExZaishitsuName
         FieldControlMappingCollectionItem2.ControlValuePropertyName = "Text"
         FieldControlMappingCollectionItem2.FieldName = New String() {"ZaishitsuName"}
-        FieldControlMappingCollectionItem3.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.LikeForward
+        FieldControlMappingCollectionItem3.Condition = GalveTor.GsData.IxneLia.ConditionEnum.EnumCondition.IsBeforeMatch
         FieldControlMappingCollectionItem3.Control = Me.GcTextBoxExNo
         FieldControlMappingCollectionItem3.ControlValuePropertyName = "Text"
         FieldControlMappingCollectionItem3.FieldName = New String() {"strNo"}

@@ -625,7 +625,7 @@ Public Class InputData
             ' M1 (for example M12 or M16). Steel examples: M16 gives 5.8, M24 gives 9.8, M20 gives
             ' 6.8, and a name holding neither "M1" nor "M2" gives 10.9.
             Select Case CType(boltDr("BoltZaishitsuKb"), EnumZaishitsuType)
-                Case EnumZaishitsuType.Ss
+                Case EnumZaishitsuType.IsKyoudoKb
                     Select Case True
                         Case Convert.ToString(boltDr("BoltName")).Contains("M1")
                             settingDr("Code1") = "5.8"
@@ -780,8 +780,8 @@ Public Class InputData
         dt.Columns.Add("LineName", GetType(String)).DefaultValue = String.Empty                   '回線名
         dt.Columns.Add("TowerNo", GetType(String)).DefaultValue = String.Empty                    '鉄塔番号
         dt.Columns.Add("TowerTypeName", GetType(String)).DefaultValue = String.Empty              '鉄塔種別
-        dt.Columns.Add("DefaultAngleKb", GetType(Integer)).DefaultValue = EnumInchOrMiliSizeType.IsInch '部材規格区分（インチサイズ、ミリサイズ）
-        dt.Columns.Add("DefaultBoltKb", GetType(Integer)).DefaultValue = EnumZaishitsuType.Ss             'ボルト材質（鋼材、非鋼材）
+        dt.Columns.Add("DefaultAngleKb", GetType(Integer)).DefaultValue = EnumInchOrMiliSizeType.IsInchSize '部材規格区分（インチサイズ、ミリサイズ）
+        dt.Columns.Add("DefaultBoltKb", GetType(Integer)).DefaultValue = EnumZaishitsuType.IsKyoudoKb             'ボルト材質（鋼材、非鋼材）
         dt.Columns.Add("DefaultAngleZaishitsuName_M", GetType(String)).DefaultValue = String.Empty
         dt.Columns.Add("DefaultAngleZaishitsuName_I", GetType(String)).DefaultValue = String.Empty
         dt.Columns.Add("DefaultBoltZaishitsuName_M", GetType(String)).DefaultValue = String.Empty

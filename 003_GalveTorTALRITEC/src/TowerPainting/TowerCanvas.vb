@@ -1509,7 +1509,7 @@ Public Class TowerCanvas
         Dim sColumnCount As Integer = pLineC(1).X
 
         Dim divLength As Integer = Math.Abs(sColumnCount - pLineC(2).X)
-        Dim divPix As Integer = CInt(MathSn.Round(divLength / (pDivCount * 3), 0, MathSn.EnumRoundType.Round))
+        Dim divPix As Integer = CInt(MathSn.Round(divLength / (pDivCount * 3), 0, MathSn.EnumRoundType.IsAwayFromZero))
 
         Dim cPoint As Point
 
@@ -1658,7 +1658,7 @@ Public Class TowerCanvas
         Dim sColumnCount As Integer = pLineC(1).X
 
         Dim divLength As Integer = Math.Abs(sColumnCount - bPointBase.X)
-        Dim divPix As Integer = CInt(MathSn.Round(divLength / (pDivCount * 3), 0, MathSn.EnumRoundType.Round))
+        Dim divPix As Integer = CInt(MathSn.Round(divLength / (pDivCount * 3), 0, MathSn.EnumRoundType.IsAwayFromZero))
 
         Dim sendPointDefault As Point = bPointBase
 
@@ -2466,24 +2466,24 @@ Public Class TowerCanvas
                             Case .PointNo = 1 AndAlso
                                  ArmType = 1
                                 'キャンバス上名称はJでも実際の名称はバラバラなものとなっている為、常にアームタイプ１の場合のみ点１の下に表示
-                                retRect.X = CInt(.RealPoint.Value.X - MathSn.Round(sz.Width / 2, 0, MathSn.EnumRoundType.Round))
-                                retRect.Y = CInt(.RealPoint.Value.Y - PointTextOffset - MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.Round))
-                                retRect.Width = CInt(MathSn.Round(sz.Width, 0, MathSn.EnumRoundType.Round))
-                                retRect.Height = CInt(MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.Round))
+                                retRect.X = CInt(.RealPoint.Value.X - MathSn.Round(sz.Width / 2, 0, MathSn.EnumRoundType.IsAwayFromZero))
+                                retRect.Y = CInt(.RealPoint.Value.Y - PointTextOffset - MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.IsAwayFromZero))
+                                retRect.Width = CInt(MathSn.Round(sz.Width, 0, MathSn.EnumRoundType.IsAwayFromZero))
+                                retRect.Height = CInt(MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.IsAwayFromZero))
 
                             Case Else
                                 Select Case .FBType
                                     Case AppBiz.EnumPointFBType.IsBack
-                                        retRect.X = CInt(.RealPoint.Value.X - MathSn.Round(sz.Width / 2, 0, MathSn.EnumRoundType.Round))
-                                        retRect.Y = CInt(.RealPoint.Value.Y - PointTextOffset - MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.Round))
-                                        retRect.Width = CInt(MathSn.Round(sz.Width, 0, MathSn.EnumRoundType.Round))
-                                        retRect.Height = CInt(MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.Round))
+                                        retRect.X = CInt(.RealPoint.Value.X - MathSn.Round(sz.Width / 2, 0, MathSn.EnumRoundType.IsAwayFromZero))
+                                        retRect.Y = CInt(.RealPoint.Value.Y - PointTextOffset - MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.IsAwayFromZero))
+                                        retRect.Width = CInt(MathSn.Round(sz.Width, 0, MathSn.EnumRoundType.IsAwayFromZero))
+                                        retRect.Height = CInt(MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.IsAwayFromZero))
 
                                     Case AppBiz.EnumPointFBType.IsFore
-                                        retRect.X = CInt(.RealPoint.Value.X - MathSn.Round(sz.Width / 2, 0, MathSn.EnumRoundType.Round))
+                                        retRect.X = CInt(.RealPoint.Value.X - MathSn.Round(sz.Width / 2, 0, MathSn.EnumRoundType.IsAwayFromZero))
                                         retRect.Y = .RealPoint.Value.Y + PointTextOffset + 2
-                                        retRect.Width = CInt(MathSn.Round(sz.Width, 0, MathSn.EnumRoundType.Round))
-                                        retRect.Height = CInt(MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.Round))
+                                        retRect.Width = CInt(MathSn.Round(sz.Width, 0, MathSn.EnumRoundType.IsAwayFromZero))
+                                        retRect.Height = CInt(MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.IsAwayFromZero))
                                 End Select
                         End Select
 
@@ -2491,16 +2491,16 @@ Public Class TowerCanvas
                     Case AppBiz.EnumLoadPointType.IsJointMiddlePoint
                         Select Case .FBType
                             Case AppBiz.EnumPointFBType.IsBack
-                                retRect.X = CInt(.RealPoint.Value.X - MathSn.Round(sz.Width / 2, 0, MathSn.EnumRoundType.Round))
-                                retRect.Y = CInt(.RealPoint.Value.Y - PointTextOffset - MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.Round))
-                                retRect.Width = CInt(MathSn.Round(sz.Width, 0, MathSn.EnumRoundType.Round))
-                                retRect.Height = CInt(MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.Round))
+                                retRect.X = CInt(.RealPoint.Value.X - MathSn.Round(sz.Width / 2, 0, MathSn.EnumRoundType.IsAwayFromZero))
+                                retRect.Y = CInt(.RealPoint.Value.Y - PointTextOffset - MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.IsAwayFromZero))
+                                retRect.Width = CInt(MathSn.Round(sz.Width, 0, MathSn.EnumRoundType.IsAwayFromZero))
+                                retRect.Height = CInt(MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.IsAwayFromZero))
 
                             Case AppBiz.EnumPointFBType.IsFore
-                                retRect.X = CInt(.RealPoint.Value.X - MathSn.Round(sz.Width / 2, 0, MathSn.EnumRoundType.Round))
+                                retRect.X = CInt(.RealPoint.Value.X - MathSn.Round(sz.Width / 2, 0, MathSn.EnumRoundType.IsAwayFromZero))
                                 retRect.Y = .RealPoint.Value.Y + PointTextOffset + 2
-                                retRect.Width = CInt(MathSn.Round(sz.Width, 0, MathSn.EnumRoundType.Round))
-                                retRect.Height = CInt(MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.Round))
+                                retRect.Width = CInt(MathSn.Round(sz.Width, 0, MathSn.EnumRoundType.IsAwayFromZero))
+                                retRect.Height = CInt(MathSn.Round(sz.Height, 0, MathSn.EnumRoundType.IsAwayFromZero))
                         End Select
                 End Select
             End If
