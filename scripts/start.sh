@@ -6,4 +6,6 @@ scripts/setup.sh
 dotnet build GalveTor.slnx -nologo -v q -clp:NoSummary
 export MONO_IOMAP=all
 if [ -n "$GT_OUT" ]; then exe=$GT_OUT/bin/GalveTorTALRITEC/Debug/GalveTorTALRITEC.exe; else exe=003_GalveTorTALRITEC/src/bin/Debug/GalveTorTALRITEC.exe; fi
-if [ -n "$DISPLAY" ]; then exec mono "$exe" "$@"; else exec xvfb-run -a mono "$exe" "$@"; fi
+# マスタデータの場所（設定 PLCDATA_DIR など）は実行フォルダーからの相対パスです
+cd "$(dirname "$exe")"
+if [ -n "$DISPLAY" ]; then exec mono GalveTorTALRITEC.exe "$@"; else exec xvfb-run -a mono GalveTorTALRITEC.exe "$@"; fi
