@@ -187,8 +187,9 @@ Namespace GrapeCity.Win.Editors
 
     ''' <summary>
     ''' 数値を入力するエディットです。打てるのは Fields の桁数に収まる数字・小数点・符号だけで、
-    ''' 打った文字列はその場で Value になります。フォーカスが離れるときに MinValue～MaxValue を
-    ''' MaxMinBehavior に従って当てはめ、Fields の書式で表示し直します。
+    ''' 打った文字列はその場で Value になります（消すと 0、AllowDeleteToNull なら Nothing）。
+    ''' フォーカスが離れるときに MinValue～MaxValue を MaxMinBehavior に従って当てはめ、Fields の書式で
+    ''' 表示し直します。初めの値は 0 です。
     ''' </summary>
     <ToolboxItem(True)>
     Public Class GcNumber
@@ -197,13 +198,14 @@ Namespace GrapeCity.Win.Editors
         Private ReadOnly _Fields As New NumberFields()
         Private ReadOnly _Spin As New NumberSpinBehavior()
         Private ReadOnly _DropDown As New DropDown()
-        Private _Value As Decimal? = Nothing
+        Private _Value As Decimal? = 0D
         Private _ValueAtEnter As Decimal? = Nothing
         Private _SettingText As Boolean = False
 
         Public Sub New()
             MyBase.New()
             AddHandler _Fields.Changed, AddressOf Fields_Changed
+            ShowValue()
         End Sub
 
         Public Sub New(ByVal container As IContainer)
@@ -233,6 +235,9 @@ Namespace GrapeCity.Win.Editors
         Public Property MaxValue As Decimal = Decimal.MaxValue
         Public Property MaxMinBehavior As MaxMinBehavior = MaxMinBehavior.ClipMask
 
+        ''' <summary>True なら、文字を消したときの値は 0 ではなく Nothing です（MultiRow の数値セルが渡します）。</summary>
+        Public Property AllowDeleteToNull As Boolean
+
         Public Property Value As Decimal?
             Get
                 Return _Value
@@ -257,12 +262,12 @@ Namespace GrapeCity.Win.Editors
         End Sub
 
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
-            If Not _SettingText Then _Value = _Fields.Parse(Me.Text)
+            If Not _SettingText Then _Value = If(_Fields.Parse(Me.Text), If(AllowDeleteToNull, Nothing, CType(0D, Decimal?)))
             MyBase.OnTextChanged(e)
         End Sub
 
         Public Overrides Sub Clear()
-            Me.Value = Nothing
+            Me.Value = If(AllowDeleteToNull, Nothing, CType(0D, Decimal?))
         End Sub
 
         Protected Friend Overrides Function AcceptsInput(ByVal typed As String, ByVal result As String) As Boolean
@@ -319,10 +324,11 @@ Namespace GrapeCity.Win.Editors
                 Case "SetZero"
                     Me.Value = 0D
                 Case "SwitchSign"
-                    If _Value.HasValue Then
+                    If _Value.GetValueOrDefault() <> 0 Then
                         Me.Value = -_Value.Value
                     ElseIf MinValue < 0 Then
-                        Me.Text = "-"
+                        ' 値が 0 や空のときは符号だけを置き、続けて打つ数字を負にします。
+                        Me.Text = If(Me.Text.StartsWith("-"), String.Empty, "-")
                     End If
                     Me.SelectionStart = Me.Text.Length
                 Case Else
