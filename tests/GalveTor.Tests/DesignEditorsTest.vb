@@ -241,8 +241,7 @@ Public Class DesignEditorsTest
     <Test>
     Public Sub PopupValueMember2Editor_ポップアップのサブ値のメンバを選ぶ()
         Dim cell As New PopupCellEx()
-        ' PopupCellEx.Popup の Set はポップアップが無いと Me.Popup.Equals で止まるので、基底のセルに置く
-        DirectCast(cell, GrapeCity.Win.MultiRow.PopupCell).Popup = New Form()
+        cell.Popup = New Form()
         EditAndPick(cell, "PopupValueMember2", "Text")
     End Sub
 

@@ -159,7 +159,7 @@ Public Overloads Property Scope() As ValueScope Implements IHelpMessageCell.Scop
 			Set(ByVal value As Object)
 				' When a different popup is assigned and it lacks the current member, the member
 				' falls back to "Tag". This happens before the base popup is replaced.
-				If (Not Me.Popup.Equals(value)) Then
+				If (Not Object.Equals(Me.Popup, value)) Then
 					If (Not ShareMethods.IsPropertyIsObjectMember(value, Me.PopupValueMember2, POPUP_BINDING_FLAGS)) Then
 						Me.PopupValueMember2 = POPUPVALUEMEMBER2_DEFAULTVALUE
 					End If
