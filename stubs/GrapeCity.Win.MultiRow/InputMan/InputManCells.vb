@@ -196,6 +196,7 @@ Namespace GrapeCity.Win.MultiRow.InputMan
             n.MinValue = Me.MinValue
             n.MaxValue = Me.MaxValue
             n.MaxMinBehavior = Me.MaxMinBehavior
+            n.AllowDeleteToNull = Me.AllowDeleteToNull
             n.Spin.AllowSpin = Me.Spin.AllowSpin
             MyBase.InitializeEditingControl(rowIndex, Nothing, style)
             If formattedValue IsNot Nothing AndAlso formattedValue IsNot DBNull.Value Then n.Value = Convert.ToDecimal(formattedValue)
