@@ -24,6 +24,7 @@ Namespace GrapeCity.Win.MultiRow
         Public Event CellValueChanged As EventHandler(Of CellEventArgs)
         Public Event CellEditedFormattedValueChanged As EventHandler(Of CellEditedFormattedValueChangedEventArgs)
         Public Event DataError As EventHandler(Of DataErrorEventArgs)
+        Public Event DataSourceChanged As EventHandler
 
 #End Region
 
@@ -52,7 +53,7 @@ Namespace GrapeCity.Win.MultiRow
 #End Region
 
         Public Sub New()
-            Me.SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or
+            Me.SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or
                         ControlStyles.ResizeRedraw Or ControlStyles.Selectable, True)
             Me.Rows = New RowCollection(Me)
             Me.BackColor = SystemColors.AppWorkspace
@@ -297,6 +298,7 @@ Namespace GrapeCity.Win.MultiRow
         End Sub
 
         Protected Overridable Sub OnDataSourceChanged(e As EventArgs)
+            RaiseEvent DataSourceChanged(Me, e)
         End Sub
 
         Protected Overridable Sub OnEditingControlShowing(e As EditingControlShowingEventArgs)

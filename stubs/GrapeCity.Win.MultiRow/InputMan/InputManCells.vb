@@ -111,7 +111,7 @@ Namespace GrapeCity.Win.MultiRow.InputMan
         Public ReadOnly Property Fields As New Editors.NumberFields
         Public Property MinValue As Decimal = -99999999999D
         Public Property MaxValue As Decimal = 99999999999D
-        Public Property MaxMinBehavior As Editors.MaxMinBehavior
+        Public Property MaxMinBehavior As Editors.MaxMinBehavior = Editors.MaxMinBehavior.ClipMask
         Public Property AllowDeleteToNull As Boolean
         Public ReadOnly Property PopUpCalculator As New PopUpCalculator
 
