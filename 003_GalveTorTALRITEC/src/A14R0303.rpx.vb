@@ -49,8 +49,8 @@ Partial Public Class Z01R03_3
     Private WithEvents LabelSubTitle1 As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents SubReport1 As GrapeCity.ActiveReports.SectionReportModel.SubReport
     Private WithEvents LabelSubTitle2 As GrapeCity.ActiveReports.SectionReportModel.Label
-    Private WithEvents GroupHeader2 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
-    Private WithEvents GroupFooter2 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Friend WithEvents GroupHeader2 As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Friend WithEvents GroupFooter2 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
 
     Private _BaseRow As DataRow = Nothing
     Private _CollectDataSource As Dictionary(Of String, DataView) = Nothing

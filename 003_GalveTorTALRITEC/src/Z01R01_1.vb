@@ -44,7 +44,7 @@ Partial Public Class Z01R01_1
     ''' <summary>
     ''' The member and bolt sub report lives from ReportStart to ReportEnd.
     ''' </summary>
-    Private _A14R1_2 As SectionReport = Nothing
+    Private _A14R1_2 As GrapeCity.ActiveReports.SectionReport = Nothing
     ''' <summary>
     ''' This is the member view with Decimal zeros already turned into DBNull.
     ''' </summary>
@@ -389,8 +389,8 @@ Partial Public Class Z01R01_1
                     ' through the C enum under IsHonsen. Its meaning depends on the position type.
                     TextBoxArmTypeName.Value = EnumStringAttribute.GetValue(CType(ArmType, AppBiz.EnumArmTypeGW), 0)
                     Select Case ArmType
-                        Case AppBiz.EnumArmTypeGW.IsGwDo
-                        Case AppBiz.EnumArmTypeGW.IsGwHane
+                        Case AppBiz.EnumArmTypeGW.IsGasshou
+                        Case AppBiz.EnumArmTypeGW.IsHaneagari
                             LabelArmHeight_Gh.Visible = True
                             TextBoxArmHeight_Gh.Visible = True
                             LabelArmHeight_Gh_m.Visible = True
@@ -398,7 +398,7 @@ Partial Public Class Z01R01_1
                 Case AppBiz.EnumArmPositionType.IsHonsen
                     TextBoxArmTypeName.Value = EnumStringAttribute.GetValue(CType(ArmType, AppBiz.EnumArmTypeC), 0)
                     Select Case ArmType
-                        Case AppBiz.EnumArmTypeC.IsCFuna
+                        Case AppBiz.EnumArmTypeC.IsGasshou
                             Select Case KType
                                 Case AppBiz.EnumKType.IsDoubleWarlen, AppBiz.EnumKType.IsSingleWarlen
                                 Case AppBiz.EnumKType.IsSuspenV
@@ -412,11 +412,11 @@ Partial Public Class Z01R01_1
                                         Case AppBiz.EnumVGaishiType.IsKensui
                                     End Select
                             End Select
-                        Case AppBiz.EnumArmTypeC.IsCFunaHashiraTate
+                        Case AppBiz.EnumArmTypeC.IsHako
                             LabelArmTopWidth_Ad.Visible = True
                             TextBoxArmTopWidth_Ad.Visible = True
                             LabelArmTopWidth_Ad_m.Visible = True
-                        Case AppBiz.EnumArmTypeC.IsC1Arm, AppBiz.EnumArmTypeC.IsC2Arm
+                        Case AppBiz.EnumArmTypeC.Is2ten, AppBiz.EnumArmTypeC.Is3ten
                             LabelArmTopWidth_Ad.Visible = True
                             TextBoxArmTopWidth_Ad.Visible = True
                             LabelArmTopWidth_Ad_m.Visible = True
@@ -465,16 +465,16 @@ Partial Public Class Z01R01_1
                     ' ArmType is read from the row again here, and it follows the same enum rules
                     ' as in the visibility step above.
                     Select Case CInt(_BaseRow("ArmType"))
-                        Case AppBiz.EnumArmTypeGW.IsGwDo
+                        Case AppBiz.EnumArmTypeGW.IsGasshou
                             workImage = My.Resources.PanelAndArmLength_Gw_L
                             workImage2 = My.Resources.BuzaiLength_Gw_L
-                        Case AppBiz.EnumArmTypeGW.IsGwHane
+                        Case AppBiz.EnumArmTypeGW.IsHaneagari
                             workImage = My.Resources.PanelAndArmLength_GwHane_L
                             workImage2 = My.Resources.BuzaiLength_GwHane_L
                     End Select
                 Case AppBiz.EnumArmPositionType.IsHonsen
                     Select Case CInt(_BaseRow("ArmType"))
-                        Case AppBiz.EnumArmTypeC.IsCFuna
+                        Case AppBiz.EnumArmTypeC.IsGasshou
                             ' Both branches use the same member diagram, and only the panel
                             ' diagram changes for V suspension.
                             If KType = AppBiz.EnumKType.IsSuspenV Then
@@ -484,13 +484,13 @@ Partial Public Class Z01R01_1
                                 workImage = My.Resources.PanelAndArmLength_Funa_L
                                 workImage2 = My.Resources.BuzaiLength_L
                             End If
-                        Case AppBiz.EnumArmTypeC.IsCFunaHashiraTate
+                        Case AppBiz.EnumArmTypeC.IsHako
                             workImage = My.Resources.PanelAndArmLength_L
                             workImage2 = My.Resources.BuzaiLength_L
-                        Case AppBiz.EnumArmTypeC.IsC1Arm
+                        Case AppBiz.EnumArmTypeC.Is2ten
                             workImage = My.Resources.PanelAndArmLength_2ten_L
                             workImage2 = My.Resources.BuzaiLength_2ten_L
-                        Case AppBiz.EnumArmTypeC.IsC2Arm
+                        Case AppBiz.EnumArmTypeC.Is3ten
                             workImage = My.Resources.PanelAndArmLength_3ten_L
                             workImage2 = My.Resources.BuzaiLength_3ten_L
                     End Select

@@ -1,5 +1,6 @@
 Imports GrapeCity.ActiveReports
 Imports GrapeCity.ActiveReports.Document.Section
+Imports GalveTor.GsData
 
 <Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class Z01R04_1
@@ -59,6 +60,143 @@ Partial Public Class Z01R04_1
     ''' </summary>
     Private _TitleNo As Integer
 
+#End Region
+
+    ''' <summary>印刷時ページ番号</summary>
+    Friend ReadOnly Property CurrentPageNumber() As Integer
+        Get
+            Return _CurrentPageNumber
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' この帳票をインスタンス化します
+    ''' </summary>
+    ''' <param name="pBase">印刷対象のベース情報が格納されているレコードを指定します。</param>
+    ''' <param name="pDataSourceCollection">印刷対象のデータセットを指定します。複数のデータセットをディクショナリで受け渡し</param>
+    Friend Sub New(ByVal pBase As DataRow _
+                 , ByVal pDataSourceCollection As Dictionary(Of String, DataView) _
+                 , ByVal pStartPageNo As Integer _
+                 , ByVal pMaxPageNo As Integer _
+                 , ByVal pTitleNo As Integer _
+                 , ByVal pOutPutDateTime As Date)
+
+        ' この呼び出しは、Active Reports デザイナで必要です。
+        InitializeComponent()
+
+        _BaseRow = pBase
+        _CollectDataSource = pDataSourceCollection
+        _CurrentPageNumber = pStartPageNo
+        _TitleNo = pTitleNo
+        _OutPutDateTime = pOutPutDateTime
+
+        ControlsInitialize()
+        SetDataSource()
+    End Sub
+
+    ''' <summary>
+    ''' データソースをセット
+    ''' </summary>
+    Private Sub SetDataSource()
+        If _CollectDataSource Is Nothing Then Exit Sub
+
+        For Each kvp As KeyValuePair(Of String, DataView) In _CollectDataSource
+            Select Case kvp.Key
+                Case "DT_ResultOuryoku"
+                    Dim targetTable As DataTable = kvp.Value.ToTable
+                    For Each row As DataRow In targetTable.Rows
+                        For Each col As DataColumn In targetTable.Columns
+                            ' ZEROの場合は空白とする
+                            If col.DataType Is GetType(Decimal) AndAlso CDec(row(col.ColumnName)) = 0 Then row(col.ColumnName) = DBNull.Value
+                        Next
+                    Next
+                    targetTable.AcceptChanges()
+                    ' 種別区分ごとにグループ化するため種別区分順とする
+                    targetTable.DefaultView.Sort = "ShubetsuKb, UniqueID"
+                    Me.DataSource = targetTable.DefaultView
+            End Select
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 指定セクションのTextBoxフィールドの一覧を取得します（コントロール名から"TextBox"を除いたものがフィールド名）
+    ''' </summary>
+    Private Function GetReportFieldMapping(ByVal pControls As GrapeCity.ActiveReports.SectionReportModel.ControlCollection) As GalveTor.Collections.CollectionEx
+        Dim result As New GalveTor.Collections.CollectionEx
+        For Each c As GrapeCity.ActiveReports.SectionReportModel.ARControl In pControls
+            If TypeOf c Is GrapeCity.ActiveReports.SectionReportModel.TextBox Then
+                result.Add(Trim(c.Name.Replace("TextBox", String.Empty)), c.Name)
+            End If
+        Next
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' 初期化（デザイン時のサンプル値を消去）
+    ''' </summary>
+    Private Sub ControlsInitialize()
+        For Each s As GrapeCity.ActiveReports.SectionReportModel.Section In New GrapeCity.ActiveReports.SectionReportModel.Section() {Me.PageHeader, Me.GroupHeader1, Me.GroupHeader2, Me.Detail}
+            For Each c As GrapeCity.ActiveReports.SectionReportModel.ARControl In s.Controls
+                If TypeOf c Is GrapeCity.ActiveReports.SectionReportModel.TextBox Then
+                    DirectCast(c, GrapeCity.ActiveReports.SectionReportModel.TextBox).Value = String.Empty
+                End If
+            Next
+        Next
+    End Sub
+
+#Region " レポートイベント "
+    Private Sub A14RR04_1_PageStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.PageStart
+        Try
+            Me.TextBoxPageNo.Value = _CurrentPageNumber + Me.PageNumber
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    Private Sub A14RR04_1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+        Try
+            AppBiz.PageSetting(Me)
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    Private Sub A14RR04_1_ReportEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportEnd
+        Try
+            ''最終ページ番号退避
+            _CurrentPageNumber += Me.PageNumber
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+#End Region
+
+#Region "データセットイベント"
+    Private Sub A14RR04_1_DataInitialize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataInitialize
+        Try
+            Me.TextBoxPutDateTime.Value = _OutPutDateTime
+            Me.LabelReportTitle.Text = String.Format(Me.LabelReportTitle.Text, StrConv(CStr(_TitleNo), VbStrConv.Uppercase))
+            Me.LabelSubTitle1.Text = String.Format(Me.LabelSubTitle1.Text, StrConv(CStr(_TitleNo), VbStrConv.Uppercase))
+            Me.Document.Name = Me.LabelReportTitle.Text
+
+            Me.TextBoxKentouKasho.Value = AppBiz.CreateKentouKashoString(_BaseRow)
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    Private Sub A14RR04_1_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataSourceChanged
+        Try
+            If Me.DataSource IsNot Nothing Then
+                ' フィールドマッピング（荷重はグループヘッダ、種別名は種別グループヘッダ、応力は明細）
+                For Each s As GrapeCity.ActiveReports.SectionReportModel.Section In New GrapeCity.ActiveReports.SectionReportModel.Section() {Me.GroupHeader1, Me.GroupHeader2, Me.Detail}
+                    GalveTor.Share.ShareMethods.DataFieldsMapping(s.Controls, GetReportFieldMapping(s.Controls))
+                Next
+            End If
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
 #End Region
 
 End Class

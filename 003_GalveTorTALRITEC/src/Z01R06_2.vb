@@ -85,7 +85,7 @@ Public Class Z01R06_2
                                         Case col.ColumnName.Contains("Section_")
                                             ' Metre lengths are rounded with ToKiriage to 3
                                             ' places, so 1.2341 becomes 1.235.
-                                            row(col.ColumnName) = MathSn.Round(ConvertSn.ToDecimalEx(row(col.ColumnName)), 3, MathSn.EnumRoundType.ToKiriage)
+                                            row(col.ColumnName) = MathSn.Round(ConvertSn.ToDecimalEx(row(col.ColumnName)), 3, MathSn.EnumRoundType.IsRoundUp)
                                     End Select
                                     ' ZEROの場合は空白とする
                                     If CDec(row(col.ColumnName)) = 0 Then row(col.ColumnName) = DBNull.Value
