@@ -54,17 +54,19 @@ Namespace GrapeCity.Win.MultiRow
     End Class
 
     ''' <summary>
-    ''' 表示モードごとの、キーと操作の割り当て。既定は Tab・Enter が次のセル、Shift+Tab・Shift+Enter が前のセルです。
+    ''' 表示モードごとの、キーと操作の割り当て。既定は Enter（編集するモードでは Tab も）が次のセル、
+    ''' Shift+Enter（同じく Shift+Tab も）が前のセルです。割り当てのない Tab はフォームの次のコントロールへ移ります。
     ''' </summary>
     Public Class ShortcutKeyManager
         Private ReadOnly _Map As New Dictionary(Of ViewMode, Dictionary(Of Keys, IAction))
 
         Friend Sub New()
             For Each m As ViewMode In [Enum].GetValues(GetType(ViewMode))
-                Me.Register(m, SelectionActions.MoveToNextCell, Keys.Tab)
                 Me.Register(m, SelectionActions.MoveToNextCell, Keys.Enter)
-                Me.Register(m, SelectionActions.MoveToPreviousCell, Keys.Shift Or Keys.Tab)
                 Me.Register(m, SelectionActions.MoveToPreviousCell, Keys.Shift Or Keys.Enter)
+                If m = ViewMode.ListBox OrElse m = ViewMode.Display Then Continue For
+                Me.Register(m, SelectionActions.MoveToNextCell, Keys.Tab)
+                Me.Register(m, SelectionActions.MoveToPreviousCell, Keys.Shift Or Keys.Tab)
             Next
         End Sub
 

@@ -261,7 +261,7 @@ Namespace GrapeCity.Win.MultiRow
                 Return New HitTestInfo(HitTestType.None, -1, -1)
             End If
             Dim r As Integer = _FirstRow + (y - Me.RowsTop) \ Me.RowHeight
-            If r >= Me.Rows.Count Then Return New HitTestInfo(HitTestType.None, -1, -1)
+            If y < Me.RowsTop OrElse r >= Me.Rows.Count Then Return New HitTestInfo(HitTestType.None, -1, -1)
             Return New HitTestInfo(HitTestType.Row, r, Me.CellIndexAt(Me.Rows(r), x, (y - Me.RowsTop) Mod Me.RowHeight))
         End Function
 
@@ -465,6 +465,7 @@ Namespace GrapeCity.Win.MultiRow
                     Dim n As Integer = If(pStatus = MoveStatus.MoveUp OrElse pStatus = MoveStatus.MoveDown, 1, Me.VisibleRowCount)
                     r = Math.Max(0, Math.Min(Me.Rows.Count - 1, _CurRow + If(pStatus = MoveStatus.MoveUp OrElse pStatus = MoveStatus.MovePageUp, -n, n)))
             End Select
+            If r = _CurRow AndAlso c = _CurCell Then Return
             If Me.MoveTo(r, c, pStatus) Then Me.BeginEditOnEnter()
         End Sub
 
@@ -840,13 +841,13 @@ Namespace GrapeCity.Win.MultiRow
         ''' <summary>行・ヘッダ・フッタのセルが受け継ぐスタイル（セル ← 行 ← 行の既定 ← グリッドの既定）</summary>
         Friend Function GetInheritedStyle(c As Cell) As CellStyle
             Dim s As CellStyle = c.Style
-            If TypeOf c.Owner Is Row Then
+            If TypeOf c Is HeaderCell Then
+                s = s.InheritFrom(New CellStyle With {.BackColor = If(c.Owner.BackColor.IsEmpty, SystemColors.Control, c.Owner.BackColor), .TextAlign = MultiRowContentAlignment.MiddleCenter})
+            ElseIf TypeOf c.Owner Is Row Then
                 Dim r As Row = DirectCast(c.Owner, Row)
                 s = s.InheritFrom(r.DefaultCellStyle)
                 If r.Index Mod 2 = 1 Then s = s.InheritFrom(Me.AlternatingRowsDefaultCellStyle)
                 s = s.InheritFrom(Me.RowsDefaultCellStyle)
-            ElseIf TypeOf c Is HeaderCell Then
-                s = s.InheritFrom(New CellStyle With {.BackColor = If(c.Owner.BackColor.IsEmpty, SystemColors.Control, c.Owner.BackColor), .TextAlign = MultiRowContentAlignment.MiddleCenter})
             End If
             s = s.InheritFrom(Me.DefaultCellStyle)
             Return s.InheritFrom(New CellStyle With {.Font = Me.Font, .BackColor = SystemColors.Window, .ForeColor = SystemColors.WindowText,
