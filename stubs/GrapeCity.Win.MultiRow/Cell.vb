@@ -286,11 +286,9 @@ Namespace GrapeCity.Win.MultiRow
 
         Friend Shared Sub DrawText(g As Graphics, r As Rectangle, pText As String, pStyle As CellStyle, pFore As Color, pWrap As Boolean)
             If String.IsNullOrEmpty(pText) Then Return
-            Dim a As Integer = If(pStyle.TextAlign = 0, MultiRowContentAlignment.MiddleLeft, pStyle.TextAlign)
-            Dim f As TextFormatFlags = TextFormatFlags.NoPrefix Or TextFormatFlags.EndEllipsis
-            f = f Or If(a >= 256, TextFormatFlags.Bottom, If(a >= 16, TextFormatFlags.VerticalCenter, TextFormatFlags.Top))
-            Dim h As Integer = If(a >= 256, a \ 256, If(a >= 16, a \ 16, a))
-            f = f Or If(h = 4, TextFormatFlags.Right, If(h = 2, TextFormatFlags.HorizontalCenter, TextFormatFlags.Left))
+            Dim a As MultiRowContentAlignment = pStyle.TextAlign
+            Dim f As TextFormatFlags = TextFormatFlags.NoPrefix Or TextFormatFlags.EndEllipsis Or TextFormatFlags.VerticalCenter
+            f = f Or If(a = MultiRowContentAlignment.MiddleRight, TextFormatFlags.Right, If(a = MultiRowContentAlignment.MiddleCenter, TextFormatFlags.HorizontalCenter, TextFormatFlags.Left))
             If pWrap Then f = f Or TextFormatFlags.WordBreak Else f = f Or TextFormatFlags.SingleLine
             Dim p As Padding = pStyle.Padding
             Dim inner As New Rectangle(r.X + 2 + p.Left, r.Y + 1 + p.Top, r.Width - 4 - p.Horizontal, r.Height - 2 - p.Vertical)

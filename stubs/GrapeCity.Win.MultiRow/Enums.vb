@@ -3,22 +3,15 @@ Namespace GrapeCity.Win.MultiRow
 
     ''' <summary>セル内の文字・画像の配置</summary>
     Public Enum MultiRowContentAlignment
-        TopLeft = 1
-        TopCenter = 2
-        TopRight = 4
         MiddleLeft = 16
         MiddleCenter = 32
         MiddleRight = 64
-        BottomLeft = 256
-        BottomCenter = 512
-        BottomRight = 1024
     End Enum
 
     ''' <summary>セルのサイズ変更の可否</summary>
     Public Enum ResizeMode
         None = 0
         Horizontal = 1
-        Vertical = 2
         Both = 3
         Disable = 4
     End Enum
@@ -67,7 +60,6 @@ Namespace GrapeCity.Win.MultiRow
     Public Enum MultiRowTriState
         NotSet = 0
         [True] = 1
-        [False] = 2
     End Enum
 
     Public Enum ThreeDEffect
