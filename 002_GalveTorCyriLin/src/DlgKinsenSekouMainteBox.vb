@@ -259,8 +259,8 @@ Public Class DlgKinsenSekouMainteBox
         Call SetData()
         Call subAllBindDataDefaultValue()                                                   '増分データ保持方法
         ' Setting ResultRowView makes the dialog close with OK.
-        _ResultRowView = ProDtMaster.AsDataView()(0)
-        SelectRowView = ProDtMaster.AsDataView()(0)
+        _ResultRowView = (New DataView(ProDtMaster))(0)
+        SelectRowView = (New DataView(ProDtMaster))(0)
 
         If PrivateInputMode = EnumInputMode.TettouJouken Then                               'Focus Bug for BeginEdit
             Call subTettouConditionInput()
@@ -1152,7 +1152,7 @@ Public Class DlgKinsenSekouMainteBox
         End Select
 
         ' SelectRowView points at the working copy, so the line name binding edits ProDtMaster.
-        SelectRowView = ProDtMaster.AsDataView()(0)
+        SelectRowView = (New DataView(ProDtMaster))(0)
 
         ' DataSource is set first, old bindings are cleared, then new ones are added. The mapping
         ' updates on property change, so each keystroke in the line name reaches the row.
@@ -1636,7 +1636,7 @@ Public Class DlgKinsenSekouMainteBox
 
 #Region "セルスタイル設定"
 
-    Private Sub GcMultiRowEx1_CellEditedFormattedValueChanged(ByVal sender As Object, ByVal e As CellEditedFormattedValueChangedEventArgs)
+    Private Sub GcMultiRowEx1_CellEditedFormattedValueChanged(ByVal sender As Object, ByVal e As CellEditedFormattedValueChangedEventArgs) Handles GcMultiRowEx1.CellEditedFormattedValueChanged
         Dim grid As GSMultiRow.GcMultiRowEx = DirectCast(sender, GSMultiRow.GcMultiRowEx)
         Dim cel As Cell
         Select Case e.Scope

@@ -34,6 +34,6 @@ CREATE TABLE KinsenSekou (
     H TEXT
 );
 INSERT INTO Master VALUES (1, 'SAMPLE-001', '見本線');
-INSERT INTO KinsenSekou VALUES (1, 'SAMPLE-001', 0, '', 'No.1', 0, 0, 0, 1, 120, 120, 3.0, 2.5, 2.5, 0, 0, 0, 0, 1.5, 1.5, 0, 0, '0.0', '0.0');
-INSERT INTO KinsenSekou VALUES (2, 'SAMPLE-001', 1, 'No.1～No.2', 'No.2', 1, 2, 30, 0, 60, 0, 3.0, 2.5, 2.5, 0, 0, 0, 0, 1.5, 1.5, 0, 0, '320.0', '5.0');
-INSERT INTO KinsenSekou VALUES (3, 'SAMPLE-001', 2, 'No.2～No.3', 'No.3', 0, 0, 0, 1, 120, 120, 3.0, 2.5, 2.5, 0, 0, 0, 0, 1.5, 1.5, 0, 0, '280.0', '-3.0');
+INSERT INTO KinsenSekou VALUES (1, 'SAMPLE-001', 0, '', 'No.1', 0, 0, 0, 1, 120, 120, 3.0, 2.5, 2.5, 0, 8.0, 0, 0, 1.5, 1.5, 0, 0, '0.0', '0.0');
+INSERT INTO KinsenSekou VALUES (2, 'SAMPLE-001', 1, 'No.1～No.2', 'No.2', 1, 2, 30, 0, 60, 0, 3.0, 2.5, 2.5, 0, 8.0, 0, 0, 1.5, 1.5, 0, 0, '320.0', '5.0');
+INSERT INTO KinsenSekou VALUES (3, 'SAMPLE-001', 2, 'No.2～No.3', 'No.3', 0, 0, 0, 1, 120, 120, 3.0, 2.5, 2.5, 0, 8.0, 0, 0, 1.5, 1.5, 0, 0, '280.0', '-3.0');

@@ -1164,7 +1164,7 @@ Namespace Win.Forms.GSMultiRow
                 Dim tNumberCell As Cell = Me.CurrentCell
 
                 If TypeOf (Me.CurrentCell) Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx AndAlso
-                   CType(tNumberCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx).EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check And
+                   CType(tNumberCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx).EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check AndAlso
                    (Not DirectCast(tNumberCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx).ReadOnly) Then
                     Dim tInputType As Decimal = Nothing
                     ' A formatted value that does not parse as a decimal skips the range check.

@@ -1,0 +1,74 @@
+Imports System.Threading
+Imports NUnit.Framework
+Imports GalveTor.Share
+Imports GrapeCity.Win.MultiRow
+
+''' <summary>
+''' 緊線施工データのメンテナンスのテストです。一覧（DlgKinsenSekouMainteTopBox）の「新規」から基数の入力
+''' （DlgKinsenSekouMainteHowManyTowers）、記録の編集（DlgKinsenSekouMainteBox）と参考図、印刷のプレビューへ
+''' プログラムがつなぐとおりに進みます。
+''' </summary>
+<TestFixture, Apartment(ApartmentState.STA)>
+Public Class KinsenSekouMainteTest
+
+    <Test>
+    Public Sub 新規_基数分の鉄塔で記録を作り_線路名の重複と径間の未入力を知らせ_保存して参考図と印刷を開く()
+        Dim dir As String = LoadMasters()
+        Dim figureOpened As Boolean
+        Dim printed As GrapeCity.ActiveReports.Document.SectionDocument = Nothing
+        Dim script As New DialogScript(
+            Function(f)
+                Select Case True
+                    Case TypeOf f Is DlgKinsenSekouMainteHowManyTowers
+                        Find(Of GrapeCity.Win.Editors.GcNumber)(f, "GcNumberExKisuu").Value = 3D
+                        Click(f, "btnOk")
+                    Case TypeOf f Is DlgKinsenSekouMainteBox
+                        Dim towers = Find(Of GcMultiRow)(f, "GcMultiRowEx1"), spans = Find(Of GcMultiRow)(f, "GcMultiRowEx2")
+                        For i As Integer = 0 To 2
+                            SetCells(towers.Rows(i), "GcTextBoxCellExTowerNo", "NO" & (i + 1), "GcNumberCellL1", 3D, "GcNumberCellL2", 2.5D)
+                        Next
+                        Find(Of Control)(f, "GcTextBoxExLineName").Text = "見本線"         '出荷データにある線路名
+                        Click(f, "ButtonEx1")
+                        Find(Of Control)(f, "GcTextBoxExLineName").Text = "試験線"
+                        Click(f, "ButtonEx1")                                           '径間長が未入力
+                        SetCells(spans.Rows(0), "GcNumberCellSpan", 300D, "GcNumberCellHeight", 5D)
+                        SetCells(spans.Rows(1), "GcNumberCellSpan", 280D, "GcNumberCellHeight", -3D)
+                        Click(f, "ButtonEx1")
+                        towers.CurrentCell = towers.Rows(0).Cells("GcNumberCellL1")
+                        Click(f, "ButtonFunctionEx5")                                   '参考図
+                        figureOpened = DlgTettouJyoukenZu.OpenUp
+                        Click(f, "ButtonEx2")                                           '印刷
+                        Click(f, "ButtonEx3")
+                    Case TypeOf f Is ReportViewer
+                        printed = Find(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(f, "Viewer1").Document
+                        f.Close()
+                    Case Else
+                        Return False
+                End Select
+                Return True
+            End Function)
+
+        Using script
+            Using top As New DlgKinsenSekouMainteTopBox(AppProperty.StDMInfo)
+                top.Show()
+                Click(top, "ButtonFunctionEx3")                                         '新規
+                Dim names = Find(Of GcMultiRow)(top, "GcMultiRowEx1").Rows.Cast(Of Row).Select(Function(r) r.Cells("LabelCellLineName").Value)
+                Assert.That(names, [Is].EqualTo({"見本線", "試験線"}))
+            End Using
+            Assert.That(script.Codes, [Is].EqualTo({"E01114", "E01001", "C00103", "I00004"}))
+        End Using
+        Assert.That(figureOpened, [Is].True)
+        Assert.That(printed.Name, [Is].EqualTo("緊線施工データ"))
+        Assert.That(printed.Pages.Count, [Is].EqualTo(1))
+
+        ' 保存した 3 基（両端とも耐張）を読み直し、緊線施工データ一覧から選べる
+        LoadMasters(dir)
+        Using sc As New DlgKinsenSekouSC(Business.AppSet, AppProperty.StDMInfo, "2")
+            sc.Show()
+            Click(sc, "ButtonFunctionExOK")
+            Assert.That(sc.LineName, [Is].EqualTo("試験線"))
+            Assert.That(sc.TSStatusCd, [Is].EqualTo("111"))
+        End Using
+    End Sub
+
+End Class

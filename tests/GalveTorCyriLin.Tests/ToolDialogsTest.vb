@@ -1,0 +1,57 @@
+Imports System.Threading
+Imports NUnit.Framework
+Imports GalveTor.GsData
+Imports GrapeCity.Win.MultiRow
+
+''' <summary>
+''' メッセージのメンテナンス（DlgMessageMainteBox）、単位変換電卓（DlgCaluculator）、注釈の入力（dlgChuShaku）のテストです。
+''' </summary>
+<TestFixture, Apartment(ApartmentState.STA)>
+Public Class ToolDialogsTest
+
+    <Test>
+    Public Sub メッセージ_内容を書き換えて保存し_読み直すと書き換えたメッセージになる()
+        Dim catalog As String = IO.Path.Combine(Application.StartupPath, "MsgCatalog", "Msg_Table.plcmsg")
+        Dim backup As Byte() = If(IO.File.Exists(catalog), IO.File.ReadAllBytes(catalog), Nothing)
+        MyMessage.GetMessageObject()
+        Try
+            Using script As New DialogScript(), owner As New Form, dlg As New DlgMessageMainteBox(MyMessage.MessageTable)
+                owner.Show()
+                dlg.Show(owner)
+                Dim row As Row = Find(Of GcMultiRow)(dlg, "GcMultiRowEx1").Rows.Cast(Of Row).Single(Function(r) CStr(r.Cells("GcTextBoxCellExMessageCd").Value) = "I00001")
+                SetCells(row, "GcTextBoxCellExMessage", "試験で登録されました。")
+                Click(dlg, "ButtonFunctionExSaveDataAndSaveToBinary")
+                Assert.That(script.Codes, [Is].EqualTo({"C00103", "I00004"}))
+            End Using
+            MyMessage.GetMessageObject()
+            Assert.That(MyMessage.MessageTable.Select("MessageCd = 'I00001'")(0)("Message"), [Is].EqualTo("試験で登録されました。"))
+        Finally
+            If backup Is Nothing Then IO.File.Delete(catalog) Else IO.File.WriteAllBytes(catalog, backup)
+            MyMessage.GetMessageObject()
+        End Try
+    End Sub
+
+    <Test>
+    Public Sub 電卓_kgfをkNに変換する()
+        Using owner As New Form, dlg As New DlgCaluculator()
+            owner.Show()
+            dlg.Show(owner)
+            Find(Of GrapeCity.Win.Editors.GcComboBox)(dlg, "GcComboBoxExHenkanJoukenKb").SelectedIndex = 0       '[ kgf ⇒ kN ]
+            Find(Of GrapeCity.Win.Editors.GcNumber)(dlg, "GcNumberEx1").Value = 1000D
+            Click(dlg, "ButtonFunctionEx1")
+            Assert.That(Find(Of GrapeCity.Win.Editors.GcNumber)(dlg, "GcNumberEx2").Value, [Is].EqualTo(9.80665D).Within(0.005D))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub 注釈_入力した注釈をOKで返す()
+        Using dlg As New dlgChuShaku(20)
+            dlg.Show()
+            Find(Of Control)(dlg, "txtChuShaku").Text = "試験の注釈"
+            Click(dlg, "OK_Button")
+            Assert.That(dlg.DialogResult, [Is].EqualTo(DialogResult.OK))
+            Assert.That(dlg.Chushaku, [Is].EqualTo("試験の注釈"))
+        End Using
+    End Sub
+
+End Class
