@@ -43,6 +43,33 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://update.example/source/check/ProgramInfo.php")>  _
+        Public ReadOnly Property PROGRAM_UPDATE_CHECK_URL() As String
+            Get
+                Return CType(Me("PROGRAM_UPDATE_CHECK_URL"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://update.example/source/check/NotificationInfo.php")>  _
+        Public ReadOnly Property NOTIFICATION_URL() As String
+            Get
+                Return CType(Me("NOTIFICATION_URL"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("www.yahoo.com")>  _
+        Public ReadOnly Property NETWORK_CHECK_HOST() As String
+            Get
+                Return CType(Me("NETWORK_CHECK_HOST"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 

@@ -110,14 +110,22 @@ Namespace Share
 
 #Region "アップデーターゲートウェイ"
         ''' <summary>本番用</summary>
-        Public Shared ReadOnly PROGRAM_UPDATE_CHECK_URL As String = "https://update.example/source/check/ProgramInfo.php"
+        Public Shared ReadOnly Property PROGRAM_UPDATE_CHECK_URL As String
+            Get
+                Return My.Settings.PROGRAM_UPDATE_CHECK_URL
+            End Get
+        End Property
         ''' <summary>開発用</summary>
         Public Shared ReadOnly DEBUG_PROGRAM_UPDATE_CHECK_URL As String = "https://update-dev.example/source/check/ProgramInfo.php"
 #End Region
 
 #Region "通知ゲートウェイ"
         ''' <summary>本番用</summary>
-        Public Shared ReadOnly NOTIFICATION_URL As String = "https://update.example/source/check/NotificationInfo.php"
+        Public Shared ReadOnly Property NOTIFICATION_URL As String
+            Get
+                Return My.Settings.NOTIFICATION_URL
+            End Get
+        End Property
         ''' <summary>開発用</summary>
         Public Shared ReadOnly DEBUG_NOTIFICATION_URL As String = "https://update-dev.example/source/check/NotificationInfo.php"
 #End Region

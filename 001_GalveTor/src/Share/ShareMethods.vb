@@ -1194,7 +1194,7 @@ Namespace Share
             Try
                 Using pinger As New System.Net.NetworkInformation.Ping
                     Dim reply As System.Net.NetworkInformation.PingReply
-                    reply = pinger.Send("www.yahoo.com")
+                    reply = pinger.Send(My.Settings.NETWORK_CHECK_HOST)
 
                     'Pingコマンドによる接続確認
                     Return reply.Status = System.Net.NetworkInformation.IPStatus.Success
