@@ -106,13 +106,14 @@ Namespace GrapeCity.ActiveReports
             Dim sums = Sections.SelectMany(Function(s) s.Controls).OfType(Of SectionReportModel.TextBox) _
                                .Where(Function(t) t.SummaryType = SummaryType.SubTotal AndAlso Not String.IsNullOrEmpty(t.DataField)).ToList()
             sums.ForEach(Sub(t) t.Sum = 0)
-            _row = Nothing
-            Print(Sections.OfType(Of ReportHeader).FirstOrDefault, x)
             Dim rows = GetRows()
+            ' 最初の行を取って（FetchData）からレポートヘッダーを並べます。ヘッダーの部品は最初の行の値です。
+            If rows.Count > 0 Then Fetch(rows(0))
+            _row = rows.FirstOrDefault
+            Print(Sections.OfType(Of ReportHeader).FirstOrDefault, x)
             For i = 0 To rows.Count - 1
                 Dim row = rows(i), prev = If(i = 0, Nothing, rows(i - 1))
-                If row IsNot Nothing Then Fields.SetRow(row)
-                RaiseEvent FetchData(Me, New FetchEventArgs)
+                If i > 0 Then Fetch(row)
                 Dim level = If(i = 0, 0, heads.FindIndex(Function(h) Not Equals(FieldValue(prev, h.DataField), FieldValue(row, h.DataField))))
                 If level >= 0 Then
                     If i > 0 Then CloseGroups(heads, foots, level, x)
@@ -137,6 +138,11 @@ Namespace GrapeCity.ActiveReports
             Print(Sections.OfType(Of ReportFooter).FirstOrDefault, x)
             If writer.Root Is Me Then writer.Finish()
             RaiseEvent ReportEnd(Me, EventArgs.Empty)
+        End Sub
+
+        Private Sub Fetch(row As DataRowView)
+            If row IsNot Nothing Then Fields.SetRow(row)
+            RaiseEvent FetchData(Me, New FetchEventArgs)
         End Sub
 
         ''' <summary>内側から level のグループまでを閉じ、グループフッターを並べます。</summary>

@@ -137,10 +137,10 @@ Public Class ReportTest
         Assert.That(t042, Does.Contain("5－２．応力集計表").And.Contain("66.8"))
         Assert.That(t061, Does.Contain("6－１．単位応力係数表").And.Contain("3.311823"))
         Assert.That(t062, Does.Contain("6－２．腕金部材長さ計算表").And.Contain("1.553").And.Contain("180"))
-        ' 主材曲げ: M1 の軸力 66.8 と安全率 1.11 / 0.26
+        ' 主材曲げ: M1 の軸力 66.8 と安全率 1.11 / 0.26、レポートヘッダーの荷重 20.17 / 4.83
         Dim moment As DataRow() = _Exam.CalcDataSet.Tables("DT_ResultMomentExamination").Select("PointName = 'M1'", "FBType")
         Assert.That(moment.Select(Function(r) r("DisplaySafe_C")), [Is].EqualTo({"0.26", "1.11"}))
-        Assert.That(t07, Does.Contain("7．腕金主材曲げ検討").And.Contain("66.8").And.Contain("1.11").And.Contain("0.26"))
+        Assert.That(t07, Does.Contain("7．腕金主材曲げ検討").And.Contain("66.8").And.Contain("1.11").And.Contain("0.26").And.Contain("20.17").And.Contain("4.83"))
     End Sub
 
 End Class
