@@ -10,8 +10,14 @@ command -v sqlite3 >/dev/null || need+=(sqlite3)
 command -v pdftoppm >/dev/null || need+=(poppler-utils)
 command -v import >/dev/null || need+=(imagemagick)
 fc-list 2>/dev/null | grep -qi 'cjk' || need+=(fonts-noto-cjk)
+[ -e /usr/sbin/cupsd ] || need+=(cups)
+[ -e /usr/lib/cups/backend/cups-pdf ] || need+=(printer-driver-cups-pdf)
+SUDO=; [ "$(id -u)" = 0 ] || SUDO=sudo
 if [ ${#need[@]} -gt 0 ]; then
-  SUDO=; [ "$(id -u)" = 0 ] || SUDO=sudo
   $SUDO env DEBIAN_FRONTEND=noninteractive apt-get update -qq
   $SUDO env DEBIAN_FRONTEND=noninteractive apt-get install -y -qq --no-install-recommends "${need[@]}" >/dev/null
 fi
+# 利用者の機械と同じく既定のプリンターを置きます（PDF プリンター cups-pdf、出力は ~/PDF）。
+lpstat -r 2>/dev/null | grep -q 'is running' || $SUDO cupsd
+lpstat -p PDF >/dev/null 2>&1 || $SUDO lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null
+lpstat -d 2>/dev/null | grep -q ': PDF$' || $SUDO lpadmin -d PDF

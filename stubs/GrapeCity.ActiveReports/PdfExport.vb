@@ -43,7 +43,7 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
     Public Class PdfExport
         Inherits Component
 
-        Private Const Dpi As Single = 200
+        Friend Const Dpi As Single = 200
 
         Public ReadOnly Property Options As New PdfExportOptions
         Public Property Version As PdfVersion

@@ -14,6 +14,12 @@ Namespace GrapeCity.ActiveReports.Extensibility.Printing
 
         Friend Sub New(document As SectionDocument)
             _document = document
+            ' Mono は CUPS の用紙の種類を 1/100 インチの寸法の一致でしか見分けない（A4 も A3 も Custom）ため、名前から入れます。
+            If Not PrinterSettings.IsValid Then Return
+            For Each p In PrinterSettings.PaperSizes.Cast(Of PaperSize).Append(PrinterSettings.DefaultPageSettings.PaperSize)
+                Dim kind As PaperKind
+                If p.Kind = PaperKind.Custom AndAlso [Enum].TryParse(p.PaperName, kind) Then p.RawKind = kind
+            Next
         End Sub
 
         Public Property PaperKind As PaperKind
@@ -58,11 +64,20 @@ Namespace GrapeCity.ActiveReports.Extensibility.Printing
             MyBase.OnBeginPrint(e)
         End Sub
 
-        ''' <summary>PrintPage の処理（拡大など）のあとで、そのページを描きます。</summary>
+        ''' <summary>
+        ''' PrintPage の処理（拡大など）のあとで、そのページを描きます。Mono の印刷 (PostScript) はピクセル単位の文字を
+        ''' 描かないため、PDF 出力と同じくページを画像にして 1/100 インチ単位で描きます。
+        ''' </summary>
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
             e.HasMorePages = _index < _last
             MyBase.OnPrintPage(e)
-            If Not e.Cancel AndAlso _index < _document.Pages.Count Then _document.Pages(_index).Draw(e.Graphics)
+            If Not e.Cancel AndAlso _index < _document.Pages.Count Then
+                Dim page = _document.Pages(_index)
+                Using bmp = page.ToBitmap(Export.Pdf.Section.PdfExport.Dpi)
+                    e.Graphics.PageUnit = GraphicsUnit.Display
+                    e.Graphics.DrawImage(bmp, 0, 0, page.Width * 100, page.Height * 100)
+                End Using
+            End If
             _index += 1
         End Sub
     End Class
