@@ -9,7 +9,8 @@ command -v xvfb-run >/dev/null || need+=(xvfb xauth)
 command -v sqlite3 >/dev/null || need+=(sqlite3)
 command -v pdftoppm >/dev/null || need+=(poppler-utils)
 command -v import >/dev/null || need+=(imagemagick)
-fc-list 2>/dev/null | grep -qi 'cjk' || need+=(fonts-noto-cjk)
+fc-list 2>/dev/null | grep -qi 'IPAGothic' || need+=(fonts-ipafont-gothic)
+command -v ping >/dev/null || need+=(iputils-ping)
 [ -e /usr/sbin/cupsd ] || need+=(cups)
 [ -e /usr/lib/cups/backend/cups-pdf ] || need+=(printer-driver-cups-pdf)
 SUDO=; [ "$(id -u)" = 0 ] || SUDO=sudo
@@ -21,3 +22,6 @@ fi
 lpstat -r 2>/dev/null | grep -q 'is running' || $SUDO cupsd
 lpstat -p PDF >/dev/null 2>&1 || $SUDO lpadmin -p PDF -E -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd 2>/dev/null
 lpstat -d 2>/dev/null | grep -q ': PDF$' || $SUDO lpadmin -d PDF
+# 画面・帳票の Windows 日本語フォント名を、寸法の同じ IPA フォントに読み替えます。
+conf=${XDG_CONFIG_HOME:-$HOME/.config}/fontconfig/conf.d/60-galvetor-fonts.conf
+cmp -s "$(dirname "$0")/fonts.conf" "$conf" || { mkdir -p "$(dirname "$conf")"; cp "$(dirname "$0")/fonts.conf" "$conf"; }
