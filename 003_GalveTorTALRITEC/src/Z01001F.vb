@@ -9,6 +9,14 @@ Imports GalveTor.Win.Forms.GSUiEvents
 Imports GalveTor.TALRITEC.GXudm
 Imports GalveTor.TALRITEC.TowerPainting
 Imports GalveTor.TALRITEC.Components.UnitWeight
+Imports GalveTor.Share
+Imports GalveTor.GsData
+Imports GalveTor.GsData.MessageEnum
+Imports GalveTor.Collections
+Imports GalveTor.CyriLin
+Imports GalveTor.CyriLin.ToolsEnum
+Imports GalveTor.Win.Forms.GSMultiRow
+Imports GalveTor.Win.Forms.ValroRo
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Z01001F
@@ -111,6 +119,718 @@ Partial Public Class Z01001F
 
     '腕金位置の表示を行うか判断する
     Private _booArmPosition As Boolean
+#End Region
+
+#Region " Windows フォーム デザイナで生成されたコード "
+
+    ''' <summary>
+    ''' コンストラクタ
+    ''' </summary>
+    Public Sub New()
+
+        ' この呼び出しは、Windows フォーム デザイナで必要です。
+        InitializeComponent()
+
+        'Iconの設定
+        Me.Icon = AppProperty.AppIcon
+
+        '入力チェッククラス
+        _CommonCheck = New CommonInputCheck
+
+        '載荷点位置選択の描画キャンバス
+        _TwCanvas = New TowerCanvas(PictureBoxInputLoadPoint.Width, PictureBoxInputLoadPoint.Height)
+
+        'コンボコントロール 初期化（腕金形状は検討腕金の確定時）
+        For Each cmb As GcComboBoxEx In New GcComboBoxEx() {GcComboBoxExDefaultAngleKb, GcComboBoxExDefaultBoltKb, GcComboBoxExExamArmPositionType, GcComboBoxExExamLRType,
+                                                            GcComboBoxExKType, GcComboBoxExKSuiheiType, GcComboBoxExVGaishiType}
+            ComboControlInitialize(cmb)
+        Next
+
+        'グリッドコントロール 初期化
+        For Each grid As GcMultiRowEx In New GcMultiRowEx() {GcMultiRowEx1, GcMultiRowEx2, GcMultiRowEx3, GcMultiRowEx3N, GcMultiRowEx4, GcMultiRowEx5}
+            GridInitialize(grid)
+        Next
+
+        '腕金分割数の下限
+        GcNumberExDivideCount.MinValue = AppConst.MIN_DIVIDE_COUNT
+
+        '入力データの作成（マスタデータは起動時に読込済み）
+        SetInputData(New InputData)
+
+    End Sub
+
+#End Region
+
+#Region " コントロール別 イベント "
+
+    ''' <summary>
+    ''' 確定ボタン：検討条件データ基本情報を確定し、腕金構造入力へ移行します。
+    ''' </summary>
+    Private Sub ButtonExCalcTypeKakutei_Click(sender As Object, e As EventArgs) Handles ButtonExCalcTypeKakutei.Click
+        Try
+            'ヘッダーの入力チェック
+            If _CommonCheck.CheckData(GroupBoxInputBaseHeader) = False Then Exit Sub
+
+            '検討データの分割長データが無ければ作成
+            If _InputData.InputBuzaiDivLengthDataTable.Select(String.Format("DataNo = {0}", _InputData.CurrentDataNo)).Length = 0 Then
+                AppBiz.CreateInputBuzaiDivLengthInitializeData(_InputData, FormMode.IsNew, 0)
+            End If
+
+            '腕金形状（検討腕金 GW／C で切替）をセットし、腕金構造を検討データにバインド
+            ComboControlInitialize(GcComboBoxExArmType)
+            ControlMappingBaseData2.DataBindingsClear()
+            ControlMappingBaseData2.DataSource = ControlMappingBaseData1.DataSource
+            ControlLumpingBindingsAdd(ControlMappingBaseData2, True)
+            '分割数（Integer 列）は数値コントロールの値（Decimal）にして表示
+            With GcNumberExDivideCount.DataBindings("Value")
+                AddHandler .Format, Sub(s As Object, ev As ConvertEventArgs) ev.Value = ConvertSn.ToDecimalEx(ev.Value)
+                .ReadValue()
+            End With
+
+            SetShoriMode(AppBiz.EnumShoriMode.IsKentouInputMode)
+            SetArmTypeControls()
+            SetDivLengthData()
+
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 次へボタン（F8）：入力をチェックし、次の処理画面へ進みます。
+    ''' </summary>
+    Private Sub ButtonFunctionEx2_Click(sender As Object, e As EventArgs) Handles ButtonFunctionEx2.Click
+        Dim divCount As Integer = 0
+        Try
+            Select Case True
+                Case _CurrentEnabledTabPage Is TabPage1
+                    '腕金構造 → 部材長さの計算
+                    SetDivLengthData()
+                    If _CommonCheck.CheckData(GroupBoxInputBaseDataAndDivLength) = False Then Exit Sub
+
+                    divCount = CInt(_InputData.GetCurrentBaseDataRow("DivCount"))
+                    AppBiz.CalcBuzaiLength_L_New(divCount, _InputData)
+
+                    GcTextBoxExDisplayArmTypeName.Text = GcComboBoxExArmType.Text
+                    GcTextBoxExDisplayDivideCount.Text = CStr(divCount)
+                    GcMultiRowEx2.DataSource = New DataView(_InputData.InputBuzaiDataTable, String.Format("DataNo = {0} AND DisplayFlg = True", _InputData.CurrentDataNo), Nothing, DataViewRowState.CurrentRows)
+                    ChangeTabPage(TabPage2)
+
+                Case _CurrentEnabledTabPage Is TabPage2
+                    '部材・ボルト → 載荷点の描画
+                    If _CommonCheck.CheckData(GcMultiRowEx2) = False Then Exit Sub
+
+                    'V吊用の場合はV吊荷重の行を作成
+                    If CInt(_InputData.GetCurrentBaseDataRow("KType")) = AppBiz.EnumKType.IsSuspenV AndAlso
+                       _InputData.InputLoadPointDataTable.Select(String.Format("DataNo = {0} AND PointNo = 0", _InputData.CurrentDataNo)).Length = 0 Then
+                        AppBiz.CreateInputLoadPointDataVKaju(_InputData)
+                    End If
+
+                    GcMultiRowEx3.DataSource = New DataView(_InputData.InputLoadPointDataTable, String.Format("DataNo = {0}", _InputData.CurrentDataNo), Nothing, DataViewRowState.CurrentRows)
+                    GcMultiRowEx3N.DataSource = New DataView(_InputData.InputNejiriSizeDataTable, String.Format("DataNo = {0}", _InputData.CurrentDataNo), Nothing, DataViewRowState.CurrentRows)
+                    PictureBoxInputLoadPoint.Image = _TwCanvas.DrawCanvas(_InputData)
+                    SetLoadPointData(Nothing)
+                    ChangeTabPage(TabPage3)
+
+                Case _CurrentEnabledTabPage Is TabPage3
+                    '載荷荷重 → 強度検討
+                    If _CommonCheck.CheckData(GcMultiRowEx3) = False Then Exit Sub
+
+                    _ExamData = New ExaminationData
+                    _ExamData.ExaminationRun(_InputData)
+
+                    GcMultiRowEx4.DataSource = New DataView(_ExamData.CalcDataSet.Tables(AppConst.DT_RESULT_STRENGE_EXAMINATION))
+                    GcMultiRowEx5.DataSource = New DataView(_ExamData.CalcDataSet.Tables(AppConst.DT_RESULT_MOMENT_EXAMINATION))
+                    ChangeTabPage(TabPage4)
+
+                    '強度不足の部材がある場合
+                    If _ExamData.NotOKFlg Then
+                        MessageBoxEx.Show(String.Format("検討結果が {0} の部材があります。", ExaminationData.SAFE_HANTEI_NOTOK), Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    End If
+            End Select
+
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 戻るボタン（F7）：前の処理画面へ戻ります。
+    ''' </summary>
+    Private Sub ButtonFunctionEx3_Click(sender As Object, e As EventArgs) Handles ButtonFunctionEx3.Click
+        Try
+            If _CurrentEnabledTabPage Is TabPage1 Then
+                '基本情報入力へ戻る（入力データは保持）
+                SetShoriMode(AppBiz.EnumShoriMode.IsHeaderInputMode)
+            Else
+                ChangeTabPage(TabControl1.TabPages(TabControl1.TabPages.IndexOf(_CurrentEnabledTabPage) - 1))
+            End If
+
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' キャンセルボタン（F11）：現在の検討データを破棄し、基本情報入力へ戻ります。
+    ''' </summary>
+    Private Sub ButtonFunctionEx4_Click(sender As Object, e As EventArgs) Handles ButtonFunctionEx4.Click
+        Try
+            If MyMessage.MessageShowForEnum(EnumMessage.C00102, Nothing) <> DialogResult.Yes Then Exit Sub
+
+            SetShoriMode(AppBiz.EnumShoriMode.IsHeaderInputMode)
+            AppBiz.RelationalDataDelete(_InputData.CurrentDataNo, _InputData)
+            SetInputData(_InputData)
+
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 処理手順で許可されたタブ以外は選択させません。
+    ''' </summary>
+    Private Sub TabControl1_Selected(sender As Object, e As TabControlEventArgs) Handles TabControl1.Selected
+        If _CurrentEnabledTabPage IsNot Nothing AndAlso e.TabPage IsNot _CurrentEnabledTabPage Then
+            '選択の処理が終わってから戻す
+            Me.BeginInvoke(New MethodInvoker(Sub() TabControl1.SelectedTab = _CurrentEnabledTabPage))
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' 腕金形状・結構タイプ・V吊がいしタイプの変更
+    ''' </summary>
+    Private Sub GcComboBoxExArmType_SelectedValueChanged(sender As Object, e As EventArgs) Handles GcComboBoxExArmType.SelectedValueChanged, GcComboBoxExKType.SelectedValueChanged, GcComboBoxExVGaishiType.SelectedValueChanged
+        Try
+            SetArmTypeControls()
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 分割長さの入力方法（等分割／寸法入力）・分割数・腕金長さ等の変更
+    ''' </summary>
+    Private Sub GroupBoxOption1_OptionsSelectedValueChanged(sender As Object, e As EventArgs) Handles GroupBoxOption1.OptionsSelectedValueChanged, GcNumberExDivideCount.TextChanged,
+                                                                                            GcNumberExArmLength_L.Validated, GcNumberExPanelWidth_Bd.Validated, GcNumberExArmTopWidth_Aw.Validated
+        Try
+            If _ShoriMode <> AppBiz.EnumShoriMode.IsKentouInputMode Then Exit Sub
+
+            If CInt(_InputData.GetCurrentBaseDataRow("DivInputHouhouKb")) <> GroupBoxOption1.SelectedOptionValue Then
+                _InputData.GetCurrentBaseDataRow("DivInputHouhouKb") = GroupBoxOption1.SelectedOptionValue
+            End If
+            SetDivLengthData()
+
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 分割長さグリッドのデータソース変更時、等分割なら分割長さを入力不可にします。
+    ''' </summary>
+    Private Sub GcMultiRowEx1_DataSourceChanged(sender As Object, e As EventArgs) Handles GcMultiRowEx1.DataSourceChanged
+        Try
+            For Each rw As GrapeCity.Win.MultiRow.Row In GcMultiRowEx1.Rows
+                rw.Cells(Z01001T_011.GcNumberCellExBuzaiLength_L.Name).ReadOnly = (GroupBoxOption1.SelectedOptionValue = AppBiz.EnumDivideInputType.IsCalculation)
+            Next
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 部材・材質・ボルトのコードセルのサイドボタン：検索画面で選択したコードをセットします。
+    ''' </summary>
+    Private Sub GcMultiRowEx2_GcTextBoxCellSideButtonClick(sender As Object, e As GcTextBoxSideButtonEventArgs) Handles GcMultiRowEx2.GcTextBoxCellSideButtonClick
+        Dim objRow As GrapeCity.Win.MultiRow.Row = Nothing
+        Dim objCell As GrapeCity.Win.MultiRow.Cell = Nothing
+        Dim code As String = String.Empty
+        Dim boltZaishitsuKb As Integer = 0
+        Try
+            If e.CellIndex < 0 OrElse e.RowIndex < 0 Then Exit Sub
+
+            objRow = GcMultiRowEx2.Rows(e.RowIndex)
+            objCell = objRow.Cells(e.CellIndex)
+            code = Convert.ToString(objCell.EditedFormattedValue)
+
+            Select Case objCell.Name
+                Case Z01001T_021.GcSearchCellExBuzaiCd.Name
+                    Using Z01SC01 As New Z01SC01(code, String.Empty, CInt(_InputData.DefaultAngleSizeType))
+                        If Z01SC01.ShowDialog(Me) = DialogResult.OK Then code = Z01SC01.BuzaiCode
+                    End Using
+                Case Z01001T_021.GcSearchCellExZaishitsuCd.Name
+                    Using Z01SC03 As New Z01SC03(code, String.Empty, 0, True)
+                        If Z01SC03.ShowDialog(Me) = DialogResult.OK Then code = Z01SC03.ZaishitsuCode
+                    End Using
+                Case Z01001T_021.GcSearchCellExBoltCd.Name
+                    Using Z01SC02 As New Z01SC02(code, String.Empty, CInt(_InputData.DefaultAngleSizeType), CInt(_InputData.DefaultBoltZaishitsuKbType))
+                        If Z01SC02.ShowDialog(Me) = DialogResult.OK Then code = Z01SC02.BoltCode
+                    End Using
+                Case Z01001T_021.GcSearchCellExBoltZaishitsuCd.Name
+                    'ボルトの材質区分の材質から選択（ボルト未選択時はボルト区分）
+                    boltZaishitsuKb = ConvertSn.ToInt32Ex(CType(objRow.DataBoundItem, DataRowView)("BoltZaishitsuKb"))
+                    If boltZaishitsuKb = 0 Then boltZaishitsuKb = CInt(_InputData.DefaultBoltZaishitsuKbType)
+                    Using Z01SC03 As New Z01SC03(code, String.Empty, boltZaishitsuKb, False, String.Format("Kb = {0}", boltZaishitsuKb))
+                        If Z01SC03.ShowDialog(Me) = DialogResult.OK Then code = Z01SC03.ZaishitsuCode
+                    End Using
+            End Select
+
+            '選択されたコードを確定（マスタの値は GcSearchCellExDifferentFromTextBeforeTheEditing で転記）
+            e.EditingControl.Text = code
+            GcMultiRowEx2.EndEdit()
+
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 部材・材質・ボルトのコードセルの編集確定：入力されたコードをマスタから検索し、部材行へ転記します。
+    ''' </summary>
+    Private Sub GcMultiRowEx2_GcSearchCellExDifferentFromTextBeforeTheEditing(sender As Object, e As CellBeforeAfterTextEventArgs) Handles GcMultiRowEx2.GcSearchCellExDifferentFromTextBeforeTheEditing
+        Dim objRow As GrapeCity.Win.MultiRow.Row = Nothing
+        Dim tmpGcSearchCellEx As InputMan.GcSearchCellEx = Nothing
+        Dim tableName As String = String.Empty
+        Dim WhereStr As String = String.Empty
+        Try
+            If e.CellIndex < 0 OrElse e.RowIndex < 0 Then Exit Sub
+
+            objRow = GcMultiRowEx2.Rows(e.RowIndex)
+            tmpGcSearchCellEx = TryCast(objRow.Cells(e.CellIndex), InputMan.GcSearchCellEx)
+            If tmpGcSearchCellEx Is Nothing Then Exit Sub
+
+            Select Case tmpGcSearchCellEx.Name
+                Case Z01001T_021.GcSearchCellExBuzaiCd.Name
+                    tableName = AppConst.DT_TOWER_BUZAI
+                Case Z01001T_021.GcSearchCellExZaishitsuCd.Name
+                    tableName = AppConst.DT_TOWER_ZAISHITSU
+                    WhereStr = "BuzaiFlg = True"
+                Case Z01001T_021.GcSearchCellExBoltCd.Name
+                    tableName = AppConst.DT_TOWER_BOLT
+                Case Z01001T_021.GcSearchCellExBoltZaishitsuCd.Name
+                    tableName = AppConst.DT_TOWER_ZAISHITSU
+                    WhereStr = "BoltFlg = True"
+            End Select
+
+            tmpGcSearchCellEx.ChildValueSearch.SearchSource = AppBiz.GetDataView(AppBiz.AppSet, String.Format("{0}_{1}", AppConst.DB_TOWER_BUZAI, tableName), WhereStr)
+            SetMasterData(CType(objRow.DataBoundItem, DataRowView).Row, tmpGcSearchCellEx.Name,
+                          tmpGcSearchCellEx.ChildValueSearch.ChildValueSearchSet(e.AfterText, GcMultiRowEx2, e.RowIndex))
+
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 載荷点のクリック：載荷点の荷重行を追加または選択します。
+    ''' </summary>
+    Private Sub PictureBoxInputLoadPoint_MouseClick(sender As Object, e As MouseEventArgs) Handles PictureBoxInputLoadPoint.MouseClick
+        Dim twPoint As TowerPoint = Nothing
+        Dim WhereStr As String = String.Empty
+        Try
+            twPoint = _TwCanvas.SearchPoint(e.Location)
+            If twPoint Is Nothing OrElse twPoint.LoadPointFlg = False Then Exit Sub
+
+            WhereStr = String.Format("DataNo = {0} AND PointName = '{1}' AND PointFBType = {2} AND PointType = {3}",
+                                     _InputData.CurrentDataNo, twPoint.PointName, CInt(twPoint.FBType), CInt(twPoint.LoadPointType))
+            If _InputData.InputLoadPointDataTable.Select(WhereStr).Length = 0 Then
+                AppBiz.CreateInputLoadPointDataInitializeData(_InputData, twPoint, AppBiz.EnumPointFBType.IsNone)
+                AppBiz.CreateInputMaGeSizeDataInitializeData(_InputData, twPoint, AppBiz.EnumPointFBType.IsNone)
+            End If
+
+            SetLoadPointData(_InputData.InputLoadPointDataTable.Select(WhereStr)(0))
+
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 荷重値の変更：荷重行と載荷点の描画を合わせます。
+    ''' </summary>
+    Private Sub GcMultiRowEx3_CellEditedFormattedValueChanged(sender As Object, e As GrapeCity.Win.MultiRow.CellEditedFormattedValueChangedEventArgs) Handles GcMultiRowEx3.CellEditedFormattedValueChanged
+        Try
+            _TwCanvas.DataSourceToSetPointInfo(CType(GcMultiRowEx3.DataSource, DataView))
+            PictureBoxInputLoadPoint.Image = _TwCanvas.RefreshPoints(Nothing)
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 部材符号図の表示
+    ''' </summary>
+    Private Sub ButtonExSankouBuzaiFugoShow_Click(sender As Object, e As EventArgs) Handles ButtonExSankouBuzaiFugoShow.Click
+        Try
+            ShowSankouForm(_OtherSankouForm)
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 金車吊金具寸法図の表示
+    ''' </summary>
+    Private Sub ButtonExKinshaturikanaguSunpouzu_Click(sender As Object, e As EventArgs) Handles ButtonExKinshaturikanaguSunpouzu.Click
+        Try
+            ShowSankouForm(_OtherSunpouForm)
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+#End Region
+
+#Region " プライベートメソッド "
+
+    ''' <summary>
+    ''' 入力データの設定：入力テーブルを用意し、検討データ（無ければ新規）を基本情報へバインドします。
+    ''' </summary>
+    ''' <param name="pInputData">入力データ</param>
+    Private Sub SetInputData(ByVal pInputData As InputData)
+
+        _InputData = pInputData
+
+        With _InputData
+            If .InputBaseDataTable Is Nothing Then
+                .InputBaseDataTable = AppBiz.GetInputBaseDataSchema()
+                .InputBuzaiDivLengthDataTable = AppBiz.GetInputBuzaiDivLengthDataSchema()
+                .InputBuzaiDataTable = AppBiz.GetInputBuzaiDataSchema()
+                .InputBuzaiDataTableVSum = AppBiz.GetInputBuzaiDataSchema()
+                .InputLoadPointDataTable = AppBiz.GetInputLoadPointDataSchema()
+                .InputNejiriSizeDataTable = AppBiz.GetInputNejiriSizeDataSchema()
+            End If
+
+            If .GetCurrentBaseDataRow Is Nothing Then
+                AppBiz.CreateInputBaseTableInitializeData(_InputData, FormMode.IsNew)
+            End If
+        End With
+
+        'ヘッダーのバインド
+        ControlMappingClassInfo.DataBindingsClear()
+        ControlMappingClassInfo.DataSource = _InputData.ClassDataTable
+        ControlLumpingBindingsAdd(ControlMappingClassInfo)
+
+        ControlMappingBaseData1.DataBindingsClear()
+        ControlMappingBaseData2.DataBindingsClear()
+        If ControlMappingBaseData1.DataSource IsNot Nothing Then CType(ControlMappingBaseData1.DataSource, DataView).Dispose()
+        ControlMappingBaseData1.DataSource = New DataView(_InputData.InputBaseDataTable, String.Format("DataNo = {0}", _InputData.CurrentDataNo), Nothing, DataViewRowState.CurrentRows)
+        ControlLumpingBindingsAdd(ControlMappingBaseData1)
+
+        SetShoriMode(AppBiz.EnumShoriMode.IsHeaderInputMode)
+
+    End Sub
+
+    ''' <summary>
+    ''' 処理モードの切替：基本情報入力中はタブと F7/F8/F11 を、検討条件入力中は基本情報を使用不可にします。
+    ''' </summary>
+    Private Sub SetShoriMode(ByVal pShoriMode As AppBiz.EnumShoriMode)
+
+        _ShoriMode = pShoriMode
+
+        Dim kentouFlg As Boolean = (pShoriMode = AppBiz.EnumShoriMode.IsKentouInputMode)
+        GroupBoxInputBaseHeader.Enabled = Not kentouFlg
+        ButtonExCalcTypeKakutei.Enabled = Not kentouFlg
+        ButtonFunctionEx3.Enabled = kentouFlg
+        ButtonFunctionEx4.Enabled = kentouFlg
+        For Each tp As TabPage In TabControl1.TabPages
+            tp.Enabled = kentouFlg
+        Next
+
+        ChangeTabPage(TabPage1)
+
+    End Sub
+
+    ''' <summary>
+    ''' 処理画面（タブ）の切替
+    ''' </summary>
+    Private Sub ChangeTabPage(ByVal pTabPage As TabPage)
+
+        _CurrentEnabledTabPage = pTabPage
+        TabControl1.SelectedTab = pTabPage
+
+        '最後の処理画面では次へ進めない
+        ButtonFunctionEx2.Enabled = (_ShoriMode = AppBiz.EnumShoriMode.IsKentouInputMode AndAlso pTabPage IsNot TabPage4)
+
+    End Sub
+
+    ''' <summary>
+    ''' コンボコントロール 初期化
+    ''' </summary>
+    Private Sub ComboControlInitialize(ByVal pCmb As GcComboBoxEx)
+        Dim enumType As Type = Nothing
+        Select Case True
+            Case pCmb Is GcComboBoxExDefaultAngleKb
+                enumType = GetType(EnumInchOrMiliSizeType)
+            Case pCmb Is GcComboBoxExDefaultBoltKb
+                enumType = GetType(EnumZaishitsuType)
+            Case pCmb Is GcComboBoxExExamArmPositionType
+                enumType = GetType(AppBiz.EnumArmPositionType)
+            Case pCmb Is GcComboBoxExExamLRType
+                enumType = GetType(AppBiz.EnumPointLRType)
+            Case pCmb Is GcComboBoxExArmType
+                If ConvertSn.ToInt32Ex(GcComboBoxExExamArmPositionType.SelectedValue) = AppBiz.EnumArmPositionType.IsChisen Then
+                    enumType = GetType(AppBiz.EnumArmTypeGW)
+                Else
+                    enumType = GetType(AppBiz.EnumArmTypeC)
+                End If
+            Case pCmb Is GcComboBoxExKType
+                enumType = GetType(AppBiz.EnumKType)
+            Case pCmb Is GcComboBoxExKSuiheiType
+                enumType = GetType(AppBiz.EnumKSuiheiType)
+            Case pCmb Is GcComboBoxExVGaishiType
+                enumType = GetType(AppBiz.EnumVGaishiType)
+        End Select
+
+        Call CommonComboSettings(pCmb, 0, 2, AppBiz.ComboSourceForEnum(enumType, True, True, True))
+    End Sub
+
+    ''' <summary>
+    ''' グリッド用コレクション作成（データの列名とテンプレートのセル名）
+    ''' </summary>
+    Private Function CreateMapping(ByVal pGrid As GcMultiRowEx) As CollectionEx
+        Dim ret As New CollectionEx()
+
+        With ret
+            Select Case True
+                Case pGrid Is GcMultiRowEx1
+                    .Add("DivNo", Z01001T_011.LabelCellDivNo.Name)
+                    .Add("DivLength_L", Z01001T_011.GcNumberCellExBuzaiLength_L.Name)
+                    .Add("SokumenZaiFlg", Z01001T_011.CheckBoxCellExSokumenZaiFlg.Name)
+                Case pGrid Is GcMultiRowEx2
+                    .Add("ShubetsuKbName", Z01001T_021.LabelCellBuzaiShubetsuKbName.Name)
+                    .Add("BuzaiNo", Z01001T_021.LabelCellBuzaiNo.Name)
+                    .Add("BuzaiCd", Z01001T_021.GcSearchCellExBuzaiCd.Name)
+                    .Add("BuzaiSize", Z01001T_021.LabelCellBuzaiSizeName.Name)
+                    .Add("BuzaiLength_L", Z01001T_021.LabelCellBuzaiLength_L.Name)
+                    .Add("BuzaiZaishitsuCd", Z01001T_021.GcSearchCellExZaishitsuCd.Name)
+                    .Add("BuzaiZaishitsu", Z01001T_021.LabelCellZaishitsuName.Name)
+                    .Add("BoltCd", Z01001T_021.GcSearchCellExBoltCd.Name)
+                    .Add("BoltSize", Z01001T_021.LabelCellBoltSizeName.Name)
+                    .Add("BoltHonsuu", Z01001T_021.GcNumberCellExBoltHonsuu.Name)
+                    .Add("BoltZaishitsuCd", Z01001T_021.GcSearchCellExBoltZaishitsuCd.Name)
+                    .Add("BoltZaishitsu", Z01001T_021.LabelCellBoltZaishitsuName.Name)
+                Case pGrid Is GcMultiRowEx3
+                    .Add("PointName", Z01001T_031.LabelCellKajuPointNo.Name)
+                    .Add("PointFBTypeName", Z01001T_031.LabelCellKajuPointShubetsuKbName.Name)
+                    .Add("DivLength_ML", Z01001T_031.GcNumberCellExPointMiddleLength_ML.Name)
+                    .Add("SuiheiKaju_Hc", Z01001T_031.GcNumberCellExSuiheiKajuX_Hc.Name)
+                    .Add("SuiheiKaju_Ha", Z01001T_031.GcNumberCellExSuiheiKajuX_Ha.Name)
+                    .Add("SuiheiKaju_P", Z01001T_031.GcNumberCellExSuiheiKajuY_P.Name)
+                    .Add("SuichokuKaju_Vc", Z01001T_031.GcNumberCellExSuichokuKajuZ_Vc.Name)
+                    .Add("SuichokuKaju_Va", Z01001T_031.GcNumberCellExSuichokuKajuZ_Va.Name)
+                    .Add("LoadSelectedFlg", Z01001T_031.CheckBoxCellExKajuFlg.Name)
+                Case pGrid Is GcMultiRowEx3N
+                    .Add("PointName", Z01001T_03N1.LabelCellKajuPointNo.Name)
+                    .Add("PointFBTypeName", Z01001T_03N1.LabelCellKajuPointShubetsuKbName.Name)
+                    .Add("gSize", Z01001T_03N1.GcNumberCellExgSize.Name)
+                    .Add("sSize", Z01001T_03N1.GcNumberCellExsSize.Name)
+                    .Add("NejiriSelectedFlg", Z01001T_03N1.CheckBoxCellExKajuFlg.Name)
+                Case pGrid Is GcMultiRowEx4
+                    .Add("ShubetsuKbName", A14001T_041.LabelCellBuzaiShubetsuKbName.Name)
+                    .Add("BuzaiNo", A14001T_041.LabelCellBuzaiNo.Name)
+                    .Add("BuzaiSize", A14001T_041.LabelCellBuzaiSizeName.Name)
+                    .Add("BuzaiLength_L", A14001T_041.LabelCellBuzaiLength_L.Name)
+                    .Add("Ouryoku_C_U1", A14001T_041.LabelCellComp_U1.Name)
+                    .Add("Ouryoku_T_U2", A14001T_041.LabelCellTens_U2.Name)
+                    .Add("BuzaiStrenge_C_U3", A14001T_041.LabelCellComp_U3.Name)
+                    .Add("BuzaiStrenge_T_U4", A14001T_041.LabelCellTens_U4.Name)
+                    .Add("DisplayBuzaiSafe_C", A14001T_041.LabelCellSafe_U3_U1.Name)
+                    .Add("DisplayBuzaiSafe_T", A14001T_041.LabelCellSafe_U4_U2.Name)
+                    .Add("BoltSize", A14001T_041.LabelCellBoltSizeName.Name)
+                    .Add("BoltHonsuu", A14001T_041.LabelCellBoltHonsuu.Name)
+                    .Add("BoltStrenge_U5", A14001T_041.LabelCellBolt_U5.Name)
+                    .Add("DisplayBoltSafe", A14001T_041.LabelCellSafe_U5_U1_U2.Name)
+                    .Add("StrengeError", A14001T_041.LabelCellStrengeError.Name)
+                Case pGrid Is GcMultiRowEx5
+                    .Add("PointName", A14001T_051.LabelCellLoadPointName.Name)
+                    .Add("FBTypeName", A14001T_051.LabelCellFBTypeName.Name)
+                    .Add("DivLength_LS_P", A14001T_051.LabelCellDivLength_Ls.Name)
+                    .Add("DivLength_ML_P", A14001T_051.LabelCellDivLength_ML.Name)
+                    .Add("BuzaiSize", A14001T_051.LabelCellBuzaiSizeName.Name)
+                    .Add("BuzaiLength_Lk", A14001T_051.LabelCellBuzaiLength_Lk.Name)
+                    .Add("Sigma_C", A14001T_051.LabelCellSigma_C.Name)
+                    .Add("Sigma_T", A14001T_051.LabelCellSigma_T.Name)
+                    .Add("Ouryokudo_CaC", A14001T_051.LabelCellSigma_CaC.Name)
+                    .Add("Ouryokudo_CaT", A14001T_051.LabelCellSigma_CaT.Name)
+                    .Add("DisplaySafe_C", A14001T_051.LabelCellSafe_C.Name)
+                    .Add("DisplaySafe_T", A14001T_051.LabelCellSafe_T.Name)
+                    .Add("StrengeError", A14001T_051.LabelCellStrengeError.Name)
+            End Select
+        End With
+
+        Return ret
+    End Function
+
+    ''' <summary>
+    ''' グリッドコントロール 初期化（入力グリッドは編集用、検討結果グリッドは参照用）
+    ''' </summary>
+    Private Sub GridInitialize(ByVal pGrid As GcMultiRowEx)
+        Select Case True
+            Case pGrid Is GcMultiRowEx1
+                ToolsBiz.EditGridSettings(pGrid, CreateMapping(pGrid), New Z01001T_01)
+            Case pGrid Is GcMultiRowEx2
+                ToolsBiz.EditGridSettings(pGrid, CreateMapping(pGrid), New Z01001T_02)
+            Case pGrid Is GcMultiRowEx3
+                ToolsBiz.EditGridSettings(pGrid, CreateMapping(pGrid), New Z01001T_03)
+            Case pGrid Is GcMultiRowEx3N
+                ToolsBiz.EditGridSettings(pGrid, CreateMapping(pGrid), New Z01001T_03N)
+            Case pGrid Is GcMultiRowEx4
+                ToolsBiz.ReadGridSettings(pGrid, CreateMapping(pGrid), New Z01001T_04)
+            Case pGrid Is GcMultiRowEx5
+                ToolsBiz.ReadGridSettings(pGrid, CreateMapping(pGrid), New Z01001T_05)
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' 腕金形状・結構タイプ・V吊がいしタイプに合わせた入力項目と参考図の切替（Z01R01_1 と同じ）
+    ''' </summary>
+    Private Sub SetArmTypeControls()
+        Dim isHonsen As Boolean = (ConvertSn.ToInt32Ex(GcComboBoxExExamArmPositionType.SelectedValue) = AppBiz.EnumArmPositionType.IsHonsen)
+        Dim armType As Integer = ConvertSn.ToInt32Ex(GcComboBoxExArmType.SelectedValue)
+        Dim suspenVFlg As Boolean = (ConvertSn.ToInt32Ex(GcComboBoxExKType.SelectedValue) = AppBiz.EnumKType.IsSuspenV)
+
+        '腕金跳上り高（GW 舟形(跳上り)）
+        Dim visibleGh As Boolean = (Not isHonsen AndAlso armType = AppBiz.EnumArmTypeGW.IsHaneagari)
+        'V吊がいしタイプ（C 舟形の V吊用）、V吊高（長幹がいし）
+        Dim visibleV As Boolean = (isHonsen AndAlso armType = AppBiz.EnumArmTypeC.IsGasshou AndAlso suspenVFlg)
+        Dim visibleVh As Boolean = (visibleV AndAlso ConvertSn.ToInt32Ex(GcComboBoxExVGaishiType.SelectedValue) = AppBiz.EnumVGaishiType.IsChokan)
+        '腕金先端幅（C 箱形）、支持点幅・支持点高（C 箱形 2点・3点支持）
+        Dim visibleAd As Boolean = (isHonsen AndAlso armType >= AppBiz.EnumArmTypeC.IsHako)
+        Dim visibleAw As Boolean = (isHonsen AndAlso armType >= AppBiz.EnumArmTypeC.Is2ten)
+
+        For Each ctl As Control In New Control() {LabelExArmHeigth_Gh, GcNumberExArmHeight_Gh, LabelEx4}
+            ctl.Visible = visibleGh
+        Next
+        For Each ctl As Control In New Control() {LabelExVGaishiType, GcComboBoxExVGaishiType}
+            ctl.Visible = visibleV
+        Next
+        'V吊用以外は V吊がいし無し（部材長さの集約・検定処理が V吊がいしタイプで V吊を判定）
+        If visibleV = False AndAlso _ShoriMode = AppBiz.EnumShoriMode.IsKentouInputMode Then
+            _InputData.GetCurrentBaseDataRow("VGaishiType") = AppBiz.EnumVGaishiType.IsNone
+        End If
+        For Each ctl As Control In New Control() {LabelExVHeigth_Vh, GcNumberExVHeight_Vh, LabelEx9}
+            ctl.Visible = visibleVh
+        Next
+        For Each ctl As Control In New Control() {LabelExArmTopWidth_Ad, GcNumberExArmTopWidth_Ad, LabelEx7}
+            ctl.Visible = visibleAd
+        Next
+        For Each ctl As Control In New Control() {LabelExArmTopWidth_Aw, GcNumberExArmTopWidth_Aw, LabelEx5, LabelExArmTopHeigth_Ah, GcNumberExArmTopHeight_Ah, LabelEx6}
+            ctl.Visible = visibleAw
+        Next
+
+        '参考図
+        Dim workImage As Image = Nothing
+        Dim workImage2 As Image = My.Resources.BuzaiLength_L
+        If isHonsen = False Then
+            Select Case armType
+                Case AppBiz.EnumArmTypeGW.IsGasshou
+                    workImage = My.Resources.PanelAndArmLength_Gw_L
+                    workImage2 = My.Resources.BuzaiLength_Gw_L
+                Case AppBiz.EnumArmTypeGW.IsHaneagari
+                    workImage = My.Resources.PanelAndArmLength_GwHane_L
+                    workImage2 = My.Resources.BuzaiLength_GwHane_L
+            End Select
+        Else
+            Select Case armType
+                Case AppBiz.EnumArmTypeC.IsGasshou
+                    workImage = If(suspenVFlg, My.Resources.PanelAndArmLength_FunaV_L, My.Resources.PanelAndArmLength_Funa_L)
+                Case AppBiz.EnumArmTypeC.IsHako
+                    workImage = My.Resources.PanelAndArmLength_L
+                Case AppBiz.EnumArmTypeC.Is2ten
+                    workImage = My.Resources.PanelAndArmLength_2ten_L
+                    workImage2 = My.Resources.BuzaiLength_2ten_L
+                Case AppBiz.EnumArmTypeC.Is3ten
+                    workImage = My.Resources.PanelAndArmLength_3ten_L
+                    workImage2 = My.Resources.BuzaiLength_3ten_L
+            End Select
+        End If
+        PictureBoxPanelAndArmLen.Image = workImage
+        PictureBoxBuzaiLen.Image = workImage2
+    End Sub
+
+    ''' <summary>
+    ''' 腕金分割長さグリッドの設定：分割数までの行を表示し、等分割の場合は分割長さを計算します。
+    ''' </summary>
+    Private Sub SetDivLengthData()
+        Dim drBase As DataRow = _InputData.GetCurrentBaseDataRow
+        Dim divCount As Integer = ConvertSn.ToInt32Ex(GcNumberExDivideCount.Value)
+        Dim dv As New DataView(_InputData.InputBuzaiDivLengthDataTable, String.Format("DataNo = {0} AND DivNo <= {1}", _InputData.CurrentDataNo, divCount), "DivNo", DataViewRowState.CurrentRows)
+
+        If GroupBoxOption1.SelectedOptionValue = AppBiz.EnumDivideInputType.IsCalculation Then
+            '等分割：腕金長さ − パネル幅/2 − 支持点幅（箱形 2点・3点支持の先端区間）を分割数で割る
+            Dim sumAw As Decimal = Decimal.Zero
+            If CInt(drBase("ArmPositionType")) = AppBiz.EnumArmPositionType.IsHonsen AndAlso CInt(drBase("ArmType")) >= AppBiz.EnumArmTypeC.Is2ten Then
+                sumAw = CDec(drBase("ArmTopWidth_Aw")) * (CInt(drBase("ArmType")) - AppBiz.EnumArmTypeC.IsHako)
+            End If
+            Dim divLength As Decimal = AppBiz.CalcDivLength_L(CDec(drBase("ArmLength_L")), CDec(drBase("PanelWidth_Bd")), sumAw, divCount)
+            For Each drv As DataRowView In dv
+                drv.Row("DivLength_L") = divLength
+            Next
+        End If
+
+        GcMultiRowEx1.DataSource = dv
+    End Sub
+
+    ''' <summary>
+    ''' 選択されたマスタ行の値を部材行へ転記します。
+    ''' </summary>
+    ''' <param name="pRow">部材行</param>
+    ''' <param name="pCellName">コードセル名</param>
+    ''' <param name="pMaster">マスタ行（該当なしは Nothing）</param>
+    Private Sub SetMasterData(ByVal pRow As DataRow, ByVal pCellName As String, ByVal pMaster As DataRow)
+        Dim columns As String() = Nothing
+        If pMaster Is Nothing Then Exit Sub
+
+        '部材行の列, マスタの列
+        Select Case pCellName
+            Case Z01001T_021.GcSearchCellExBuzaiCd.Name
+                columns = {"BuzaiCd", "No", "BuzaiSize", "SizeName", "BuzaiKb", "SizeType", "BuzaiFrange", "FrangeWidth", "BuzaiAtsu", "Atsumi",
+                           "BuzaiDanmenseki", "Danmenseki", "BuzaiDanmenK", "DanmenK", "BuzaiRv", "Rv", "BuzaiRxy", "Rxy", "BuzaiJushin", "Jushin"}
+            Case Z01001T_021.GcSearchCellExZaishitsuCd.Name
+                columns = {"BuzaiZaishitsuCd", "No", "BuzaiZaishitsu", "ZaishitsuName", "BuzaiZaishitsuKb", "ZaishitsuKb"}
+            Case Z01001T_021.GcSearchCellExBoltCd.Name
+                columns = {"BoltCd", "No", "BoltSize", "BoltName", "BoltKb", "BoltType", "BoltZaishitsuKb", "BoltZaishitsuKb", "BoltYukouKei", "YukouKei",
+                           "BoltKoujoKei", "KoujoKei", "BoltTaniKei", "TaniKei", "BoltShiatsuKei", "ShiatsuKei",
+                           "BoltDanmenseki_Sendan", "Danmenseki_Sendan", "BoltDanmenseki_Tension", "Danmenseki_Tension"}
+            Case Z01001T_021.GcSearchCellExBoltZaishitsuCd.Name
+                columns = {"BoltZaishitsuCd", "No", "BoltZaishitsu", "ZaishitsuName", "BoltZaishitsuKb", "ZaishitsuKb"}
+        End Select
+
+        For i As Integer = 0 To columns.Length - 1 Step 2
+            pRow(columns(i)) = pMaster(columns(i + 1))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 荷重行の設定：寸法 ML は接点間の行のみ入力可とし、指定の行を選択して載荷点を再描画します。
+    ''' </summary>
+    ''' <param name="pSelectRow">選択する荷重行（無しは Nothing）</param>
+    Private Sub SetLoadPointData(ByVal pSelectRow As DataRow)
+        For Each rw As GrapeCity.Win.MultiRow.Row In GcMultiRowEx3.Rows
+            Dim drv As DataRowView = CType(rw.DataBoundItem, DataRowView)
+            rw.Cells(Z01001T_031.GcNumberCellExPointMiddleLength_ML.Name).ReadOnly = (CInt(drv("PointType")) <> AppBiz.EnumLoadPointType.IsJointMiddlePoint)
+            If drv.Row Is pSelectRow Then
+                GcMultiRowEx3.CurrentCell = rw.Cells(Z01001T_031.GcNumberCellExSuiheiKajuX_Hc.Name)
+            End If
+        Next
+
+        _TwCanvas.DataSourceToSetPointInfo(CType(GcMultiRowEx3.DataSource, DataView))
+        PictureBoxInputLoadPoint.Image = _TwCanvas.RefreshPoints(Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' 参考図フォームの表示（表示中なら前面へ）
+    ''' </summary>
+    Private Sub ShowSankouForm(Of T As {Form, New})(ByRef pForm As T)
+        If pForm Is Nothing OrElse pForm.IsDisposed Then
+            pForm = New T With {.Owner = Me}
+        End If
+        pForm.Show()
+        pForm.Activate()
+    End Sub
+
 #End Region
 
 End Class

@@ -346,8 +346,8 @@ Namespace GrapeCity.Win.Editors
             If _Popup Is Nothing Then Return
             Dim p As ToolStripDropDown = _Popup
             _Popup = Nothing
+            ' 閉じるだけにします（Mono は閉じた一覧を後のメッセージ処理でも参照するため、破棄すると落ちます）
             p.Close()
-            p.Dispose()
             If Me.CanFocus Then Inner.Focus()
         End Sub
 

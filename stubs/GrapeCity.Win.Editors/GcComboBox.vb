@@ -411,7 +411,8 @@ Namespace GrapeCity.Win.Editors
                 Dim texts As String() = shown.Select(Function(c) Convert.ToString(item.SubItem(c))).ToArray()
                 list.Items.Add(New ListViewItem(texts))
             Next
-            Dim rowHeight As Integer = list.Font.Height + 4
+            ' 行の高さは一覧自身の行の大きさ（Mono では文字の高さ + 6）
+            Dim rowHeight As Integer = If(list.Items.Count > 0, list.GetItemRect(0).Height, list.Font.Height + 4)
             Dim headerHeight As Integer = If(_ListHeaderPane.Visible, _ListHeaderPane.Height, 0)
             list.Size = New Size(Math.Max(Me.Width, totalWidth + SystemInformation.VerticalScrollBarWidth + 4),
                                  Math.Min(_Items.Count, 10) * rowHeight + headerHeight + 4)

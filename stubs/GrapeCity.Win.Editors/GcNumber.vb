@@ -201,6 +201,10 @@ Namespace GrapeCity.Win.Editors
         Private _Value As Decimal? = 0D
         Private _ValueAtEnter As Decimal? = Nothing
         Private _SettingText As Boolean = False
+        Private _RaisedValue As Decimal? = 0D
+
+        ''' <summary>値が変わったとき（データバインドの OnPropertyChanged が使います）。</summary>
+        Public Event ValueChanged As EventHandler
 
         Public Sub New()
             MyBase.New()
@@ -264,6 +268,10 @@ Namespace GrapeCity.Win.Editors
         Protected Overrides Sub OnTextChanged(ByVal e As EventArgs)
             If Not _SettingText Then _Value = If(_Fields.Parse(Me.Text), If(AllowDeleteToNull, Nothing, CType(0D, Decimal?)))
             MyBase.OnTextChanged(e)
+            If Not Nullable.Equals(_RaisedValue, _Value) Then
+                _RaisedValue = _Value
+                RaiseEvent ValueChanged(Me, EventArgs.Empty)
+            End If
         End Sub
 
         Public Overrides Sub Clear()
