@@ -133,6 +133,50 @@ Partial Public Class AppBiz
         pReport.Document.Printer.PrinterName = String.Empty
     End Sub
 
+    ''' <summary>
+    ''' 指定セクションのTextBoxを初期化します（デザイン時のサンプル値を消去）
+    ''' </summary>
+    Friend Shared Sub ReportTextBoxClear(ByVal ParamArray pSections As SectionReportModel.Section())
+        For Each s As SectionReportModel.Section In pSections
+            For Each c As SectionReportModel.ARControl In s.Controls
+                If TypeOf c Is SectionReportModel.TextBox Then DirectCast(c, SectionReportModel.TextBox).Value = String.Empty
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 指定セクションのTextBoxにフィールドをマッピングします（コントロール名から"TextBox"を除いたものがフィールド名）
+    ''' </summary>
+    Friend Shared Sub ReportFieldsMapping(ByVal ParamArray pSections As SectionReportModel.Section())
+        For Each s As SectionReportModel.Section In pSections
+            Dim mapping As New CollectionEx
+            For Each c As SectionReportModel.ARControl In s.Controls
+                If TypeOf c Is SectionReportModel.TextBox Then mapping.Add(Trim(c.Name.Replace("TextBox", String.Empty)), c.Name)
+            Next
+            ShareMethods.DataFieldsMapping(s.Controls, mapping)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' 帳票のデータソースを作成します（ZEROの場合は空白とし、指定の順に並べます）
+    ''' </summary>
+    ''' <param name="pDataSourceCollection">帳票に渡されたデータセット（テーブル名がキー）</param>
+    ''' <param name="pTableName">帳票の明細とするテーブル名。無い場合は Nothing を返します</param>
+    Friend Shared Function CreateReportDataSource(ByVal pDataSourceCollection As Dictionary(Of String, DataView), ByVal pTableName As String, ByVal pSort As String) As DataView
+        If pDataSourceCollection Is Nothing OrElse Not pDataSourceCollection.ContainsKey(pTableName) Then Return Nothing
+
+        Dim targetTable As DataTable = pDataSourceCollection(pTableName).ToTable
+        For Each row As DataRow In targetTable.Rows
+            For Each col As DataColumn In targetTable.Columns
+                ' ZEROの場合は空白とする
+                If col.DataType Is GetType(Decimal) AndAlso CDec(row(col.ColumnName)) = 0 Then row(col.ColumnName) = DBNull.Value
+            Next
+        Next
+        targetTable.AcceptChanges()
+        targetTable.DefaultView.Sort = pSort
+        Return targetTable.DefaultView
+    End Function
+
 #End Region
 
 

@@ -1,58 +1,25 @@
-Imports GrapeCity.ActiveReports
 Imports GrapeCity.ActiveReports.SectionReportModel
 
 ''' <summary>
 ''' 節点荷重振分表（振分後）
+''' V吊荷重の振分表（Z01R03_1_2V）と同じ表で、見出しと載荷点の項目（PointName）が異なる
 ''' </summary>
 Public Class Z01R03_1_2
+    Inherits Z01R03_1_2V
 
     ' DataViewを受け取るコンストラクタ
     Friend Sub New(ByVal pDataSource As DataView)
-        MyBase.New()
+        MyBase.New(pDataSource)
 
-        InitializeComponent()
-
-        ControlsInitialize()
-
-        pDataSource.Sort = "PointName"
-        MyBase.DataSource = pDataSource
-    End Sub
-
-    Private Function GetReportFieldMapping() As Collections.CollectionEx
-        Dim reportFields As New Collections.CollectionEx
-
-        ' キー = DataSource.Column.Name
-        With reportFields
-            .Add("PointName", TextBoxPointName.Name)
-            .Add("TopFlgText", TextBoxTopFlg.Name)
-
-            .Add("HFC", TextBoxHFC.Name)
-            .Add("HFT", TextBoxHFT.Name)
-            .Add("HBC", TextBoxHBC.Name)
-            .Add("HBT", TextBoxHBT.Name)
-            .Add("PF", TextBoxPF.Name)
-            .Add("PB", TextBoxPB.Name)
-            .Add("VFU", TextBoxVFU.Name)
-            .Add("VFD", TextBoxVFD.Name)
-            .Add("VBU", TextBoxVBU.Name)
-            .Add("VBD", TextBoxVBD.Name)
-        End With
-
-        Return reportFields
-    End Function
-
-    Private Sub ControlsInitialize()
-        For Each control As ARControl In Me.Detail.Controls
-            Select Case True
-                Case TypeOf control Is SectionReportModel.TextBox
-                    DirectCast(control, SectionReportModel.TextBox).Value = String.Empty
-            End Select
+        For Each s As Section In Me.Sections
+            For Each c As ARControl In s.Controls
+                Select Case c.Name
+                    Case "Label2" : DirectCast(c, Label).Text = "載荷点"
+                    Case "Label4" : DirectCast(c, Label).Text = "載荷荷重（ 振分後 ）"
+                    Case "TextBoxPointName" : c.DataField = "PointName"
+                End Select
+            Next
         Next
-    End Sub
-
-    Private Sub A14R03_1_2_DataSourceChanged(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.DataSourceChanged
-        If MyBase.DataSource Is Nothing Then Exit Sub
-        Share.ShareMethods.DataFieldsMapping(Me.Detail.Controls, GetReportFieldMapping())
     End Sub
 
 End Class

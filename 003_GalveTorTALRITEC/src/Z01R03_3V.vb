@@ -1,5 +1,3 @@
-Imports GrapeCity.ActiveReports.SectionReportModel
-
 ''' <summary>
 ''' V吊荷重集計表（荷重集計表のサブレポート）
 ''' </summary>
@@ -21,14 +19,7 @@ Public Class Z01R03_3V
     End Sub
 
     Private Sub A14R03_3V_DataSourceChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Me.DataSourceChanged
-        If Me.DataSource Is Nothing Then Exit Sub
-
-        ' フィールド名はコントロール名から"TextBox"を除いたもの
-        Dim mapping As New GalveTor.Collections.CollectionEx
-        For Each ctl As ARControl In _Layout.Detail.Controls
-            If TypeOf ctl Is TextBox Then mapping.Add(Trim(ctl.Name.Replace("TextBox", String.Empty)), ctl.Name)
-        Next
-        GalveTor.Share.ShareMethods.DataFieldsMapping(_Layout.Detail.Controls, mapping)
+        If Me.DataSource IsNot Nothing Then AppBiz.ReportFieldsMapping(_Layout.Detail)
     End Sub
 
 End Class

@@ -95,58 +95,10 @@ Partial Public Class Z01R04_1V
         _TitleNo = pTitleNo
         _OutPutDateTime = pOutPutDateTime
 
-        ControlsInitialize()
-        SetDataSource()
-    End Sub
-
-    ''' <summary>
-    ''' データソースをセット
-    ''' </summary>
-    Private Sub SetDataSource()
-        If _CollectDataSource Is Nothing Then Exit Sub
-
-        For Each kvp As KeyValuePair(Of String, DataView) In _CollectDataSource
-            Select Case kvp.Key
-                Case "DT_ResultOuryokuV"
-                    Dim targetTable As DataTable = kvp.Value.ToTable
-                    For Each row As DataRow In targetTable.Rows
-                        For Each col As DataColumn In targetTable.Columns
-                            ' ZEROの場合は空白とする
-                            If col.DataType Is GetType(Decimal) AndAlso CDec(row(col.ColumnName)) = 0 Then row(col.ColumnName) = DBNull.Value
-                        Next
-                    Next
-                    targetTable.AcceptChanges()
-                    ' 種別区分ごとにグループ化するため種別区分順とする
-                    targetTable.DefaultView.Sort = "ShubetsuKb, UniqueID"
-                    Me.DataSource = targetTable.DefaultView
-            End Select
-        Next
-    End Sub
-
-    ''' <summary>
-    ''' 指定セクションのTextBoxフィールドの一覧を取得します（コントロール名から"TextBox"を除いたものがフィールド名）
-    ''' </summary>
-    Private Function GetReportFieldMapping(ByVal pControls As GrapeCity.ActiveReports.SectionReportModel.ControlCollection) As GalveTor.Collections.CollectionEx
-        Dim result As New GalveTor.Collections.CollectionEx
-        For Each c As GrapeCity.ActiveReports.SectionReportModel.ARControl In pControls
-            If TypeOf c Is GrapeCity.ActiveReports.SectionReportModel.TextBox Then
-                result.Add(Trim(c.Name.Replace("TextBox", String.Empty)), c.Name)
-            End If
-        Next
-        Return result
-    End Function
-
-    ''' <summary>
-    ''' 初期化（デザイン時のサンプル値を消去）
-    ''' </summary>
-    Private Sub ControlsInitialize()
-        For Each s As GrapeCity.ActiveReports.SectionReportModel.Section In New GrapeCity.ActiveReports.SectionReportModel.Section() {Me.PageHeader, Me.GroupHeader1, Me.GroupHeader2, Me.Detail}
-            For Each c As GrapeCity.ActiveReports.SectionReportModel.ARControl In s.Controls
-                If TypeOf c Is GrapeCity.ActiveReports.SectionReportModel.TextBox Then
-                    DirectCast(c, GrapeCity.ActiveReports.SectionReportModel.TextBox).Value = String.Empty
-                End If
-            Next
-        Next
+        ' 初期化（デザイン時のサンプル値を消去）
+        AppBiz.ReportTextBoxClear(Me.PageHeader, Me.GroupHeader1, Me.GroupHeader2, Me.Detail)
+        ' 種別区分ごとにグループ化するため種別区分順とする
+        Me.DataSource = AppBiz.CreateReportDataSource(_CollectDataSource, "DT_ResultOuryokuV", "ShubetsuKb, UniqueID")
     End Sub
 
 #Region " レポートイベント "
@@ -192,12 +144,8 @@ Partial Public Class Z01R04_1V
 
     Private Sub A14RR04_1V_DataSourceChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.DataSourceChanged
         Try
-            If Me.DataSource IsNot Nothing Then
-                ' フィールドマッピング（荷重はグループヘッダ、種別名は種別グループヘッダ、応力は明細）
-                For Each s As GrapeCity.ActiveReports.SectionReportModel.Section In New GrapeCity.ActiveReports.SectionReportModel.Section() {Me.GroupHeader1, Me.GroupHeader2, Me.Detail}
-                    GalveTor.Share.ShareMethods.DataFieldsMapping(s.Controls, GetReportFieldMapping(s.Controls))
-                Next
-            End If
+            ' フィールドマッピング（荷重はグループヘッダ、種別名は種別グループヘッダ、応力は明細）
+            If Me.DataSource IsNot Nothing Then AppBiz.ReportFieldsMapping(Me.GroupHeader1, Me.GroupHeader2, Me.Detail)
         Catch ex As Exception
             MyMessage.MessageShow(ex)
         End Try
