@@ -547,16 +547,22 @@ Namespace GrapeCity.Win.MultiRow
             Try
                 Dim e As New CellValidatingEventArgs(c, c.EditedFormattedValue)
                 Me.OnCellValidating(e)
-                If e.Cancel Then Return False
+                If e.Cancel Then Return Me.KeepEditing()
                 If _EditCell IsNot c Then Return True
                 Dim pe As New CellParsingEventArgs(c, c.GetEditedFormattedValue(_EditControl))
                 c.OnCellParsing(pe)
-                If Not Me.SetValueFromUser(c, pe.Value) Then Return False
+                If Not Me.SetValueFromUser(c, pe.Value) Then Return Me.KeepEditing()
                 Me.CloseEdit(False)
                 Return True
             Finally
                 _Validating = False
             End Try
+        End Function
+
+        ''' <summary>検証で止められたとき、開いたままの編集コントロールへフォーカスを戻します（メッセージの後もすぐ打ち直せます）。False を返します。</summary>
+        Private Function KeepEditing() As Boolean
+            If _EditControl IsNot Nothing AndAlso Not _EditControl.ContainsFocus Then _EditControl.Focus()
+            Return False
         End Function
 
         ''' <summary>表示値を解釈してセルの値にします。失敗は DataError（Commit）にします。</summary>
@@ -908,6 +914,7 @@ Namespace GrapeCity.Win.MultiRow
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
+            If _EditControl IsNot Nothing Then _EditControl.Focus()
             Me.Invalidate()
         End Sub
 

@@ -37,6 +37,8 @@ Public Class GcMultiRowExTest
         For Each name As String In {"Length", "Width", "Height"}
             Dim c As New GcNumberCellEx With {.Name = "GcNumberCellEx" & name, .DataField = name, .Location = New Point(40 + 60 * t.Row.Cells.Count, 0), .Size = New Size(60, 22), .TabIndex = t.Row.Cells.Count}
             c.Fields.DecimalPart.MaxDigits = 2
+            c.Scope = New GalveTor.Win.Forms.ValueScope With {.MinValue = 0.1D, .MaxValue = 100D}
+            c.EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
             t.Row.Cells.Add(c)
         Next
 
@@ -71,6 +73,14 @@ Public Class GcMultiRowExTest
         Assert.That(_Grid.BeginEdit(True), [Is].True)
         Dim editor As GrapeCity.Win.MultiRow.InputMan.GcNumberEditingControl = DirectCast(_Grid.EditingControl, GrapeCity.Win.MultiRow.InputMan.GcNumberEditingControl)
         Assert.That(editor.Value, [Is].EqualTo(2.25D))
+        ' 範囲外（100 まで）はメッセージを閉じた後も編集コントロールにフォーカスと選択した文字が残り、すぐ打ち直せる
+        editor.Value = 500D
+        GalveTor.GsData.MyMessage.GetMessageObject()
+        Using closer As New Timer With {.Interval = 100, .Enabled = True}
+            AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)?.Close()
+            Assert.That(_Grid.EndEdit(), [Is].False)
+        End Using
+        Assert.That(editor.ContainsFocus AndAlso editor.SelectionLength = editor.Text.Length, [Is].True)
         editor.Value = 12.5D
         Assert.That(_Grid.CurrentCell.EditedFormattedValue, [Is].EqualTo(12.5D))
         Assert.That(_Grid.EndEdit(), [Is].True)
@@ -79,7 +89,7 @@ Public Class GcMultiRowExTest
         Assert.That(_Table.Rows(1).RowState, [Is].EqualTo(DataRowState.Modified))
         Assert.That(_Grid.EditingControl, [Is].Null)
         Assert.That(log, [Is].EqualTo({"RowEnter 1", "CellEnter GcNumberCellExLength", "EditingControlShowingEx GcNumberCellExLength 1",
-                                       "CellEditedFormattedValueChanged 1", "CellValueChanged GcNumberCellExLength"}))
+                                       "CellEditedFormattedValueChanged 1", "CellEditedFormattedValueChanged 1", "CellValueChanged GcNumberCellExLength"}))
     End Sub
 
     <Test>
