@@ -1279,7 +1279,7 @@ Namespace Win.Forms.GSMultiRow
                     ' value used there, reach this check. Every other data error goes straight to
                     ' the base handler.
                     If TypeOf Me.CurrentCell Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx AndAlso
-                       CType(Me.CurrentCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx).EnumCheckInputDuringMinToMaxOnDataError = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check And
+                       CType(Me.CurrentCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx).EnumCheckInputDuringMinToMaxOnDataError = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check AndAlso
                        (Not DirectCast(Me.CurrentCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx).ReadOnly) Then
                         ' The range check runs on the clipboard text, not on the cell's value or
                         ' the exception.
@@ -1287,7 +1287,7 @@ Namespace Win.Forms.GSMultiRow
                         Dim tNumberPasteText As String = String.Empty
                         Dim tNumberType As Decimal
 
-                        If tClipBoardObject.GetDataPresent(System.Windows.Forms.DataFormats.Text) Then
+                        If tClipBoardObject IsNot Nothing AndAlso tClipBoardObject.GetDataPresent(System.Windows.Forms.DataFormats.Text) Then
 
                             '---------------------------------------------------------------------------
                             ' DATAエラー元クリップボード内容の取得
