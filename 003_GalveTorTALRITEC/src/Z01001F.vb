@@ -288,6 +288,202 @@ Partial Public Class Z01001F
     End Sub
 
     ''' <summary>
+    ''' 読込ボタン（F5）・読込メニュー：保存ファイルの入力データを読み込み、検討データを選択して表示します。
+    ''' </summary>
+    Private Sub ButtonFunctionEx5_Click(sender As Object, e As EventArgs) Handles ButtonFunctionEx5.Click, ToolStripMenuItemOpenFile.Click
+        Dim tmpInputData As InputData = Nothing
+        Try
+            Try
+                If AppBiz.LoadToInputData(Me, My.Settings.Z1_SAVE_DIR_PATH, tmpInputData) <> DialogResult.OK Then Exit Sub
+            Catch ex As Exception
+                '入力データのファイルとして読めない場合
+                MyMessage.MessageShowForEnum(EnumMessage.E08007, New String() {"選択した", vbCrLf & "ファイルが破損している可能性があります。"})
+                Exit Sub
+            End Try
+
+            '以前の形式で保存されたデータを現在の形式へ更新
+            With tmpInputData
+                .UpdateClassTable()
+                .UpdateClassSettingTable()
+                .UpdateInputBaseDataTable()
+                .UpdateInputBuzaiDivLengthDataTable()
+                .UpdateInputBuzaiDataTable()
+                .UpdateInputLoadPointDataTable()
+            End With
+
+            If SelectInputBaseData(tmpInputData) Then SetInputData(tmpInputData)
+
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 保存ボタン（F6）・名前を付けて保存メニュー：入力データをファイルへ保存します。
+    ''' </summary>
+    Private Sub ButtonFunctionEx6_Click(sender As Object, e As EventArgs) Handles ButtonFunctionEx6.Click, ToolStripMenuItemSaveFile.Click
+        Try
+            AppBiz.SaveToInputData(Me, My.Settings.Z1_SAVE_DIR_PATH, _InputData)
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 印刷ボタン（F2）・印刷メニュー：検討結果の計算書を作成してプレビューします。
+    ''' </summary>
+    Private Sub ButtonFunctionEx7_Click(sender As Object, e As EventArgs) Handles ButtonFunctionEx7.Click, ToolStripMenuItemPrint.Click
+        Try
+            Using viewer As New ReportViewerMixPaperSize(CreateReportDocuments(), String.Format("鉄塔腕金強度検討_{0}", _InputData.ProjectName), Printing.PaperKind.A3)
+                viewer.ShowDialog(Me)
+            End Using
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 終了ボタン（F12）・終了メニュー
+    ''' </summary>
+    Private Sub ButtonFunctionEx1_Click(sender As Object, e As EventArgs) Handles ButtonFunctionEx1.Click, ToolStripMenuItemExit.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' 終了の確認
+    ''' </summary>
+    Private Sub Z01001F_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Try
+            e.Cancel = Not fncFormClosingCommonProcess(e)
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 新規メニュー：編集内容を取り消し、新しい入力データにします。
+    ''' </summary>
+    Private Sub ToolStripMenuItemNewData_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemNewData.Click
+        Try
+            If MyMessage.MessageShowForEnum(EnumMessage.C00107, Nothing) <> DialogResult.Yes Then Exit Sub
+
+            SetInputData(New InputData)
+
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 検討データ選択メニュー：検討データを新規・複写・呼出します。
+    ''' </summary>
+    Private Sub ToolStripMenuItemSelectInputBaseData_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemSelectInputBaseData.Click
+        Try
+            If SelectInputBaseData(_InputData) Then SetInputData(_InputData)
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 部材・ボルト・材質初期値設定メニュー
+    ''' </summary>
+    Private Sub ToolStripMenuItemDefaultSettings_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemDefaultSettings.Click
+        Try
+            Using Z01098F As New Z01098F(_InputData)
+                Z01098F.ShowDialog(Me)
+            End Using
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 全ての入力値クリアメニュー
+    ''' </summary>
+    Private Sub ToolStripMenuItemAllClear_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemAllClear.Click
+        Try
+            ControlValueClear(Me)
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 切り取り・コピー・貼り付けメニュー：フォーカスのある入力欄で行います。
+    ''' </summary>
+    Private Sub ToolStripMenuItemCut_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemCut.Click, ToolStripMenuItemCopy.Click, ToolStripMenuItemPaste.Click
+        Try
+            Dim activeTextBox As TextBoxBase = TryCast(GetLowestLevelActiveControl(Me), TextBoxBase)
+            If activeTextBox Is Nothing Then Exit Sub
+
+            Select Case True
+                Case sender Is ToolStripMenuItemCut
+                    activeTextBox.Cut()
+                Case sender Is ToolStripMenuItemCopy
+                    activeTextBox.Copy()
+                Case sender Is ToolStripMenuItemPaste
+                    activeTextBox.Paste()
+            End Select
+
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 単位変換ツールメニュー
+    ''' </summary>
+    Private Sub ToolStripMenuItemTaniTransTool_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemTaniTransTool.Click
+        Try
+            Using DlgCaluculator As New DlgCaluculator
+                DlgCaluculator.ShowDialog(Me)
+            End Using
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' システムメッセージメンテナンスメニュー
+    ''' </summary>
+    Private Sub ToolStripMenuItemDMMessage_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemDMMessage.Click
+        Try
+            Using DlgMessageMainteBox As New DlgMessageMainteBox(MyMessage.MessageTable)
+                DlgMessageMainteBox.ShowDialog(Me)
+            End Using
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' 通知一覧メニュー
+    ''' </summary>
+    Private Sub ToolStripMenuItemNotificationList_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemNotificationList.Click
+        Try
+            Using NotificationListForm As New NotificationListForm
+                NotificationListForm.ShowDialog(Me)
+            End Using
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' バージョン情報メニュー：起動時に設定した製品の識別番号・試用版の別を表示します。
+    ''' </summary>
+    Private Sub ToolStripMenuItemVersionInfo_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemVersionInfo.Click
+        Try
+            MessageBoxEx.Show(String.Format("{0}  Ver.{1}{2}{3}{4}", My.Application.Info.ProductName, My.Application.Info.Version, vbCrLf,
+                                            AppProperty.AppCompanyProductNo_TALRITECSeries, If(AppProperty.AppTrial_Period, "（試用版）", String.Empty)),
+                              "バージョン情報", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' 処理手順で許可されたタブ以外は選択させません。
     ''' </summary>
     Private Sub TabControl1_Selected(sender As Object, e As TabControlEventArgs) Handles TabControl1.Selected
@@ -552,6 +748,9 @@ Partial Public Class Z01001F
 
         '最後の処理画面では次へ進めない
         ButtonFunctionEx2.Enabled = (_ShoriMode = AppBiz.EnumShoriMode.IsKentouInputMode AndAlso pTabPage IsNot TabPage4)
+        '検討結果（最後の処理画面）があるときだけ印刷できる
+        ButtonFunctionEx7.Enabled = (pTabPage Is TabPage4)
+        ToolStripMenuItemPrint.Enabled = ButtonFunctionEx7.Enabled
 
     End Sub
 
@@ -706,6 +905,8 @@ Partial Public Class Z01001F
         For Each ctl As Control In New Control() {LabelExVGaishiType, GcComboBoxExVGaishiType}
             ctl.Visible = visibleV
         Next
+        '表示しない V吊がいしタイプ（V吊がいし無し）は入力チェックしない
+        GcComboBoxExVGaishiType.Enabled = visibleV
         'V吊用以外は V吊がいし無し（部材長さの集約・検定処理が V吊がいしタイプで V吊を判定）
         If visibleV = False AndAlso _ShoriMode = AppBiz.EnumShoriMode.IsKentouInputMode Then
             _InputData.GetCurrentBaseDataRow("VGaishiType") = AppBiz.EnumVGaishiType.IsNone
@@ -830,6 +1031,95 @@ Partial Public Class Z01001F
         pForm.Show()
         pForm.Activate()
     End Sub
+
+    ''' <summary>
+    ''' 検討データ選択画面（Z01000F）を表示し、選択された新規・複写・呼出を入力データへ反映します。
+    ''' </summary>
+    ''' <param name="pInputData">入力データ</param>
+    ''' <returns>選択された場合 True</returns>
+    Private Function SelectInputBaseData(ByVal pInputData As InputData) As Boolean
+        Using Z01000F As New Z01000F(pInputData)
+            If Z01000F.ShowDialog(Me) <> DialogResult.OK Then Return False
+
+            Select Case Z01000F.ResultMode
+                Case FormMode.IsNew
+                    AppBiz.CreateInputBaseTableInitializeData(pInputData, FormMode.IsNew)
+                Case FormMode.IsCopy
+                    '複写元の検討データ（基本・分割長・部材・荷重）を新しい検討データNoで追加
+                    pInputData.CurrentDataNo = Z01000F.ResultDataNo
+                    AppBiz.CreateInputBaseTableInitializeData(pInputData, FormMode.IsCopy)
+                    AppBiz.CreateInputBuzaiDivLengthInitializeData(pInputData, FormMode.IsCopy, Z01000F.ResultDataNo)
+                    AppBiz.CreateInputBuzaiDataInitializeData(pInputData, FormMode.IsCopy, Z01000F.ResultDataNo)
+                    AppBiz.CopyInputLoadPointData(pInputData, Z01000F.ResultDataNo)
+                    pInputData.CurrentDataNo = pInputData.GetMaxDataNo
+                Case FormMode.IsRead
+                    pInputData.CurrentDataNo = Z01000F.ResultDataNo
+            End Select
+        End Using
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' 計算書の作成：検討結果を印刷順に各帳票で出力し、ページ番号を帳票から帳票へ続けます。
+    ''' V吊荷重振分・応力の帳票は V吊荷重がある場合だけ出力します。
+    ''' </summary>
+    ''' <returns>帳票のドキュメント（印刷順）</returns>
+    Private Function CreateReportDocuments() As List(Of GrapeCity.ActiveReports.Document.SectionDocument)
+        Dim ret As New List(Of GrapeCity.ActiveReports.Document.SectionDocument)
+        Dim drBase As DataRow = _InputData.GetCurrentBaseDataRow
+        Dim outPutDateTime As Date = Now
+        Dim vFlg As Boolean = (_ExamData.CalcDataSet.Tables(AppConst.DT_RESULT_KAJU_FURIWAKE_V).Rows.Count > 0)
+        Dim pageNo As Integer = 0
+
+        pageNo = RunReport(New Z01R01_1(drBase, CreateReportDataSource(vFlg), pageNo, 0, 1, outPutDateTime), ret).CurrentPageNumber
+        pageNo = RunReport(New Z01R02_1(drBase, CreateReportDataSource(vFlg), _TwCanvas.CanvasImage, pageNo, 0, 2, outPutDateTime), ret).CurrentPageNumber
+        pageNo = RunReport(New Z01R03_2(drBase, CreateReportDataSource(vFlg), pageNo, 0, 3, outPutDateTime), ret).CurrentPageNumber
+        If vFlg Then pageNo = RunReport(New Z01R03_2V(drBase, CreateReportDataSource(vFlg), pageNo, 0, 3, outPutDateTime), ret).CurrentPageNumber
+        pageNo = RunReport(New Z01R03_3(drBase, CreateReportDataSource(vFlg), pageNo, 0, 4, outPutDateTime), ret).CurrentPageNumber
+        pageNo = RunReport(New Z01R04_1(drBase, CreateReportDataSource(vFlg), pageNo, 0, 5, outPutDateTime), ret).CurrentPageNumber
+        If vFlg Then pageNo = RunReport(New Z01R04_1V(drBase, CreateReportDataSource(vFlg), pageNo, 0, 5, outPutDateTime), ret).CurrentPageNumber
+        pageNo = RunReport(New Z01R04_2(drBase, CreateReportDataSource(vFlg), pageNo, 0, 5, outPutDateTime), ret).CurrentPageNumber
+        If vFlg Then pageNo = RunReport(New Z01R04_2V(drBase, CreateReportDataSource(vFlg), pageNo, 0, 5, outPutDateTime), ret).CurrentPageNumber
+        pageNo = RunReport(New Z01R06_1(drBase, CreateReportDataSource(vFlg), pageNo, 0, 6, outPutDateTime), ret).CurrentPageNumber
+        pageNo = RunReport(New Z01R06_2(drBase, CreateReportDataSource(vFlg), pageNo, 0, 6, outPutDateTime), ret).CurrentPageNumber
+        RunReport(New Z01R07_1(drBase, CreateReportDataSource(vFlg), pageNo, 0, 7, outPutDateTime), ret)
+
+        Return ret
+    End Function
+
+    ''' <summary>
+    ''' 帳票を実行し、ドキュメントを加えます。
+    ''' </summary>
+    ''' <returns>実行した帳票（CurrentPageNumber が次の帳票の開始ページ）</returns>
+    Private Function RunReport(Of T As GrapeCity.ActiveReports.SectionReport)(ByVal pReport As T, ByVal pDocList As List(Of GrapeCity.ActiveReports.Document.SectionDocument)) As T
+        pReport.Run()
+        pDocList.Add(pReport.Document)
+        Return pReport
+    End Function
+
+    ''' <summary>
+    ''' 帳票のデータソース（テーブル名をキーとするビュー）：検討結果と、検討中のデータの入力。
+    ''' 帳票がビューに条件を掛けるため、帳票ごとに作成します。
+    ''' </summary>
+    ''' <param name="pVFlg">V吊荷重の有無</param>
+    Private Function CreateReportDataSource(ByVal pVFlg As Boolean) As Dictionary(Of String, DataView)
+        Dim ret As New Dictionary(Of String, DataView)
+        Dim WhereStr As String = String.Format("DataNo = {0}", _InputData.CurrentDataNo)
+
+        'V吊荷重が無い場合、V吊の検討結果は渡さない：帳票は V吊の欄を出力しない
+        Dim vTables As String() = {AppConst.DT_RESULT_KAJU_FURIWAKE_V, AppConst.DT_RESULT_KAJU_FURIWAKE_SHUKEI_V, AppConst.DT_RESULT_TANI_OURYOKU_K_V,
+                                   AppConst.DT_RESULT_JIKURYOKU_SHUKEI_V, AppConst.DT_RESULT_OURYOKU_V}
+        For Each dt As DataTable In _ExamData.CalcDataSet.Tables
+            If pVFlg OrElse Not vTables.Contains(dt.TableName) Then ret(dt.TableName) = AppBiz.GetDataView(_ExamData.CalcDataSet, dt.TableName, String.Empty)
+        Next
+        For Each dt As DataTable In New DataTable() {_InputData.InputBuzaiDataTable, _InputData.InputLoadPointDataTable, _InputData.InputNejiriSizeDataTable}
+            ret(dt.TableName) = New DataView(dt, WhereStr, Nothing, DataViewRowState.CurrentRows)
+        Next
+        '分割長は分割数まで
+        ret(_InputData.InputBuzaiDivLengthDataTable.TableName) = New DataView(_InputData.InputBuzaiDivLengthDataTable,
+                                                                               String.Format("{0} AND DivNo <= {1}", WhereStr, _InputData.GetCurrentBaseDataRow("DivCount")), Nothing, DataViewRowState.CurrentRows)
+        Return ret
+    End Function
 
 #End Region
 

@@ -140,7 +140,8 @@ Namespace GrapeCity.ActiveReports.Document.Section
         Friend Zoom, AlignBottom As Boolean
 
         Friend Overrides Sub Draw(g As Graphics, s As Single)
-            Dim w = Image.Width / Image.HorizontalResolution, h = Image.Height / Image.VerticalResolution
+            ' 解像度の無い画像（Mono でコードが描いた Bitmap は 0 dpi）は画面と同じ 96 dpi とします
+            Dim w = Image.Width / If(Image.HorizontalResolution > 0, Image.HorizontalResolution, 96), h = Image.Height / If(Image.VerticalResolution > 0, Image.VerticalResolution, 96)
             If Zoom Then
                 Dim k = Math.Min(Bounds.Width / w, Bounds.Height / h)
                 w *= k

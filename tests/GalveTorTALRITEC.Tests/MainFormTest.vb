@@ -12,7 +12,7 @@ Imports GalveTor.Win.Forms.GSMultiRow
 Public Class MainFormTest
 
     ''' <summary>開いたモーダル画面（メッセージ・検索画面）を見つけ、キャプションを記録して渡された処理で閉じます。</summary>
-    Private Class ModalCloser
+    Friend Class ModalCloser
         Implements IDisposable
 
         Public ReadOnly Captions As New List(Of String)
@@ -40,13 +40,13 @@ Public Class MainFormTest
     End Class
 
     ''' <summary>コントロールの保護されたイベント処理（OnMouseClick など）を呼び、利用者の操作と同じイベントを起こします。</summary>
-    Private Sub Raise(pTarget As Control, pMethod As String, e As EventArgs)
+    Friend Shared Sub Raise(pTarget As Control, pMethod As String, e As EventArgs)
         pTarget.GetType().GetMethod(pMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(pTarget, {e})
         Application.DoEvents()
     End Sub
 
     ''' <summary>入力欄にフォーカスを置いて値を打ち込み、次の欄へ移ります。</summary>
-    Private Sub Type(pForm As Z01001F, pControl As Control, pText As String)
+    Friend Shared Sub Type(pForm As Z01001F, pControl As Control, pText As String)
         pControl.Focus()
         pControl.Text = pText
         pForm.SelectNextControl(pControl, True, True, True, True)
@@ -54,7 +54,7 @@ Public Class MainFormTest
     End Sub
 
     ''' <summary>グリッドのセルを編集して値を打ち込み、確定します。</summary>
-    Private Sub TypeCell(pGrid As GcMultiRowEx, pRow As Integer, pCellName As String, pText As String)
+    Friend Shared Sub TypeCell(pGrid As GcMultiRowEx, pRow As Integer, pCellName As String, pText As String)
         pGrid.Focus()
         pGrid.CurrentCell = pGrid.Rows(pRow).Cells(pCellName)
         pGrid.BeginEdit(True)
@@ -64,7 +64,7 @@ Public Class MainFormTest
     End Sub
 
     ''' <summary>基本情報（線路名・鉄塔番号・ミリサイズ）を入れて確定します。</summary>
-    Private Sub ConfirmHeader(pForm As Z01001F)
+    Friend Shared Sub ConfirmHeader(pForm As Z01001F)
         Type(pForm, pForm.GcTextBoxExLineName, "Line-A")
         Type(pForm, pForm.GcTextBoxExTowerNo, "12")
         pForm.GcComboBoxExDefaultAngleKb.SelectedValue = 2
@@ -72,7 +72,7 @@ Public Class MainFormTest
     End Sub
 
     ''' <summary>C 腕金・舟形の取付パネルと腕金の寸法（TestMaster.NewArmInput と同じ、2 分割）を入れて F8 を押します。</summary>
-    Private Sub InputArm(pForm As Z01001F)
+    Friend Shared Sub InputArm(pForm As Z01001F)
         Type(pForm, pForm.GcNumberExPanelWidth_Bu, "1.2")
         Type(pForm, pForm.GcNumberExPanelWidth_Bd, "1.6")
         Type(pForm, pForm.GcNumberExPanelHeight_H, "1")
@@ -81,7 +81,7 @@ Public Class MainFormTest
     End Sub
 
     ''' <summary>全部材に L75×6 (SS400)、ボルト M16 (5.8) 2 本のコードを打ち込みます。</summary>
-    Private Sub InputMembers(pForm As Z01001F)
+    Friend Shared Sub InputMembers(pForm As Z01001F)
         For i As Integer = 0 To pForm.GcMultiRowEx2.Rows.Count - 1
             TypeCell(pForm.GcMultiRowEx2, i, pForm.Z01001T_021.GcSearchCellExBuzaiCd.Name, "8")
             TypeCell(pForm.GcMultiRowEx2, i, pForm.Z01001T_021.GcSearchCellExZaishitsuCd.Name, "1")
@@ -92,7 +92,7 @@ Public Class MainFormTest
     End Sub
 
     ''' <summary>描いた腕金の中から、名前と位置が合う載荷点をクリックします。</summary>
-    Private Sub ClickPoint(pForm As Z01001F, pName As String, pFBType As AppBiz.EnumPointFBType)
+    Friend Shared Sub ClickPoint(pForm As Z01001F, pName As String, pFBType As AppBiz.EnumPointFBType)
         Dim canvas As TowerPainting.TowerCanvas = CType(GetType(Z01001F).GetField("_TwCanvas", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(pForm), TowerPainting.TowerCanvas)
         For x As Integer = 0 To pForm.PictureBoxInputLoadPoint.Width - 1
             For y As Integer = 0 To pForm.PictureBoxInputLoadPoint.Height - 1
@@ -107,7 +107,7 @@ Public Class MainFormTest
     End Sub
 
     ''' <summary>先端（1）に鉛直荷重 Vc 30、接点間（M1-2）に寸法 ML 1.0 と鉛直荷重 Vc 10 を入れます。</summary>
-    Private Sub InputLoads(pForm As Z01001F)
+    Friend Shared Sub InputLoads(pForm As Z01001F)
         ClickPoint(pForm, "1", AppBiz.EnumPointFBType.IsFore)
         TypeCell(pForm.GcMultiRowEx3, 0, pForm.Z01001T_031.GcNumberCellExSuichokuKajuZ_Vc.Name, "30")
         ClickPoint(pForm, "M1-2", AppBiz.EnumPointFBType.IsBack)
