@@ -716,6 +716,10 @@ Partial Public Class Z01001F
 
         SetShoriMode(AppBiz.EnumShoriMode.IsHeaderInputMode)
 
+        '前の検討データの腕金構造の表示をクリア（確定で検討データをバインド）
+        ControlValueClear(TabPage1)
+        GcMultiRowEx1.DataSource = Nothing
+
     End Sub
 
     ''' <summary>

@@ -81,6 +81,7 @@ Public Class MainFormFileTest
                 Assert.That(closer.Captions.Single(), Does.EndWith("C00107"))
             End Using
             Assert.That({f.GcTextBoxExLineName.Text, f.GcTextBoxExTowerNo.Text}, [Is].EqualTo({"", ""}))
+            Assert.That(f.GcNumberExArmLength_L.Value, [Is].EqualTo(0D))
             Assert.That(f.ButtonFunctionEx7.Enabled, [Is].False)
 
             Assert.That(Load(f), [Is].EqualTo(1))
