@@ -76,8 +76,7 @@ Public Class GcMultiRowExTest
         ' 範囲外（100 まで）はメッセージを閉じた後も編集コントロールにフォーカスと選択した文字が残り、すぐ打ち直せる
         editor.Value = 500D
         GalveTor.GsData.MyMessage.GetMessageObject()
-        Using closer As New Timer With {.Interval = 100, .Enabled = True}
-            AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal)?.Close()
+        Using New DialogAnswerer(Sub(f) f.Close())
             Assert.That(_Grid.EndEdit(), [Is].False)
         End Using
         Assert.That(editor.ContainsFocus AndAlso editor.SelectionLength = editor.Text.Length, [Is].True)

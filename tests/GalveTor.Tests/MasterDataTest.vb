@@ -75,25 +75,11 @@ Public Class MasterDataTest
     <Test>
     Public Sub TALRITECDataSetInitialize_無いファイルをバックアップから復元して読み込む()
         MakeMdb("TowerBuzai", BackupDir)
-        Dim asked As String = Nothing
         ' 復元するかの確認（MessageBox）に「はい」で答えます
-        Dim timer As New Windows.Forms.Timer With {.Interval = 100}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                       If f.Modal Then
-                                           asked = f.Text
-                                           f.DialogResult = DialogResult.Yes
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
+        Using answerer As New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.Yes)
             Assert.That(Initialize(), [Is].True)
-        Finally
-            timer.Dispose()
-        End Try
-
-        Assert.That(asked, [Is].EqualTo("確認"))
+            Assert.That(answerer.Captions.Last(), [Is].EqualTo("確認"))
+        End Using
         Assert.That(File.Exists(PlcDataDir & "TowerBuzai.mdb"), [Is].True)
         Assert.That(Business.AppSet.Tables("TowerBuzai.mdb_ZaishitsuData").Rows.Count, [Is].GreaterThan(0))
     End Sub

@@ -12,34 +12,6 @@ Imports GalveTor.Win.Forms.GsCheck
 <TestFixture, Apartment(ApartmentState.STA)>
 Public Class MessageInputCheckTest
 
-    ''' <summary>開いたモーダルダイアログを見つけ、キャプションを記録して閉じます。</summary>
-    Private Class DialogCloser
-        Implements IDisposable
-
-        Public ReadOnly Captions As New List(Of String)
-        Private ReadOnly _Close As Action(Of Form)
-        Private WithEvents _Timer As New System.Windows.Forms.Timer With {.Interval = 100}
-
-        Public Sub New(pClose As Action(Of Form))
-            _Close = pClose
-            _Timer.Start()
-        End Sub
-
-        Private Sub _Timer_Tick(sender As Object, e As EventArgs) Handles _Timer.Tick
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If f.Modal AndAlso f.Visible Then
-                    Captions.Add(f.Text)
-                    _Close(f)
-                    Exit For
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            _Timer.Dispose()
-        End Sub
-    End Class
-
     <SetUp>
     Public Sub SetUp()
         MyMessage.GetMessageObject()
@@ -47,7 +19,7 @@ Public Class MessageInputCheckTest
 
     <Test>
     Public Sub メッセージを表示し押されたボタンを返す()
-        Using closer As New DialogCloser(Sub(f) f.DialogResult = DialogResult.Yes)
+        Using closer As New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.Yes)
             Dim result = MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.C00105, Nothing)
             Assert.That(result, [Is].EqualTo(DialogResult.Yes))
             Assert.That(closer.Captions, [Is].EqualTo({"確認：C00105"}))
@@ -62,10 +34,10 @@ Public Class MessageInputCheckTest
         ExceptionOutPutData.ExceptionDataAutoSaveDirPath = dir
         Dim details As String = Nothing
         Try
-            Using closer As New DialogCloser(Sub(f)
-                                                 details = f.Controls.Find("DetailsTextBox", True)(0).Text
-                                                 f.Close()
-                                             End Sub)
+            Using closer As New DialogAnswerer(Sub(f)
+                                                   details = f.Controls.Find("DetailsTextBox", True)(0).Text
+                                                   f.Close()
+                                               End Sub)
                 MyMessage.MessageShow(New InvalidOperationException("テスト例外"))
                 Assert.That(closer.Captions, [Is].EqualTo({"システムエラー"}))
             End Using
@@ -96,7 +68,7 @@ Public Class MessageInputCheckTest
             frm.Show()
             numCount.Value = 1D
             Dim check As New CommonInputCheck
-            Using closer As New DialogCloser(Sub(f) f.DialogResult = DialogResult.OK)
+            Using closer As New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.OK)
                 ' 線路名が未入力
                 Assert.That(check.CheckData(frm), [Is].False)
                 Assert.That(frm.ActiveControl, [Is].SameAs(txtLine))

@@ -2,7 +2,7 @@ Imports GalveTor.Share
 
 ''' <summary>
 ''' テスト共通: 呼び出し側と同じ手順でマスタ（Wire.mdb, PowerLine.mdb, KinsenSekou.mdb）を読み込み、
-''' 開いたモーダルのフォームをタイマーで見つけて操作します。
+''' フォームのコントロールを操作します。
 ''' </summary>
 Friend Module DialogTestKit
 
@@ -46,47 +46,5 @@ Friend Module DialogTestKit
         Next
         CType(pRow.DataBoundItem, DataRowView).EndEdit()
     End Sub
-
-    ''' <summary>
-    ''' 開いたモーダルのフォームを見つけて操作します。pSteps が扱わないもの（メッセージボックス）は
-    ''' キャプション（「確認：C00103」など）を記録して既定のボタン（「はい」「OK」）で閉じます。
-    ''' </summary>
-    Friend Class DialogScript
-        Implements IDisposable
-
-        Public ReadOnly Captions As New List(Of String)
-        Private ReadOnly _Steps As Func(Of Form, Boolean)
-        Private ReadOnly _Handled As New HashSet(Of Form)
-        Private WithEvents _Timer As New Timer With {.Interval = 100}
-
-        Public Sub New(Optional ByVal pSteps As Func(Of Form, Boolean) = Nothing)
-            _Steps = pSteps
-            _Timer.Start()
-        End Sub
-
-        ''' <summary>記録したキャプションのメッセージコード（「確認：C00103」の C00103）を出た順に返します。</summary>
-        Public Function Codes() As String()
-            Return Captions.Select(Function(c) c.Substring(c.IndexOf("："c) + 1)).ToArray()
-        End Function
-
-        Private Sub _Timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles _Timer.Tick
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If f.Modal AndAlso f.Visible AndAlso _Handled.Add(f) Then
-                    ' 手順はタイマーの外で進めます（Tick の中から開いたメッセージボックスも次の Tick で閉じられるように）
-                    f.BeginInvoke(New MethodInvoker(Sub()
-                                                        If _Steps Is Nothing OrElse Not _Steps(f) Then
-                                                            Captions.Add(f.Text)
-                                                            If f.AcceptButton Is Nothing Then f.DialogResult = DialogResult.Yes Else f.AcceptButton.PerformClick()
-                                                        End If
-                                                    End Sub))
-                    Exit For
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            _Timer.Dispose()
-        End Sub
-    End Class
 
 End Module

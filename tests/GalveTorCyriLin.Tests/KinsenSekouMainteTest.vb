@@ -16,8 +16,8 @@ Public Class KinsenSekouMainteTest
         Dim dir As String = LoadMasters()
         Dim figureOpened As Boolean
         Dim printed As GrapeCity.ActiveReports.Document.SectionDocument = Nothing
-        Dim script As New DialogScript(
-            Function(f)
+        Dim script As New DialogAnswerer(
+            Sub(f)
                 Select Case True
                     Case TypeOf f Is DlgKinsenSekouMainteHowManyTowers
                         Find(Of GrapeCity.Win.Editors.GcNumber)(f, "GcNumberExKisuu").Value = 3D
@@ -43,10 +43,9 @@ Public Class KinsenSekouMainteTest
                         printed = Find(Of GrapeCity.ActiveReports.Viewer.Win.Viewer)(f, "Viewer1").Document
                         f.Close()
                     Case Else
-                        Return False
+                        DialogAnswerer.AnswerDefault(f)
                 End Select
-                Return True
-            End Function)
+            End Sub)
 
         Using script
             Using top As New DlgKinsenSekouMainteTopBox(AppProperty.StDMInfo)

@@ -17,7 +17,7 @@ Public Class MasterMainteTest
 
     <Test>
     Public Sub ワイヤ_追加した行の重複と範囲外を知らせ_保存した行を開き直して変更し一覧から選ぶ()
-        Using script As New DialogScript()
+        Using script As New DialogAnswerer()
             Using dlg As New DlgWireMainteBox(AppProperty.StDMInfo)
                 dlg.Show()
                 Dim grid = Find(Of GcMultiRow)(dlg, "GcMultiRowEx1")
@@ -56,7 +56,7 @@ Public Class MasterMainteTest
 
     <Test>
     Public Sub 電力線_複写した行の重複と範囲外を知らせ_保存した行を開き直して一覧から選ぶ()
-        Using script As New DialogScript()
+        Using script As New DialogAnswerer()
             Using dlg As New DlgPowerLineMainteBox(AppProperty.StDMInfo)
                 dlg.Show()
                 Dim grid = Find(Of GcMultiRow)(dlg, "GcMultiRowEx1")

@@ -11,34 +11,6 @@ Imports GalveTor.Share
 <TestFixture, Apartment(ApartmentState.STA)>
 Public Class NotificationUpdateTest
 
-    ''' <summary>開いたモーダルダイアログを見つけ、プロジェクトのフォームは型名、他 (メッセージ、保存先) はキャプションを記録して答えます。</summary>
-    Private Class DialogAnswerer
-        Implements IDisposable
-
-        Public ReadOnly Shown As New List(Of String)
-        Private ReadOnly _Answer As Action(Of Form)
-        Private ReadOnly _Seen As New HashSet(Of Form)
-        Private WithEvents _Timer As New System.Windows.Forms.Timer With {.Interval = 100}
-
-        Public Sub New(pAnswer As Action(Of Form))
-            _Answer = pAnswer
-            _Timer.Start()
-        End Sub
-
-        Private Sub _Timer_Tick(sender As Object, e As EventArgs) Handles _Timer.Tick
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If f.Modal AndAlso f.Visible AndAlso _Seen.Add(f) Then
-                    Shown.Add(If(f.GetType().Namespace.StartsWith("GalveTor"), f.GetType().Name, f.Text))
-                    _Answer(f)
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            _Timer.Dispose()
-        End Sub
-    End Class
-
     ''' <summary>
     ''' ワーカーとダウンロードの完了をこのテストのスレッドへ戻す同期コンテキスト。
     ''' (Mono の WindowsFormsSynchronizationContext は、最初に使われたスレッドへ戻すため)
@@ -107,6 +79,11 @@ Public Class NotificationUpdateTest
         Loop
     End Sub
 
+    ''' <summary>答えたダイアログ: プロジェクトのフォームは型名、他 (メッセージ、保存先) はキャプション</summary>
+    Private Shared Function Shown(pAnswerer As DialogAnswerer) As String()
+        Return pAnswerer.Forms.Zip(pAnswerer.Captions, Function(f, c) If(f.GetType().Namespace.StartsWith("GalveTor"), f.GetType().Name, c)).ToArray()
+    End Function
+
     Private Shared Function GridMessages(f As Form) As String()
         Dim grid = CType(f.Controls.Find("GcMultiRowEx1", True)(0), GrapeCity.Win.MultiRow.GcMultiRow)
         Return grid.Rows.Cast(Of GrapeCity.Win.MultiRow.Row).Select(Function(r) CStr(r.Cells(0).Value)).ToArray()
@@ -155,10 +132,10 @@ Public Class NotificationUpdateTest
             End Sub)
             CyriLin.ToolsBiz.subUpdateNotificationForFormShown(lastDate)
             Assert.That(lastDate, [Is].EqualTo(Date.Now).Within(TimeSpan.FromMinutes(1)))
-            Pump(Function() answerer.Shown.Contains("確認：C00401"))
+            Pump(Function() Shown(answerer).Contains("確認：C00401"))
 
             ' 進捗ダイアログはダウンロードが済むとすぐ閉じるため、記録されるとは限らない
-            Assert.That(answerer.Shown.Where(Function(s) s <> "DownloadProgres"), [Is].EqualTo({"NotificationConfirm", "NotificationListForm", "UpdateConfirm", "保存先のファイルを選択してください", "確認：C00401"}))
+            Assert.That(Shown(answerer).Where(Function(s) s <> "DownloadProgres"), [Is].EqualTo({"NotificationConfirm", "NotificationListForm", "UpdateConfirm", "保存先のファイルを選択してください", "確認：C00401"}))
         End Using
         ' コードが持ち回る進捗ダイアログは、ダウンロードの進捗を最後まで受けて閉じている
         Dim progres = DirectCast(GetType(ShareMethods).GetField("progresForm", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing), DownloadProgres)
@@ -174,9 +151,9 @@ Public Class NotificationUpdateTest
     Public Sub 新しい通知がなく更新確認にいいえと答えるとダウンロードしない()
         Using answerer As New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.No)
             CyriLin.ToolsBiz.subUpdateNotificationForFormShown(New Date(2024, 5, 1))
-            Pump(Function() answerer.Shown.Count > 0)
+            Pump(Function() answerer.Captions.Count > 0)
             Pump(Function() False, 1)
-            Assert.That(answerer.Shown, [Is].EqualTo({"UpdateConfirm"}))
+            Assert.That(Shown(answerer), [Is].EqualTo({"UpdateConfirm"}))
         End Using
     End Sub
 
@@ -186,15 +163,15 @@ Public Class NotificationUpdateTest
         Using answerer As New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.OK)
             Using f As New NotificationListForm
                 f.Show()
-                Pump(Function() answerer.Shown.Count > 0, 5)
-                Assert.That(answerer.Shown, [Is].EqualTo({"エラー：E01202"}))
+                Pump(Function() answerer.Captions.Count > 0, 5)
+                Assert.That(Shown(answerer), [Is].EqualTo({"エラー：E01202"}))
                 Assert.That(f.IsDisposed OrElse Not f.Visible, [Is].True)
             End Using
 
             CyriLin.ToolsBiz.subUpdateNotificationForFormShown(New Date(2024, 3, 1))
             ShareMethods.applicationUpdateCheck("鉄塔腕金部材強度検討")
             Pump(Function() False, 3)
-            Assert.That(answerer.Shown, [Is].EqualTo({"エラー：E01202"}))
+            Assert.That(Shown(answerer), [Is].EqualTo({"エラー：E01202"}))
         End Using
     End Sub
 

@@ -15,7 +15,7 @@ Public Class ToolDialogsTest
         Dim backup As Byte() = If(IO.File.Exists(catalog), IO.File.ReadAllBytes(catalog), Nothing)
         MyMessage.GetMessageObject()
         Try
-            Using script As New DialogScript(), owner As New Form, dlg As New DlgMessageMainteBox(MyMessage.MessageTable)
+            Using script As New DialogAnswerer(), owner As New Form, dlg As New DlgMessageMainteBox(MyMessage.MessageTable)
                 owner.Show()
                 dlg.Show(owner)
                 Dim row As Row = Find(Of GcMultiRow)(dlg, "GcMultiRowEx1").Rows.Cast(Of Row).Single(Function(r) CStr(r.Cells("GcTextBoxCellExMessageCd").Value) = "I00001")

@@ -9,24 +9,8 @@ Public Class ExaminationDataTest
 
     <Test>
     Public Sub 先端鉛直荷重_主材の応力と耐力を判定する()
-        Dim data As InputData = NewArmInput()
-        AppBiz.CalcBuzaiLength_L_New(2, data)
-        ' 全部材 L75×6 (SS400)、ボルト M16 強度区分 5.8 を 2 本
-        For Each row As DataRow In data.InputBuzaiDataTable.Rows
-            row("BuzaiSize") = "L75×6" : row("BuzaiFrange") = 75D : row("BuzaiAtsu") = 6D : row("BuzaiDanmenseki") = 8.727D
-            row("BuzaiDanmenK") = 8.47D : row("BuzaiRv") = 1.48D : row("BuzaiRxy") = 2.3D : row("BuzaiJushin") = 2.06D
-            row("BuzaiZaishitsu") = "SS400" : row("BuzaiZaishitsuKb") = "1"
-            row("BoltSize") = "M16" : row("BoltHonsuu") = 2D : row("BoltZaishitsu") = "5.8" : row("BoltZaishitsuKb") = "2"
-            row("BoltKoujoKei") = 17.5D : row("BoltYukouKei") = 14.701D : row("BoltTaniKei") = 13.835D : row("BoltShiatsuKei") = 16D
-            row("BoltDanmenseki_Sendan") = 201.1D : row("BoltDanmenseki_Tension") = 157D
-        Next
-        ' 先端（M 点）に鉛直荷重 Vc = 30
-        Dim load As DataRow = data.InputLoadPointDataTable.NewRow
-        ShareMethods.DataRowDefaultValue(load)
-        load("DataNo") = data.CurrentDataNo : load("PointNo") = 1 : load("PointName") = "1"
-        load("PointFBType") = CInt(AppBiz.EnumPointFBType.IsMiddle) : load("PointType") = CInt(AppBiz.EnumLoadPointType.IsJointPoint)
-        load("SuichokuKaju_Vc") = 30D : load("LoadSelectedFlg") = True : load("LoadPointFlg") = True
-        data.InputLoadPointDataTable.Rows.Add(load)
+        ' 全部材 L75×6 (SS400)、ボルト M16 強度区分 5.8 を 2 本、先端に鉛直荷重 Vc = 30
+        Dim data As InputData = NewTipLoadInput()
 
         Dim exam As New ExaminationData
         exam.ExaminationRun(data)

@@ -22,14 +22,14 @@ Public Class MainFormFileTest
     ''' <summary>F5 でファイルを読み込み、検討データ選択画面で呼び出します。選択画面の検討データの数を返します。</summary>
     Private Function Load(pForm As Z01001F) As Integer
         Dim count As Integer = 0
-        Using New MainFormTest.ModalCloser(Sub(d)
-                                               If TypeOf d Is Z01000F Then
-                                                   count = CType(d, Z01000F).GcMultiRowEx1.Rows.Count
-                                                   CType(d, Z01000F).ButtonFunctionEx4.PerformClick()
-                                               Else
-                                                   AnswerFileDialog(d, _File)
-                                               End If
-                                           End Sub)
+        Using New DialogAnswerer(Sub(d)
+                                     If TypeOf d Is Z01000F Then
+                                         count = CType(d, Z01000F).GcMultiRowEx1.Rows.Count
+                                         CType(d, Z01000F).ButtonFunctionEx4.PerformClick()
+                                     Else
+                                         AnswerFileDialog(d, _File)
+                                     End If
+                                 End Sub)
             pForm.ButtonFunctionEx5.PerformClick()
         End Using
         Return count
@@ -37,7 +37,7 @@ Public Class MainFormFileTest
 
     ''' <summary>確定し F8 で検討結果まで進みます（NOT O.K の案内は閉じる）。検討結果の各行を返します。</summary>
     Private Function Calculate(pForm As Z01001F) As List(Of Object())
-        Using New MainFormTest.ModalCloser(Sub(d) d.Close())
+        Using New DialogAnswerer(Sub(d) d.Close())
             pForm.ButtonExCalcTypeKakutei.PerformClick()
             pForm.ButtonFunctionEx2.PerformClick()
             pForm.ButtonFunctionEx2.PerformClick()
@@ -54,7 +54,7 @@ Public Class MainFormFileTest
     ''' <summary>MainFormTest と同じ腕金・部材・荷重を入れて検討結果まで進めた主画面</summary>
     Private Function ShowResults() As Z01001F
         Dim f As Z01001F = ShowMainForm()
-        Using New MainFormTest.ModalCloser(Sub(d) d.Close())
+        Using New DialogAnswerer(Sub(d) d.Close())
             MainFormTest.ConfirmHeader(f)
             MainFormTest.InputArm(f)
             MainFormTest.InputMembers(f)
@@ -70,13 +70,13 @@ Public Class MainFormFileTest
         Using f As Z01001F = ShowResults()
             Dim results As List(Of Object()) = ResultRows(f)
             File.Delete(_File)
-            Using New MainFormTest.ModalCloser(Sub(d) AnswerFileDialog(d, _File))
+            Using New DialogAnswerer(Sub(d) AnswerFileDialog(d, _File))
                 f.ButtonFunctionEx6.PerformClick()
             End Using
             Assert.That(File.Exists(_File), [Is].True)
 
             ' 新規: 確認（C00107）の後、基本情報は空
-            Using closer As New MainFormTest.ModalCloser(Sub(d) d.DialogResult = DialogResult.Yes)
+            Using closer As New DialogAnswerer(Sub(d) d.DialogResult = DialogResult.Yes)
                 f.ToolStripMenuItemNewData.PerformClick()
                 Assert.That(closer.Captions.Single(), Does.EndWith("C00107"))
             End Using
@@ -96,17 +96,17 @@ Public Class MainFormFileTest
         Using f As Z01001F = ShowResults()
             Dim results As List(Of Object()) = ResultRows(f)
             ' 検討データ 1 を複写（F7）すると、複写した検討データ 2 の基本情報入力に戻る
-            Using New MainFormTest.ModalCloser(Sub(d) CType(d, Z01000F).ButtonFunctionEx3.PerformClick())
+            Using New DialogAnswerer(Sub(d) CType(d, Z01000F).ButtonFunctionEx3.PerformClick())
                 f.ToolStripMenuItemSelectInputBaseData.PerformClick()
             End Using
             Assert.That(f.GroupBoxInputBaseHeader.Enabled, [Is].True)
             MainFormTest.Type(f, f.GcTextBoxExChushaku, "複写した検討データ")
 
             File.Delete(_File)
-            Using New MainFormTest.ModalCloser(Sub(d) AnswerFileDialog(d, _File))
+            Using New DialogAnswerer(Sub(d) AnswerFileDialog(d, _File))
                 f.ButtonFunctionEx6.PerformClick()
             End Using
-            Using New MainFormTest.ModalCloser(Sub(d) d.DialogResult = DialogResult.Yes)
+            Using New DialogAnswerer(Sub(d) d.DialogResult = DialogResult.Yes)
                 f.ToolStripMenuItemNewData.PerformClick()
             End Using
             ' 読み込むと検討データは 2 つ、読込中の複写した検討データを呼び出すと元と同じ検討結果になる
@@ -119,9 +119,9 @@ Public Class MainFormFileTest
     <Test>
     Public Sub 入力データでないファイルの読込はE08007で断る()
         File.WriteAllText(_File, "入力データではありません")
-        Using f As Z01001F = ShowMainForm(), closer As New MainFormTest.ModalCloser(Sub(d)
-                                                                                       If d.Controls.OfType(Of ComboBox).Any() Then AnswerFileDialog(d, _File) Else d.Close()
-                                                                                   End Sub)
+        Using f As Z01001F = ShowMainForm(), closer As New DialogAnswerer(Sub(d)
+                                                                             If d.Controls.OfType(Of ComboBox).Any() Then AnswerFileDialog(d, _File) Else d.Close()
+                                                                         End Sub)
             f.ButtonFunctionEx5.PerformClick()
             Assert.That(closer.Captions.Last(), Does.EndWith("E08007"))
             Assert.That(f.GcTextBoxExProjectName.Text, [Is].EqualTo("新規データファイル"))
@@ -131,7 +131,7 @@ Public Class MainFormFileTest
     <Test>
     Public Sub F2で全帳票のページを印刷順にビューアへ出す()
         Dim text As String = Nothing
-        Using f As Z01001F = ShowResults(), closer As New MainFormTest.ModalCloser(Sub(d)
+        Using f As Z01001F = ShowResults(), closer As New DialogAnswerer(Sub(d)
                                                                                        ' ビューアの文書を PDF にして文字を読み、閉じる
                                                                                        Dim viewer = CType(d.Controls.Find("Viewer1", True).Single(), GrapeCity.ActiveReports.Viewer.Win.Viewer)
                                                                                        Dim pdf As String = Path.ChangeExtension(_File, "pdf")

@@ -11,34 +11,6 @@ Imports GalveTor.Win.Forms.GSMultiRow
 <TestFixture, Apartment(ApartmentState.STA)>
 Public Class MainFormTest
 
-    ''' <summary>開いたモーダル画面（メッセージ・検索画面）を見つけ、キャプションを記録して渡された処理で閉じます。</summary>
-    Friend Class ModalCloser
-        Implements IDisposable
-
-        Public ReadOnly Captions As New List(Of String)
-        Private ReadOnly _Close As Action(Of Form)
-        Private WithEvents _Timer As New System.Windows.Forms.Timer With {.Interval = 100}
-
-        Public Sub New(pClose As Action(Of Form))
-            _Close = pClose
-            _Timer.Start()
-        End Sub
-
-        Private Sub _Timer_Tick(sender As Object, e As EventArgs) Handles _Timer.Tick
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If f.Modal AndAlso f.Visible Then
-                    Captions.Add(f.Text)
-                    _Close(f)
-                    Exit For
-                End If
-            Next
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            _Timer.Dispose()
-        End Sub
-    End Class
-
     ''' <summary>コントロールの保護されたイベント処理（OnMouseClick など）を呼び、利用者の操作と同じイベントを起こします。</summary>
     Friend Shared Sub Raise(pTarget As Control, pMethod As String, e As EventArgs)
         pTarget.GetType().GetMethod(pMethod, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, {e.GetType()}, Nothing).Invoke(pTarget, {e})
@@ -117,7 +89,7 @@ Public Class MainFormTest
 
     <Test>
     Public Sub 基本情報_線路名が空なら確定できない()
-        Using f As Z01001F = ShowMainForm(), closer As New ModalCloser(Sub(d) d.Close())
+        Using f As Z01001F = ShowMainForm(), closer As New DialogAnswerer(Sub(d) d.Close())
             f.ButtonExCalcTypeKakutei.PerformClick()
             ' E01001「{0}が入力されていません。」を示し、基本情報の入力のまま
             Assert.That(closer.Captions.Single(), Does.EndWith("E01001"))
@@ -147,7 +119,7 @@ Public Class MainFormTest
             ConfirmHeader(f)
             Assert.That(f.GcNumberExArmLength_L.Value, [Is].EqualTo(3.8D))
 
-            Using closer As New ModalCloser(Sub(d) d.DialogResult = DialogResult.Yes)
+            Using closer As New DialogAnswerer(Sub(d) d.DialogResult = DialogResult.Yes)
                 f.ButtonFunctionEx4.PerformClick()
                 Assert.That(closer.Captions.Single(), Does.EndWith("C00102"))
             End Using
@@ -188,12 +160,12 @@ Public Class MainFormTest
             InputArm(f)
             ' 1 行目の部材コードのサイドボタンで部材検索を開き、L75×6 を選ぶ
             Dim picked As String = Nothing
-            Using closer As New ModalCloser(Sub(d)
-                                                Dim sc As Z01SC01 = CType(d, Z01SC01)
-                                                sc.GcMultiRowEx1.Rows.Single(Function(r) CStr(r.Cells(sc.A14SC01T1.LabelCellSizeName.Name).Value) = "L75×6").Selected = True
-                                                picked = sc.Text
-                                                sc.ButtonFunctionExOK.PerformClick()
-                                            End Sub)
+            Using closer As New DialogAnswerer(Sub(d)
+                                                   Dim sc As Z01SC01 = CType(d, Z01SC01)
+                                                   sc.GcMultiRowEx1.Rows.Single(Function(r) CStr(r.Cells(sc.A14SC01T1.LabelCellSizeName.Name).Value) = "L75×6").Selected = True
+                                                   picked = sc.Text
+                                                   sc.ButtonFunctionExOK.PerformClick()
+                                               End Sub)
                 f.GcMultiRowEx2.Focus()
                 f.GcMultiRowEx2.CurrentCell = f.GcMultiRowEx2.Rows(0).Cells(f.Z01001T_021.GcSearchCellExBuzaiCd.Name)
                 f.GcMultiRowEx2.BeginEdit(True)
@@ -245,7 +217,7 @@ Public Class MainFormTest
 
     <Test>
     Public Sub 検討結果_F8で部材強度と曲げの検討結果を示す()
-        Using f As Z01001F = ShowMainForm(), closer As New ModalCloser(Sub(d) d.Close())
+        Using f As Z01001F = ShowMainForm(), closer As New DialogAnswerer(Sub(d) d.Close())
             ConfirmHeader(f)
             InputArm(f)
             InputMembers(f)

@@ -13,29 +13,6 @@ Public Class ReportTest
 
     Private _Data As InputData
     Private _Exam As ExaminationData
-    ''' <summary>帳票のイベントで起きた例外のダイアログ（MyMessage.MessageShow）の文字</summary>
-    Private ReadOnly _Dialogs As New List(Of String)
-
-    ''' <summary>ExaminationDataTest と同じ腕金: 全部材 L75×6 (SS400)、ボルト M16 強度区分 5.8 を 2 本、先端に鉛直荷重 Vc = 30。</summary>
-    Private Function NewTipLoadInput() As InputData
-        Dim data As InputData = NewArmInput()
-        AppBiz.CalcBuzaiLength_L_New(2, data)
-        For Each row As DataRow In data.InputBuzaiDataTable.Rows
-            row("BuzaiSize") = "L75×6" : row("BuzaiFrange") = 75D : row("BuzaiAtsu") = 6D : row("BuzaiDanmenseki") = 8.727D
-            row("BuzaiDanmenK") = 8.47D : row("BuzaiRv") = 1.48D : row("BuzaiRxy") = 2.3D : row("BuzaiJushin") = 2.06D
-            row("BuzaiZaishitsu") = "SS400" : row("BuzaiZaishitsuKb") = "1"
-            row("BoltSize") = "M16" : row("BoltHonsuu") = 2D : row("BoltZaishitsu") = "5.8" : row("BoltZaishitsuKb") = "2"
-            row("BoltKoujoKei") = 17.5D : row("BoltYukouKei") = 14.701D : row("BoltTaniKei") = 13.835D : row("BoltShiatsuKei") = 16D
-            row("BoltDanmenseki_Sendan") = 201.1D : row("BoltDanmenseki_Tension") = 157D
-        Next
-        Dim load As DataRow = data.InputLoadPointDataTable.NewRow
-        ShareMethods.DataRowDefaultValue(load)
-        load("DataNo") = data.CurrentDataNo : load("PointNo") = 1 : load("PointName") = "1"
-        load("PointFBType") = CInt(AppBiz.EnumPointFBType.IsMiddle) : load("PointType") = CInt(AppBiz.EnumLoadPointType.IsJointPoint)
-        load("SuichokuKaju_Vc") = 30D : load("LoadSelectedFlg") = True : load("LoadPointFlg") = True
-        data.InputLoadPointDataTable.Rows.Add(load)
-        Return data
-    End Function
 
     ''' <summary>帳票ごとの新しいビュー（帳票がビューに RowFilter を掛けるため）。入力は検討中のデータだけ。</summary>
     Private Function Views() As Dictionary(Of String, DataView)
@@ -69,25 +46,13 @@ Public Class ReportTest
 
     <Test>
     Public Sub 検定結果を印刷順に出力_値とページ番号が続く()
-        ' 例外のダイアログは閉じて記録する
-        Dim closer As New Timer With {.Interval = 200}
-        AddHandler closer.Tick, Sub()
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                        _Dialogs.Add(f.Text)
-                                        f.Close()
-                                    Next
-                                End Sub
-        closer.Start()
+        ' 帳票のイベントで起きた例外のダイアログ（MyMessage.MessageShow）は閉じて記録する
+        Dim closer As New DialogAnswerer(Sub(f) f.Close())
 
         _Data = NewTipLoadInput()
         ' 主材の節点間 M1（節点 1 から 0.75 m）の F・B に鉛直荷重 Vc = 10: 主材曲げ検討の対象になる
         For Each fb In {AppBiz.EnumPointFBType.IsFore, AppBiz.EnumPointFBType.IsBack}
-            Dim load As DataRow = _Data.InputLoadPointDataTable.NewRow
-            ShareMethods.DataRowDefaultValue(load)
-            load("DataNo") = _Data.CurrentDataNo : load("PointNo") = 1 : load("PointName") = "M1" : load("DivLength_ML") = 0.75D
-            load("PointFBType") = CInt(fb) : load("PointType") = CInt(AppBiz.EnumLoadPointType.IsJointMiddlePoint)
-            load("SuichokuKaju_Vc") = 10D : load("LoadSelectedFlg") = True : load("LoadPointFlg") = True
-            _Data.InputLoadPointDataTable.Rows.Add(load)
+            AddLoad(_Data, "M1", fb, AppBiz.EnumLoadPointType.IsJointMiddlePoint, 10D)("DivLength_ML") = 0.75D
         Next
         _Exam = New ExaminationData
         _Exam.ExaminationRun(_Data)
@@ -119,9 +84,9 @@ Public Class ReportTest
         Dim t062 As String = Print(r062, pages)
         Dim r07 As New Z01R07_1(base, Views(), r062.CurrentPageNumber, 0, 7, d)
         Dim t07 As String = Print(r07, pages)
-        closer.Stop()
+        closer.Dispose()
 
-        Assert.That(_Dialogs, [Is].Empty)
+        Assert.That(closer.Captions, [Is].Empty)
         ' ページ番号は帳票から帳票へ続き、各ページの下に 1 行で出る
         Assert.That(r07.CurrentPageNumber, [Is].EqualTo(pages.Count))
         For i As Integer = 0 To pages.Count - 1

@@ -42,4 +42,31 @@ Friend Module TestMaster
         Return data
     End Function
 
+    ''' <summary>NewArmInput の腕金の全部材を L75×6 (SS400)、ボルト M16 強度区分 5.8 を 2 本とし、先端（節点 1）に鉛直荷重 Vc = 30 を載せます。</summary>
+    Friend Function NewTipLoadInput() As InputData
+        Dim data As InputData = NewArmInput()
+        AppBiz.CalcBuzaiLength_L_New(2, data)
+        For Each row As DataRow In data.InputBuzaiDataTable.Rows
+            row("BuzaiSize") = "L75×6" : row("BuzaiFrange") = 75D : row("BuzaiAtsu") = 6D : row("BuzaiDanmenseki") = 8.727D
+            row("BuzaiDanmenK") = 8.47D : row("BuzaiRv") = 1.48D : row("BuzaiRxy") = 2.3D : row("BuzaiJushin") = 2.06D
+            row("BuzaiZaishitsu") = "SS400" : row("BuzaiZaishitsuKb") = "1"
+            row("BoltSize") = "M16" : row("BoltHonsuu") = 2D : row("BoltZaishitsu") = "5.8" : row("BoltZaishitsuKb") = "2"
+            row("BoltKoujoKei") = 17.5D : row("BoltYukouKei") = 14.701D : row("BoltTaniKei") = 13.835D : row("BoltShiatsuKei") = 16D
+            row("BoltDanmenseki_Sendan") = 201.1D : row("BoltDanmenseki_Tension") = 157D
+        Next
+        AddLoad(data, "1", AppBiz.EnumPointFBType.IsMiddle, AppBiz.EnumLoadPointType.IsJointPoint, 30D)
+        Return data
+    End Function
+
+    ''' <summary>節点 1 側の載荷点 pPointName に鉛直荷重 pVc の荷重行を加え、その行を返します。</summary>
+    Friend Function AddLoad(pData As InputData, pPointName As String, pFBType As AppBiz.EnumPointFBType, pPointType As AppBiz.EnumLoadPointType, pVc As Decimal) As DataRow
+        Dim load As DataRow = pData.InputLoadPointDataTable.NewRow
+        ShareMethods.DataRowDefaultValue(load)
+        load("DataNo") = pData.CurrentDataNo : load("PointNo") = 1 : load("PointName") = pPointName
+        load("PointFBType") = CInt(pFBType) : load("PointType") = CInt(pPointType)
+        load("SuichokuKaju_Vc") = pVc : load("LoadSelectedFlg") = True : load("LoadPointFlg") = True
+        pData.InputLoadPointDataTable.Rows.Add(load)
+        Return load
+    End Function
+
 End Module
