@@ -66,11 +66,11 @@ Namespace GrapeCity.ActiveReports.Extensibility.Printing
 
         ''' <summary>
         ''' PrintPage の処理（拡大など）のあとで、そのページを描きます。Mono の印刷 (PostScript) はピクセル単位の文字を
-        ''' 描かないため、PDF 出力と同じくページを画像にして 1/100 インチ単位で描きます。
+        ''' 描かないため、PDF 出力と同じくページを画像にして 1/100 インチ単位で描きます。続くページの有無は印刷範囲 (PrintRange) で決めます。
         ''' </summary>
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
-            e.HasMorePages = _index < _last
             MyBase.OnPrintPage(e)
+            e.HasMorePages = _index < _last
             If Not e.Cancel AndAlso _index < _document.Pages.Count Then
                 Dim page = _document.Pages(_index)
                 Using bmp = page.ToBitmap(Export.Pdf.Section.PdfExport.Dpi)

@@ -131,16 +131,22 @@ Public Class MainFormFileTest
     <Test>
     Public Sub F2で全帳票のページを印刷順にビューアへ出す()
         Dim text As String = Nothing
+        Dim printed As New Printing.PreviewPrintController
         Using f As Z01001F = ShowResults(), closer As New DialogAnswerer(Sub(d)
-                                                                                       ' ビューアの文書を PDF にして文字を読み、閉じる
+                                                                                       ' 印刷ダイアログは範囲「すべて」のまま OK
+                                                                                       If d.Controls.Find("Viewer1", True).Length = 0 Then d.AcceptButton.PerformClick() : Return
+                                                                                       ' ビューアの文書を PDF にして文字を読み、最後のページを見たまま印刷して閉じる
                                                                                        Dim viewer = CType(d.Controls.Find("Viewer1", True).Single(), GrapeCity.ActiveReports.Viewer.Win.Viewer)
                                                                                        Dim pdf As String = Path.ChangeExtension(_File, "pdf")
                                                                                        Call New PdfExport().Export(viewer.Document, pdf)
                                                                                        text = ReadPdfText(pdf)
+                                                                                       viewer.CurrentPage = viewer.Document.Pages.Count
+                                                                                       viewer.Document.Printer.PrintController = printed
+                                                                                       viewer.Toolbar.ToolStrip.Items("tsbPrint").PerformClick()
                                                                                        d.Close()
                                                                                    End Sub)
             f.ButtonFunctionEx7.PerformClick()
-            Assert.That(closer.Captions.Single(), Does.StartWith("鉄塔腕金強度検討_"))
+            Assert.That(closer.Captions(0), Does.StartWith("鉄塔腕金強度検討_"))
         End Using
         ' 各帳票の題名が印刷順に並び、ページ番号は 1 から続く（V吊荷重が無いので V吊の帳票は無い）
         Dim titles As String() = {"1．検討条件", "2．載荷条件", "3．荷重振分表", "4．荷重集計表", "5－１．応力表", "5－２．応力集計表", "6－１．単位応力係数表", "6－２．腕金部材長さ計算表", "7．腕金主材曲げ検討"}
@@ -150,6 +156,8 @@ Public Class MainFormFileTest
         For i As Integer = 0 To pages.Length - 1
             Assert.That(pages(i), Does.Match("(?m)^ +" & (i + 1) & "\s*$"), "page " & (i + 1))
         Next
+        ' 範囲「すべて」の印刷は全ページ
+        Assert.That(printed.GetPreviewPageInfo().Length, [Is].EqualTo(pages.Length))
     End Sub
 
     ''' <summary>PDF の文字（pdftotext、ページは改ページ文字で区切られる）</summary>
