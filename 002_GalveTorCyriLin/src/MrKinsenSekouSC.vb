@@ -1,13 +1,8 @@
 ''' <summary>
-''' 緊線施工データ一覧行テンプレートオブジェクトクラス（利用欄なし）
+''' 緊線施工データ一覧行テンプレートオブジェクトクラス（一覧の形は MrKinSenSekouScNew と同じ）
 ''' </summary>
 <System.ComponentModel.ToolboxItem(True)> _
 Public Class MrKinsenSekouSC
-    ''' <summary>
-    ''' コンストラクタ
-    ''' </summary>
-    Public Sub New()
-        InitializeComponent()
-    End Sub
+    Inherits MrKinSenSekouScNew
 
 End Class
