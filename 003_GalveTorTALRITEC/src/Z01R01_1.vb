@@ -170,6 +170,8 @@ Partial Public Class Z01R01_1
                     Next
 
                     workDt.AcceptChanges()
+                    '部材は入力画面と同じく、表示する部材（DisplayFlg = True）だけを出力する
+                    workDt.DefaultView.RowFilter = "DisplayFlg = True"
                     _A14R1_2Source = workDt.DefaultView
             End Select
         Next

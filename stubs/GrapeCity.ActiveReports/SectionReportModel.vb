@@ -135,7 +135,7 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         End Sub
     End Class
 
-    ''' <summary>テキストボックス。Value を入れると OutputFormat で書式化した文字を見せます。</summary>
+    ''' <summary>テキストボックス。Value を入れると OutputFormat で書式化した文字を見せます（数値に変えられる文字も数値として書式化します）。</summary>
     Public Class TextBox
         Inherits ARControl
 
@@ -162,6 +162,8 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
             Get
                 If Not _hasValue Then Return _text
                 If _value Is Nothing OrElse TypeOf _value Is DBNull Then Return String.Empty
+                Dim number As Double
+                If Not String.IsNullOrEmpty(OutputFormat) AndAlso TypeOf _value Is String AndAlso Double.TryParse(CStr(_value), number) Then Return number.ToString(OutputFormat)
                 If Not String.IsNullOrEmpty(OutputFormat) AndAlso TypeOf _value Is IFormattable Then
                     Return DirectCast(_value, IFormattable).ToString(OutputFormat, Nothing)
                 End If

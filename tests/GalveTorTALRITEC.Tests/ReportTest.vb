@@ -54,6 +54,11 @@ Public Class ReportTest
         For Each fb In {AppBiz.EnumPointFBType.IsFore, AppBiz.EnumPointFBType.IsBack}
             AddLoad(_Data, "M1", fb, AppBiz.EnumLoadPointType.IsJointMiddlePoint, 10D)("DivLength_ML") = 0.75D
         Next
+        ' 先端（節点 1）のねじれ: 継手ボルト間隔 g 4.5、s 6
+        Dim nejiri As DataRow = _Data.InputNejiriSizeDataTable.NewRow
+        ShareMethods.DataRowDefaultValue(nejiri)
+        nejiri("DataNo") = _Data.CurrentDataNo : nejiri("PointName") = "1" : nejiri("gSize") = 4.5D : nejiri("sSize") = 6D : nejiri("NejiriSelectedFlg") = True
+        _Data.InputNejiriSizeDataTable.Rows.Add(nejiri)
         _Exam = New ExaminationData
         _Exam.ExaminationRun(_Data)
 
@@ -63,7 +68,7 @@ Public Class ReportTest
         Dim r01 As New Z01R01_1(base, Views(), 0, 0, 1, d)
         Dim t01 As String = Print(r01, pages)
         Dim r02 As New Z01R02_1(base, Views(), Nothing, r01.CurrentPageNumber, 0, 2, d)
-        Print(r02, pages)
+        Dim t02 As String = Print(r02, pages)
         Dim r03 As New Z01R03_2(base, Views(), r02.CurrentPageNumber, 0, 3, d)
         Dim t03 As String = Print(r03, pages)
         Dim r03V As New Z01R03_2V(base, Views(), r03.CurrentPageNumber, 0, 3, d)
@@ -92,15 +97,18 @@ Public Class ReportTest
         For i As Integer = 0 To pages.Count - 1
             Assert.That(pages(i), Does.Match("(?m)^ +" & (i + 1) & "\s*$"), "page " & (i + 1))
         Next
-        ' 検討条件: 部材長 155 cm の主材、分割 2
-        Assert.That(t01, Does.Contain("1．検討条件").And.Contain("L75×6").And.Contain("155"))
+        ' 検討条件: 部材長 155 cm の主材、分割 2。部材は入力画面と同じく表示する部材だけ（舟形に無い吊/支平面材【SPS】は出ない）
+        Assert.That(t01, Does.Contain("1．検討条件").And.Contain("L75×6").And.Contain("155").And.Not.Contain("SPS"))
+        ' 載荷条件: ねじれの g・s（帳票では文字の欄）も欄の書式 "99.99" で
+        Assert.That(t02, Does.Contain("2．載荷条件").And.Contain("4.50").And.Contain("6.00"))
         ' 荷重振分: 先端 Vc 30 を F・B へ 15.0 ずつ、M1 の 10 を節点 1・2 へ 5.168 / 4.833
         Assert.That(t03, Does.Contain("3．荷重振分表").And.Contain("30").And.Contain("15.0").And.Contain("5.168").And.Contain("4.833"))
         Assert.That(t033, Does.Contain("4．荷重集計表").And.Contain("荷重点合計").And.Contain("15.0"))
         ' 応力: 節点 1 の荷重 15 + 5.168 = 20.17（見出し）に主材 AV 3.31 で 66.8、吊材 3.41 で 68.8
         Assert.That(t041, Does.Contain("5－１．応力表").And.Contain("20.17").And.Contain("3.31").And.Contain("66.8").And.Contain("68.8"))
         Assert.That(t042, Does.Contain("5－２．応力集計表").And.Contain("66.8"))
-        Assert.That(t061, Does.Contain("6－１．単位応力係数表").And.Contain("3.311823"))
+        ' 値は各欄の書式（OutputFormat）で: 単位応力係数 3.311823 は "99.99" の欄に 3.31、出力日時は yyyy/MM/dd HH:mm:ss（PDF の文字はページの右端までで、秒は読めない）
+        Assert.That(t061, Does.Contain("6－１．単位応力係数表").And.Contain("3.31").And.Not.Contain("3.311").And.Contain("2024/05/01 10:00"))
         Assert.That(t062, Does.Contain("6－２．腕金部材長さ計算表").And.Contain("1.553").And.Contain("180"))
         ' 主材曲げ: M1 の軸力 66.8 と安全率 1.11 / 0.26、レポートヘッダーの荷重 20.17 / 4.83
         Dim moment As DataRow() = _Exam.CalcDataSet.Tables("DT_ResultMomentExamination").Select("PointName = 'M1'", "FBType")
