@@ -628,11 +628,14 @@ Partial Public Class Z01001F
             twPoint = _TwCanvas.SearchPoint(e.Location)
             If twPoint Is Nothing OrElse twPoint.LoadPointFlg = False Then Exit Sub
 
+            '舟形（GW は全て舟形）の先端（節点１）の荷重は、検定処理が読む M（先端）の行（1/2 ずつ F・B へ振り分け）
+            Dim fbType As AppBiz.EnumPointFBType = If(twPoint.PointName = "1" AndAlso (CInt(_InputData.GetCurrentBaseDataRow("ArmPositionType")) = AppBiz.EnumArmPositionType.IsChisen OrElse
+                                                      CInt(_InputData.GetCurrentBaseDataRow("ArmType")) = AppBiz.EnumArmTypeC.IsGasshou), AppBiz.EnumPointFBType.IsMiddle, twPoint.FBType)
             WhereStr = String.Format("DataNo = {0} AND PointName = '{1}' AND PointFBType = {2} AND PointType = {3}",
-                                     _InputData.CurrentDataNo, twPoint.PointName, CInt(twPoint.FBType), CInt(twPoint.LoadPointType))
+                                     _InputData.CurrentDataNo, twPoint.PointName, CInt(fbType), CInt(twPoint.LoadPointType))
             If _InputData.InputLoadPointDataTable.Select(WhereStr).Length = 0 Then
-                AppBiz.CreateInputLoadPointDataInitializeData(_InputData, twPoint, AppBiz.EnumPointFBType.IsNone)
-                AppBiz.CreateInputMaGeSizeDataInitializeData(_InputData, twPoint, AppBiz.EnumPointFBType.IsNone)
+                AppBiz.CreateInputLoadPointDataInitializeData(_InputData, twPoint, fbType)
+                AppBiz.CreateInputMaGeSizeDataInitializeData(_InputData, twPoint, fbType)
             End If
 
             SetLoadPointData(_InputData.InputLoadPointDataTable.Select(WhereStr)(0))
@@ -911,9 +914,11 @@ Partial Public Class Z01001F
         Next
         '表示しない V吊がいしタイプ（V吊がいし無し）は入力チェックしない
         GcComboBoxExVGaishiType.Enabled = visibleV
-        'V吊用以外は V吊がいし無し（部材長さの集約・検定処理が V吊がいしタイプで V吊を判定）
+        'V吊用以外は V吊がいし無し（部材長さの集約・検定処理が V吊がいしタイプで V吊を判定）、V吊用は表示している V吊がいしタイプ（空欄は選ぶまで無し）
         If visibleV = False AndAlso _ShoriMode = AppBiz.EnumShoriMode.IsKentouInputMode Then
             _InputData.GetCurrentBaseDataRow("VGaishiType") = AppBiz.EnumVGaishiType.IsNone
+        ElseIf visibleV AndAlso GcComboBoxExVGaishiType.SelectedValue IsNot Nothing AndAlso _ShoriMode = AppBiz.EnumShoriMode.IsKentouInputMode Then
+            _InputData.GetCurrentBaseDataRow("VGaishiType") = GcComboBoxExVGaishiType.SelectedValue
         End If
         For Each ctl As Control In New Control() {LabelExVHeigth_Vh, GcNumberExVHeight_Vh, LabelEx9}
             ctl.Visible = visibleVh

@@ -153,6 +153,30 @@ Public Class MainFormTest
         End Using
     End Sub
 
+    ''' <summary>
+    ''' V吊用を選ぶと示される V吊がいしタイプ（「1：懸垂がいし」）が検討データにも入り、V吊荷重の行の荷重が部材の応力になる。
+    ''' </summary>
+    <Test>
+    Public Sub 腕金構造_V吊用で示したV吊がいしタイプでV吊荷重を検討する()
+        Using f As Z01001F = ShowMainForm(), closer As New DialogAnswerer(Sub(d) d.Close())
+            ConfirmHeader(f)
+            f.GcComboBoxExKType.SelectedValue = CInt(AppBiz.EnumKType.IsSuspenV)
+            Dim base As DataRowView = CType(f.GcComboBoxExVGaishiType.DataBindings("SelectedValue").BindingManagerBase.Current, DataRowView)
+            Assert.That(f.GcComboBoxExVGaishiType.Text, [Is].EqualTo("1：懸垂がいし"))
+            Assert.That(base("VGaishiType"), [Is].EqualTo(CInt(AppBiz.EnumVGaishiType.IsKensui)))
+            InputArm(f)
+            InputMembers(f)
+            f.ButtonFunctionEx2.PerformClick()
+            ' V吊荷重の行（1～2）に Vc 30
+            TypeCell(f.GcMultiRowEx3, 0, f.Z01001T_031.GcNumberCellExSuichokuKajuZ_Vc.Name, "30")
+
+            f.ButtonFunctionEx2.PerformClick()
+            Dim shuzai As DataRowView = CType(f.GcMultiRowEx4.Rows(0).DataBoundItem, DataRowView)
+            Assert.That(shuzai("ShubetsuKb"), [Is].EqualTo(1))
+            Assert.That(shuzai("Ouryoku_C_U1"), [Is].GreaterThan(0D))
+        End Using
+    End Sub
+
     <Test>
     Public Sub 部材ボルト_検索画面で選んだマスタの値を部材行へ写す()
         Using f As Z01001F = ShowMainForm()
@@ -212,6 +236,34 @@ Public Class MainFormTest
             Assert.That(loads(1)("DivLength_ML"), [Is].EqualTo(1D))
             ' 接点間の点にはねじり寸法の行も加わる
             Assert.That(f.GcMultiRowEx3N.Rows.Count, [Is].EqualTo(1))
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' 描いた腕金の先端（節点 1）で押せるのは F・B の点。押すと検定処理が先端の荷重を読む行（舟形は GW・C とも M（先端）、
+    ''' 箱形は押した点）を加え、先端の鉛直荷重 Vc 30 が主材の応力になる。
+    ''' </summary>
+    <TestCase(AppBiz.EnumArmPositionType.IsHonsen, AppBiz.EnumArmTypeC.IsGasshou, AppBiz.EnumPointFBType.IsMiddle)>
+    <TestCase(AppBiz.EnumArmPositionType.IsChisen, AppBiz.EnumArmTypeGW.IsGasshou, AppBiz.EnumPointFBType.IsMiddle)>
+    <TestCase(AppBiz.EnumArmPositionType.IsHonsen, AppBiz.EnumArmTypeC.IsHako, AppBiz.EnumPointFBType.IsFore)>
+    Public Sub 載荷荷重_先端のクリックで検定処理が読む荷重行を加える(pPosition As Integer, pArmType As Integer, pFBType As Integer)
+        Using f As Z01001F = ShowMainForm(), closer As New DialogAnswerer(Sub(d) d.Close())
+            f.GcComboBoxExExamArmPositionType.SelectedValue = pPosition
+            ConfirmHeader(f)
+            f.GcComboBoxExArmType.SelectedValue = pArmType
+            If pArmType = AppBiz.EnumArmTypeC.IsHako Then Type(f, f.GcNumberExArmTopWidth_Ad, "0.4")
+            InputArm(f)
+            InputMembers(f)
+            f.ButtonFunctionEx2.PerformClick()
+            ClickPoint(f, "1", AppBiz.EnumPointFBType.IsFore)
+            TypeCell(f.GcMultiRowEx3, 0, f.Z01001T_031.GcNumberCellExSuichokuKajuZ_Vc.Name, "30")
+            Assert.That(CType(f.GcMultiRowEx3.Rows(0).DataBoundItem, DataRowView)("PointFBType"), [Is].EqualTo(pFBType))
+
+            f.ButtonFunctionEx2.PerformClick()
+            Dim shuzai As DataRowView = CType(f.GcMultiRowEx4.Rows(0).DataBoundItem, DataRowView)
+            Assert.That(shuzai("ShubetsuKb"), [Is].EqualTo(1))
+            ' 主材の応力（C は圧縮、GW は引張）
+            Assert.That(CDec(shuzai("Ouryoku_C_U1")) + CDec(shuzai("Ouryoku_T_U2")), [Is].GreaterThan(0D))
         End Using
     End Sub
 
