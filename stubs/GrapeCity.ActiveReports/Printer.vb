@@ -61,6 +61,9 @@ Namespace GrapeCity.ActiveReports.Extensibility.Printing
             Dim some = PrinterSettings.PrintRange = PrintRange.SomePages
             _index = If(some, PrinterSettings.FromPage - 1, 0)
             _last = If(some, PrinterSettings.ToPage, _document.Pages.Count) - 1
+            ' 用紙の向きはページの向き（横長なら横）に従います。Mono は 1 つの用紙ですべてのページを印刷するため、印刷するページの向きがそろうときに用紙をその向きにします。
+            Dim landscape = _document.Pages.Skip(_index).Take(_last - _index + 1).Select(Function(p) p.Width > p.Height).Distinct().ToList()
+            If landscape.Count = 1 Then DefaultPageSettings.Landscape = landscape(0)
             MyBase.OnBeginPrint(e)
         End Sub
 

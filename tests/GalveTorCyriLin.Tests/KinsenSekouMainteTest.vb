@@ -14,7 +14,7 @@ Public Class KinsenSekouMainteTest
     <Test>
     Public Sub 新規_基数分の鉄塔で記録を作り_線路名の重複と径間の未入力を知らせ_保存して参考図と印刷を開く()
         Dim dir As String = LoadMasters()
-        Dim figureOpened As Boolean
+        Dim figureOpened, suspenLocked As Boolean
         Dim printed As GrapeCity.ActiveReports.Document.SectionDocument = Nothing
         Dim script As New DialogAnswerer(
             Sub(f)
@@ -27,6 +27,8 @@ Public Class KinsenSekouMainteTest
                         For i As Integer = 0 To 2
                             SetCells(towers.Rows(i), "GcTextBoxCellExTowerNo", "NO" & (i + 1), "GcNumberCellL1", 3D, "GcNumberCellL2", 2.5D)
                         Next
+                        SetCells(towers.Rows(1), "GcComboBoxCellExGaishiType", 0)               '2 基目は懸垂（一覧の区分 Kb）
+                        suspenLocked = towers.Rows(1).Cells("GcNumberCellI1").ReadOnly
                         Find(Of Control)(f, "GcTextBoxExLineName").Text = "見本線"         '出荷データにある線路名
                         Click(f, "ButtonEx1")
                         Find(Of Control)(f, "GcTextBoxExLineName").Text = "試験線"
@@ -56,17 +58,18 @@ Public Class KinsenSekouMainteTest
             End Using
             Assert.That(script.Codes, [Is].EqualTo({"E01114", "E01001", "C00103", "I00004"}))
         End Using
+        Assert.That(suspenLocked, [Is].True)
         Assert.That(figureOpened, [Is].True)
         Assert.That(printed.Name, [Is].EqualTo("緊線施工データ"))
         Assert.That(printed.Pages.Count, [Is].EqualTo(1))
 
-        ' 保存した 3 基（両端とも耐張）を読み直し、緊線施工データ一覧から選べる
+        ' 保存した 3 基（両端は耐張、中は懸垂）を読み直し、緊線施工データ一覧から選べる
         LoadMasters(dir)
         Using sc As New DlgKinsenSekouSC(Business.AppSet, AppProperty.StDMInfo, "2")
             sc.Show()
             Click(sc, "ButtonFunctionExOK")
             Assert.That(sc.LineName, [Is].EqualTo("試験線"))
-            Assert.That(sc.TSStatusCd, [Is].EqualTo("111"))
+            Assert.That(sc.TSStatusCd, [Is].EqualTo("101"))
         End Using
     End Sub
 
