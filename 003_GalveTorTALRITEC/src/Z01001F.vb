@@ -1006,7 +1006,35 @@ Partial Public Class Z01001F
         For i As Integer = 0 To columns.Length - 1 Step 2
             pRow(columns(i)) = pMaster(columns(i + 1))
         Next
+
+        '部材・ボルトの材質は初期値設定（部材はサイズ区分と辺長×厚さの範囲、ボルトは呼びと材質区分）から転記
+        Select Case pCellName
+            Case Z01001T_021.GcSearchCellExBuzaiCd.Name
+                SetMasterData(pRow, Z01001T_021.GcSearchCellExZaishitsuCd.Name, GetDefaultZaishitsuData(
+                              String.Format("SettingType = '{0}' AND KeyCd2 = '{1}' AND Number1 <= {2} AND Number2 <= {3} AND (Number3 = 0 OR (Number3 >= {2} AND Number4 >= {3}))",
+                                            InputData.CLASS_SETTING_BUZAI_ZAISHITSU, pMaster("SizeType"), pMaster("FrangeWidth"), pMaster("Atsumi")), "BuzaiFlg", pMaster("Atsumi")))
+            Case Z01001T_021.GcSearchCellExBoltCd.Name
+                SetMasterData(pRow, Z01001T_021.GcSearchCellExBoltZaishitsuCd.Name, GetDefaultZaishitsuData(
+                              String.Format("SettingType = '{0}' AND KeyCd1 = '{1}' AND KeyCd2 = '{2}'",
+                                            InputData.CLASS_SETTING_BOLT_ZAISHITSU, pMaster("BoltName"), pMaster("BoltZaishitsuKb")), "BoltFlg", pMaster("YukouKei")))
+        End Select
     End Sub
+
+    ''' <summary>
+    ''' 初期値設定の材質（Code1）の材質マスタ行を、判定範囲（HanteiMinScope ＜ 判定値 ≦ HanteiMaxScope）で返します。
+    ''' </summary>
+    ''' <param name="pSettingFilter">初期値設定の検索条件</param>
+    ''' <param name="pFlgName">部材用 BuzaiFlg、ボルト用 BoltFlg</param>
+    ''' <param name="pHantei">判定値（部材は板厚 t、ボルトは有効径 d2）</param>
+    ''' <returns>材質マスタ行（該当なしは Nothing）</returns>
+    Private Function GetDefaultZaishitsuData(ByVal pSettingFilter As String, ByVal pFlgName As String, ByVal pHantei As Object) As DataRow
+        Dim dv As DataView = _InputData.GetClassSettingData(pSettingFilter)
+        If dv.Count = 0 Then Return Nothing
+        dv = AppBiz.GetDataView(AppBiz.AppSet, String.Format("{0}_{1}", AppConst.DB_TOWER_BUZAI, AppConst.DT_TOWER_ZAISHITSU),
+                                String.Format("ZaishitsuName = '{0}' AND {1} = True AND HanteiMinScope < {2} AND HanteiMaxScope >= {2}", dv(0)("Code1"), pFlgName, pHantei))
+        If dv.Count = 0 Then Return Nothing
+        Return dv(0).Row
+    End Function
 
     ''' <summary>
     ''' 荷重行の設定：寸法 ML は接点間の行のみ入力可とし、指定の行を選択して載荷点を再描画します。

@@ -11,7 +11,8 @@ Public Class AppBizTest
         LoadMaster()
         Dim data As New InputData
         Dim bolts() As DataRow = data.ClassSettingTable.Select("SettingType = 'SettingBoltZaishitsu'")
-        Assert.That(bolts.Length, [Is].EqualTo(AppBiz.AppSet.Tables("TowerBuzai.mdb_BoltData").Rows.Count))
+        ' 呼びと材質区分ごとに 1 行（インチサイズ・ミリサイズの強度区分の M ボルトは同じ行）
+        Assert.That(bolts.Length, [Is].EqualTo(AppBiz.AppSet.Tables("TowerBuzai.mdb_BoltData").DefaultView.ToTable(True, "BoltName", "BoltZaishitsuKb").Rows.Count))
         ' 強度区分のボルトは強度区分の名前、材質区分のボルトは鋼材名
         Assert.That(data.ClassSettingTable.Select("SettingType = 'SettingBoltZaishitsu' AND KeyCd1 = 'M12' AND KeyCd2 = '2'")(0)("Code1"), [Is].EqualTo("5.8"))
         Assert.That(data.ClassSettingTable.Select("SettingType = 'SettingBoltZaishitsu' AND KeyCd1 = 'W5/8' AND KeyCd2 = '1'")(0)("Code1"), [Is].EqualTo("SS490"))

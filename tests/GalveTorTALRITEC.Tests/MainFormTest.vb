@@ -35,11 +35,11 @@ Public Class MainFormTest
         Application.DoEvents()
     End Sub
 
-    ''' <summary>基本情報（線路名・鉄塔番号・ミリサイズ）を入れて確定します。</summary>
-    Friend Shared Sub ConfirmHeader(pForm As Z01001F)
+    ''' <summary>基本情報（線路名・鉄塔番号・ミリサイズ）を入れて確定します。pMiliSize が False なら山形鋼区分は既定のまま。</summary>
+    Friend Shared Sub ConfirmHeader(pForm As Z01001F, Optional pMiliSize As Boolean = True)
         Type(pForm, pForm.GcTextBoxExLineName, "Line-A")
         Type(pForm, pForm.GcTextBoxExTowerNo, "12")
-        pForm.GcComboBoxExDefaultAngleKb.SelectedValue = 2
+        If pMiliSize Then pForm.GcComboBoxExDefaultAngleKb.SelectedValue = 2
         pForm.ButtonExCalcTypeKakutei.PerformClick()
     End Sub
 
@@ -62,6 +62,26 @@ Public Class MainFormTest
             TypeCell(pForm.GcMultiRowEx2, i, pForm.Z01001T_021.GcNumberCellExBoltHonsuu.Name, "2")
         Next
     End Sub
+
+    ''' <summary>部材行のコードセルのサイドボタンで検索画面を開き、一覧から pText の行を選んで OK を押します。</summary>
+    ''' <returns>検索画面の一覧の行数</returns>
+    Friend Shared Function PickBySideButton(pForm As Z01001F, pRow As Integer, pCellName As String, pText As String) As Integer
+        Dim listed As Integer = 0
+        Using closer As New DialogAnswerer(Sub(d)
+                                               Dim grid As GcMultiRowEx = CType(d.Controls.Find("GcMultiRowEx1", True).Single(), GcMultiRowEx)
+                                               listed = grid.Rows.Count
+                                               grid.Rows.Single(Function(r) r.Cells.Any(Function(c) pText.Equals(c.Value))).Selected = True
+                                               CType(d.Controls.Find("ButtonFunctionExOK", True).Single(), Button).PerformClick()
+                                           End Sub)
+            pForm.GcMultiRowEx2.Focus()
+            pForm.GcMultiRowEx2.CurrentCell = pForm.GcMultiRowEx2.Rows(pRow).Cells(pCellName)
+            pForm.GcMultiRowEx2.BeginEdit(True)
+            Dim face As Control = pForm.GcMultiRowEx2.EditingControl.Controls.Cast(Of Control).Single(Function(c) Not TypeOf c Is TextBoxBase)
+            Raise(face, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+            Raise(face, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+        End Using
+        Return listed
+    End Function
 
     ''' <summary>描いた腕金の中から、名前と位置が合う載荷点をクリックします。</summary>
     Friend Shared Sub ClickPoint(pForm As Z01001F, pName As String, pFBType As AppBiz.EnumPointFBType)
@@ -158,22 +178,8 @@ Public Class MainFormTest
         Using f As Z01001F = ShowMainForm()
             ConfirmHeader(f)
             InputArm(f)
-            ' 1 行目の部材コードのサイドボタンで部材検索を開き、L75×6 を選ぶ
-            Dim picked As String = Nothing
-            Using closer As New DialogAnswerer(Sub(d)
-                                                   Dim sc As Z01SC01 = CType(d, Z01SC01)
-                                                   sc.GcMultiRowEx1.Rows.Single(Function(r) CStr(r.Cells(sc.A14SC01T1.LabelCellSizeName.Name).Value) = "L75×6").Selected = True
-                                                   picked = sc.Text
-                                                   sc.ButtonFunctionExOK.PerformClick()
-                                               End Sub)
-                f.GcMultiRowEx2.Focus()
-                f.GcMultiRowEx2.CurrentCell = f.GcMultiRowEx2.Rows(0).Cells(f.Z01001T_021.GcSearchCellExBuzaiCd.Name)
-                f.GcMultiRowEx2.BeginEdit(True)
-                Dim face As Control = f.GcMultiRowEx2.EditingControl.Controls.Cast(Of Control).Single(Function(c) Not TypeOf c Is TextBoxBase)
-                Raise(face, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
-                Raise(face, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
-            End Using
-            Assert.That(picked, Does.Contain("部材検索"))
+            ' 1 行目の部材コードのサイドボタンで部材検索（ミリサイズ 15 件）を開き、L75×6 を選ぶ
+            Assert.That(PickBySideButton(f, 0, f.Z01001T_021.GcSearchCellExBuzaiCd.Name, "L75×6"), [Is].EqualTo(15))
             ' 2 行目はコードを打ち込む
             TypeCell(f.GcMultiRowEx2, 1, f.Z01001T_021.GcSearchCellExBuzaiCd.Name, "8")
 
@@ -190,6 +196,49 @@ Public Class MainFormTest
             Dim first As DataRow = CType(f.GcMultiRowEx2.Rows(0).DataBoundItem, DataRowView).Row
             Assert.That({first("BoltSize"), first("BoltYukouKei"), first("BoltDanmenseki_Tension"), first("BoltZaishitsu"), first("BoltZaishitsuKb")},
                         [Is].EqualTo({"M16", 14.701D, 157D, "5.8", "2"}))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub 部材ボルト_既定のインチサイズ強度区分で選んだ部材とボルトに材質の初期値を入れる()
+        Using f As Z01001F = ShowMainForm()
+            ConfirmHeader(f, False)
+            InputArm(f)
+            ' 部材検索はインチサイズの山形鋼 17 件を並べ、L101.6×12.7 を選ぶ
+            Assert.That(PickBySideButton(f, 0, f.Z01001T_021.GcSearchCellExBuzaiCd.Name, "L101.6×12.7"), [Is].EqualTo(17))
+            ' ボルト検索はインチサイズの強度区分のボルト 5 件を並べ、M16 を選ぶ
+            Assert.That(PickBySideButton(f, 0, f.Z01001T_021.GcSearchCellExBoltCd.Name, "M16"), [Is].EqualTo(5))
+            ' 2 行目は L127.0×9.5 のコードを打ち込む（L127.0×9.5～ の範囲は SS540）
+            TypeCell(f.GcMultiRowEx2, 1, f.Z01001T_021.GcSearchCellExBuzaiCd.Name, "31")
+
+            ' 材質は初期値設定の既定（L31.8×3.2～L101.6×15.9 は SS400、強度区分 M16 は 5.8）
+            Dim first As DataRow = CType(f.GcMultiRowEx2.Rows(0).DataBoundItem, DataRowView).Row
+            Assert.That({first("BuzaiSize"), first("BuzaiDanmenseki"), first("BuzaiZaishitsu"), first("BuzaiZaishitsuCd"), first("BoltSize"), first("BoltKb"), first("BoltZaishitsu"), first("BoltZaishitsuCd")},
+                        [Is].EqualTo({"L101.6×12.7", 24.3D, "SS400", "1", "M16", "1", "5.8", "7"}))
+            Assert.That(f.GcMultiRowEx2.Rows(0).Cells(f.Z01001T_021.LabelCellBoltZaishitsuName.Name).Value, [Is].EqualTo("5.8"))
+            Dim second As DataRow = CType(f.GcMultiRowEx2.Rows(1).DataBoundItem, DataRowView).Row
+            Assert.That({second("BuzaiSize"), second("BuzaiZaishitsu"), second("BuzaiZaishitsuCd")}, [Is].EqualTo({"L127.0×9.5", "SS540", "5"}))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub 部材ボルト_初期値設定で変えたボルト材質を新しい部材が受け取る()
+        Using f As Z01001F = ShowMainForm()
+            ConfirmHeader(f, False)
+            InputArm(f)
+            ' 部材・ボルト・材質初期値設定のボルト強度区分で M16 を 8.8（材質コード 9）にして閉じる
+            Using closer As New DialogAnswerer(Sub(d)
+                                                   Dim dlg As Z01098F = CType(d, Z01098F)
+                                                   Dim m16 As Integer = dlg.GcMultiRowEx4.Rows.Single(Function(r) CStr(r.Cells(dlg.Z01098T_011.LabelCellName1.Name).Value) = "M16").Index
+                                                   TypeCell(dlg.GcMultiRowEx4, m16, dlg.Z01098T_011.GcSearchCellExZaishitsuCd.Name, "9")
+                                                   dlg.ButtonFunctionExClose.PerformClick()
+                                               End Sub)
+                f.ToolStripMenuItemDefaultSettings.PerformClick()
+            End Using
+            ' インチサイズの強度区分 M16 のコードを打ち込む
+            TypeCell(f.GcMultiRowEx2, 0, f.Z01001T_021.GcSearchCellExBoltCd.Name, "13")
+            Dim first As DataRow = CType(f.GcMultiRowEx2.Rows(0).DataBoundItem, DataRowView).Row
+            Assert.That({first("BoltSize"), first("BoltKb"), first("BoltZaishitsu"), first("BoltZaishitsuCd")}, [Is].EqualTo({"M16", "1", "8.8", "9"}))
         End Using
     End Sub
 
