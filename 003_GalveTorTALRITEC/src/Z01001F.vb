@@ -399,11 +399,21 @@ Partial Public Class Z01001F
     End Sub
 
     ''' <summary>
-    ''' 全ての入力値クリアメニュー
+    ''' 全ての入力値クリアメニュー：入力中の処理画面の入力値（基本情報入力中はヘッダー、腕金構造入力中は腕金構造）をクリアします。
     ''' </summary>
     Private Sub ToolStripMenuItemAllClear_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemAllClear.Click
         Try
-            ControlValueClear(Me)
+            'クリアした区分はバインドで DBNull になるので、0（未選択）にして次の処理で読めるようにする
+            If _ShoriMode = AppBiz.EnumShoriMode.IsHeaderInputMode Then
+                ControlValueClear(GroupBoxInputBaseHeader)
+                DataRowDefaultValue(_InputData.ClassDataTable.Rows(0))
+                DataRowDefaultValue(_InputData.GetCurrentBaseDataRow)
+            ElseIf _CurrentEnabledTabPage Is TabPage1 Then
+                ControlValueClear(TabPage1)
+                DataRowDefaultValue(_InputData.GetCurrentBaseDataRow)
+                '分割長さはクリアした値で計算し直す
+                SetDivLengthData()
+            End If
         Catch ex As Exception
             MyMessage.MessageShow(ex)
         End Try
@@ -445,11 +455,11 @@ Partial Public Class Z01001F
     End Sub
 
     ''' <summary>
-    ''' システムメッセージメンテナンスメニュー
+    ''' システムメッセージメンテナンスメニュー：メッセージの写しを編集し、保存したときだけ写しをメッセージにします。
     ''' </summary>
     Private Sub ToolStripMenuItemDMMessage_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemDMMessage.Click
         Try
-            Using DlgMessageMainteBox As New DlgMessageMainteBox(MyMessage.MessageTable)
+            Using DlgMessageMainteBox As New DlgMessageMainteBox(MyMessage.MessageTable.Copy)
                 DlgMessageMainteBox.ShowDialog(Me)
             End Using
         Catch ex As Exception
@@ -749,6 +759,8 @@ Partial Public Class Z01001F
 
         _CurrentEnabledTabPage = pTabPage
         TabControl1.SelectedTab = pTabPage
+        '前の処理画面（非表示）にフォーカスを残さない
+        pTabPage.SelectNextControl(pTabPage, True, True, True, False)
 
         '最後の処理画面では次へ進めない
         ButtonFunctionEx2.Enabled = (_ShoriMode = AppBiz.EnumShoriMode.IsKentouInputMode AndAlso pTabPage IsNot TabPage4)
@@ -1042,6 +1054,8 @@ Partial Public Class Z01001F
     ''' <param name="pInputData">入力データ</param>
     ''' <returns>選択された場合 True</returns>
     Private Function SelectInputBaseData(ByVal pInputData As InputData) As Boolean
+        '入力中の検討データ（バインドで編集中の行）を確定してから一覧へ渡す
+        BindingContext(ControlMappingBaseData1.DataSource).EndCurrentEdit()
         Using Z01000F As New Z01000F(pInputData)
             If Z01000F.ShowDialog(Me) <> DialogResult.OK Then Return False
 

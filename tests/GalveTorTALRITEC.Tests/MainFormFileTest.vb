@@ -117,6 +117,22 @@ Public Class MainFormFileTest
     End Sub
 
     <Test>
+    Public Sub 検討データ選択の一覧は打ち込んだ注釈を示す()
+        Dim listed As String = Nothing
+        Using f As Z01001F = ShowMainForm()
+            MainFormTest.Type(f, f.GcTextBoxExChushaku, "打ち込んだ注釈")
+            Using New DialogAnswerer(Sub(d)
+                                         Dim z As Z01000F = CType(d, Z01000F)
+                                         listed = CStr(z.GcMultiRowEx1.Rows.Single().Cells(z.Z01000T_011.LabelCellBikou.Name).Value)
+                                         z.ButtonFunctionEx5.PerformClick()
+                                     End Sub)
+                f.ToolStripMenuItemSelectInputBaseData.PerformClick()
+            End Using
+        End Using
+        Assert.That(listed, [Is].EqualTo("打ち込んだ注釈"))
+    End Sub
+
+    <Test>
     Public Sub 入力データでないファイルの読込はE08007で断る()
         File.WriteAllText(_File, "入力データではありません")
         Using f As Z01001F = ShowMainForm(), closer As New DialogAnswerer(Sub(d)

@@ -2,6 +2,7 @@ Imports System.Reflection
 Imports System.Threading
 Imports NUnit.Framework
 Imports GalveTor.Share
+Imports GalveTor.GsData
 Imports GalveTor.Win.Forms.GSMultiRow
 
 ''' <summary>
@@ -201,6 +202,8 @@ Public Class MainFormTest
             InputMembers(f)
             f.ButtonFunctionEx2.PerformClick()
             Assert.That(f.TabControl1.SelectedTab, [Is].SameAs(f.TabPage3))
+            ' 打鍵は載荷荷重の処理画面へ（隠れた部材グリッドには残らない）
+            Assert.That(f.TabPage3.ContainsFocus, [Is].True)
             Assert.That(f.PictureBoxInputLoadPoint.Image, [Is].Not.Null)
             InputLoads(f)
             ' 同じ点をもう一度クリックしても行は増えない
@@ -212,6 +215,58 @@ Public Class MainFormTest
             Assert.That(loads(1)("DivLength_ML"), [Is].EqualTo(1D))
             ' 接点間の点にはねじり寸法の行も加わる
             Assert.That(f.GcMultiRowEx3N.Rows.Count, [Is].EqualTo(1))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub 全ての入力値クリア_腕金構造の入力値を消しF8は入力チェックで止める()
+        Using f As Z01001F = ShowMainForm(), closer As New DialogAnswerer(Sub(d) d.Close())
+            ConfirmHeader(f)
+            Type(f, f.GcNumberExArmLength_L, "3.8")
+            ClickAllClear(f)
+            ' 腕金構造の入力値は空（分割長さも計算し直す）、使用不可の基本情報は残る
+            Assert.That(f.GcNumberExArmLength_L.Value, [Is].EqualTo(0D))
+            Assert.That(f.GcMultiRowEx1.Rows(0).Cells(f.Z01001T_011.GcNumberCellExBuzaiLength_L.Name).Value, [Is].EqualTo(0D))
+            Assert.That(f.GcComboBoxExArmType.SelectedIndex, [Is].EqualTo(-1))
+            Assert.That(f.GcTextBoxExLineName.Text, [Is].EqualTo("Line-A"))
+            ' F8: 腕金形状が選択されていない（E01004）で腕金構造のまま
+            f.ButtonFunctionEx2.PerformClick()
+            Assert.That(closer.Codes, [Is].EqualTo({"E01004"}))
+            Assert.That(f.TabControl1.SelectedTab, [Is].SameAs(f.TabPage1))
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub 全ての入力値クリア_基本情報を消しても初期値設定と検討データ選択を開ける()
+        Using f As Z01001F = ShowMainForm(), closer As New DialogAnswerer(Sub(d) d.Close())
+            Type(f, f.GcTextBoxExLineName, "Line-A")
+            ClickAllClear(f)
+            Assert.That({f.GcTextBoxExProjectName.Text, f.GcTextBoxExLineName.Text, f.GcTextBoxExChushaku.Text}, [Is].EqualTo({"", "", ""}))
+            Assert.That(f.GcComboBoxExDefaultAngleKb.SelectedIndex, [Is].EqualTo(-1))
+            ' 区分は未選択（0）として読める
+            f.ToolStripMenuItemDefaultSettings.PerformClick()
+            f.ToolStripMenuItemSelectInputBaseData.PerformClick()
+            Assert.That(closer.Captions, [Is].EqualTo({"[ 部材・ボルト・材質初期値設定 ]", "[ 検討条件データ選択 ]"}))
+        End Using
+    End Sub
+
+    ''' <summary>編集メニューの「全ての入力値クリア」（非表示の項目）をクリックします。</summary>
+    Private Shared Sub ClickAllClear(pForm As Z01001F)
+        CType(pForm.Controls.OfType(Of MenuStrip).Single().Items("ToolStripMenuItemEditGroup"), ToolStripMenuItem).DropDownItems("ToolStripMenuItemAllClear").PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    <Test>
+    Public Sub システムメッセージ保守_保存せずに閉じた編集はメッセージに残らない()
+        Using f As Z01001F = ShowMainForm(), closer As New DialogAnswerer(Sub(d)
+                                                                             Dim grid As GcMultiRowEx = CType(d.Controls.Find("GcMultiRowEx1", True).Single(), GcMultiRowEx)
+                                                                             TypeCell(grid, grid.Rows.Single(Function(r) CStr(r.Cells("GcTextBoxCellExMessageCd").Value) = "I00001").Index, "GcTextBoxCellExMessage", "保存しない書き換え")
+                                                                             CType(d.Controls.Find("ButtonFunctionExExit", True).Single(), Button).PerformClick()
+                                                                         End Sub)
+            Dim message As Object = MyMessage.MessageTable.Select("MessageCd = 'I00001'")(0)("Message")
+            f.ToolStripMenuItemDMMessage.PerformClick()
+            Assert.That(closer.Captions.Single(), Does.StartWith("PLCメッセージメンテナンス"))
+            Assert.That(MyMessage.MessageTable.Select("MessageCd = 'I00001'")(0)("Message"), [Is].EqualTo(message))
         End Using
     End Sub
 
