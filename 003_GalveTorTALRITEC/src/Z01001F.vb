@@ -361,6 +361,17 @@ Partial Public Class Z01001F
     End Sub
 
     ''' <summary>
+    ''' 表示時：新しい通知とプログラムの更新を確認します。
+    ''' </summary>
+    Private Sub Z01001F_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        Try
+            ToolsBiz.subUpdateNotificationForFormShown(My.Settings.TALRITEC_LAST_NOTIFICATION_DATE)
+        Catch ex As Exception
+            MyMessage.MessageShow(ex)
+        End Try
+    End Sub
+
+    ''' <summary>
     ''' 新規メニュー：編集内容を取り消し、新しい入力データにします。
     ''' </summary>
     Private Sub ToolStripMenuItemNewData_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemNewData.Click

@@ -16,7 +16,7 @@ Namespace GrapeCity.Win.Editors
         Inherits UserControl
         Implements ISupportInitialize
 
-        Friend WithEvents Inner As New TextBox()
+        Friend WithEvents Inner As New InnerTextBox()
         Private ReadOnly _SideButtons As New SideButtonCollection()
         Private _ContentAlignment As System.Drawing.ContentAlignment = System.Drawing.ContentAlignment.MiddleLeft
         Private _AcceptsCrLf As CrLfMode = 0
@@ -271,6 +271,27 @@ Namespace GrapeCity.Win.Editors
         Protected Friend Overridable Function AcceptsInput(ByVal typed As String, ByVal result As String) As Boolean
             Return _MaxLength <= 0 OrElse MeasureLength(result) <= _MaxLength
         End Function
+
+        ''' <summary>
+        ''' 入力欄の TextBox です。貼り付け（選択範囲の置き換え）も、打鍵と同じくエディットの MaxLength で止めます。
+        ''' </summary>
+        Friend Class InnerTextBox
+            Inherits TextBox
+
+            Public Overrides Property SelectedText As String
+                Get
+                    Return MyBase.SelectedText
+                End Get
+                Set(ByVal value As String)
+                    Dim edit As EditBase = CType(Me.Parent, EditBase)
+                    Dim rest As String = Me.Text.Remove(Me.SelectionStart, Me.SelectionLength)
+                    Do While edit.MaxLength > 0 AndAlso value.Length > 0 AndAlso edit.MeasureLength(rest.Insert(Me.SelectionStart, value)) > edit.MaxLength
+                        value = value.Substring(0, value.Length - 1)
+                    Loop
+                    MyBase.SelectedText = value
+                End Set
+            End Property
+        End Class
 
 #End Region
 

@@ -99,6 +99,18 @@ Public Class MainFormTest
     End Sub
 
     <Test>
+    Public Sub 基本情報_鉄塔番号へは貼り付けても10文字までしか入らない()
+        Using f As Z01001F = ShowMainForm()
+            Clipboard.SetText("1234567890ABCDEF")
+            f.GcTextBoxExTowerNo.Focus()
+            ' 編集メニューの「貼り付け」
+            Dim edit = f.Controls.OfType(Of MenuStrip)().Single().Items.OfType(Of ToolStripMenuItem)().Single(Function(m) m.Text.StartsWith("編集"))
+            edit.DropDownItems.OfType(Of ToolStripItem)().Single(Function(i) i.Text = "貼り付け").PerformClick()
+            Assert.That(f.GcTextBoxExTowerNo.Text, [Is].EqualTo("1234567890"))
+        End Using
+    End Sub
+
+    <Test>
     Public Sub 基本情報_確定で腕金構造へ進みF7で戻りF11で破棄する()
         Using f As Z01001F = ShowMainForm()
             ConfirmHeader(f)

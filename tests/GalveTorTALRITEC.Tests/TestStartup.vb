@@ -8,6 +8,7 @@ Friend Module TestStartup
 
     ''' <summary>
     ''' 設定、マスタデータ、バージョンダイヤログ用の値を起動時と同じく初期化し、主画面を作って表示します。
+    ''' 表示時に始まる新しい通知と更新の確認 (サーバーがなければ何も出しません) が済んでから返ります。
     ''' </summary>
     Friend Function ShowMainForm() As Z01001F
         ShareMethods.netFunctionDebugFlag = False
@@ -17,7 +18,8 @@ Friend Module TestStartup
         LoadMaster()
         ShareMethods.subVersionDialogInitialize("Z-1", False, Global.GalveTor.TALRITEC.My.Resources.TowerInnerIcon)
         Dim f As New Z01001F
-        f.Show()
+        ' 表示時の通知・更新の確認は、このスレッドで終わるまで待ちます
+        UpdateCheckKit.ShowAndWaitChecks(f)
         Application.DoEvents()
         Return f
     End Function
