@@ -56,11 +56,16 @@ Public Class UpdateCheckKit
         Dim port As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
         l.Stop()
         Server = New UpdateServer.Server(port, DataDir)
+        PointSettingsAt(port)
+    End Sub
 
-        ' 001 の設定 (既定は本来のサーバー) をこのサーバーと 127.0.0.1 へ向ける
+    ''' <summary>
+    ''' 001 の設定 (既定は本来のサーバー) を 127.0.0.1 のこのポートと 127.0.0.1 への ping へ向けます。
+    ''' </summary>
+    Public Shared Sub PointSettingsAt(pPort As Integer)
         Dim settings = DirectCast(GetType(ShareMethods).Assembly.GetType("GalveTor.My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
-        settings("PROGRAM_UPDATE_CHECK_URL") = String.Format("http://127.0.0.1:{0}/source/check/ProgramInfo.php", port)
-        settings("NOTIFICATION_URL") = String.Format("http://127.0.0.1:{0}/source/check/NotificationInfo.php", port)
+        settings("PROGRAM_UPDATE_CHECK_URL") = String.Format("http://127.0.0.1:{0}/source/check/ProgramInfo.php", pPort)
+        settings("NOTIFICATION_URL") = String.Format("http://127.0.0.1:{0}/source/check/NotificationInfo.php", pPort)
         settings("NETWORK_CHECK_HOST") = "127.0.0.1"
     End Sub
 

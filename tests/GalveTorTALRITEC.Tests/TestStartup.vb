@@ -1,4 +1,5 @@
 Imports GalveTor.Share
+Imports NUnit.Framework
 Imports GalveTor.Win.Forms
 
 ''' <summary>
@@ -25,3 +26,15 @@ Friend Module TestStartup
     End Function
 
 End Module
+
+''' <summary>
+''' テスト共通: 主画面の表示時の通知・更新の確認を、初めからこの機械へ向けます（待ち受けの無いポート 9 なので、確認は何も出さずに終わります）。
+''' サーバーを使うテストは UpdateCheckKit が自分のサーバーへ向け直します。
+''' </summary>
+<SetUpFixture>
+Public Class TestSettings
+    <OneTimeSetUp>
+    Public Sub PointUpdateCheckAtThisMachine()
+        UpdateCheckKit.PointSettingsAt(9)
+    End Sub
+End Class
