@@ -1139,8 +1139,8 @@ Partial Public Class Z01001F
         If vFlg Then pageNo = RunReport(New Z01R03_2V(drBase, CreateReportDataSource(vFlg), pageNo, 0, 3, outPutDateTime), ret).CurrentPageNumber
         pageNo = RunReport(New Z01R03_3(drBase, CreateReportDataSource(vFlg), pageNo, 0, 4, outPutDateTime), ret).CurrentPageNumber
         pageNo = RunReport(New Z01R04_1(drBase, CreateReportDataSource(vFlg), pageNo, 0, 5, outPutDateTime), ret).CurrentPageNumber
-        If vFlg Then pageNo = RunReport(New Z01R04_1V(drBase, CreateReportDataSource(vFlg), pageNo, 0, 5, outPutDateTime), ret).CurrentPageNumber
         pageNo = RunReport(New Z01R04_2(drBase, CreateReportDataSource(vFlg), pageNo, 0, 5, outPutDateTime), ret).CurrentPageNumber
+        If vFlg Then pageNo = RunReport(New Z01R04_1V(drBase, CreateReportDataSource(vFlg), pageNo, 0, 5, outPutDateTime), ret).CurrentPageNumber
         If vFlg Then pageNo = RunReport(New Z01R04_2V(drBase, CreateReportDataSource(vFlg), pageNo, 0, 5, outPutDateTime), ret).CurrentPageNumber
         pageNo = RunReport(New Z01R06_1(drBase, CreateReportDataSource(vFlg), pageNo, 0, 6, outPutDateTime), ret).CurrentPageNumber
         pageNo = RunReport(New Z01R06_2(drBase, CreateReportDataSource(vFlg), pageNo, 0, 6, outPutDateTime), ret).CurrentPageNumber

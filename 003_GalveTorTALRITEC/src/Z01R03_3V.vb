@@ -14,6 +14,8 @@ Public Class Z01R03_3V
         Me.Sections.Add(_Layout.GroupHeader2)
         Me.Sections.Add(_Layout.Detail)
         Me.Sections.Add(_Layout.GroupFooter2)
+        ' 見出しの「ー1．荷重点（節点）に掛かる荷重集計表」は荷重集計表のもの：V吊荷重集計表（4ー2）には出さない
+        _Layout.GroupHeader2.Controls("LabelSubTitle1").Visible = False
 
         Me.DataSource = pDataSource
     End Sub

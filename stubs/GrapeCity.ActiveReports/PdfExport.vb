@@ -39,6 +39,7 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
     ''' <summary>
     ''' ドキュメントを PDF に書き出します。各ページは絵（JPEG）として描き、その上に見えない文字
     ''' （CJK フォント、Identity-H、ToUnicode 付き）を重ねるので、文字は検索や取り出しもできます。
+    ''' 文字の幅は全角 1 em、半角（ASCII・半角カナ）0.5 em です。
     ''' </summary>
     Public Class PdfExport
         Inherits Component
@@ -66,7 +67,7 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
             pdf.Add(String.Format("<< /Type /Catalog /Pages 2 0 R{0} >>", If(Options.DisplayTitle, " /ViewerPreferences << /DisplayDocTitle true >>", "")))
             pdf.Add(String.Format("<< /Type /Pages /Count {0} /Kids [{1}] >>", pages.Count, String.Join(" ", pages.Select(Function(p, i) $"{8 + i * 3} 0 R"))))
             pdf.Add("<< /Type /Font /Subtype /Type0 /BaseFont /NotoSansCJKjp-Regular /Encoding /Identity-H /DescendantFonts [4 0 R] /ToUnicode 6 0 R >>")
-            pdf.Add("<< /Type /Font /Subtype /CIDFontType2 /BaseFont /NotoSansCJKjp-Regular /CIDSystemInfo << /Registry (Adobe) /Ordering (Identity) /Supplement 0 >> /FontDescriptor 5 0 R /DW 1000 /CIDToGIDMap /Identity >>")
+            pdf.Add("<< /Type /Font /Subtype /CIDFontType2 /BaseFont /NotoSansCJKjp-Regular /CIDSystemInfo << /Registry (Adobe) /Ordering (Identity) /Supplement 0 >> /FontDescriptor 5 0 R /DW 1000 /W [32 126 500 65377 65439 500] /CIDToGIDMap /Identity >>")
             pdf.Add("<< /Type /FontDescriptor /FontName /NotoSansCJKjp-Regular /Flags 4 /FontBBox [0 -120 1000 880] /ItalicAngle 0 /Ascent 880 /Descent -120 /CapHeight 700 /StemV 80 >>")
             pdf.AddStream("", Encoding.ASCII.GetBytes(ToUnicodeCMap()))
             pdf.Add(String.Format("<< /Title {0} /Author {1} /Subject {2} /Creator {3} /Producer (GrapeCity.ActiveReports stand-in) >>",

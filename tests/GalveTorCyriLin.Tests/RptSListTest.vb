@@ -42,11 +42,11 @@ Public Class RptSListTest
 
         Dim pdf = Path.Combine(Path.GetTempPath(), "RptSListTest.pdf")
         Call New PdfExport().Export(report.Document, pdf)
-        Dim page1 = RunTool("pdftotext", String.Format("-f 1 -l 1 ""{0}"" -", pdf))
+        Dim page1 = RunTool("pdftotext", String.Format("-layout -f 1 -l 1 ""{0}"" -", pdf))
         Dim page2 = RunTool("pdftotext", String.Format("-f 2 -l 2 ""{0}"" -", pdf))
-        Assert.That(page1, Does.Contain("鉄塔番号").And.Contain("T-1" & vbLf).And.Contain("T-44").And.Not.Contain("T-45"))
+        Assert.That(page1, Does.Contain("鉄塔番号").And.Match("(?m)^T-1 ").And.Contain("T-44").And.Not.Contain("T-45"))
         ' L1 は小数 1 桁、害止 0/1 は K/T、屈曲 2 は R、下向き角度は 度°分′
-        Assert.That(page1, Does.Contain("12.3").And.Not.Contain("12.34").And.Contain("K R").And.Contain("T R").And.Contain("5°30′"))
+        Assert.That(page1, Does.Contain("12.3").And.Not.Contain("12.34").And.Match("K +R +5°30′").And.Match("T +R +5°30′"))
         Assert.That(page2, Does.Contain("鉄塔番号").And.Contain("T-45").And.Contain("T-60"))
 
         ' pdftoppm の絵（50 dpi、レター縦）: 1 行目の鉄塔番号の枠（左余白 1 インチ、見出しの下）に文字の点がある

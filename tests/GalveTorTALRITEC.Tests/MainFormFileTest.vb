@@ -51,15 +51,17 @@ Public Class MainFormFileTest
         Return pForm.GcMultiRowEx4.Rows.Concat(pForm.GcMultiRowEx5.Rows).Select(Function(r) CType(r.DataBoundItem, DataRowView).Row.ItemArray).ToList()
     End Function
 
-    ''' <summary>MainFormTest と同じ腕金・部材・荷重を入れて検討結果まで進めた主画面</summary>
-    Private Function ShowResults() As Z01001F
+    ''' <summary>MainFormTest と同じ腕金・部材・荷重を入れて検討結果まで進めた主画面。pV なら V吊用で、V吊荷重の行（1～2）にも Vc 30。</summary>
+    Private Function ShowResults(Optional pV As Boolean = False) As Z01001F
         Dim f As Z01001F = ShowMainForm()
         Using New DialogAnswerer(Sub(d) d.Close())
             MainFormTest.ConfirmHeader(f)
+            If pV Then f.GcComboBoxExKType.SelectedValue = CInt(AppBiz.EnumKType.IsSuspenV)
             MainFormTest.InputArm(f)
             MainFormTest.InputMembers(f)
             f.ButtonFunctionEx2.PerformClick()
-            MainFormTest.InputLoads(f)
+            If pV Then MainFormTest.TypeCell(f.GcMultiRowEx3, 0, f.Z01001T_031.GcNumberCellExSuichokuKajuZ_Vc.Name, "30")
+            MainFormTest.InputLoads(f, If(pV, 1, 0))
             f.ButtonFunctionEx2.PerformClick()
         End Using
         Return f
@@ -144,29 +146,39 @@ Public Class MainFormFileTest
         End Using
     End Sub
 
-    <Test>
-    Public Sub F2で全帳票のページを印刷順にビューアへ出す()
+    ''' <summary>F2 で計算書のビューアを開き、その文書を PDF にした文字を返します。pPrinted があれば、最後のページを見たまま印刷します。</summary>
+    Private Function PrintToText(pForm As Z01001F, Optional pPrinted As Printing.PreviewPrintController = Nothing) As String
         Dim text As String = Nothing
-        Dim printed As New Printing.PreviewPrintController
-        Using f As Z01001F = ShowResults(), closer As New DialogAnswerer(Sub(d)
-                                                                                       ' 印刷ダイアログは範囲「すべて」のまま OK
-                                                                                       If d.Controls.Find("Viewer1", True).Length = 0 Then d.AcceptButton.PerformClick() : Return
-                                                                                       ' ビューアの文書を PDF にして文字を読み、最後のページを見たまま印刷して閉じる
-                                                                                       Dim viewer = CType(d.Controls.Find("Viewer1", True).Single(), GrapeCity.ActiveReports.Viewer.Win.Viewer)
-                                                                                       Dim pdf As String = Path.ChangeExtension(_File, "pdf")
-                                                                                       Call New PdfExport().Export(viewer.Document, pdf)
-                                                                                       text = ReadPdfText(pdf)
-                                                                                       viewer.CurrentPage = viewer.Document.Pages.Count
-                                                                                       viewer.Document.Printer.PrintController = printed
-                                                                                       viewer.Toolbar.ToolStrip.Items("tsbPrint").PerformClick()
-                                                                                       d.Close()
-                                                                                   End Sub)
+        Using f As Z01001F = pForm, closer As New DialogAnswerer(Sub(d)
+                                                                       ' 印刷ダイアログは範囲「すべて」のまま OK
+                                                                       If d.Controls.Find("Viewer1", True).Length = 0 Then d.AcceptButton.PerformClick() : Return
+                                                                       ' ビューアの文書を PDF にして文字を読み、最後のページを見たまま印刷して閉じる
+                                                                       Dim viewer = CType(d.Controls.Find("Viewer1", True).Single(), GrapeCity.ActiveReports.Viewer.Win.Viewer)
+                                                                       Dim pdf As String = Path.ChangeExtension(_File, "pdf")
+                                                                       Call New PdfExport().Export(viewer.Document, pdf)
+                                                                       text = ReadPdfText(pdf)
+                                                                       If pPrinted IsNot Nothing Then
+                                                                           viewer.CurrentPage = viewer.Document.Pages.Count
+                                                                           viewer.Document.Printer.PrintController = pPrinted
+                                                                           viewer.Toolbar.ToolStrip.Items("tsbPrint").PerformClick()
+                                                                       End If
+                                                                       d.Close()
+                                                                   End Sub)
             f.ButtonFunctionEx7.PerformClick()
             Assert.That(closer.Captions(0), Does.StartWith("鉄塔腕金強度検討_"))
         End Using
+        Return text
+    End Function
+
+    <Test>
+    Public Sub F2で全帳票のページを印刷順にビューアへ出す()
+        Dim printed As New Printing.PreviewPrintController
+        Dim text As String = PrintToText(ShowResults(), printed)
         ' 各帳票の題名が印刷順に並び、ページ番号は 1 から続く（V吊荷重が無いので V吊の帳票は無い）
         Dim titles As String() = {"1．検討条件", "2．載荷条件", "3．荷重振分表", "4．荷重集計表", "5－１．応力表", "5－２．応力集計表", "6－１．単位応力係数表", "6－２．腕金部材長さ計算表", "7．腕金主材曲げ検討"}
         Assert.That(titles.Select(Function(t) text.IndexOf(t)), [Is].Ordered.And.All.GreaterThanOrEqualTo(0))
+        ' PDF の文字は各欄の文字のまま読める（半角は半角の幅）：日時は秒まで、3－２の欄の値は離れる
+        Assert.That(text, Does.Match("DateTime: +\d{4}/\d\d/\d\d \d\d:\d\d:\d\d").And.Match("M1-2 +1\.552 +10\.00"))
         Assert.That(text, Does.Not.Contain("V吊荷重振分表").And.Not.Contain("V吊荷重集計表").And.Not.Contain("軸力表（V吊荷重）"))
         Dim pages As String() = text.Split(ChrW(12)).Where(Function(p) p.Trim().Length > 0).ToArray()
         For i As Integer = 0 To pages.Length - 1
@@ -174,6 +186,19 @@ Public Class MainFormFileTest
         Next
         ' 範囲「すべて」の印刷は全ページ
         Assert.That(printed.GetPreviewPageInfo().Length, [Is].EqualTo(pages.Length))
+    End Sub
+
+    ''' <summary>
+    ''' V吊荷重があれば V吊の帳票も番号順に出す。V吊荷重集計表（4ー2）の表には荷重集計表（4ー1）の見出しを出さない。
+    ''' </summary>
+    <Test>
+    Public Sub F2でV吊荷重の帳票を番号順にビューアへ出す()
+        Dim text As String = PrintToText(ShowResults(True))
+        Dim titles As String() = {"3ー1．節点荷重振分表", "3ー3．V吊荷重振分表", "4ー1．荷重点（節点）に掛かる荷重集計表", "4ー2．V吊荷重集計表",
+                                  "5－１．応力表", "5－２．応力集計表", "5－3．応力表（V吊荷重）", "5－4．応力集計表（V吊荷重）", "6－１．単位応力係数表"}
+        Assert.That(titles.Select(Function(t) text.IndexOf(t)), [Is].Ordered.And.All.GreaterThanOrEqualTo(0))
+        Dim sheet42 As String = text.Substring(text.IndexOf(titles(3)), text.IndexOf(titles(4)) - text.IndexOf(titles(3)))
+        Assert.That(sheet42, Does.Not.Contain("荷重点（節点）に掛かる荷重集計表").And.Not.Contain("{0}"))
     End Sub
 
     ''' <summary>PDF の文字（pdftotext、ページは改ページ文字で区切られる）</summary>

@@ -99,13 +99,13 @@ Public Class MainFormTest
         Assert.Fail("載荷点 " & pName & " がありません")
     End Sub
 
-    ''' <summary>先端（1）に鉛直荷重 Vc 30、接点間（M1-2）に寸法 ML 1.0 と鉛直荷重 Vc 10 を入れます。</summary>
-    Friend Shared Sub InputLoads(pForm As Z01001F)
+    ''' <summary>先端（1）に鉛直荷重 Vc 30、接点間（M1-2）に寸法 ML 1.0 と鉛直荷重 Vc 10 を入れます。pRow は加わる最初の荷重行（V吊荷重の行の後）。</summary>
+    Friend Shared Sub InputLoads(pForm As Z01001F, Optional pRow As Integer = 0)
         ClickPoint(pForm, "1", AppBiz.EnumPointFBType.IsFore)
-        TypeCell(pForm.GcMultiRowEx3, 0, pForm.Z01001T_031.GcNumberCellExSuichokuKajuZ_Vc.Name, "30")
+        TypeCell(pForm.GcMultiRowEx3, pRow, pForm.Z01001T_031.GcNumberCellExSuichokuKajuZ_Vc.Name, "30")
         ClickPoint(pForm, "M1-2", AppBiz.EnumPointFBType.IsBack)
-        TypeCell(pForm.GcMultiRowEx3, 1, pForm.Z01001T_031.GcNumberCellExPointMiddleLength_ML.Name, "1")
-        TypeCell(pForm.GcMultiRowEx3, 1, pForm.Z01001T_031.GcNumberCellExSuichokuKajuZ_Vc.Name, "10")
+        TypeCell(pForm.GcMultiRowEx3, pRow + 1, pForm.Z01001T_031.GcNumberCellExPointMiddleLength_ML.Name, "1")
+        TypeCell(pForm.GcMultiRowEx3, pRow + 1, pForm.Z01001T_031.GcNumberCellExSuichokuKajuZ_Vc.Name, "10")
     End Sub
 
     <Test>

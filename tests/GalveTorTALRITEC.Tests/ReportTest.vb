@@ -77,11 +77,11 @@ Public Class ReportTest
         Dim t033 As String = Print(r033, pages)
         Dim r041 As New Z01R04_1(base, Views(), r033.CurrentPageNumber, 0, 5, d)
         Dim t041 As String = Print(r041, pages)
-        Dim r041V As New Z01R04_1V(base, Views(), r041.CurrentPageNumber, 0, 5, d)
-        Print(r041V, pages)
-        Dim r042 As New Z01R04_2(base, Views(), r041V.CurrentPageNumber, 0, 5, d)
+        Dim r042 As New Z01R04_2(base, Views(), r041.CurrentPageNumber, 0, 5, d)
         Dim t042 As String = Print(r042, pages)
-        Dim r042V As New Z01R04_2V(base, Views(), r042.CurrentPageNumber, 0, 5, d)
+        Dim r041V As New Z01R04_1V(base, Views(), r042.CurrentPageNumber, 0, 5, d)
+        Print(r041V, pages)
+        Dim r042V As New Z01R04_2V(base, Views(), r041V.CurrentPageNumber, 0, 5, d)
         Print(r042V, pages)
         Dim r061 As New Z01R06_1(base, Views(), r042V.CurrentPageNumber, 0, 6, d)
         Dim t061 As String = Print(r061, pages)
@@ -107,8 +107,8 @@ Public Class ReportTest
         ' 応力: 節点 1 の荷重 15 + 5.168 = 20.17（見出し）に主材 AV 3.31 で 66.8、吊材 3.41 で 68.8
         Assert.That(t041, Does.Contain("5－１．応力表").And.Contain("20.17").And.Contain("3.31").And.Contain("66.8").And.Contain("68.8"))
         Assert.That(t042, Does.Contain("5－２．応力集計表").And.Contain("66.8"))
-        ' 値は各欄の書式（OutputFormat）で: 単位応力係数 3.311823 は "99.99" の欄に 3.31、出力日時は yyyy/MM/dd HH:mm:ss（PDF の文字はページの右端までで、秒は読めない）
-        Assert.That(t061, Does.Contain("6－１．単位応力係数表").And.Contain("3.31").And.Not.Contain("3.311").And.Contain("2024/05/01 10:00"))
+        ' 値は各欄の書式（OutputFormat）で: 単位応力係数 3.311823 は "99.99" の欄に 3.31、出力日時は yyyy/MM/dd HH:mm:ss
+        Assert.That(t061, Does.Contain("6－１．単位応力係数表").And.Contain("3.31").And.Not.Contain("3.311").And.Contain("2024/05/01 10:00:00"))
         Assert.That(t062, Does.Contain("6－２．腕金部材長さ計算表").And.Contain("1.553").And.Contain("180"))
         ' 主材曲げ: M1 の軸力 66.8 と安全率 1.11 / 0.26、レポートヘッダーの荷重 20.17 / 4.83
         Dim moment As DataRow() = _Exam.CalcDataSet.Tables("DT_ResultMomentExamination").Select("PointName = 'M1'", "FBType")
