@@ -191,7 +191,10 @@ Namespace Drawing.Design
                     pNode.Expand()
 
                     ' 履歴があれば、選択させる为
-                    Dim pNodes() As System.Windows.Forms.TreeNode = Me.Nodes.Find(Me.SelectedValue, True)
+                    Dim pNodes() As System.Windows.Forms.TreeNode = Nothing
+                    If Not String.IsNullOrEmpty(Me.SelectedValue) Then
+                        pNodes = Me.Nodes.Find(Me.SelectedValue, True)
+                    End If
                     If pNodes IsNot Nothing AndAlso pNodes.Length <> 0 Then
                         Me.SelectedNode = pNodes(0)
                     End If
@@ -215,7 +218,7 @@ Namespace Drawing.Design
                 ' pNodeList が null の時確認用
                 If pNodeList Is Nothing Then
                     ' With no name list, the root is created with no children.
-                    pNode = New TreeNode("InstancePublicProperty", pNodes)
+                    pNode = New TreeNode("InstancePublicProperty")
 
                 Else
                     ' Sized to the list count. Three names fill indices 0 to 2, and an empty list
