@@ -52,7 +52,7 @@ Namespace Drawing.Design
 
             ' Without the editor service, no list is shown and the value passes through unchanged.
             If (WindowsFormsEditorService IsNot Nothing) Then
-                Dim columnNameUIEditor As New ChildControlDisplayPropertyUIEditor
+                Using columnNameUIEditor As New ChildControlDisplayPropertyUIEditor
                 ' The owning object decides where the current value and the name list come from.
                 ' Any type other than the three below raises ArgumentException.
                 Dim instance As Object = context.Instance
@@ -85,6 +85,7 @@ Namespace Drawing.Design
                 If (String.IsNullOrEmpty(columnNameUIEditor.SelectedValue) = False) Then
                     value = columnNameUIEditor.SelectedValue
                 End If
+                End Using
             End If
 
             Return MyBase.EditValue(context, provider, value)
@@ -181,7 +182,7 @@ Namespace Drawing.Design
                     trNode.Expand()
                     ' Find matches on node Name, which CreateTreeNode sets to the property name,
                     ' and searches all levels. With duplicate names, the first node wins.
-                    Dim nds() As TreeNode = Me.Nodes.Find(Me.SelectedValue, True)
+                    Dim nds() As TreeNode = If(String.IsNullOrEmpty(Me.SelectedValue), Nothing, Me.Nodes.Find(Me.SelectedValue, True))
                     If (nds IsNot Nothing) AndAlso (nds.Length <> 0) Then
                         Me.SelectedNode = nds(0)
                     End If
@@ -201,7 +202,7 @@ Namespace Drawing.Design
                     trNode = Me.CreateTreeNode(propInfs, pItem.ChildControlPropertyNames)
                     Me.Nodes.Add(trNode)
                     trNode.Expand()
-                    Dim nds() As TreeNode = Me.Nodes.Find(Me.SelectedValue, True)
+                    Dim nds() As TreeNode = If(String.IsNullOrEmpty(Me.SelectedValue), Nothing, Me.Nodes.Find(Me.SelectedValue, True))
                     If (nds IsNot Nothing) AndAlso (nds.Length <> 0) Then
                         Me.SelectedNode = nds(0)
                     End If
@@ -221,7 +222,7 @@ Namespace Drawing.Design
                     trNode = Me.CreateTreeNode(propInfs, pItem.ChildControlPropertyNames)
                     Me.Nodes.Add(trNode)
                     trNode.Expand()
-                    Dim nds() As TreeNode = Me.Nodes.Find(Me.SelectedValue, True)
+                    Dim nds() As TreeNode = If(String.IsNullOrEmpty(Me.SelectedValue), Nothing, Me.Nodes.Find(Me.SelectedValue, True))
                     If (nds IsNot Nothing) AndAlso (nds.Length <> 0) Then
                         Me.SelectedNode = nds(0)
                     End If
@@ -236,7 +237,7 @@ Namespace Drawing.Design
 
                 ' Without a name list, no leaves are built; the root node is still created.
                 If (pNodeList Is Nothing) Then
-                    result = New TreeNode("InstancePublicProperty", propInfoArray)
+                    result = New TreeNode("InstancePublicProperty")
                 Else
                     ' A Count of 0 gives an empty array, so the root has no leaves.
                     ReDim propInfoArray(pNodeList.Count - 1)
