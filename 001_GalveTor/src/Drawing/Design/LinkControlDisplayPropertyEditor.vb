@@ -96,6 +96,8 @@ Namespace Drawing.Design
                 ' SelectedValue starts as the control's current LinkControlDisplayProperty, so
                 ' closing without a pick returns that property rather than the incoming value.
                 If String.IsNullOrEmpty(myType.SelectedValue) = False Then value = myType.SelectedValue
+                RemoveHandler myType.NodeMouseClick, AddressOf PropertyNameUIEditor_NodeMouseClick
+                myType.Dispose()
             End If
 
             Return MyBase.EditValue(context, provider, value)
@@ -200,8 +202,10 @@ Namespace Drawing.Design
                     Me.Nodes.Add(rootNode)
                     rootNode.Expand()
                     'プロパティ表示名の選択
-                    Dim nodeList As TreeNode() = Me.Nodes.Find(SelectedValue, True)
-                    If nodeList IsNot Nothing AndAlso nodeList.Length <> 0 Then Me.SelectedNode = nodeList(0)
+                    If String.IsNullOrEmpty(SelectedValue) = False Then
+                        Dim nodeList As TreeNode() = Me.Nodes.Find(SelectedValue, True)
+                        If nodeList IsNot Nothing AndAlso nodeList.Length <> 0 Then Me.SelectedNode = nodeList(0)
+                    End If
                 End If
             End Sub
 
@@ -216,7 +220,7 @@ Namespace Drawing.Design
 
                 Dim writeAbleProp As New List(Of Reflection.PropertyInfo)
                 If pNodeList Is Nothing Then
-                    Node = New TreeNode("InstancePublicProperty", ChildNodes)
+                    Node = New TreeNode("InstancePublicProperty")
                 Else
                     ' Array sized to the list, e.g. three names give indexes 0 to 2.
                     ReDim ChildNodes(pNodeList.Count - 1)
