@@ -97,6 +97,7 @@ Namespace Drawing.Design
                         value = .SelectedValue
                     End If
                 End With
+                oEditor.Dispose()
 
             End If
 
@@ -367,6 +368,7 @@ Namespace Drawing.Design
                         value = .SelectedValue
                     End If
                 End With
+                oEditor.Dispose()
 
             End If
 
