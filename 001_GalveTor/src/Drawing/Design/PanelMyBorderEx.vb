@@ -31,7 +31,7 @@ Namespace Drawing.Design
         If WindowsFormsEditorService IsNot Nothing Then
           Dim targetPanel As PanelMyBorderEx
           Dim result As DialogResult
-          Dim borderDialog As New MyBorderDialog
+          Using borderDialog As New MyBorderDialog
           ' context.Instance must be a PanelMyBorderEx; any other instance raises
           ' InvalidCastException, which the Catch below takes.
           targetPanel = DirectCast(context.Instance, PanelMyBorderEx)
@@ -45,6 +45,7 @@ Namespace Drawing.Design
             ' same Border reference.
             PropertyClone(borderDialog.CurrentBorderStyle, targetPanel.Border)
           End If
+          End Using
         End If
       Catch ex As Exception
         Dim errMsg As String = "罫線の設定ダイアログの初期化に失敗しました。"
