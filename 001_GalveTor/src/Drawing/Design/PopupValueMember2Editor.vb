@@ -47,6 +47,8 @@ Friend Class PopupValueMember2Editor : Inherits UITypeEditor : Implements IDispo
 			If Not String.IsNullOrEmpty(ee.SelectedValue) Then
 				value = ee.SelectedValue
 			End If
+			RemoveHandler ee.NodeMouseClick, AddressOf ValueMember2UIEditor_NodeMouseClick
+			ee.Dispose()
 		End If
 		Return MyBase.EditValue(context, provider, value)
 	End Function
@@ -153,9 +155,11 @@ Friend Class PopupValueMember2Editor : Inherits UITypeEditor : Implements IDispo
 			treeNode.Expand()
 			' Nodes are named after their property, and the search includes children because each
 			' property sits under the root node.
-			Dim result As TreeNode() = Me.Nodes.Find(Me.SelectedValue, True)
-			If (result IsNot Nothing) AndAlso (result.Length <> 0) Then
-				MyBase.SelectedNode = result(0)
+			If Not String.IsNullOrEmpty(Me.SelectedValue) Then
+				Dim result As TreeNode() = Me.Nodes.Find(Me.SelectedValue, True)
+				If (result IsNot Nothing) AndAlso (result.Length <> 0) Then
+					MyBase.SelectedNode = result(0)
+				End If
 			End If
 		End Sub
 
