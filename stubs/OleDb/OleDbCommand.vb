@@ -49,6 +49,10 @@ Namespace OleDb
             Return Inner.ExecuteScalar()
         End Function
 
+        Public Sub Dispose()
+            Inner.Dispose()
+        End Sub
+
     End Class
 
 End Namespace

@@ -32,6 +32,10 @@ Namespace OleDb
             _Connection = Nothing
         End Sub
 
+        Public Sub Dispose()
+            Inner.Dispose()
+        End Sub
+
     End Class
 
 End Namespace

@@ -81,18 +81,20 @@ Namespace GsData.GsOleDb
         ''' <param name="pIsoLevel">トランザクション</param>
         ''' <remarks></remarks>
         Public Sub Open(ByVal pBeginTransaction As Boolean, ByVal pIsoLevel As IsolationLevel)
+            If _Command IsNot Nothing Then _Command.Dispose()
             _Command = _Connection.CreateCommand
 
             If _Connection.State <> ConnectionState.Open Then
 
                 _Connection.Open()
 
-                If pBeginTransaction Then
-                    '   トランザクション開始
-                    _Transaction = _Connection.BeginTransaction
-                    _Command.Connection = _Connection
-                    _Command.Transaction = _Transaction
-                End If
+            End If
+
+            If pBeginTransaction Then
+                '   トランザクション開始
+                _Transaction = _Connection.BeginTransaction
+                _Command.Connection = _Connection
+                _Command.Transaction = _Transaction
             End If
         End Sub
 
@@ -246,7 +248,7 @@ Namespace GsData.GsOleDb
                                                ByVal pTableName As String,
                                                ByVal pJogaiFields As DataColumn()) As String()
 
-            Dim results(0) As String
+            Dim results(-1) As String
 
             Dim i As Integer = 0
             For Each row As DataRow In pTable.Rows
@@ -361,7 +363,7 @@ Namespace GsData.GsOleDb
                                                ByVal pTableName As String,
                                                ByVal pKeyFields As DataColumn(),
                                                ByVal pJogaiFields As DataColumn()) As String()
-            Dim results(0) As String
+            Dim results(-1) As String
 
             Dim i As Integer = 0
             For Each row As DataRow In pTable.Rows
@@ -460,7 +462,7 @@ Namespace GsData.GsOleDb
                                                ByVal pTableName As String,
                                                ByVal pKeyFields As DataColumn()) As String()
 
-            Dim results(0) As String
+            Dim results(-1) As String
 
             Dim i As Integer = 0
             For Each row As DataRow In pTable.Rows
@@ -518,6 +520,14 @@ Namespace GsData.GsOleDb
 
                     If _OrgAdapter IsNot Nothing Then
                         _OrgAdapter.Dispose()
+                    End If
+
+                    If _Transaction IsNot Nothing Then
+                        _Transaction.Dispose()
+                    End If
+
+                    If _Command IsNot Nothing Then
+                        _Command.Dispose()
                     End If
 
                 End If
