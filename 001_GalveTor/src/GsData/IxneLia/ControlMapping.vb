@@ -103,7 +103,7 @@ Namespace GsData.IxneLia
         End Property
         Private _Name As String = String.Empty
         Private Function ShouldSerializeName() As Boolean
-            Return String.Compare(_Name, CreateItemName) = 0
+            Return Not String.IsNullOrEmpty(_Name) AndAlso String.Compare(_Name, CreateItemName) <> 0
         End Function
         Protected Sub ResetName()
             _Name = String.Empty
