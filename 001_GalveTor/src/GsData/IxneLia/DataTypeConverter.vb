@@ -23,7 +23,7 @@ Namespace GsData.IxneLia
         '''             of the given type to Type.
         '''             </summary>
         Public Overrides Function CanConvertFrom(ByVal context As ITypeDescriptorContext, ByVal sourceType As Type) As Boolean
-            If sourceType IsNot GetType(String) AndAlso Not MyBase.CanConvertTo(context, sourceType) Then Return False
+            If sourceType IsNot GetType(String) AndAlso Not MyBase.CanConvertFrom(context, sourceType) Then Return False
             Return True
         End Function
         ''' 
@@ -64,7 +64,7 @@ Namespace GsData.IxneLia
             '	If we are being asked to convert to instance descriptor, special-case 
             '	this. 
             If ((value IsNot Nothing) AndAlso (destinationType Is GetType(InstanceDescriptor))) Then
-                Dim target As Object = value
+                Dim target As Object = If(TypeOf value Is String, CType(GetType(String), Object), value)
                 If TypeOf value Is String Then
                     For i As Integer = 0 To Types.Length - 1
                         If Types(i).ToString.Equals(value) Then target = Types(i)
