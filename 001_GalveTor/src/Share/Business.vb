@@ -30,7 +30,7 @@ Namespace Share
             End Get
 
             Set(ByVal value As DataSet)
-                _AppSet = value
+                AppProperty.WorkDataSet = value
             End Set
         End Property
 
