@@ -93,7 +93,7 @@ Public Class ConvertSn
 
         ''' <summary>kgfcm_To_kNm</summary>
         ''' <remarks></remarks>
-        <EnumDecimal(0.0001)> _
+        <EnumDecimal(0.00001)> _
         kgfcm_To_kNm = 8
 
         ''' <summary>kgf_cm2_To_kN_m2</summary>
@@ -376,7 +376,7 @@ Public Class ConvertSn
 
         ' The leading piece is converted before the count is checked, so text that does not start
         ' with a number throws an InvalidCastException.
-        If CDec(ss_Array(0)) < 0D Then
+        If CDec(ss_Array(0)) < 0D OrElse ss_Array(0).Trim().StartsWith("-") Then
 
             d_Plus = -1D * d_Plus
 
@@ -459,7 +459,12 @@ Public Class ConvertSn
         End If
 
         '0未満だった場合、全体にマイナスをつける
-        ddDegree(0) = ddDegree(0) * d_Plus
+        For i As Integer = 0 To ddDegree.Length - 1
+            If ddDegree(i) <> 0D Then
+                ddDegree(i) = ddDegree(i) * d_Plus
+                Exit For
+            End If
+        Next
 
         For i As Integer = 0 To oDegrees.Length - 1
 
