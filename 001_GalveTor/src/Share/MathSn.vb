@@ -105,7 +105,8 @@ Public Class MathSn
     Private Shared Sub RoundCore(pValue As Decimal, pDecimals As Integer, pRoundType As EnumRoundType, ByRef pDecValue As Decimal)
 
         '指定された桁で丸めた値を返す
-        Dim lShiftValue As Decimal = CDec(System.Math.Pow(10, pDecimals))
+        ' The shift never exceeds the value's own scale, so pValue * lShiftValue stays within the Decimal range.
+        Dim lShiftValue As Decimal = CDec(System.Math.Pow(10, System.Math.Min(pDecimals, (Decimal.GetBits(pValue)(3) >> 16) And &HFF)))
 
         Select Case pRoundType
 
