@@ -277,7 +277,7 @@ Namespace Share
         Public Shared Function IsNumberType(ByVal pType As Type) As Boolean
             Dim nums As Type() = Nothing
             nums = {GetType(SByte), _
-                   GetType(Byte), GetType(Byte()), GetType(Single), GetType(Double), GetType(Decimal), GetType(Short), GetType(Integer), GetType(Long), _
+                   GetType(Byte), GetType(Single), GetType(Double), GetType(Decimal), GetType(Short), GetType(Integer), GetType(Long), _
                    GetType(UShort), GetType(UInteger), GetType(ULong)}
 
             Return nums.Contains(pType)
