@@ -113,7 +113,7 @@ Public Class FieldConditionMapping
     Get
 
       ' The clause is rebuilt on every read. Example: item expressions P and Q with manual text R
-      ' give " WHERE P AND Q AND R ". Without manual text they give " WHERE P AND Q ".
+      ' give " WHERE P AND Q AND (R) ". Without manual text they give " WHERE P AND Q ".
       Dim ReturnString As String = String.Empty
       Dim ConditionsCount As Integer
       Dim SB As New Text.StringBuilder
@@ -180,10 +180,10 @@ Public Class FieldConditionMapping
         Return String.Empty
       End If
 
-      ' The manual text follows the last " AND " without parentheses. In SQL, AND binds tighter
-      ' than OR, so "P AND A <> 1 OR B >= 20" reads as "(P AND A <> 1) OR B >= 20".
+      ' The manual text follows the last " AND " in parentheses, so an OR inside it stays within
+      ' them: "P AND (A <> 1 OR B >= 20)".
       If True = Not String.IsNullOrEmpty(OtherConditionalExpression) Then
-        SB.AppendFormat("{0} ", OtherConditionalExpression)
+        SB.AppendFormat("({0}) ", OtherConditionalExpression)
       End If
 
       ReturnString = SB.ToString
