@@ -82,7 +82,7 @@ Public Class FieldControlMappingCollectionItem
     End Set
   End Property
   Private Function ShouldSerializeName() As Boolean
-    Return 0 = String.Compare(_Name, CreateItemName())
+    Return Not String.IsNullOrEmpty(_Name) AndAlso 0 <> String.Compare(_Name, CreateItemName())
   End Function
   Protected Sub ResetName()
     _Name = String.Empty
@@ -423,7 +423,7 @@ Public Class FieldControlMappingCollectionItem
 
         Case Else
 
-          ValueString = String.Format("'{0}'", ValueString)
+          ValueString = String.Format("'{0}'", pString.Replace("'", "''"))
 
       End Select
 
@@ -528,8 +528,9 @@ Public Class FieldControlMappingCollectionItem
 
       If EscapeChar = Nothing Then
 
-        ' Backslash is bracketed first, and no later replacement adds a backslash, so nothing is
-        ' escaped twice.
+        ' The opening bracket is bracketed first, before any replacement adds one, and no later
+        ' replacement adds a backslash, so nothing is escaped twice.
+        ReturnString = ReturnString.Replace("[", "[[]")
         ReturnString = ReturnString.Replace("\", "[\]")
         ReturnString = ReturnString.Replace("'", "''")
         ReturnString = ReturnString.Replace("%", "[%]")
@@ -539,6 +540,8 @@ Public Class FieldControlMappingCollectionItem
 
         ' Each metacharacter gets EscapeChar in front, matching the ESCAPE clause added by
         ' GetExpressionStrings.
+        ' An EscapeChar that is itself one of them is doubled by its own line below.
+        If "[]\%_".IndexOf(EscapeChar) < 0 Then ReturnString = ReturnString.Replace(EscapeChar.ToString(), String.Format("{0}{0}", EscapeChar))
         ReturnString = ReturnString.Replace("[", String.Format("{0}[", EscapeChar))
         ReturnString = ReturnString.Replace("]", String.Format("{0}]", EscapeChar))
         ReturnString = ReturnString.Replace("\", String.Format("{0}\", EscapeChar))
