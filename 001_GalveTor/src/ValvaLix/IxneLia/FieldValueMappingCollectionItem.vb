@@ -55,7 +55,7 @@ Public Class FieldValueMappingCollectionItem
     End Set
   End Property
   Private Function ShouldSerializeName() As Boolean
-    Return 0 = String.Compare(_Name, CreateItemName())
+    Return Not String.IsNullOrEmpty(_Name)
   End Function
   Protected Sub ResetName()
     _Name = String.Empty
