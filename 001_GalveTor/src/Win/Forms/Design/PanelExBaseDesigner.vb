@@ -200,6 +200,12 @@ Namespace Win.Forms.Design
                 '変更を検知するイベントを設定する
                 RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
                 AddHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
+                AddHandler Me.FRelatedDesigner.Component.Disposed, AddressOf RelatedComponent_Disposed
+            End Sub
+
+            Private Sub RelatedComponent_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+                RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
+                RemoveHandler Me.FRelatedDesigner.Component.Disposed, AddressOf RelatedComponent_Disposed
             End Sub
 
             Public Overrides ReadOnly Property Bounds() As Rectangle
@@ -212,7 +218,7 @@ Namespace Win.Forms.Design
                     ' ControlRectInAdornerWindow gives the control's rectangle in adorner-window
                     ' coordinates, which is where glyphs paint.
                     Dim adornerBounds As Rectangle = Me.BehaviorManageService.ControlRectInAdornerWindow(Me.RelatedControl)
-                    Return New Rectangle(adornerBounds.Left - control.Margin.Left, adornerBounds.Top - control.Margin.Top, adornerBounds.Width + (control.Margin.Right * 2), adornerBounds.Height + (control.Margin.Bottom * 2))
+                    Return New Rectangle(adornerBounds.Left - control.Margin.Left, adornerBounds.Top - control.Margin.Top, adornerBounds.Width + (control.Margin.Left + control.Margin.Right), adornerBounds.Height + (control.Margin.Top + control.Margin.Bottom))
                 End Get
             End Property
 
@@ -226,7 +232,7 @@ Namespace Win.Forms.Design
                     Dim adornerBounds As Rectangle = Me.BehaviorManageService.ControlRectInAdornerWindow(Me.RelatedControl)
                     ' Worked example: adorner rect (10,10,100,50) with Padding 5 on all sides
                     ' gives (15,15,90,40).
-                    Return New Rectangle(adornerBounds.Left + control.Padding.Left, adornerBounds.Top + control.Padding.Top, adornerBounds.Width - (control.Padding.Right * 2), adornerBounds.Height - (control.Padding.Bottom * 2))
+                    Return New Rectangle(adornerBounds.Left + control.Padding.Left, adornerBounds.Top + control.Padding.Top, adornerBounds.Width - (control.Padding.Left + control.Padding.Right), adornerBounds.Height - (control.Padding.Top + control.Padding.Bottom))
                 End Get
             End Property
 
@@ -433,6 +439,12 @@ Namespace Win.Forms.Design
                 '変更を検知するイベントを設定する
                 RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
                 AddHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
+                AddHandler Me.FRelatedDesigner.Component.Disposed, AddressOf RelatedComponent_Disposed
+            End Sub
+
+            Private Sub RelatedComponent_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
+                RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
+                RemoveHandler Me.FRelatedDesigner.Component.Disposed, AddressOf RelatedComponent_Disposed
             End Sub
 
 
