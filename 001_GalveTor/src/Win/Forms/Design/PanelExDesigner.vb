@@ -139,6 +139,8 @@ Namespace Win.Forms.Design
 
                 AddHandler Me.ComponentChangeService.ComponentChanged, AddressOf Me.ChangeService_ComponentChanged
 
+                AddHandler Me.RelatedDesigner.Component.Disposed, Sub() RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf Me.ChangeService_ComponentChanged
+
             End Sub
 #End Region
 
@@ -374,6 +376,8 @@ Namespace Win.Forms.Design
                 RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf Me.ChangeService_ComponentChanged
 
                 AddHandler Me.ComponentChangeService.ComponentChanged, AddressOf Me.ChangeService_ComponentChanged
+
+                AddHandler Me.RelatedDesigner.Component.Disposed, Sub() RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf Me.ChangeService_ComponentChanged
 
             End Sub
 #End Region
