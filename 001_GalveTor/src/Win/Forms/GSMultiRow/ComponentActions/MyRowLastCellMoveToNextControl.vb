@@ -18,6 +18,7 @@ Namespace Win.Forms.GSMultiRow.ComponentActions
         Private LastCellIndex As Integer = 0
         Private LastTabStopCellIndex As Integer = 0
         Private OwnerGrid As GcMultiRow = Nothing
+        Private OwnerTemplate As Template = Nothing
         ''' <summary>
         ''' True makes the last cell of every row trigger the callback; False restricts it to the
         ''' last row.
@@ -71,12 +72,13 @@ Namespace Win.Forms.GSMultiRow.ComponentActions
 
         Public Sub Execute(ByVal target As GcMultiRow) Implements IAction.Execute
             If target Is Nothing Then Throw New ArgumentNullException("target", "target を NULL とする事はできません。")
-            ' Built on the first call; later calls reuse the cached end-cell indexes.
-            If CellListView Is Nothing Then
-                If OwnerGrid Is Nothing OrElse OwnerGrid.Template IsNot target.Template Then
-                    OwnerGrid = target
-                    SetRowSectionInfo(target)
-                End If
+            ' Built on the first call and rebuilt when the grid or its template changes; otherwise
+            ' later calls reuse the cached end-cell indexes.
+            If CellListView Is Nothing OrElse OwnerGrid IsNot target OrElse OwnerTemplate IsNot target.Template Then
+                OwnerGrid = target
+                OwnerTemplate = target.Template
+                LastTabStopCellIndex = 0
+                SetRowSectionInfo(target)
             End If
             Dim sectionIndex As Integer = target.CurrentCellPosition.RowIndex
             Dim cellIndex As Integer = target.CurrentCellPosition.CellIndex
