@@ -86,6 +86,9 @@ Namespace Win.Forms.GSMultiRow.InputMan
                         rowFilter += String.Format("{0} = '{1}'", colName, Convert.ToString(Me.Value).Replace("'", "''"))
                 End Select
                 dv.RowFilter = rowFilter
+                If dv.Count = 0 Then
+                    Return Nothing
+                End If
 
                 ' When several rows share the value, only the first is returned, in table order,
                 ' because the new view keeps no sort.
