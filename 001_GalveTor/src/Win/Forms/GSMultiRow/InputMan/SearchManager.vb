@@ -712,7 +712,11 @@ Namespace Win.Forms.GSMultiRow.InputMan
 #Region "内部のAutoView実行クラスの返すCollectionのさらにサブCollection展開 2012.09.06"
                     ' The value is converted to String before writing; an integer 120 in the
                     ' source becomes "120" in the child cell.
-                    settingValue = CType(valueRecordItem.GetValue(0), String)
+                    If TypeOf valueRecordItem.GetValue(0) Is DBNull Then
+                        settingValue = String.Empty
+                    Else
+                        settingValue = CType(valueRecordItem.GetValue(0), String)
+                    End If
                     ' All entries carry the same matched row, so the first non-Nothing one is
                     ' kept. With no match or empty input it stays Nothing.
                     If valueRecordItem.GetValue(1) IsNot Nothing AndAlso res Is Nothing = True Then
