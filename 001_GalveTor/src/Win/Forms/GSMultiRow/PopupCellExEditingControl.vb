@@ -53,8 +53,8 @@ Namespace Win.Forms.GSMultiRow
 #End Region
 #Region "イベント"
 		Private Sub PopupFormClosed(ByVal sender As Object, ByVal e As System.EventArgs)
-			' Without a data source, neither value is read and PopupWindowClosed is not raised.
-			If GcMultiRow.DataSource Is Nothing Then
+			' Without an owning grid, neither value is read and PopupWindowClosed is not raised.
+			If GcMultiRow Is Nothing Then
 				Exit Sub
 			End If
 			Dim frm As Form = DirectCast(sender, Form)
