@@ -21,6 +21,7 @@ Namespace Win.Forms.GSMultiRow.SelectionActions
         Private LastCellIndex As Integer = 0
         Private LastTabStopCellIndex As Integer = 0
         Private OwnerGrid As GcMultiRow = Nothing
+        Private OwnerTemplate As Template = Nothing
 #Region "Fields"
         Private Const FIELD_CELLNAME As String = "CellName"
         Private Const FIELD_CELL_TABSTOP As String = "TabStop"
@@ -64,10 +65,13 @@ Namespace Win.Forms.GSMultiRow.SelectionActions
         Public Sub Execute(ByVal target As GcMultiRow) Implements IAction.Execute
             If target Is Nothing Then Throw New ArgumentNullException("target", "target を NULL とする事はできません。")
             ' The cell list is built on the first call; later calls reuse the cached end-cell
-            ' indexes.
-            If CellListView Is Nothing Then
-                If OwnerGrid Is Nothing OrElse OwnerGrid.Template IsNot target.Template Then
+            ' indexes until the grid or its template changes.
+            If CellListView Is Nothing OrElse OwnerGrid IsNot target OrElse OwnerTemplate IsNot target.Template Then
+                If OwnerGrid IsNot target OrElse OwnerTemplate IsNot target.Template Then
                     OwnerGrid = target
+                    OwnerTemplate = target.Template
+                    LastCellIndex = 0
+                    LastTabStopCellIndex = 0
                     SetRowSectionInfo(target)
                 End If
             End If
