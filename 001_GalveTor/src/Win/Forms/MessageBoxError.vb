@@ -192,8 +192,9 @@ Partial Public Class MessageBoxError
         Try
             'アイコン更新
             Dim myBmp As New Bitmap(32, 32)
-            Dim g As Graphics = Graphics.FromImage(myBmp)
-            g.DrawIcon(System.Drawing.SystemIcons.Error, 0, 0)
+            Using g As Graphics = Graphics.FromImage(myBmp)
+                g.DrawIcon(System.Drawing.SystemIcons.Error, 0, 0)
+            End Using
             Me.IconPictureBox.Image = myBmp
         Catch ex As Exception
             MessageBoxErrorInnerExceptions.Add(ex)
@@ -209,10 +210,9 @@ Partial Public Class MessageBoxError
         Try
             '描画領域
             Dim DrawRect As New Bitmap(13, 4)
-            Dim Ava As New Pen(Color.Black, 1)
 
             'インスタンス化後必ず破棄
-            Using g As Graphics = Graphics.FromImage(DrawRect)
+            Using Ava As New Pen(Color.Black, 1), g As Graphics = Graphics.FromImage(DrawRect)
                 '描画実行
                 g.DrawLine(Ava, 3, 0, 9, 0)
                 g.DrawLine(Ava, 4, 1, 8, 1)
@@ -343,8 +343,9 @@ Partial Public Class MessageBoxError
                 If myWidth < sizeF.Width Then
                     myWidth = sizeF.Width
                 End If
-                myWidth += 10
             Next
+            myWidth += 10
+            g.Dispose()
             'テキストボックスの幅が文字列の幅より小さければ、横のスクロールバーが必要 
             If Me.DetailsTextBox.Height < myHeight AndAlso Me.DetailsTextBox.Width < myWidth Then
                 '横縦にスクロールバーを表示する 
