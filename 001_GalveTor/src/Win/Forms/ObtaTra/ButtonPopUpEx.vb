@@ -65,6 +65,10 @@ Public Class ButtonPopUpEx
             Return _PopUpForm
         End Get
         Set(value As Form)
+            If _PopUpForm IsNot Nothing Then
+                RemoveHandler _PopUpForm.Shown, AddressOf OnPopUpShown
+                RemoveHandler _PopUpForm.FormClosing, AddressOf OnPopUpClosing
+            End If
             _PopUpForm = value
             ' Subscribes to Shown and FormClosing; the closing handler is where the chosen values
             ' are copied back.
@@ -203,7 +207,6 @@ Public Class ButtonPopUpEx
         End Get
         Set(value As String)
 
-            _PopUpChildControlDisplayProperty = value
             ' An empty name is accepted without a child control; any other name needs
             ' PopUpChildControl set and a matching public instance property, otherwise
             ' ArgumentException, which the property grid shows.
@@ -286,10 +289,11 @@ Public Class ButtonPopUpEx
 
         End If
 
-        ' This block runs for every dialog result and writes srcText into the child control's
-        ' chosen property.
-        T = PopUpChildControl.GetType
-        If ChildControlPropertyNames.Contains(PopUpChildControlDisplayProperty) Then
+        ' This block runs only for OK or Yes and only when a child control is set, and writes
+        ' srcText into the child control's chosen property.
+        If PopUpChildControl IsNot Nothing AndAlso (PopUpForm.DialogResult = DialogResult.OK OrElse PopUpForm.DialogResult = DialogResult.Yes) _
+            AndAlso ChildControlPropertyNames.Contains(PopUpChildControlDisplayProperty) Then
+            T = PopUpChildControl.GetType
             ''"PopUpChildControlDisplayProperty"に指定された名称のプロパティを取得
             member = T.GetProperty(PopUpChildControlDisplayProperty)
 
