@@ -44,8 +44,11 @@ Namespace Win.Forms.ObtaTra
         ''' <remarks></remarks>
         Public Overloads Overrides Function ConvertTo(ByVal context As System.ComponentModel.ITypeDescriptorContext, ByVal culture As System.Globalization.CultureInfo, ByVal value As Object, ByVal destinationType As System.Type) As Object
 
-            ' Every conversion, including to DragDropReorderingSetting, is left to
-            ' ExpandableObjectConverter.
+            ' A DragDropReorderingSetting value asked for as DragDropReorderingSetting is returned
+            ' as is; every other conversion is left to ExpandableObjectConverter.
+            If destinationType Is GetType(DragDropReorderingSetting) AndAlso TypeOf value Is DragDropReorderingSetting Then
+                Return value
+            End If
             Return MyBase.ConvertTo(context, culture, value, destinationType)
         End Function
 
