@@ -31,6 +31,7 @@ Namespace Win.Forms.ObtaTra
         ''' <remarks></remarks>
         <Description("必須入力項目であるかどうかを設定します。")> _
         <TypeConverter(GetType(RequiredItemConverter)), Category("MyProperty")> _
+        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
         Public Property RequiredItem() As RequiredItem
             Get
                 ' Created on first read, so callers never see Nothing. Assigning Nothing yields a
@@ -65,6 +66,7 @@ Namespace Win.Forms.ObtaTra
         End Function
         Protected Sub ResetRequiredItem()
             _RequiredItem = New RequiredItem
+            SetRequiredItemColor()
         End Sub
 
         ''' <summary>
@@ -123,9 +125,9 @@ Namespace Win.Forms.ObtaTra
             End Set
         End Property
         Private Function ShouldSerializeForeColor() As Boolean
-            ' While required, the shown fore colour is RequiredItemForeColor, Orange by default,
-            ' which differs from White, so ForeColor is serialized then.
-            Return Me.ForeColor <> _DefaultForeColor
+            ' Compares the saved fore colour, so the required colour alone does not cause
+            ' ForeColor to be serialized.
+            Return _ForeColor <> _DefaultForeColor
         End Function
         Public Overrides Sub ResetForeColor()
             Me.ForeColor = _DefaultForeColor
