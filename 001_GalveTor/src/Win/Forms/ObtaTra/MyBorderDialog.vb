@@ -511,6 +511,7 @@ Public Class MyBorderDialog
                     Dim pen As Pen = New Pen(NoneLineColor, 1)
                     pen.DashStyle = Drawing2D.DashStyle.Dash
                     gr.DrawLine(pen, penTopRightPadding, bmp.Height \ 2, bmp.Width - penTopRightPadding, bmp.Height \ 2)
+                    pen.Dispose()
                 Case MyBorderStyleEnum.Single
                     gr.DrawLine(penBlack, penTopRightPadding, bmp.Height \ 2, bmp.Width - penTopRightPadding, bmp.Height \ 2)
                 Case MyBorderStyleEnum.Inset
