@@ -64,17 +64,26 @@ Namespace Win.Forms.ObtaTra
                 ' gray 3 and white 1. Both double styles use 1 and 1.
                 Select Case value
                     Case MyBorderStyleEnum.Single
+                        BorderColorPen.Dispose()
                         BorderColorPen = New Pen(System.Drawing.SystemColors.ButtonShadow, 1)
                     Case MyBorderStyleEnum.Inset
+                        BorderColorPen.Dispose()
+                        BorderWhitePen.Dispose()
                         BorderColorPen = New Pen(System.Drawing.SystemColors.ButtonShadow, 1)
                         BorderWhitePen = New Pen(Color.White, 3)
                     Case MyBorderStyleEnum.InsetDouble
+                        BorderColorPen.Dispose()
+                        BorderWhitePen.Dispose()
                         BorderColorPen = New Pen(System.Drawing.SystemColors.ButtonShadow, 1)
                         BorderWhitePen = New Pen(Color.White, 1)
                     Case MyBorderStyleEnum.Outset
+                        BorderColorPen.Dispose()
+                        BorderWhitePen.Dispose()
                         BorderColorPen = New Pen(System.Drawing.SystemColors.ButtonShadow, 3)
                         BorderWhitePen = New Pen(Color.White, 1)
                     Case MyBorderStyleEnum.OutsetDouble
+                        BorderColorPen.Dispose()
+                        BorderWhitePen.Dispose()
                         BorderColorPen = New Pen(System.Drawing.SystemColors.ButtonShadow, 1)
                         BorderWhitePen = New Pen(Color.White, 1)
                     Case MyBorderStyleEnum.None
@@ -173,6 +182,14 @@ Namespace Win.Forms.ObtaTra
             ' Every border coordinate derives from ClientRectangle. Without a full repaint on
             ' resize, edges drawn at the old size would remain.
             Me.Invalidate()
+        End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then
+                BorderColorPen.Dispose()
+                BorderWhitePen.Dispose()
+            End If
+            MyBase.Dispose(disposing)
         End Sub
 
 #End Region
