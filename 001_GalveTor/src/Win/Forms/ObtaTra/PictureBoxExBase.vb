@@ -150,6 +150,7 @@ Namespace Win.Forms.ObtaTra
             End Get
             Set(ByVal Value As Boolean)
                 _AllowDrop = Value
+                MyBase.AllowDrop = Value
             End Set
         End Property
         Private _AllowDrop As Boolean
@@ -296,8 +297,8 @@ Namespace Win.Forms.ObtaTra
             Dim aExtension() As String = _DragDropFileExtensionFormat
             Dim bIsMatch As Boolean = False
             Try
-                ' With no extension list, nothing is filtered here; Effect is not set, and the
-                ' base handler runs.
+                ' With no extension list, nothing is filtered here; any file drop gets the Copy
+                ' effect, and the base handler runs.
                 If aExtension IsNot Nothing Then
                     If (drgevent.Data.GetDataPresent(DataFormats.FileDrop)) Then
                         Dim files() As String = CType(drgevent.Data.GetData(DataFormats.FileDrop, True), String())
@@ -321,6 +322,8 @@ Namespace Win.Forms.ObtaTra
                     Else
                         Exit Sub
                     End If
+                ElseIf drgevent.Data.GetDataPresent(DataFormats.FileDrop) Then
+                    drgevent.Effect = DragDropEffects.Copy
                 End If
             Catch ex As Exception
                 Throw
@@ -339,10 +342,15 @@ Namespace Win.Forms.ObtaTra
                 ImageBaffer = Nothing
 
                 For Each file__1 As String In files
+                    If _DragDropFileExtensionFormat IsNot Nothing AndAlso Not _DragDropFileExtensionFormat.Contains(System.IO.Path.GetExtension(file__1)) Then
+                        Continue For
+                    End If
 
                     ' GetFileToImage has already set Image through ImageBaffer; this replaces it
                     ' with the separately converted copy it returns.
-                    Me.Image = GetFileToImage(file__1)
+                    Dim oDropImage As System.Drawing.Image = GetFileToImage(file__1)
+                    If Me.Image IsNot Nothing Then Me.Image.Dispose()
+                    Me.Image = oDropImage
 
                     'Imageキャッシュの関係上複数ドロップには対応しない
                     Exit For
@@ -361,9 +369,10 @@ Namespace Win.Forms.ObtaTra
         ''' <param name="pFilePath"></param>
         ''' <remarks></remarks>
         Public Sub SetImageFileToImage(ByVal pFilePath As String)
-            ' The returned image is discarded. Image is updated only through the ImageBaffer
+            ' The returned image is disposed. Image is updated only through the ImageBaffer
             ' setter inside GetFileToImage.
-            GetFileToImage(pFilePath)
+            Dim oImage As System.Drawing.Image = GetFileToImage(pFilePath)
+            If oImage IsNot Nothing Then oImage.Dispose()
         End Sub
 
         ''' <summary>
