@@ -124,6 +124,9 @@ Namespace Win.Forms.ValroRo
                 Throw New ArgumentException("自身を子コントロールとして追加する事は出来ません。", "value")
               End If
             End With
+            If _ChildControl IsNot value Then
+              Me.ResetChildControlDisplayProperty()
+            End If
             _ChildControl = value
 
           Case _ChildControl IsNot value
