@@ -163,7 +163,9 @@ Public Class GcSearchEx
             ' The flag is left as it is, so a value already recorded by ProposedValueEndEdit still
             ' counts at the next Validating.
             Me.TextBeforeTheEditing = Me.Text
-            Me.TextProposedTheEditing = Me.TextBeforeTheEditing
+            If Not Me.TextProposedTheEditingFlg Then
+                Me.TextProposedTheEditing = Me.TextBeforeTheEditing
+            End If
         End If
     End Sub
 
