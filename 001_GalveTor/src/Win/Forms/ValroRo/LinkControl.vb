@@ -199,7 +199,10 @@ Namespace Win.Forms.ValroRo
           '連携元コントロールのプロパティを取得
           Dim ValueMemberProp As Reflection.PropertyInfo = Me.d.GetType.GetProperty(Me.LinkControlDisplayProperty, Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance)
           If ValueMemberProp IsNot Nothing Then
-            retStr = ValueMemberProp.GetValue(Me.d, Nothing).ToString
+            Dim propValue As Object = ValueMemberProp.GetValue(Me.d, Nothing)
+            If propValue IsNot Nothing Then
+              retStr = propValue.ToString
+            End If
           End If
         End If
 
