@@ -62,7 +62,8 @@ Public Class DlgCaluculator
         Dim intSubValue As EnumTaniTransType
 
         If String.IsNullOrEmpty(Me.GcComboBoxExHenkanJoukenKb.Text) Then Return
-        ' An empty value or zero returns early and leaves the previous result in GcNumberEx2.
+        ' An empty value or zero returns early and leaves GcNumberEx2 cleared.
+        Me.GcNumberEx2.Value = Nothing
         If Me.GcNumberEx1.Value IsNot Nothing Then
             If Me.GcNumberEx1.Value.Value = 0 Then
                 Return
@@ -77,11 +78,11 @@ Public Class DlgCaluculator
 
     Private Sub ButtonFunctionEx1_Click(sender As Object, e As EventArgs) Handles ButtonFunctionEx1.Click
         Try
-            ' Any exception from the conversion is discarded, so the result keeps its previous
-            ' value.
+            ' Any exception from the conversion is shown to the user, and the result stays
+            ' cleared.
             Transfer()
         Catch ex As Exception
-
+            MessageBox.Show(Me, ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub
