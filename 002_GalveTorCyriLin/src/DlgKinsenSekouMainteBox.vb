@@ -195,6 +195,7 @@ Public Class DlgKinsenSekouMainteBox
             ' below would miss them.
             Call DataEndEdit(ProDtMaster)
             Call DataEndEdit(ProDtTettou)
+            Call DataEndEdit(ProDtJudanjoken)
             Dim ds_Change As DataSet = fncReadyDatasetForChangeAndAddCheck()
             ' If nothing changed, a message is shown and nothing is saved.
             If fncCheckChangeOrAdd(ds_Change) = False Then                                     '更新していない場合
@@ -355,6 +356,7 @@ Public Class DlgKinsenSekouMainteBox
         Try
             Call DataEndEdit(ProDtMaster)
             Call DataEndEdit(ProDtTettou)
+            Call DataEndEdit(ProDtJudanjoken)
 
             Dim ds_Change As DataSet = fncReadyDatasetForChangeAndAddCheck()
             ' Unsaved changes must be saved before printing. Answering No, or a failed save, ends
@@ -540,6 +542,7 @@ Public Class DlgKinsenSekouMainteBox
         Try
             Call DataEndEdit(ProDtMaster)
             Call DataEndEdit(ProDtTettou)
+            Call DataEndEdit(ProDtJudanjoken)
             Dim ds_Change As DataSet = fncReadyDatasetForChangeAndAddCheck()
             If fncCheckChangeOrAdd(ds_Change) = True Then                                      '更新していた場合
                 Dim Result As DialogResult = MyMessage.MessageShowForEnum( _
@@ -986,14 +989,16 @@ Public Class DlgKinsenSekouMainteBox
             dr("ControlCode") = ControlCode                              '2013_0804_01
             If currentIndex = -1 Then
                 dv.Table.Rows.InsertAt(dr, 0)
+            ElseIf currentIndex < dv.Count Then
+                dv.Table.Rows.InsertAt(dr, dv.Table.Rows.IndexOf(dv(currentIndex).Row))
             Else
-                dv.Table.Rows.InsertAt(dr, currentIndex)
+                dv.Table.Rows.Add(dr)
             End If
 
             If pGrid.Name = GcMultiRowEx1.Name Then
                 Dim tensionType As ToolsEnum.EnumTensionOrSuspenType = ToolsEnum.EnumTensionOrSuspenType.IsNone
                 tensionType = CType( _
-                    pGrid.Rows(pGrid.Rows.Count() - 1).Cells( _
+                    pGrid.Rows(currentIndex).Cells( _
                     MrKinsenSekouMainteBox1.GcComboBoxCellExGaishiType.Name).Value, ToolsEnum.EnumTensionOrSuspenType) '懸垂/緊張懸垂
                 Call CellStyleSetting(pGrid.Rows(currentIndex), tensionType)
             Else
@@ -1829,8 +1834,8 @@ Handles GcMultiRowEx2.RowEnter
             e.Context = DataErrorContexts.InitialValueRestoration Then
             Exit Sub
         End If
-        '他のエラーの場合、デバッグブレークを呼び出す
-        Debugger.Break()
+        '他のエラーの場合、エラーを表示する
+        MyMessage.MessageShow(e.Exception)
     End Sub
 
 #End Region
