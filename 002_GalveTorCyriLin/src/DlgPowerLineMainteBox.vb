@@ -333,9 +333,9 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
 
         Dim TxtSize As Win.Forms.GSMultiRow.InputMan.GcNumberCellEx = CType(pRow.Cells(Me.MrPowerLineMainteBoxNewGcNumberEx1.GcNumberCellSize.Name), Win.Forms.GSMultiRow.InputMan.GcNumberCellEx)
 
-        ' Type and size are joined without a separator. For example, type "A" and size 12 give
-        ' "A12".
-        Dim CurrentString As String = String.Format("{0}{1}", _
+        ' Type and size are joined with a tab between them. For example, type "A" and size 12 give
+        ' "A", a tab and "12".
+        Dim CurrentString As String = String.Format("{0}" & vbTab & "{1}", _
                                                      Trim(Convert.ToString(TxtShubetsu.Value)), _
                                                      Trim(Convert.ToString(TxtSize.Value)))
         Dim ChkRow As GrapeCity.Win.MultiRow.Row
@@ -345,7 +345,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
             If ChkRow.Equals(pRow) = True Then Continue For
             Dim ChkShubetsu As String = Convert.ToString(ChkRow.Cells(Me.MrPowerLineMainteBoxNewGcNumberEx1.GcTextBoxCellExShubetsu.Name).Value)
             Dim ChkSize As String = Convert.ToString(ChkRow.Cells(Me.MrPowerLineMainteBoxNewGcNumberEx1.GcNumberCellSize.Name).Value)
-            Dim ChkString As String = String.Format("{0}{1}", Trim(ChkShubetsu), Trim(ChkSize))
+            Dim ChkString As String = String.Format("{0}" & vbTab & "{1}", Trim(ChkShubetsu), Trim(ChkSize))
             If CurrentString = ChkString Then
                 ' Pointing the error at the size cell lets the message target that cell.
                 Throw New CustomException.InputErrorException(MessageEnum.EnumMessage.E01003, New String() {"種別サイズ"}, TxtSize)
@@ -373,7 +373,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
     Private Sub RowAdd(ByVal pGrid As GalveTor.Win.Forms.GSMultiRow.GcMultiRowEx)
         If Not pGrid.DataSource Is Nothing Then
             ' RowCopy and RowDelete read SelectedRows(0), so the current row is selected first.
-            pGrid.CurrentRow.Selected = True
+            If pGrid.CurrentRow IsNot Nothing Then pGrid.CurrentRow.Selected = True
             Dim Dr As System.Windows.Forms.DialogResult = MyMessage.MessageShowForEnum(GsData.MessageEnum.EnumMessage.C00203, Nothing)
             If Dr = Windows.Forms.DialogResult.Yes Then
                 Dim DataView As DataView = CType(pGrid.DataSource, DataView)
