@@ -297,6 +297,7 @@ Public Class DlgWireMainteBox
 
         ' For each row, the key check runs before the numeric check. The first failure anywhere
         ' stops the loop.
+        CType(Me.GcMultiRowEx1.DataSource, DataView).RowFilter = String.Empty
         For Each _Row As GrapeCity.Win.MultiRow.Row In Me.GcMultiRowEx1.Rows
 
             '重複チェック 及び 未入力チェック
@@ -309,6 +310,7 @@ Public Class DlgWireMainteBox
 
         ' Pending edits are committed to the table only after every row has passed.
         ShareMethods.DataEndEdit(CType(Me.GcMultiRowEx1.DataSource, DataView).Table)
+        SetListFilter()
 
         Return True
     End Function
@@ -401,8 +403,9 @@ Public Class DlgWireMainteBox
             End If
         End With
 
-        ' The key joins the trimmed values. For example, 種別 "A", 線種 text "B" and 径 10 give "AB10".
-        _NewValue = String.Format("{0}{1}{2}", _
+        ' The key joins the trimmed values with a tab between each. For example, 種別 "A", 線種 text "B"
+        ' and 径 10 give "A", "B" and "10" separated by tabs.
+        _NewValue = String.Format("{0}" & vbTab & "{1}" & vbTab & "{2}", _
              Trim(Convert.ToString(_Shubetsu.Value)), _
              Trim(Convert.ToString(_Senshu.FormattedValue)), _
              Trim(Convert.ToString(_Keti.Value)) _
@@ -425,7 +428,7 @@ Public Class DlgWireMainteBox
             _Senshu_Temp = Convert.ToString(_Row.Cells.Item(Me.MrWireMainteBox1.GcComboBoxCellExLineCategory.Name).FormattedValue)
             _Keti_Temp = Convert.ToString(_Row.Cells.Item(Me.MrWireMainteBox1.GcNumberCell1.Name).Value)
 
-            _OldValue = String.Format("{0}{1}{2}", _
+            _OldValue = String.Format("{0}" & vbTab & "{1}" & vbTab & "{2}", _
                                        Trim(_Shubetsu_Temp), _
                                        Trim(_Senshu_Temp), _
                                        Trim(_Keti_Temp) _
@@ -472,6 +475,7 @@ Public Class DlgWireMainteBox
             DataRowDefaultValueForWire(_Row)
 
             ' The row is added at the end of the table, and focus goes to the last grid row.
+            _View.RowFilter = String.Empty
             _View.Table.Rows.Add(_Row)
             ''フォーカスをセット
             pGrid.CurrentCell = pGrid.Rows(pGrid.Rows.Count - 1).Cells(pGrid.FirstDisplayedCurrentOnCellName)
