@@ -145,16 +145,18 @@ Public Class DlgWireSC
 
             ' Only the first selected row is used. Its bound item is a DataRowView because the
             ' grid is bound to a DataView.
-            Me._SelectedItem = CType(GcMultiRowEx1.SelectedRows(0).DataBoundItem, DataRowView)
+            Dim pSelectedItem As DataRowView = CType(GcMultiRowEx1.SelectedRows(0).DataBoundItem, DataRowView)
+            ' If 線種 is null or not convertible, the cast throws before any result field changes.
+            Dim pSenshu As ToolsEnum.EnumWireSenshuType = CType(pSelectedItem("線種"), ToolsEnum.EnumWireSenshuType)
+            Me._SelectedItem = pSelectedItem
 
             Me._WLKey = Convert.ToString(Me._SelectedItem("Key"))
             Me._WLName = Convert.ToString(Me._SelectedItem("WireName"))
 
             Me._WLNo = Convert.ToString(Me._SelectedItem("No"))
             Me._WLShubetsu = Convert.ToString(Me._SelectedItem("種別"))
-            ' If 線種 is null or not convertible, the cast throws and the empty catch keeps the
-            ' dialog open. Key, WireName, No and 種別 already hold the new row's values by then.
-            Me._WLSenshu = CType(Me._SelectedItem("線種"), ToolsEnum.EnumWireSenshuType)
+            ' The catch shows the error and keeps the dialog open.
+            Me._WLSenshu = pSenshu
             Me._WLSize = Convert.ToString(Me._SelectedItem("径"))
             ' Joins 種別, the numeric value of 線種 and 径 with no separator. For example, 種別 "A", 線種
             ' value 2 and 径 "10" give "A210".
@@ -164,6 +166,7 @@ Public Class DlgWireSC
             Me.Close()
 
         Catch ex As Exception
+            MyMessage.MessageShow(ex)
         End Try
 
     End Sub
