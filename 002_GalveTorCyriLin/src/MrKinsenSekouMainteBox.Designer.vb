@@ -878,7 +878,7 @@ Partial Public Class MrKinsenSekouMainteBox
         Me.GcNumberCellHenshin.Location = New System.Drawing.Point(668, 0)
         Me.GcNumberCellHenshin.MaxMinBehavior = GrapeCity.Win.Editors.MaxMinBehavior.Keep
         Me.GcNumberCellHenshin.MaxValue = New Decimal(New Integer() {99, 0, 0, 65536})
-        Me.GcNumberCellHenshin.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
+        Me.GcNumberCellHenshin.MinValue = New Decimal(New Integer() {99, 0, 0, -2147418112})
         Me.GcNumberCellHenshin.Name = "GcNumberCellHenshin"
         NumberCtrlScope13.MaxValue = New Decimal(New Integer() {90, 0, 0, 65536})
         NumberCtrlScope13.MinValue = New Decimal(New Integer() {90, 0, 0, -2147418112})
