@@ -187,7 +187,7 @@ Partial Class MrKinsenSekouMainteBoxKeikan
         Me.GcNumberCellSpan.InputCheckProcess = GalveTor.Win.Forms.GsCheck.EnumCheckProcessType.IsInputNoneAndScope
         Me.GcNumberCellSpan.Location = New System.Drawing.Point(125, 0)
         Me.GcNumberCellSpan.MaxMinBehavior = GrapeCity.Win.Editors.MaxMinBehavior.Keep
-        Me.GcNumberCellSpan.MaxValue = New Decimal(New Integer() {9999, 0, 0, 65536})
+        Me.GcNumberCellSpan.MaxValue = New Decimal(New Integer() {99999, 0, 0, 65536})
         Me.GcNumberCellSpan.MinValue = New Decimal(New Integer() {0, 0, 0, 0})
         Me.GcNumberCellSpan.Name = "GcNumberCellSpan"
         ValueScope2.MaxValue = New Decimal(New Integer() {20000, 0, 0, 65536})
