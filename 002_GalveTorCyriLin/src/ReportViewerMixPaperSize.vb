@@ -333,9 +333,13 @@ Public Class ReportViewerMixPaperSize
 
         Try
             Dim Put As GrapeCity.ActiveReports.Extensibility.Printing.Printer = CType(sender, GrapeCity.ActiveReports.Extensibility.Printing.Printer)
-            ' The counter starts at the first page of the chosen range, so page-setting lookups
-            ' use absolute page numbers in the merged document.
-            Me._PrintCurrentPageNo = Put.PrinterSettings.FromPage
+            ' The counter starts at the first page of the chosen range (page 1 for all pages), so
+            ' page-setting lookups use absolute page numbers in the merged document.
+            If Put.PrinterSettings.PrintRange = System.Drawing.Printing.PrintRange.AllPages Then
+                Me._PrintCurrentPageNo = 1
+            Else
+                Me._PrintCurrentPageNo = Put.PrinterSettings.FromPage
+            End If
 
         Catch ex As Exception
             MessageShow(ex)
@@ -678,6 +682,13 @@ Public Class ReportViewerMixPaperSize
                         End If
                 End Select
             Next
+
+            If ReturnHorizontalMaxSize Is Nothing Then
+                ReturnHorizontalMaxSize = ReturnVerticalMaxSize
+            End If
+            If ReturnVerticalMaxSize Is Nothing Then
+                ReturnVerticalMaxSize = ReturnHorizontalMaxSize
+            End If
 
             '一番面倒なのは最大サイズを割り出しプリンタの用紙に一致するものがあるか確認
             '一致するものがなければ帳票は印刷できない
