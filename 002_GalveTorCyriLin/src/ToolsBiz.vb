@@ -531,7 +531,7 @@ Public Class ToolsBiz
         ' but Sort stays "No ASC" for anything else bound to that view.
         _dv = pAppSet.Tables(_key).DefaultView
         _ret = String.Empty
-        _dv.RowFilter = String.Format("ControlCode = '{0}'", pControlCode)
+        _dv.RowFilter = String.Format("ControlCode = '{0}'", If(pControlCode, String.Empty).Replace("'", "''"))
         _dv.Sort = "No ASC"
 
         For Each _rv As DataRowView In _dv
@@ -1038,7 +1038,7 @@ Public Class ToolsBiz
             Case Else
                 ' パラメータ指定された行と重複行が存在する
                 For Each _dataRow As DataRowView In _checkDataView
-                    Dim _iResult = CheckPowerLineData(pInputWireData, _dataRow.Row)
+                    Dim _iResult = CheckWireData(pInputWireData, _dataRow.Row)
                     Select Case _iResult
                         Case EnumDMProcResult.IsOverlayData
                             If (pMessageOnFlg) Then
