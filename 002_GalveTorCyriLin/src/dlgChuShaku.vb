@@ -19,21 +19,21 @@ Public Class dlgChuShaku
 
         'ラベルの長さ制限文の表示
         Me.LabelMojiMax.Text = String.Format(ConstMaxLengthExplain, Math.Floor((50)).ToString())
-        Me.txtChuShaku.MaxLengthUnit = LengthUnit.Character
+        Me.txtChuShaku.MaxLengthUnit = LengthUnit.Byte
         Me.txtChuShaku.MaxLength = ConstMaxLength
         Me.txtChuShaku.Focus()
     End Sub
 
     ''' <summary>
-    ''' The label shows half the limit, rounded down, so 101 gives 50. MaxLength itself still counts
-    ''' characters.
+    ''' The label shows half the limit, rounded down, so 101 gives 50. MaxLength itself counts
+    ''' bytes.
     ''' </summary>
     Public Sub New(ByVal pIntMaxLength As Integer)
         InitializeComponent()
 
         'ラベルの長さ制限文の表示を変更
         Me.LabelMojiMax.Text = String.Format(ConstMaxLengthExplain, Math.Floor((pIntMaxLength / 2)).ToString())
-        Me.txtChuShaku.MaxLengthUnit = LengthUnit.Character
+        Me.txtChuShaku.MaxLengthUnit = LengthUnit.Byte
         Me.txtChuShaku.MaxLength = pIntMaxLength
         Me.txtChuShaku.Focus()
     End Sub
