@@ -671,7 +671,7 @@ Partial Public Class AppBiz
                 extractCalcValue = 10
         End Select
 
-        calcValue = Decimal.Parse(rtnVal.ToString.Substring(0, (rtnVal.ToString.Length - 1)))
+        calcValue = Decimal.Truncate(rtnVal / 10D)
         calcValue = calcValue * 10
 
         rtnVal = calcValue + extractCalcValue
@@ -728,7 +728,7 @@ Partial Public Class AppBiz
                 extractCalcValue = 10
         End Select
 
-        calcValue = Decimal.Parse(rtnValue.ToString.Substring(0, (rtnValue.ToString.Length - 1)))
+        calcValue = Decimal.Truncate(rtnValue / 10D)
         calcValue = calcValue * 10
 
         rtnValue = calcValue + extractCalcValue
