@@ -173,7 +173,7 @@ Partial Public Class AppBiz
         End Select
 
         ' ''ローカル変数を宣言します
-        Dim decAarmTopWidth As Decimal = CType(pInputData.InputBaseDataTable.Rows(0).Item("ArmTopWidth_Aw"), Decimal)
+        Dim decAarmTopWidth As Decimal = CType(targetRows.First.Item("ArmTopWidth_Aw"), Decimal)
 
         ' Runs from the last row down so each row copies from a row insertCount positions earlier
         ' that has not been overwritten yet. With insertCount 2 and six rows: 5←3, 4←2, 3←1, 2←0,
@@ -191,8 +191,8 @@ Partial Public Class AppBiz
                     targetDataView(row)("SokumenZaiFlg") = targetDataView(row - insertCount)("SokumenZaiFlg")
 
                 ' Only reached when insertCount is 1 or 2. Row 0 gets SokumenZaiFlg False, while
-                ' row 1 for insertCount 2 gets both flags True. The top width comes from the first
-                ' row of InputBaseDataTable, not the row for pDataNo.
+                ' row 1 for insertCount 2 gets both flags True. The top width comes from the
+                ' InputBaseDataTable row for pDataNo.
                 Case row = 0
 
                     targetDataView(row)("DivLength_L") = decAarmTopWidth
