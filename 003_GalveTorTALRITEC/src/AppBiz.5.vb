@@ -90,7 +90,7 @@ Partial Public Class AppBiz
 
             Select Case Angles(3)
                 Case 0
-                    Angles(6) = 0
+                    Angles(6) = Math.Atan(Bd_div / Math.Cos(Angles(1)) / Bu)
                 Case Else
                     Angles(6) = Math.Atan(Bd_div / Math.Cos(Angles(1)) / (Bu - Bd_div / Math.Cos(Angles(1)) * Math.Tan(Angles(3))))
             End Select
