@@ -256,6 +256,9 @@ Partial Public Class AppBiz
                         Case 33
                             BuzaiLen(i) = CDec(torinoL) / Cos(pSita(11))
 
+                        Case 43
+                            BuzaiLen(i) = CDec(torinoL) / Cos(pSita(13))
+
                             '---▼上弦L0(斜め)
                         Case 16
                             '0固定なので何もしない
@@ -360,7 +363,7 @@ Partial Public Class AppBiz
                             BuzaiLen(i) = Ad
 
                         Case 53
-                            BuzaiLen(i) = CDec(torinoL) / Sin(pSita(16))
+                            BuzaiLen(i) = CDec(torinoL) / Cos(pSita(16))
 
                             '---▼山折り線(下部)
                         Case 14
