@@ -437,6 +437,11 @@ Partial Public Class AppBiz
                 End If
         End Select
 
+        ' With no row of the category there is nothing to collapse.
+        If String.IsNullOrEmpty(sMaxNum) Then
+            Exit Sub
+        End If
+
         '集約元を削除
         sFilterStrSql = String.Format("ShubetsuKb = {0} AND UniqueID <> {1}", CType(pBuzaiCategoryKb, Integer), sMaxNum)
         'Row配列を取得
@@ -446,9 +451,8 @@ Partial Public Class AppBiz
         If sMaxNumARR.Length > 0 Then
             'Rowを消去
             Dim drow As DataRow
-            ' Leaves exactly one row of the category, the one whose UniqueID is sMaxNum. At
-            ' least one row of the category must exist; otherwise sMaxNum is empty, the filter
-            ' ends in "UniqueID <> " and cannot be parsed, so Select throws.
+            ' Leaves exactly one row of the category, the one whose UniqueID is sMaxNum. With
+            ' no row of the category the method has already returned above.
             For Each drow In sMaxNumARR
                 pBuzaiData.Rows.Remove(drow)
             Next
