@@ -638,7 +638,7 @@ Partial Public Class AppBiz
     Friend Shared Sub CreateInputLoadPointDataVKaju(ByVal pInputData As InputData)
 
         Dim _DivStartNum As Integer = 1
-        Dim _DivEndNum As Integer = CInt(pInputData.InputBaseDataTable.Rows(0)("DivCount"))           '区間数
+        Dim _DivEndNum As Integer = CInt(pInputData.InputBaseDataTable.Select(String.Format("DataNo = {0}", pInputData.CurrentDataNo))(0)("DivCount"))           '区間数
 
         Dim _ID_Name As String = String.Format("{0}～{1}", _DivStartNum, _DivEndNum)
         Dim _DT As DataTable = pInputData.InputLoadPointDataTable
