@@ -588,13 +588,6 @@ Partial Public Class ExaminationData
 
         BuzaiDrv = GetZaishitsuData(BuzaiZaishitsu, BuzaiAtsu)
 
-        ' Prevents dividing by zero. With Sigma_Ka at 0, Buzai_Sigma_Ca, Buzai_Sigma_t and
-        ' Buzai_Omega are not written at all, so the next step reads whatever Buzai_Sigma_t
-        ' already held.
-        If Sigma_Ka = 0 Then
-            Return
-        End If
-
         ' 0629追加 材質データの許容応力度を参照する
         If Not BuzaiDrv Is Nothing Then
 
@@ -603,7 +596,10 @@ Partial Public Class ExaminationData
 
             Ourikitension = ConvertSn.ToDecimalEx(BuzaiDrv("OurikiTension"))
 
-            omega = Ourikicompression / Sigma_Ka
+            ' Prevents dividing by zero. With Sigma_Ka at 0, Buzai_Omega is written as 0.
+            If Sigma_Ka <> 0 Then
+                omega = Ourikicompression / Sigma_Ka
+            End If
 
         Else
 
