@@ -105,11 +105,10 @@ Partial Public Class ExaminationData
         For intDivNo As Integer = intCurDivHead To intDivCount
             Dim tmpDrv As DataRowView
 
-            ' The row is picked by position (DivNo - 1) using the head panel number, not intDivNo,
-            ' so dcmDivLength_H is the head panel's DivLength_L on every pass. A DivNo below 1, or
-            ' past the view's row count, throws here before anything is written, and the view's
-            ' sort order decides which row is the head panel.
-            tmpDrv = pDivView(intCurDivHead - 1)
+            ' The row is picked by position (intDivNo - 1), so dcmDivLength_H is the current
+            ' panel's DivLength_L on each pass. A panel number below 1, or past the view's row
+            ' count, throws here, and the view's sort order decides which row is each panel.
+            tmpDrv = pDivView(intDivNo - 1)
 
             dcmDivLength_H = CType(tmpDrv("DivLength_L"), Decimal)
             dcmDivLength_L = AppBiz.GetDivLength_L(pDivView, intDivNo, True)
