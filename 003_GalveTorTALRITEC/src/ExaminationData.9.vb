@@ -458,7 +458,7 @@ Partial Public Class ExaminationData
         dtSum = dvSum.ToTable()
 
 ExitSub:
-        dtSum.AcceptChanges()
+        dvSum.Table.AcceptChanges()
     End Sub
 #End Region
 
