@@ -48,9 +48,9 @@ Partial Public Class ExaminationData
 
         Dim sortRw As DataRow()
         sortRw = Nothing
-        ' Here the key is built from pBeforeSection, but DivNo must still equal pDivNo. For
-        ' example, pDivNo 3, pBeforeSection 2 and group 1 look for UniqueID 21 with DivNo 3.
-        strWhere = String.Format("DivNo = {0} AND BuzaiGroupKb = {1} AND UniqueID = {2}{1}", pDivNo, CInt(pBuzaiGroup), pBeforeSection)
+        ' Here the key and DivNo are both taken from pBeforeSection. For
+        ' example, pBeforeSection 2 and group 1 look for UniqueID 21 with DivNo 2.
+        strWhere = String.Format("DivNo = {2} AND BuzaiGroupKb = {1} AND UniqueID = {2}{1}", pDivNo, CInt(pBuzaiGroup), pBeforeSection)
         sortRw = pDt.Select(strWhere)
 
         If sortRw.Length > 0 Then
