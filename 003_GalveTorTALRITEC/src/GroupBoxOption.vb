@@ -73,6 +73,15 @@ Public Class GroupBoxOption
 
     End Sub
 
+    Protected Overrides Sub OnCreateControl()
+        MyBase.OnCreateControl()
+        ' When Options was never assigned, buttons are collected from the child controls once the
+        ' control is created, so checking one updates SelectedOptionValue.
+        If _Options Is Nothing OrElse _Options.Count = 0 Then
+            GetCurrentOptions(Me)
+        End If
+    End Sub
+
     Private Sub GetCurrentOptions(ByVal pControl As Control)
         For Each Ctrl As Control In pControl.Controls
             If (Ctrl.Controls Is Nothing OrElse Ctrl.Controls.Count <= 0) <> True Then
