@@ -170,7 +170,7 @@ Namespace My
 
             Catch ex As Exception
                 '' 予期せぬ例外対応
-                Call MessageBox.Show(New StringBuilder().AppendFormat("予期せぬエラーが発生しました。開発元にお知らせください。{0}", Environment.NewLine).AppendFormat(Environment.NewLine).AppendFormat(ex.Message).ToString(), "予期せぬ例外が発生しました。", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Call MessageBox.Show(New StringBuilder().AppendFormat("予期せぬエラーが発生しました。開発元にお知らせください。{0}", Environment.NewLine).AppendFormat(Environment.NewLine).Append(ex.Message).ToString(), "予期せぬ例外が発生しました。", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End Sub
 
