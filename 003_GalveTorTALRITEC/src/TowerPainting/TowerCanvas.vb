@@ -435,6 +435,8 @@ Public Class TowerCanvas
         ArmPositionType = CType(row.Item("ArmPositionType"), AppBiz.EnumArmPositionType)
         If Not IsDBNull(row.Item("ArmType")) Then
             ArmType = CInt(row.Item("ArmType"))
+        Else
+            ArmType = 0
         End If
 
         If ArmType = 0 Then
@@ -457,6 +459,7 @@ Public Class TowerCanvas
             Return Nothing
         End If
 
+        If PointTextFont IsNot Nothing Then PointTextFont.Dispose()
         PointTextFont = New Font("メイリオ", 8)
 
         '-----------------------------------------------------------------------------
@@ -479,12 +482,13 @@ Public Class TowerCanvas
         '-----------------------------------------------------------------------------
         CreateBasePoint(centerPoint, startPoint, LRType, ArmPositionType, ArmType, KType)
 
-        Dim pnFrame As New Pen(Color.Blue, 0.1F)
+        Using pnFrame As New Pen(Color.Blue, 0.1F)
 
-        '-----------------------------------------------------------------------------
-        '描画処理
-        '-----------------------------------------------------------------------------
-        DrawInitialize(_DwPointDictionary, pnFrame)
+            '-----------------------------------------------------------------------------
+            '描画処理
+            '-----------------------------------------------------------------------------
+            DrawInitialize(_DwPointDictionary, pnFrame)
+        End Using
 
         Return Me.CanvasImage
 
@@ -543,8 +547,9 @@ Public Class TowerCanvas
     ''' <remarks></remarks>
     Friend Function RefreshPoints(pTwPoint As TowerPoint) As Image
 
-        Dim pnFrame As New Pen(Color.Blue, 0.1F)
-        DrawInitialize(_DwPointDictionary, pnFrame)
+        Using pnFrame As New Pen(Color.Blue, 0.1F)
+            DrawInitialize(_DwPointDictionary, pnFrame)
+        End Using
 
         Return Me.CanvasImage
 
@@ -2412,6 +2417,7 @@ Public Class TowerCanvas
                 b = New SolidBrush(PointNormalColorJM)
                 _CanvasGraphics.FillEllipse(b, rcPoint)
         End Select
+        If b IsNot Nothing Then b.Dispose()
 
         '-----------------------------------------------------------------------------
         '（描画点コレクションを見て、）前に選択されているかまたはHover状態なら、それを示す
@@ -2419,7 +2425,9 @@ Public Class TowerCanvas
         '-----------------------------------------------------------------------------
         If pTwPoint.PointFocus = True Then
             rcPoint = CreateRectPoint(pTwPoint, PointHoverRectSize)
-            _CanvasGraphics.FillRectangle(New SolidBrush(PointHoverColor), rcPoint)
+            Using hb As New SolidBrush(PointHoverColor)
+                _CanvasGraphics.FillRectangle(hb, rcPoint)
+            End Using
         End If
 
         '-----------------------------------------------------------------------------
@@ -2430,6 +2438,7 @@ Public Class TowerCanvas
             p = New Pen(PointSelectionColor, 1)
             p.DashStyle = Drawing2D.DashStyle.Solid
             _CanvasGraphics.DrawRectangle(p, rcPoint)
+            p.Dispose()
         End If
     End Sub
 
@@ -2508,6 +2517,8 @@ Public Class TowerCanvas
 
         b = New SolidBrush(PointTextColor)
         _CanvasGraphics.DrawString(pTwPoint.PointName, PointTextFont, b, retRect)
+        b.Dispose()
+        sf.Dispose()
 
     End Sub
 
