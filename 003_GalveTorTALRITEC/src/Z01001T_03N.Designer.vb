@@ -243,7 +243,7 @@ Partial Public Class Z01001T_03N
         Me.RowHeaderCell1.Style = CellStyle32
         Me.RowHeaderCell1.TabIndex = 0
         Me.GcNumberCellExsSize.AcceptsCrLf = GrapeCity.Win.Editors.CrLfMode.Cut
-        Me.GcNumberCellExsSize.CellName = "金車吊金具寸法_g"
+        Me.GcNumberCellExsSize.CellName = "金車吊金具寸法_s"
         Me.GcNumberCellExsSize.DropDown.AllowDrop = False
         Me.GcNumberCellExsSize.EnumCheckInputDuringMinToMaxOnDataError = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.NoCheck
         Me.GcNumberCellExsSize.EnumCheckInputDuringMinToMaxOnValidating = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.NoCheck
