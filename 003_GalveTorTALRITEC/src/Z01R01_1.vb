@@ -258,7 +258,7 @@ Partial Public Class Z01R01_1
             With TextBoxPageNo
                 .SummaryFunc = SummaryFunc.Sum
                 .SummaryRunning = SummaryRunning.All
-                .SummaryType = SummaryType.PageCount
+                .SummaryType = SummaryType.None
             End With
         Catch ex As Exception
             MyMessage.MessageShow(ex)
@@ -440,7 +440,7 @@ Partial Public Class Z01R01_1
                 DirectCast(Me.GroupHeader1.Controls(String.Format("TextBoxDivLength_Ls{0}", i + 1)), TextBox).Visible = True
                 DirectCast(Me.GroupHeader1.Controls(String.Format("TextBoxSokumenZaiFlgText{0}", i + 1)), TextBox).Visible = True
 
-                DirectCast(Me.GroupHeader1.Controls(String.Format("TextBoxSectionText{0}", i + 1)), TextBox).Value = _MainSource(i).Row("DivNo")
+                DirectCast(Me.GroupHeader1.Controls(String.Format("TextBoxSectionText{0}", i + 1)), TextBox).Value = _MainSource(i).Row("SectionText")
                 DirectCast(Me.GroupHeader1.Controls(String.Format("TextBoxDivLength_Ls{0}", i + 1)), TextBox).Value = _MainSource(i).Row("DivLength_L")
                 DirectCast(Me.GroupHeader1.Controls(String.Format("TextBoxSokumenZaiFlgText{0}", i + 1)), TextBox).Value = _MainSource(i).Row("SokumenZaiFlgText")
 
