@@ -80,7 +80,7 @@ Public Class Z01R02_1
                                 Case dc.DataType Is GetType(Decimal)           '数値の場合は0をNullに変換する
                                     ' A zero decimal is stored as DBNull so the cell prints blank
                                     ' instead of 0.
-                                    If CType(dr(dc.ColumnName), Decimal) = 0 OrElse dr(dc.ColumnName) Is Nothing Then dr(dc.ColumnName) = DBNull.Value
+                                    If dr(dc.ColumnName) Is DBNull.Value OrElse dr(dc.ColumnName) Is Nothing OrElse CType(dr(dc.ColumnName), Decimal) = 0 Then dr(dc.ColumnName) = DBNull.Value
                             End Select
                         Next
                     Next
@@ -110,7 +110,7 @@ Public Class Z01R02_1
                         For Each dc As DataColumn In nejiriDt.Columns
                             Select Case True
                                 Case dc.DataType Is GetType(Decimal)           '数値の場合は0をNullに変換する
-                                    If CType(dr(dc.ColumnName), Decimal) = 0 OrElse dr(dc.ColumnName) Is Nothing Then dr(dc.ColumnName) = DBNull.Value
+                                    If dr(dc.ColumnName) Is DBNull.Value OrElse dr(dc.ColumnName) Is Nothing OrElse CType(dr(dc.ColumnName), Decimal) = 0 Then dr(dc.ColumnName) = DBNull.Value
                             End Select
                         Next
 
