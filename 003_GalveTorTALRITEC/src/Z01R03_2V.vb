@@ -80,7 +80,8 @@ Public Class Z01R03_2V
                                 Case tmpColumn.DataType Is GetType(Decimal)
                                     ' Zero decimal values become DBNull so they print blank
                                     ' instead of 0.
-                                    If CType(dr.Item(tmpColumn.ColumnName), Decimal) = 0 Then
+                                    If Not IsDBNull(dr.Item(tmpColumn.ColumnName)) AndAlso
+                                        CType(dr.Item(tmpColumn.ColumnName), Decimal) = 0 Then
                                         dr.Item(tmpColumn.ColumnName) = DBNull.Value
                                     End If
                             End Select
