@@ -316,7 +316,7 @@ Public Class Z01R06_1
                         '//ゼロはNULLにする
                         For Each DrColumn As DataColumn In SubTable.Columns
                             Select Case True
-                                Case DrColumn.DataType Is GetType(Decimal) AndAlso CType(DrRow.Item(DrColumn.ColumnName), Decimal) = 0
+                                Case DrColumn.DataType Is GetType(Decimal) AndAlso Not IsDBNull(DrRow.Item(DrColumn.ColumnName)) AndAlso CType(DrRow.Item(DrColumn.ColumnName), Decimal) = 0
                                     DrRow.Item(DrColumn.ColumnName) = DBNull.Value
                             End Select
                         Next
