@@ -88,7 +88,7 @@ Public Class Z01R06_2
                                             row(col.ColumnName) = MathSn.Round(ConvertSn.ToDecimalEx(row(col.ColumnName)), 3, MathSn.EnumRoundType.IsRoundUp)
                                     End Select
                                     ' ZEROの場合は空白とする
-                                    If CDec(row(col.ColumnName)) = 0 Then row(col.ColumnName) = DBNull.Value
+                                    If Not IsDBNull(row(col.ColumnName)) AndAlso CDec(row(col.ColumnName)) = 0 Then row(col.ColumnName) = DBNull.Value
                                 Case Else
                             End Select
                         Next
