@@ -299,7 +299,7 @@ Partial Public Class Z01R07_1
                                 ' A decimal zero is replaced by DBNull so the cell prints blank
                                 ' instead of "0". For example, a force of 0 prints as an empty
                                 ' cell.
-                                Case dc.DataType Is GetType(Decimal) AndAlso CDec(dr.Item(dc.ColumnName)) = 0
+                                Case dc.DataType Is GetType(Decimal) AndAlso Not IsDBNull(dr.Item(dc.ColumnName)) AndAlso CDec(dr.Item(dc.ColumnName)) = 0
                                     dr.Item(dc.ColumnName) = DBNull.Value
                             End Select
                         Next
@@ -318,7 +318,7 @@ Partial Public Class Z01R07_1
                     For Each dr In dt.Rows
                         For Each dc In dt.Columns
                             Select Case True
-                                Case dc.DataType Is GetType(Decimal) AndAlso CDec(dr.Item(dc.ColumnName)) = 0
+                                Case dc.DataType Is GetType(Decimal) AndAlso Not IsDBNull(dr.Item(dc.ColumnName)) AndAlso CDec(dr.Item(dc.ColumnName)) = 0
                                     dr.Item(dc.ColumnName) = DBNull.Value
                             End Select
                         Next
@@ -334,7 +334,7 @@ Partial Public Class Z01R07_1
                     For Each dr In dt.Rows
                         For Each dc In dt.Columns
                             Select Case True
-                                Case dc.DataType Is GetType(Decimal) AndAlso CDec(dr.Item(dc.ColumnName)) = 0
+                                Case dc.DataType Is GetType(Decimal) AndAlso Not IsDBNull(dr.Item(dc.ColumnName)) AndAlso CDec(dr.Item(dc.ColumnName)) = 0
                                     dr.Item(dc.ColumnName) = DBNull.Value
                             End Select
                         Next
@@ -349,7 +349,7 @@ Partial Public Class Z01R07_1
                     For Each dr In dt.Rows
                         For Each dc In dt.Columns
                             Select Case True
-                                Case dc.DataType Is GetType(Decimal) AndAlso CDec(dr.Item(dc.ColumnName)) = 0
+                                Case dc.DataType Is GetType(Decimal) AndAlso Not IsDBNull(dr.Item(dc.ColumnName)) AndAlso CDec(dr.Item(dc.ColumnName)) = 0
                                     dr.Item(dc.ColumnName) = DBNull.Value
                             End Select
                         Next
