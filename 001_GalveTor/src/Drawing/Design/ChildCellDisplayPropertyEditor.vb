@@ -58,6 +58,7 @@ Namespace Drawing.Design
                 If Not (String.IsNullOrEmpty(pListSet.SelectedValue)) Then
                     value = pListSet.SelectedValue
                 End If
+                pListSet.Dispose()
 
             End If
 
