@@ -93,10 +93,9 @@ Namespace Win.Forms.ObtaTra
             End Set
         End Property
         Private Function ShouldSerializeBackColor() As Boolean
-            ' Compares the colour shown, which is the required colour while IsRequiredItem is
-            ' True. The default back colour and the default required back colour are both (5, 93,
-            ' 152), so a required label with default colours writes no BackColor.
-            Return BackColor <> _DefaultBackColor
+            ' Compares the saved back colour, so the required colour alone does not cause
+            ' BackColor to be serialized.
+            Return _BackColor <> _DefaultBackColor
         End Function
         Public Overrides Sub ResetBackColor()
             Me.BackColor = _DefaultBackColor
