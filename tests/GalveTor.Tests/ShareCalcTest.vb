@@ -19,6 +19,12 @@ Public Class ShareCalcTest
     End Sub
 
     <Test>
+    Public Sub TaniTrans_kgfcmをkNmにする()
+        ' 100000 kgf·cm = 1000 kgf·m = 9.80665 kN·m
+        Assert.That(ConvertSn.TaniTrans(100000D, ConvertSn.EnumTaniTransType.kgfcm_To_kNm), [Is].EqualTo(9.80665D))
+    End Sub
+
+    <Test>
     Public Sub DegreesToDegree_度分秒を度にする()
         Assert.That(ConvertSn.DegreesToDegree(10, 30, 36), [Is].EqualTo(10.51D))
         Assert.That(ConvertSn.DegreesToDegree(-10, 30, 36), [Is].EqualTo(-10.51D))
