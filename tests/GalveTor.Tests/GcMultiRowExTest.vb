@@ -105,4 +105,17 @@ Public Class GcMultiRowExTest
         Assert.That(_Grid.CurrentCellPosition.RowIndex, [Is].EqualTo(1))
     End Sub
 
+    <Test>
+    Public Sub 検索で一致した行の表示列が空なら子セルを空にして行を返す()
+        Dim master As New DataTable
+        master.Columns.Add("No", GetType(String))
+        master.Columns.Add("SizeName", GetType(String))
+        master.Rows.Add("1", DBNull.Value)
+        Dim search As New SearchManager With {.SearchSource = master, .ValueMember = "No"}
+        search.ChildCells.Add(New ChildCell With {.ChildCell = _Grid.Template.Row.Cells("LabelCellName"), .ChildCellDisplayProperty = "Value", .DisplayMember = "SizeName"})
+
+        Assert.That(search.ChildValueSearchSet("1", _Grid, 0), [Is].SameAs(master.Rows(0)))
+        Assert.That(_Grid.Rows(0).Cells("LabelCellName").Value, [Is].EqualTo(String.Empty))
+    End Sub
+
 End Class
