@@ -303,6 +303,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
         Dim SumString As String = String.Empty
         Dim CurString As String = String.Empty
         ' Every row is checked against every other row. The first failure stops the save.
+        CType(GcMultiRowEx1.DataSource, DataView).RowFilter = String.Empty
         For Each Row As GrapeCity.Win.MultiRow.Row In GcMultiRowEx1.Rows
             InputDataCheck_ShubetsuAndSize(Row)
             Dim DisabledCheck As Boolean = InputDataCheck_DisabledValue(Row)
@@ -313,6 +314,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
 
         ' Pending cell edits are committed to the table only after all checks pass.
         Call GalveTor.Share.ShareMethods.DataEndEdit(CType(GcMultiRowEx1.DataSource, System.Data.DataView).Table)
+        Call Me.SetListFilter()
         Return True
     End Function
 
@@ -379,6 +381,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
                 Dim DataView As DataView = CType(pGrid.DataSource, DataView)
                 Dim NewRow As DataRow = DataView.Table.NewRow
                 DataRowDefaultValueForPowerLine(NewRow)
+                DataView.RowFilter = String.Empty
                 DataView.Table.Rows.Add(NewRow)
                 ' A new row is appended to the table, so the focus goes to the last grid row.
                 pGrid.CurrentCell = pGrid.Rows(pGrid.Rows.Count - 1).Cells(pGrid.FirstDisplayedCurrentOnCellName)
@@ -395,7 +398,7 @@ Public Class DlgPowerLineMainteBox : Inherits MainteBoxBaseEx
             Dim NewRow As DataRow = DataView.Table.NewRow
             Dim NextIndex As Integer = pGrid.CurrentRow.Index
             DataRowDefaultValueForPowerLine(NewRow)
-            DataView.Table.Rows.InsertAt(NewRow, NextIndex)
+            DataView.Table.Rows.InsertAt(NewRow, DataView.Table.Rows.IndexOf(DataView(NextIndex).Row))
             pGrid.CurrentCell = pGrid.Rows(NextIndex).Cells(pGrid.FirstDisplayedCurrentOnCellName)
             pGrid.Focus()
         End If
