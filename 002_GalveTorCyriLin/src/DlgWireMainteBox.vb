@@ -497,7 +497,7 @@ Public Class DlgWireMainteBox
 
             DataRowDefaultValueForWire(_Row)
 
-            _View.Table.Rows.InsertAt(_Row, _Index)
+            _View.Table.Rows.InsertAt(_Row, _View.Table.Rows.IndexOf(_View(_Index).Row))
             ''フォーカスをセット
             pGrid.CurrentCell = pGrid.Rows(_Index).Cells(pGrid.FirstDisplayedCurrentOnCellName)
             pGrid.Focus()
