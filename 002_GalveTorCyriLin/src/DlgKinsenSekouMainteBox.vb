@@ -404,6 +404,7 @@ Public Class DlgKinsenSekouMainteBox
             ' Edits are committed so the change check in FormClosing sees them.
             Call DataEndEdit(ProDtMaster)
             Call DataEndEdit(ProDtTettou)
+            Call DataEndEdit(ProDtJudanjoken)
             Me.Close()
         Catch ex As Exception
             MyMessage.MessageShow(ex)
