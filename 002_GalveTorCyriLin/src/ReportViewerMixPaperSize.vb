@@ -210,7 +210,7 @@ Public Class ReportViewerMixPaperSize
                             Dim PrintPageSettingList As New List(Of PageSettings)()
 
                             'プリンタ設定に付属するページ設定の取得
-                            For i As Integer = dlg.PrinterSettings.FromPage To dlg.PrinterSettings.ToPage
+                            For i As Integer = If(dlg.PrinterSettings.PrintRange = Printing.PrintRange.AllPages, 1, dlg.PrinterSettings.FromPage) To dlg.PrinterSettings.ToPage
                                 ' Page numbers are 1-based. Pages past the end of the list are
                                 ' skipped.
                                 If Me._PageSettingsList.Count >= i Then
