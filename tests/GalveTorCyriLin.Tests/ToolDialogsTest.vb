@@ -44,6 +44,21 @@ Public Class ToolDialogsTest
     End Sub
 
     <Test>
+    Public Sub 電卓_値を0にして変換し直すと前の結果を消す()
+        Using owner As New Form, dlg As New DlgCaluculator()
+            owner.Show()
+            dlg.Show(owner)
+            Dim input As GrapeCity.Win.Editors.GcNumber = Find(Of GrapeCity.Win.Editors.GcNumber)(dlg, "GcNumberEx1")
+            Find(Of GrapeCity.Win.Editors.GcComboBox)(dlg, "GcComboBoxExHenkanJoukenKb").SelectedIndex = 0
+            For Each value As Decimal In {500D, 0D}                                    '変換してから 0 で変換し直す
+                input.Value = value
+                Click(dlg, "ButtonFunctionEx1")
+            Next
+            Assert.That(Find(Of GrapeCity.Win.Editors.GcNumber)(dlg, "GcNumberEx2").Value, [Is].Null)
+        End Using
+    End Sub
+
+    <Test>
     Public Sub 注釈_入力した注釈をOKで返す()
         Using dlg As New dlgChuShaku(20)
             dlg.Show()
