@@ -33,4 +33,25 @@ Public Class AppBizTest
         Assert.That(AppBiz.AppCalcSet.Tables("DT_ResultBuzaiLength").Rows.Count, [Is].EqualTo(8))
     End Sub
 
+    <Test>
+    Public Sub 長さ10cm未満と部材長0も5cm単位に丸める()
+        ' 0.09 m → 9 cm → 末尾 8 以上は切上げで 10、部材長 0 の Lk は 0
+        Assert.That(AppBiz.ConvertLengthMToCM(0.09D), [Is].EqualTo(10D))
+        Assert.That(AppBiz.CalcBuzaiLength_LK(0D, 0.9D, 5), [Is].EqualTo(0D))
+    End Sub
+
+    <Test>
+    Public Sub 複写した検討データの挿入行はその検討データのAwを使う()
+        Dim data As InputData = NewArmInput()
+        Dim sourceNo As Integer = data.CurrentDataNo
+        data.GetCurrentBaseDataRow("ArmTopWidth_Aw") = 0.3D
+        AppBiz.CreateInputBaseTableInitializeData(data, GalveTor.Win.Forms.FormsEnum.FormMode.IsCopy)
+        AppBiz.CreateInputBuzaiDivLengthInitializeData(data, GalveTor.Win.Forms.FormsEnum.FormMode.IsCopy, sourceNo)
+        data.CurrentDataNo = data.GetMaxDataNo
+        data.GetCurrentBaseDataRow("ArmTopWidth_Aw") = 0.5D
+        ' 本線・土上（腕金形状 3）は先頭に Aw の行を 1 つ挿入する
+        Dim view As DataView = AppBiz.CreateDivLengthView(data, AppBiz.EnumArmPositionType.IsHonsen, 3, 2, data.CurrentDataNo)
+        Assert.That(view(0)("DivLength_L"), [Is].EqualTo(0.5D))
+    End Sub
+
 End Class
