@@ -30,4 +30,28 @@ Public Class ExaminationDataTest
         Assert.That(exam.NotOKFlg, [Is].True)
     End Sub
 
+    <Test>
+    Public Sub 箱形_不等分割の2段目以降の主材Apは各区間の長さを足す()
+        ' 箱形・水平材なし、3 分割を 1.2 / 1.0 / 0.8 m と寸法入力
+        Dim data As InputData = NewArmInput()
+        Dim base As DataRow = data.GetCurrentBaseDataRow
+        base("ArmType") = CInt(AppBiz.EnumArmTypeC.IsHako) : base("DivCount") = 3 : base("ArmTopWidth_Ad") = 0.4D
+        base("KSuiheiType") = CInt(AppBiz.EnumKSuiheiType.IsSuiheiNotExists) : base("DivInputHouhouKb") = CInt(AppBiz.EnumDivideInputType.IsInput)
+        Dim lengths() As Decimal = {1.2D, 1D, 0.8D}
+        For Each row As DataRow In data.InputBuzaiDivLengthDataTable.Rows
+            If CInt(row("DivNo")) <= 3 Then row("DivLength_L") = lengths(CInt(row("DivNo")) - 1)
+        Next
+        AppBiz.CalcBuzaiLength_L_New(3, data)
+        AddLoad(data, "1", AppBiz.EnumPointFBType.IsMiddle, AppBiz.EnumLoadPointType.IsJointPoint, 30D)
+
+        Dim exam As New ExaminationData
+        exam.ExaminationRun(data)
+
+        ' 2 段目から先端までの主材 Ap の最終区間は (区間2 + 区間3) ÷ Bd、3 段目は 区間3 ÷ Bd（ともに ÷ cosθ2）
+        Dim k As DataTable = exam.CalcDataSet.Tables("DT_ResultTaniOuryokuK")
+        Dim ap2 As Decimal = CDec(k.Select("UniqueID = 21")(0)("AP_3"))
+        Dim ap3 As Decimal = CDec(k.Select("UniqueID = 31")(0)("AP_3"))
+        Assert.That(ap2 / ap3, [Is].EqualTo((1D + 0.8D) / 0.8D).Within(0.000001D))
+    End Sub
+
 End Class
