@@ -233,7 +233,7 @@ Public Class Z01R02_1
             With Me.TextBoxPageNo
                 .SummaryFunc = SummaryFunc.Sum
                 .SummaryRunning = SummaryRunning.All
-                .SummaryType = SummaryType.PageCount
+                .SummaryType = SummaryType.None
             End With
 
         Catch ex As Exception
