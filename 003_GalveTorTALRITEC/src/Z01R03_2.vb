@@ -180,7 +180,7 @@ Partial Public Class Z01R03_2
                             If (targetColumn.DataType Is GetType(Decimal)) Then
                                 ' Only Decimal columns are cleared, so the string TopFlgText is
                                 ' left as it is.
-                                If (CDec(targetRow(targetColumn.ColumnName)) = 0.0D) Then
+                                If (Not IsDBNull(targetRow(targetColumn.ColumnName)) AndAlso CDec(targetRow(targetColumn.ColumnName)) = 0.0D) Then
                                     targetRow(targetColumn.ColumnName) = DBNull.Value
                                 End If
                             End If
@@ -272,7 +272,7 @@ Partial Public Class Z01R03_2
                     For Each targetRow As DataRow In dataSourceTemp.Rows
                         For Each targetColumn As DataColumn In dataSourceTemp.Columns
                             If (targetColumn.DataType Is GetType(Decimal)) Then
-                                If (CDec(targetRow(targetColumn.ColumnName)) = 0.0D) Then
+                                If (Not IsDBNull(targetRow(targetColumn.ColumnName)) AndAlso CDec(targetRow(targetColumn.ColumnName)) = 0.0D) Then
                                     targetRow(targetColumn.ColumnName) = DBNull.Value
                                 End If
                             End If
