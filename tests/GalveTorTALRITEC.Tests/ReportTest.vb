@@ -116,4 +116,28 @@ Public Class ReportTest
         Assert.That(t07, Does.Contain("7．腕金主材曲げ検討").And.Contain("66.8").And.Contain("1.11").And.Contain("0.26").And.Contain("20.17").And.Contain("4.83"))
     End Sub
 
+    <Test>
+    Public Sub 検討条件_分割寸法のセクションは節点の区間で出る()
+        _Data = NewTipLoadInput()
+        _Exam = New ExaminationData
+        _Exam.ExaminationRun(_Data)
+        Dim t As String = Print(New Z01R01_1(_Data.GetCurrentBaseDataRow, Views(), 0, 0, 1, Now), New List(Of String))
+        ' 分割長の表: セクション（節点の区間）と分割長
+        Assert.That(t, Does.Match("(?m)^ *1-2 +1\.500").And.Match("(?m)^ *2-3 +1\.500"))
+    End Sub
+
+    <Test>
+    Public Sub 載荷条件_空の荷重欄があっても出力する()
+        Dim closer As New DialogAnswerer(Sub(f) f.Close())
+        _Data = NewTipLoadInput()
+        _Exam = New ExaminationData
+        _Exam.ExaminationRun(_Data)
+        ' 検定の後、先端の荷重行の Hc を消した（空欄）まま印刷する
+        _Data.InputLoadPointDataTable.Select("PointName = '1'")(0)("SuiheiKaju_Hc") = DBNull.Value
+        Dim t As String = Print(New Z01R02_1(_Data.GetCurrentBaseDataRow, Views(), Nothing, 0, 0, 2, Now), New List(Of String))
+        closer.Dispose()
+        Assert.That(closer.Captions, [Is].Empty)
+        Assert.That(t, Does.Contain("2．載荷条件").And.Contain("30"))
+    End Sub
+
 End Class
