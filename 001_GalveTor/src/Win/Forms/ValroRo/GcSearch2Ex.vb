@@ -244,7 +244,7 @@ Public Class GcSearch2Ex
                 pValues = pSearchManager.GetChildValues(pSearchText, Me.SearchValue.LinkControls)
                 For Each iv As Collections.CollectionItem In pValues
                     pValuesArray = CType(iv.Item, Array) 'object型を配列へキャスト
-                    pV = CStr(pValuesArray.GetValue(0)) '表示値の取得
+                    pV = If(IsDBNull(pValuesArray.GetValue(0)), String.Empty, CStr(pValuesArray.GetValue(0))) '表示値の取得
                     'Rowが存在し取得出来ていなければ Row を取得()
                     If pValuesArray.GetValue(1) IsNot Nothing Then
                         ' Only the first non-Nothing row across all items is returned. Rows from
