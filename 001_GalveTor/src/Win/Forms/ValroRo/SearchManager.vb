@@ -145,6 +145,9 @@ Namespace Win.Forms.ValroRo
             If DirectCast(value, GcSearchEx).ChildValueSearch Is Me Then
               Throw New ArgumentException("自身を子コントロールとして追加する事は出来ません。", "value")
             End If
+            If _ChildControl IsNot value Then
+              Me.ResetChildControlDisplayProperty()
+            End If
             _ChildControl = value
 
           Case _ChildControl IsNot value
