@@ -210,7 +210,7 @@ Public Class ReportViewerMixPaperSize
                             Dim PrintPageSettingList As New List(Of PageSettings)()
 
                             'プリンタ設定に付属するページ設定の取得
-                            For i As Integer = dlg.PrinterSettings.FromPage To dlg.PrinterSettings.ToPage
+                            For i As Integer = If(dlg.PrinterSettings.PrintRange = Printing.PrintRange.AllPages, 1, dlg.PrinterSettings.FromPage) To dlg.PrinterSettings.ToPage
                                 ' Page numbers are 1-based. Pages past the end of the list are
                                 ' skipped.
                                 If Me._PageSettingsList.Count >= i Then
@@ -333,9 +333,13 @@ Public Class ReportViewerMixPaperSize
 
         Try
             Dim Put As GrapeCity.ActiveReports.Extensibility.Printing.Printer = CType(sender, GrapeCity.ActiveReports.Extensibility.Printing.Printer)
-            ' The counter starts at the first page of the chosen range, so page-setting lookups
-            ' use absolute page numbers in the merged document.
-            Me._PrintCurrentPageNo = Put.PrinterSettings.FromPage
+            ' The counter starts at the first page of the chosen range (page 1 for all pages), so
+            ' page-setting lookups use absolute page numbers in the merged document.
+            If Put.PrinterSettings.PrintRange = System.Drawing.Printing.PrintRange.AllPages Then
+                Me._PrintCurrentPageNo = 1
+            Else
+                Me._PrintCurrentPageNo = Put.PrinterSettings.FromPage
+            End If
 
         Catch ex As Exception
             MessageShow(ex)
@@ -678,6 +682,13 @@ Public Class ReportViewerMixPaperSize
                         End If
                 End Select
             Next
+
+            If ReturnHorizontalMaxSize Is Nothing Then
+                ReturnHorizontalMaxSize = ReturnVerticalMaxSize
+            End If
+            If ReturnVerticalMaxSize Is Nothing Then
+                ReturnVerticalMaxSize = ReturnHorizontalMaxSize
+            End If
 
             '一番面倒なのは最大サイズを割り出しプリンタの用紙に一致するものがあるか確認
             '一致するものがなければ帳票は印刷できない

@@ -31,6 +31,7 @@ Namespace Win.Forms.ObtaTra
         ''' <remarks></remarks>
         <Description("必須入力項目であるかどうかを設定します。")> _
         <TypeConverter(GetType(RequiredItemConverter)), Category("MyProperty")> _
+        <DesignerSerializationVisibility(DesignerSerializationVisibility.Content)> _
         Public Property RequiredItem() As RequiredItem
             Get
                 ' Created on first read, so callers never see Nothing. Assigning Nothing yields a
@@ -65,6 +66,7 @@ Namespace Win.Forms.ObtaTra
         End Function
         Protected Sub ResetRequiredItem()
             _RequiredItem = New RequiredItem
+            SetRequiredItemColor()
         End Sub
 
         ''' <summary>
@@ -91,10 +93,9 @@ Namespace Win.Forms.ObtaTra
             End Set
         End Property
         Private Function ShouldSerializeBackColor() As Boolean
-            ' Compares the colour shown, which is the required colour while IsRequiredItem is
-            ' True. The default back colour and the default required back colour are both (5, 93,
-            ' 152), so a required label with default colours writes no BackColor.
-            Return BackColor <> _DefaultBackColor
+            ' Compares the saved back colour, so the required colour alone does not cause
+            ' BackColor to be serialized.
+            Return _BackColor <> _DefaultBackColor
         End Function
         Public Overrides Sub ResetBackColor()
             Me.BackColor = _DefaultBackColor
@@ -123,9 +124,9 @@ Namespace Win.Forms.ObtaTra
             End Set
         End Property
         Private Function ShouldSerializeForeColor() As Boolean
-            ' While required, the shown fore colour is RequiredItemForeColor, Orange by default,
-            ' which differs from White, so ForeColor is serialized then.
-            Return Me.ForeColor <> _DefaultForeColor
+            ' Compares the saved fore colour, so the required colour alone does not cause
+            ' ForeColor to be serialized.
+            Return _ForeColor <> _DefaultForeColor
         End Function
         Public Overrides Sub ResetForeColor()
             Me.ForeColor = _DefaultForeColor
