@@ -12,8 +12,6 @@ Imports System.Drawing.Design
 Imports System.Reflection
 
 Imports GalveTor.GsAttribute
-Imports GalveTor.ValvaLix
-Imports GalveTor.ValvaLix.IxneLia
 Imports GalveTor.Share.ShareMethods
 
 Namespace GsData.IxneLia

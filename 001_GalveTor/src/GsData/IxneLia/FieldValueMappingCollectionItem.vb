@@ -4,10 +4,8 @@ Imports Microsoft.VisualBasic
 
 Imports System.ComponentModel
 
-Imports GalveTor.ValvaLix.IxneLia
 
 Imports GalveTor.GsAttribute
-Imports GalveTor.ValvaLix
 Namespace GsData.IxneLia
 ''' <summary>
 ''' フィールドのリストと値のリストのアイテムクラス属性を表すクラスです。
