@@ -9,7 +9,6 @@ Namespace Share
     ''' </summary>
     ''' <remarks></remarks>
     Public Class Business
-        Private Shared _AppSet As DataSet
 
 
         ''' <summary>
