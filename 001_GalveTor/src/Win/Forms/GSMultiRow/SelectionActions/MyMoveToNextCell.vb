@@ -66,14 +66,12 @@ Namespace Win.Forms.GSMultiRow.SelectionActions
             If target Is Nothing Then Throw New ArgumentNullException("target", "target を NULL とする事はできません。")
             ' The cell list is built on the first call; later calls reuse the cached end-cell
             ' indexes until the grid or its template changes.
-            If CellListView Is Nothing OrElse OwnerGrid IsNot target OrElse OwnerTemplate IsNot target.Template Then
-                If OwnerGrid IsNot target OrElse OwnerTemplate IsNot target.Template Then
-                    OwnerGrid = target
-                    OwnerTemplate = target.Template
-                    LastCellIndex = 0
-                    LastTabStopCellIndex = 0
-                    SetRowSectionInfo(target)
-                End If
+            If OwnerGrid IsNot target OrElse OwnerTemplate IsNot target.Template Then
+                OwnerGrid = target
+                OwnerTemplate = target.Template
+                LastCellIndex = 0
+                LastTabStopCellIndex = 0
+                SetRowSectionInfo(target)
             End If
             Dim sectionIndex As Integer = target.CurrentCellPosition.RowIndex
             Dim cellIndex As Integer = target.CurrentCellPosition.CellIndex
