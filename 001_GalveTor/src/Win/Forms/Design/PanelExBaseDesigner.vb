@@ -200,12 +200,7 @@ Namespace Win.Forms.Design
                 '変更を検知するイベントを設定する
                 RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
                 AddHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
-                AddHandler Me.FRelatedDesigner.Component.Disposed, AddressOf RelatedComponent_Disposed
-            End Sub
-
-            Private Sub RelatedComponent_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
-                RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
-                RemoveHandler Me.FRelatedDesigner.Component.Disposed, AddressOf RelatedComponent_Disposed
+                AddHandler Me.FRelatedDesigner.Component.Disposed, Sub() RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
             End Sub
 
             Public Overrides ReadOnly Property Bounds() As Rectangle
@@ -439,12 +434,7 @@ Namespace Win.Forms.Design
                 '変更を検知するイベントを設定する
                 RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
                 AddHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
-                AddHandler Me.FRelatedDesigner.Component.Disposed, AddressOf RelatedComponent_Disposed
-            End Sub
-
-            Private Sub RelatedComponent_Disposed(ByVal sender As Object, ByVal e As System.EventArgs)
-                RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
-                RemoveHandler Me.FRelatedDesigner.Component.Disposed, AddressOf RelatedComponent_Disposed
+                AddHandler Me.FRelatedDesigner.Component.Disposed, Sub() RemoveHandler Me.ComponentChangeService.ComponentChanged, AddressOf ChangeService_ComponentChanged
             End Sub
 
 
