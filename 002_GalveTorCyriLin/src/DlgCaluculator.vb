@@ -82,7 +82,7 @@ Public Class DlgCaluculator
             ' cleared.
             Transfer()
         Catch ex As Exception
-            MessageBox.Show(Me, ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            GalveTor.GsData.MyMessage.MessageShow(ex)
         End Try
 
     End Sub
