@@ -46,6 +46,7 @@ Public Class DesignEditorsTest
         End Function
 
         Public Sub DropDownControl(control As Control) Implements IWindowsFormsEditorService.DropDownControl
+            If Pick Is Nothing Then Return ' 何も選ばずに閉じる
             Using dropDown As New Form With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .ClientSize = control.Size}
                 dropDown.Controls.Add(control)
                 dropDown.Show()
@@ -243,6 +244,14 @@ Public Class DesignEditorsTest
         Dim cell As New PopupCellEx()
         cell.Popup = New Form()
         EditAndPick(cell, "PopupValueMember2", "Text")
+    End Sub
+
+    <Test>
+    Public Sub PopupValueMember2Editor_ポップアップが未設定なら空の一覧を出し値はそのまま()
+        Dim cell As New PopupCellEx()
+        Dim editor As UITypeEditor = DirectCast(TypeDescriptor.GetProperties(cell)("PopupValueMember2").GetEditor(GetType(UITypeEditor)), UITypeEditor)
+        Dim host As New EditorHost(cell, Nothing)
+        Assert.That(editor.EditValue(host, host, cell.PopupValueMember2), [Is].EqualTo("Tag"))
     End Sub
 
     <Test>

@@ -143,12 +143,13 @@ Friend Class PopupValueMember2Editor : Inherits UITypeEditor : Implements IDispo
 			' ポップアップ項目を取得
 			target = pCell.Popup
 			' A Form or CommonDialog instance gives its runtime type, and a Type popup is used as
-			' given. For anything else popupType stays Nothing.
+			' given. For anything else, or no popup, the list stays empty and the value is kept.
 			If TypeOf target Is Form OrElse TypeOf target Is CommonDialog Then
 				popupType = target.GetType
 			ElseIf TypeOf target Is Type Then
 				popupType = CType(target, Type)
 			End If
+			If popupType Is Nothing Then Return
 			lineInfos = popupType.GetProperties(System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Public)
 			Dim treeNode As TreeNode = CreateTreeNode(lineInfos)
 			Me.Nodes.Add(treeNode)
