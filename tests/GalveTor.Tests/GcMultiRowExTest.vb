@@ -106,6 +106,17 @@ Public Class GcMultiRowExTest
     End Sub
 
     <Test>
+    Public Sub 貼り付けの桁数チェックがない数値セルには小数点以下の桁が多い値も貼り付ける()
+        Clipboard.SetText("1.234")
+        _Grid.CurrentCell = _Grid.Rows(0).Cells("GcNumberCellExHeight")
+        Dim msg As New Message()
+        Using New DialogAnswerer(Sub(f) f.Close())
+            GetType(GcMultiRow).GetMethod("ProcessCmdKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(_Grid, New Object() {msg, Keys.Control Or Keys.V})
+        End Using
+        Assert.That(_Table.Rows(0)("Height"), [Is].EqualTo(1.234D))
+    End Sub
+
+    <Test>
     Public Sub 検索で一致した行の表示列が空なら子セルを空にして行を返す()
         Dim master As New DataTable
         master.Columns.Add("No", GetType(String))

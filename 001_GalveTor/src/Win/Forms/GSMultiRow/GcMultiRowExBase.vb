@@ -1367,7 +1367,7 @@ Namespace Win.Forms.GSMultiRow
                     '===============================================================
 
                     If TypeOf (Me.CurrentCell) Is GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx AndAlso
-                       (CType(Me.CurrentCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx).EnumCheckPasteValueOverDecimalParts = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check Or
+                       (CType(Me.CurrentCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx).EnumCheckPasteValueOverDecimalParts = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check AndAlso
                        (Not DirectCast(Me.CurrentCell, GalveTor.Win.Forms.GSMultiRow.InputMan.GcNumberCellEx).ReadOnly)) Then
 
                         ' The value being pasted is read from the system clipboard, not from the
