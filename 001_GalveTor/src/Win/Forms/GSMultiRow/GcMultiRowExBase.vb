@@ -537,7 +537,7 @@ Namespace Win.Forms.GSMultiRow
 
                         tFirstDisplayedRowPosition = Me.FirstDisplayedCellPosition
 
-                        If tFirstDisplayedRowPosition.RowIndex < Me.RowCount Then
+                        If tFirstDisplayedRowPosition.RowIndex < Me.RowCount - 1 Then
                             tCurrentRowIndex = tFirstDisplayedRowPosition.RowIndex + 1
                         Else
                             tCurrentRowIndex = tFirstDisplayedRowPosition.RowIndex
