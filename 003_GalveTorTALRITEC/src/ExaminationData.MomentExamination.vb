@@ -499,7 +499,7 @@ Partial Public Class ExaminationData
                     End If
                 Next
 
-                If neji_S = True Then
+                If neji_B = True Then
                     pRow_B("Buzai_B") = nejiHalf
                     pRow_B("Buzai_G") = B_P_B
                     pRow_B("Buzai_S") = Gamma_B

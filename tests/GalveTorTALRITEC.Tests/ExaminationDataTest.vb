@@ -54,4 +54,28 @@ Public Class ExaminationDataTest
         Assert.That(ap2 / ap3, [Is].EqualTo((1D + 0.8D) / 0.8D).Within(0.000001D))
     End Sub
 
+    <Test>
+    Public Sub ねじり_組の後の行だけ選択したときはその行のねじり寸法を入れる()
+        ' 前面 M2-1（ねじりなし）と M2-2（ねじりあり g 4・s 5、P = 10）の組。ΣM の大きい M2-2 が残る
+        Dim data As InputData = NewTipLoadInput()
+        Dim names() As String = {"M2-1", "M2-2"}
+        For k As Integer = 0 To 1
+            Dim load As DataRow = AddLoad(data, names(k), AppBiz.EnumPointFBType.IsFore, AppBiz.EnumLoadPointType.IsJointMiddlePoint, 0D)
+            load("DivLength_ML") = 0.5D : load("X") = k + 1 : load("SuiheiKaju_P") = 10D * k
+            Dim nejiri As DataRow = data.InputNejiriSizeDataTable.NewRow
+            ShareMethods.DataRowDefaultValue(nejiri)
+            nejiri("DataNo") = data.CurrentDataNo : nejiri("PointName") = names(k) : nejiri("PointFBType") = CInt(AppBiz.EnumPointFBType.IsFore)
+            nejiri("NejiriSelectedFlg") = (k = 1) : nejiri("gSize") = 4D : nejiri("sSize") = 5D
+            data.InputNejiriSizeDataTable.Rows.Add(nejiri)
+        Next
+
+        Dim exam As New ExaminationData
+        exam.ExaminationRun(data)
+
+        ' M2-2 は B = 主材の板厚 0.6 cm の半分 = 0.3、g = 4、s = 5
+        Dim moment As DataRow = exam.CalcDataSet.Tables("DT_ResultMomentExamination").Select("PointName = 'M2-2'")(0)
+        Assert.That(moment("NejiriFlg"), [Is].True)
+        Assert.That(New Object() {moment("Buzai_B"), moment("Buzai_G"), moment("Buzai_S")}, [Is].EqualTo(New Object() {0.3D, 4D, 5D}))
+    End Sub
+
 End Class
