@@ -139,10 +139,11 @@ Partial Public Class ExaminationData
                                 vFlgContinue = True
                             End If
 
-                            PDIV_LengthLStotal = PDIV_LengthLStotal + pDIV_LengthLS
+                            Dim vSectionLS As Decimal = MathSn.Round(CType(pDvBuzaiLen.Item(0)(vSectionName), Decimal), 3, MathSn.EnumRoundType.IsAwayFromZero) '区間の部材長(Ls)
+                            PDIV_LengthLStotal = PDIV_LengthLStotal + vSectionLS
                             ' This is a sum of per-section values each rounded to 2 places, so it
                             ' can differ from PDIV_LengthLStotal rounded once.
-                            PDIV_LengthLShukuSum = PDIV_LengthLShukuSum + MathSn.Round(pDIV_LengthLS, 2, MathSn.EnumRoundType.IsAwayFromZero)
+                            PDIV_LengthLShukuSum = PDIV_LengthLShukuSum + MathSn.Round(vSectionLS, 2, MathSn.EnumRoundType.IsAwayFromZero)
 
                             vSectionNameKeep = i
                         ElseIf CInt(vPointName) = i Then

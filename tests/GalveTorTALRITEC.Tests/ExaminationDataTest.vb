@@ -55,6 +55,30 @@ Public Class ExaminationDataTest
     End Sub
 
     <Test>
+    Public Sub 側面材のない区間が続く中間点のV区間長はその各区間の長さを足す()
+        ' 舟形 3 分割を 1.2 / 1.0 / 0.8 m と寸法入力し、区間 2・3 は側面材なし。前面 M2-1（ML 0.5 m）に鉛直荷重
+        Dim data As InputData = NewTipLoadInput()
+        Dim base As DataRow = data.GetCurrentBaseDataRow
+        base("DivCount") = 3 : base("DivInputHouhouKb") = CInt(AppBiz.EnumDivideInputType.IsInput)
+        Dim lengths() As Decimal = {1.2D, 1D, 0.8D}
+        For Each row As DataRow In data.InputBuzaiDivLengthDataTable.Rows
+            If CInt(row("DivNo")) <= 3 Then row("DivLength_L") = lengths(CInt(row("DivNo")) - 1)
+            If CInt(row("DivNo")) >= 2 Then row("SokumenZaiFlg") = False
+        Next
+        AddLoad(data, "M2-1", AppBiz.EnumPointFBType.IsFore, AppBiz.EnumLoadPointType.IsJointMiddlePoint, 10D)("DivLength_ML") = 0.5D
+
+        Dim exam As New ExaminationData
+        exam.ExaminationRun(data)
+
+        ' 主材は平面で 3.0 m に Bd/2 = 0.8 m 絞れるので、区間長 = 分割長 × √(1 + (0.8/3)²) = 分割長 × 1.034945:
+        ' 区間 2 = 1.035、区間 3 = 0.828（3桁）。V の区間長 = 1.035 + 0.828 = 1.863、ML = 0.5 + 0.828 = 1.328
+        Dim middle As DataRow = exam.CalcDataSet.Tables("DT_ResultMiddleKajuFuriwake").Select("PointName = 'M2-1'")(0)
+        Assert.That(middle("DivLength_LS_P"), [Is].EqualTo(1.035D))
+        Assert.That(middle("DivLength_LS_V"), [Is].EqualTo(1.863D))
+        Assert.That(middle("DivLength_ML_V"), [Is].EqualTo(1.328D))
+    End Sub
+
+    <Test>
     Public Sub ねじり_組の後の行だけ選択したときはその行のねじり寸法を入れる()
         ' 前面 M2-1（ねじりなし）と M2-2（ねじりあり g 4・s 5、P = 10）の組。ΣM の大きい M2-2 が残る
         Dim data As InputData = NewTipLoadInput()
