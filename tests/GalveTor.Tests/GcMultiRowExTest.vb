@@ -105,15 +105,28 @@ Public Class GcMultiRowExTest
         Assert.That(_Grid.CurrentCellPosition.RowIndex, [Is].EqualTo(1))
     End Sub
 
+    ''' <summary>高さのセルを現在のセルにして Ctrl+V を押し、出たメッセージのキャプションを返します。</summary>
+    Private Function PasteIntoHeight() As List(Of String)
+        _Grid.CurrentCell = _Grid.Rows(0).Cells("GcNumberCellExHeight")
+        Using answerer As New DialogAnswerer(Sub(f) f.Close())
+            GetType(GcMultiRow).GetMethod("ProcessCmdKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(_Grid, New Object() {New Message(), Keys.Control Or Keys.V})
+            Return answerer.Captions
+        End Using
+    End Function
+
     <Test>
     Public Sub 貼り付けの桁数チェックがない数値セルには小数点以下の桁が多い値も貼り付ける()
         Clipboard.SetText("1.234")
-        _Grid.CurrentCell = _Grid.Rows(0).Cells("GcNumberCellExHeight")
-        Dim msg As New Message()
-        Using New DialogAnswerer(Sub(f) f.Close())
-            GetType(GcMultiRow).GetMethod("ProcessCmdKey", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(_Grid, New Object() {msg, Keys.Control Or Keys.V})
-        End Using
+        PasteIntoHeight()
         Assert.That(_Table.Rows(0)("Height"), [Is].EqualTo(1.234D))
+    End Sub
+
+    <Test>
+    Public Sub 貼り付けの桁数チェックがある数値セルへ空のクリップボードを貼り付けても何も起きない()
+        Clipboard.Clear()
+        DirectCast(_Grid.Rows(0).Cells("GcNumberCellExHeight"), GcNumberCellEx).EnumCheckPasteValueOverDecimalParts = GalveTor.Win.Forms.ObtaTra.enumCheckORNone.Check
+        Assert.That(PasteIntoHeight(), [Is].Empty)
+        Assert.That(_Table.Rows(0)("Height"), [Is].EqualTo(0.2D))
     End Sub
 
     <Test>

@@ -1375,7 +1375,7 @@ Namespace Win.Forms.GSMultiRow
                         Dim tClipBoardObject As System.Windows.Forms.IDataObject = System.Windows.Forms.Clipboard.GetDataObject
                         Dim tNumberPasteText As String = String.Empty
 
-                        If tClipBoardObject.GetDataPresent(System.Windows.Forms.DataFormats.Text) Then
+                        If tClipBoardObject IsNot Nothing AndAlso tClipBoardObject.GetDataPresent(System.Windows.Forms.DataFormats.Text) Then
 
                             '---------------------------------------------------------------------------
                             ' クリップボード内容の取得
