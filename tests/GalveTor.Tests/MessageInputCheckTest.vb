@@ -4,6 +4,8 @@ Imports GalveTor.GsData
 Imports GalveTor.Win.Forms
 Imports GalveTor.Win.Forms.ValroRo
 Imports GalveTor.Win.Forms.GsCheck
+Imports GalveTor.Win.Forms.GSMultiRow
+Imports GalveTor.Win.Forms.GSMultiRow.InputMan
 
 ''' <summary>
 ''' MyMessage によるメッセージ・エラーダイアログの表示と、CommonInputCheck による入力エラーの検出と通知のテストです。
@@ -80,6 +82,31 @@ Public Class MessageInputCheckTest
                 Assert.That(check.CheckData(frm), [Is].True)
                 Assert.That(closer.Captions, [Is].EqualTo({"エラー：E01001", "エラー：E02002"}))
             End Using
+        End Using
+    End Sub
+
+    <Test>
+    Public Sub 表のチェックはセルのハンドラがCheckEndを立てるとそこで止めFalseを返す()
+        Dim table As New DataTable
+        table.Columns.Add("Name", GetType(String))
+        table.Rows.Add("A")
+        table.Rows.Add("B")
+        Dim t As New GrapeCity.Win.MultiRow.Template
+        t.Row.Cells.Add(New GcTextBoxCellEx With {.Name = "GcTextBoxCellExName", .DataField = "Name", .Size = New Size(80, 22),
+                                                   .InputCheckProcess = EnumCheckProcessType.IsInputNone})
+        Using frm As New Form, grid As New GcMultiRowEx With {.Dock = DockStyle.Fill}
+            frm.Controls.Add(grid)
+            grid.Template = t
+            grid.DataSource = table.DefaultView
+            frm.Show()
+            Dim check As New CommonInputCheck
+            Dim count As Integer = 0
+            AddHandler check.CellBeforeCheck, Sub(s, e)
+                                                  count += 1
+                                                  e.CheckEnd = True
+                                              End Sub
+            Assert.That(check.CheckData(grid), [Is].False)
+            Assert.That(count, [Is].EqualTo(1))
         End Using
     End Sub
 

@@ -306,8 +306,8 @@ Namespace Win.Forms.GsCheck
         Public Function CheckData(ByVal pGrid As GrapeCity.Win.MultiRow.GcMultiRow) As Boolean
 
             Try
-                ' Errors arrive as exceptions and are shown here; True means nothing was thrown.
-                Me.CheckDataCellCore(pGrid)
+                ' Errors arrive as exceptions and are shown here; a handler's CheckEnd also gives False.
+                If Me.CheckDataCellCore(pGrid) = False Then Return False
             Catch ex As Exception
                 GalveTor.GsData.MyMessage.MessageShow(ex)
                 Return False
@@ -364,7 +364,7 @@ Namespace Win.Forms.GsCheck
                     For Each kvpList In pSortedList
                         pCell = pSection.Cells.Item(kvpList.Value.Name)
                         '入力チェック
-                        CheckDataCell(pCell)
+                        If Me.CheckDataCell(pCell) = False Then Return False
                     Next
 
                 ElseIf TypeOf kvp.Key Is GrapeCity.Win.MultiRow.Row Then
@@ -377,7 +377,7 @@ Namespace Win.Forms.GsCheck
                         For Each kvpList In pSortedList
                             pCell = pSection.Cells.Item(kvpList.Value.Name)
                             '入力チェック
-                            CheckDataCell(pCell)
+                            If Me.CheckDataCell(pCell) = False Then Return False
                         Next
                     Next
 
@@ -388,7 +388,7 @@ Namespace Win.Forms.GsCheck
                     For Each kvpList In pSortedList
                         pCell = pSection.Cells.Item(kvpList.Value.Name)
                         '入力チェック
-                        CheckDataCell(pCell)
+                        If Me.CheckDataCell(pCell) = False Then Return False
                     Next
 
                 End If
