@@ -86,6 +86,23 @@ Public Class MessageInputCheckTest
     End Sub
 
     <Test>
+    Public Sub 入力できるコンボは打った文字があれば未入力としない()
+        Using frm As New Form
+            Dim cmbLine As New GcComboBoxEx With {.Name = "cmbLine", .ControlName = "線種", .DropDownStyle = ComboBoxStyle.DropDown,
+                                                  .InputCheckProcess = EnumCheckProcessType.IsInputNone}
+            frm.Controls.Add(cmbLine)
+            frm.Show()
+            Dim check As New CommonInputCheck
+            Using closer As New DialogAnswerer(Sub(f) f.DialogResult = DialogResult.OK)
+                Assert.That(check.CheckData(frm), [Is].False)
+                cmbLine.Text = "ACSR 160"
+                Assert.That(check.CheckData(frm), [Is].True)
+                Assert.That(closer.Captions, [Is].EqualTo({"エラー：E01004"}))
+            End Using
+        End Using
+    End Sub
+
+    <Test>
     Public Sub 表のチェックはセルのハンドラがCheckEndを立てるとそこで止めFalseを返す()
         Dim table As New DataTable
         table.Columns.Add("Name", GetType(String))

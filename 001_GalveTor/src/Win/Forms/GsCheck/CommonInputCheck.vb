@@ -802,9 +802,9 @@ Namespace Win.Forms.GsCheck
                 With DirectCast(pControl, GalveTor.Win.Forms.ValroRo.GcComboBoxEx)
                     Select Case .DropDownStyle
                         Case ComboBoxStyle.Simple
-                            Me.InputNoneCheckOfType(pControl, .ControlName, .SelectedText, EnumInputNoneType.IsSelect)
+                            Me.InputNoneCheckOfType(pControl, .ControlName, .Text, EnumInputNoneType.IsSelect)
                         Case ComboBoxStyle.DropDown
-                            Me.InputNoneCheckOfType(pControl, .ControlName, .SelectedText, EnumInputNoneType.IsSelect)
+                            Me.InputNoneCheckOfType(pControl, .ControlName, .Text, EnumInputNoneType.IsSelect)
                         Case ComboBoxStyle.DropDownList
                             ' For DropDownList combos the SelectedValue is judged. Decimal 0, Long
                             ' or Integer ≤ 0, and empty text all count as not selected. IsNumeric
