@@ -2,7 +2,7 @@ Imports NUnit.Framework
 Imports GalveTor.GsIO
 
 ''' <summary>
-''' FileIOSn のバイナリ（BinaryFormatter）と XML（XmlSerializer）の保存・読込の往復テストです。
+''' FileIOSn のバイナリ（BinaryFormatter）と XML（XmlSerializer）の保存・読込の往復と、保存する型でないファイルを読まないことのテストです。
 ''' </summary>
 <TestFixture>
 Public Class FileIOSnTest
@@ -34,6 +34,13 @@ Public Class FileIOSnTest
         Dim loaded As DataSet = DirectCast(FileIOSn.OpenFromBinaryFile(path), DataSet)
 
         Assert.That(loaded.Tables("InputBase").Rows(0).ItemArray, [Is].EqualTo(New Object() {1, "○○線", 5.125D}))
+    End Sub
+
+    <Test>
+    Public Sub 保存する型でないバイナリファイルは読み込まない()
+        Dim path As String = IO.Path.Combine(_Dir, "other.dat")
+        Assert.That(FileIOSn.SaveToBinaryFile(New List(Of String) From {"入力データではありません"}, path), [Is].True)
+        Assert.Throws(Of Runtime.Serialization.SerializationException)(Sub() FileIOSn.OpenFromBinaryFile(path))
     End Sub
 
     <Test>

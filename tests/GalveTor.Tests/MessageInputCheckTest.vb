@@ -47,7 +47,7 @@ Public Class MessageInputCheckTest
 
             Dim files() As String = IO.Directory.GetFiles(dir, "*.plcdbg", IO.SearchOption.AllDirectories)
             Assert.That(files.Length, [Is].EqualTo(1))
-            Using saved = DirectCast(GsIO.FileIOSn.OpenFromBinaryFile(files(0)), ExceptionOutPutData)
+            Using saved = DirectCast(New Runtime.Serialization.Formatters.Binary.BinaryFormatter().Deserialize(New IO.MemoryStream(IO.File.ReadAllBytes(files(0)))), ExceptionOutPutData)
                 Assert.That(saved.ExceptionData.Message, [Is].EqualTo("テスト例外"))
                 Assert.That(saved.WindowImages.Count, [Is].GreaterThan(0))
             End Using

@@ -128,7 +128,7 @@ Namespace GsIO
         Public Overloads Shared Function OpenFromBinaryFile(ByVal pLoadFileFullName As String) As Object
             OpenFromBinaryFile = Nothing
             Using lFS As New System.IO.FileStream(pLoadFileFullName, FileMode.Open, FileAccess.Read)
-                Dim lBF As New BinaryFormatter
+                Dim lBF As New BinaryFormatter With {.Binder = New SaveDataBinder}
                 Try
                     Return lBF.Deserialize(lFS)
                 Catch lEx As Exception
@@ -138,6 +138,21 @@ Namespace GsIO
                 End Try
             End Using
         End Function
+
+        ''' <summary>
+        ''' 本システムが保存する型（入力データ・データテーブル等）のみ復元し、他の型のファイルは読み込まない
+        ''' </summary>
+        Private Class SaveDataBinder
+            Inherits System.Runtime.Serialization.SerializationBinder
+            Public Overrides Function BindToType(ByVal assemblyName As String, ByVal typeName As String) As Type
+                For Each lType As Type In New Type() {GetType(DataSet), GetType(DataTable), GetType(Version)}
+                    If typeName = lType.FullName Then Return lType
+                Next
+                '入力データ（GalveTorTALRITEC）は既定の解決
+                If typeName = "GalveTor.TALRITEC.InputData" AndAlso assemblyName.StartsWith("GalveTorTALRITEC,") Then Return Nothing
+                Throw New System.Runtime.Serialization.SerializationException(String.Format("読み込めない型です。（{0}）", typeName))
+            End Function
+        End Class
 #End Region
 
 #Region " シリアライズXMLファイル保存 "
