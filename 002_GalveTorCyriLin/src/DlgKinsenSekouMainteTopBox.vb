@@ -175,17 +175,20 @@ Public Class DlgKinsenSekouMainteTopBox
                 ' This list is hidden while the edit dialog is open and shown again whatever that
                 ' dialog returns.
                 Me.Hide()
-                If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                    ' Take the row returned by the edit dialog, so the selection follows the
-                    ' edited record after the reload.
-                    selview = frm.SelectRowView
-                    SetData(Me)
-                    SetListFilter()
+                Try
+                    If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                        ' Take the row returned by the edit dialog, so the selection follows the
+                        ' edited record after the reload.
+                        selview = frm.SelectRowView
+                        SetData(Me)
+                        SetListFilter()
 
-                    '戻り値をセット（選択状態にするため）
-                    Me.FormResult = Windows.Forms.DialogResult.OK
-                End If
-                Me.Show()
+                        '戻り値をセット（選択状態にするため）
+                        Me.FormResult = Windows.Forms.DialogResult.OK
+                    End If
+                Finally
+                    Me.Show()
+                End Try
             End Using
 
             If Not selview Is Nothing Then
@@ -229,15 +232,18 @@ Public Class DlgKinsenSekouMainteTopBox
             ' passes 0.
             Using frm As DlgKinsenSekouMainteBox = New DlgKinsenSekouMainteBox(selview, Win.Forms.FormsEnum.FormMode.IsNew, Me.CurStDMConst, _intTowerCount)
                 Me.Hide()
-                If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
-                    selview = frm.SelectRowView
-                    SetData(Me)
-                    SetListFilter()
+                Try
+                    If frm.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
+                        selview = frm.SelectRowView
+                        SetData(Me)
+                        SetListFilter()
 
-                    '戻り値をセット（選択状態にするため）
-                    Me.FormResult = Windows.Forms.DialogResult.OK
-                End If
-                Me.Show()
+                        '戻り値をセット（選択状態にするため）
+                        Me.FormResult = Windows.Forms.DialogResult.OK
+                    End If
+                Finally
+                    Me.Show()
+                End Try
             End Using
 
             ' selview stays Nothing when the entry is cancelled, so no reselection happens.

@@ -73,4 +73,36 @@ Public Class KinsenSekouMainteTest
         End Using
     End Sub
 
+    <TestCase("ButtonFunctionEx2"), TestCase("ButtonFunctionEx3")>
+    Public Sub 変更と新規_保存のあと一覧の読み直しに失敗しても_一覧をまた表示する(ByVal pButton As String)
+        Dim dir As String = LoadMasters()
+        Dim script As New DialogAnswerer(
+            Sub(f)
+                Select Case True
+                    Case TypeOf f Is DlgKinsenSekouMainteHowManyTowers
+                        Find(Of GrapeCity.Win.Editors.GcNumber)(f, "GcNumberExKisuu").Value = 2D
+                        Click(f, "btnOk")
+                    Case TypeOf f Is DlgKinsenSekouMainteBox
+                        For i As Integer = 0 To 1
+                            SetCells(Find(Of GcMultiRow)(f, "GcMultiRowEx1").Rows(i), "GcTextBoxCellExTowerNo", "NO" & (i + 1), "GcNumberCellL1", 3D, "GcNumberCellL2", 2.5D)
+                        Next
+                        SetCells(Find(Of GcMultiRow)(f, "GcMultiRowEx2").Rows(0), "GcNumberCellSpan", 300D, "GcNumberCellHeight", 5D)
+                        Find(Of Control)(f, "GcTextBoxExLineName").Text = "変更線"
+                        Click(f, "ButtonEx1")                                           '保存
+                        IO.File.Move(dir & "KinsenSekou.mdb", dir & "KinsenSekou.bak")    'データベースが開けなくなる
+                        Click(f, "ButtonEx3")                                           '閉じる
+                    Case Else
+                        DialogAnswerer.AnswerDefault(f)
+                End Select
+            End Sub)
+        Using script
+            Using top As New DlgKinsenSekouMainteTopBox(AppProperty.StDMInfo)
+                top.Show()
+                Click(top, pButton)                                                     '変更（先頭の行）または新規
+                Assert.That(script.Codes.Take(2), [Is].EqualTo({"C00103", "I00004"}))
+                Assert.That(top.Visible, [Is].True)
+            End Using
+        End Using
+    End Sub
+
 End Class
