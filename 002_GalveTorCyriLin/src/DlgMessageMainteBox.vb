@@ -227,11 +227,13 @@ Public Class DlgMessageMainteBox
         Try
             Dim lStr As New Text.StringBuilder
             Dim lDrvList As New List(Of DataRowView)
-            ' Selected mode is checked before the filter is cleared below, while the selection is
-            ' still the one the user made.
+            Dim lSelectedRow As DataRow = Nothing
+            ' Selected mode is checked, and its row taken, before the filter is cleared below,
+            ' while the selection is still the one the user made; clearing it rebinds the grid.
             If Me.RadioButtonEx3.Checked Then
                 Dim pValues() As String = {"処理対象"}
                 If Me.GcMultiRowEx1.SelectedRows.Count = 0 Then Throw New MyException(MessageEnum.EnumMessage.E01004, pValues)
+                lSelectedRow = DirectCast(Me.GcMultiRowEx1.SelectedRows(0).DataBoundItem, DataRowView).Row
             End If
             '全行
             Me.GcTextBoxExMessageCd.Text = String.Empty
@@ -263,7 +265,7 @@ Public Class DlgMessageMainteBox
                         Case Me.RadioButtonEx3.Checked
                             ' Only the first selected row is exported, even when several rows are
                             ' selected.
-                            If lRow.Equals(Me.GcMultiRowEx1.SelectedRows(0)) Then
+                            If lRowView.Row Is lSelectedRow Then
                                 lDrvList.Add(lRowView)
                             End If
 

@@ -9,6 +9,12 @@ Imports GrapeCity.Win.MultiRow
 <TestFixture, Apartment(ApartmentState.STA)>
 Public Class ToolDialogsTest
 
+    ''' <summary>ファイル選択画面（Mono の FileDialog）ならファイル名欄に pPath を入れて確定し、ほかは既定のボタンで閉じます。</summary>
+    Private Shared Sub AnswerWithFile(ByVal pForm As Form, ByVal pPath As String)
+        Dim name As ComboBox = pForm.Controls.OfType(Of ComboBox).FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+        If name Is Nothing Then DialogAnswerer.AnswerDefault(pForm) Else name.Text = pPath : pForm.AcceptButton.PerformClick()
+    End Sub
+
     <Test>
     Public Sub メッセージ_内容を書き換えて保存し_読み直すと書き換えたメッセージになる()
         Dim catalog As String = IO.Path.Combine(Application.StartupPath, "MsgCatalog", "Msg_Table.plcmsg")
@@ -29,6 +35,24 @@ Public Class ToolDialogsTest
             If backup Is Nothing Then IO.File.Delete(catalog) Else IO.File.WriteAllBytes(catalog, backup)
             MyMessage.GetMessageObject()
         End Try
+    End Sub
+
+    <Test>
+    Public Sub メッセージ_選択中の行の列挙値記述を出力する()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "ToolDialogsTest_" & Guid.NewGuid().ToString("N") & ".txt")
+        MyMessage.GetMessageObject()
+        Using script As New DialogAnswerer(Sub(f) AnswerWithFile(f, file)), owner As New Form, dlg As New DlgMessageMainteBox(MyMessage.MessageTable.Copy)
+            owner.Show()
+            dlg.Show(owner)
+            Dim grid As GcMultiRow = Find(Of GcMultiRow)(dlg, "GcMultiRowEx1")
+            Dim row As Row = grid.Rows.Cast(Of Row).Single(Function(r) CStr(r.Cells("GcTextBoxCellExMessageCd").Value) = "I00001")
+            grid.CurrentCell = row.Cells("GcTextBoxCellExMessage")
+            row.Selected = True
+            Find(Of RadioButton)(dlg, "RadioButtonEx3").Checked = True                 '選択中
+            Click(dlg, "ButtonFunctionExEnumCodeOutput")
+        End Using
+        Assert.That(IO.File.ReadAllText(file), [Does].Contain("I00001=1I").And.Not.Contain("I00002"))
+        IO.File.Delete(file)
     End Sub
 
     <Test>
