@@ -302,6 +302,8 @@ Public Class DlgMessageMainteBox
                         ' catalogue receives every edit, including deleted rows.
                         GsData.MyMessage.MessageTable = Me.EditSource
                         GsData.MyMessage.PutMessageDataToBinary()
+                        ' Once written, the edits are accepted, so edit cancel no longer reverts them.
+                        Me.EditSource.AcceptChanges()
                         GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.I00004, Nothing)
                     End If
                 End If
@@ -319,25 +321,31 @@ Public Class DlgMessageMainteBox
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     Private Sub ButtonFunctionExSaveDataAndSaveToBinary2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonFunctionExSaveDataAndSaveToBinary2.Click
-        Dim lGrid As GcMultiRowEx = Me.GcMultiRowEx1
-        If Not lGrid.DataSource Is Nothing Then
-            ShareMethods.DataEndEdit(DirectCast(lGrid.DataSource, DataView).Table)
-            '名前を付けて保存
-            Dim lSave2 As SaveFileDialog = FileIOSn.CreateSaveMsgFileDialog(String.Empty)
-            lSave2.FileName = "Msg_Table.plcmsg"
+        Try
+            Dim lGrid As GcMultiRowEx = Me.GcMultiRowEx1
+            If Not lGrid.DataSource Is Nothing Then
+                ShareMethods.DataEndEdit(DirectCast(lGrid.DataSource, DataView).Table)
+                '名前を付けて保存
+                Dim lSave2 As SaveFileDialog = FileIOSn.CreateSaveMsgFileDialog(String.Empty)
+                lSave2.FileName = "Msg_Table.plcmsg"
 
-            If lSave2.ShowDialog(Me) = DialogResult.OK Then
-                GsData.MyMessage.MessageTable = Me.EditSource
-                ' The default catalogue file is always written first. The chosen file is written
-                ' as well only when its path differs from StartupPath\MsgCatalog\Msg_Table.plcmsg.
-                ' The paths are compared as exact strings.
-                GsData.MyMessage.PutMessageDataToBinary()
-                If lSave2.FileName <> (IO.Path.Combine(Application.StartupPath, IO.Path.Combine("MsgCatalog", "Msg_Table.plcmsg"))) Then
-                    GsData.MyMessage.PutMessageDataToBinary(lSave2.FileName)
+                If lSave2.ShowDialog(Me) = DialogResult.OK Then
+                    GsData.MyMessage.MessageTable = Me.EditSource
+                    ' The default catalogue file is always written first. The chosen file is written
+                    ' as well only when its path differs from StartupPath\MsgCatalog\Msg_Table.plcmsg.
+                    ' The paths are compared as exact strings.
+                    GsData.MyMessage.PutMessageDataToBinary()
+                    ' The catalogue is written, so its edits are accepted here as well.
+                    Me.EditSource.AcceptChanges()
+                    If lSave2.FileName <> (IO.Path.Combine(Application.StartupPath, IO.Path.Combine("MsgCatalog", "Msg_Table.plcmsg"))) Then
+                        GsData.MyMessage.PutMessageDataToBinary(lSave2.FileName)
+                    End If
+                    GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.I00004, Nothing)
                 End If
-                GsData.MyMessage.MessageShowForEnum(MessageEnum.EnumMessage.I00004, Nothing)
             End If
-        End If
+        Catch ex As Exception
+            GsData.MyMessage.MessageShow(ex)
+        End Try
 
         '処理終わり
     End Sub

@@ -16,18 +16,22 @@ Public Class ToolDialogsTest
     End Sub
 
     <Test>
-    Public Sub メッセージ_内容を書き換えて保存し_読み直すと書き換えたメッセージになる()
+    Public Sub メッセージ_内容を書き換えて保存し_編集取消しても読み直しても書き換えたメッセージで_書けない名前での保存は知らせる()
         Dim catalog As String = IO.Path.Combine(Application.StartupPath, "MsgCatalog", "Msg_Table.plcmsg")
         Dim backup As Byte() = If(IO.File.Exists(catalog), IO.File.ReadAllBytes(catalog), Nothing)
         MyMessage.GetMessageObject()
         Try
-            Using script As New DialogAnswerer(), owner As New Form, dlg As New DlgMessageMainteBox(MyMessage.MessageTable)
+            Using script As New DialogAnswerer(Sub(f) AnswerWithFile(f, "/proc/Msg_Table.plcmsg")), owner As New Form, dlg As New DlgMessageMainteBox(MyMessage.MessageTable)
                 owner.Show()
                 dlg.Show(owner)
                 Dim row As Row = Find(Of GcMultiRow)(dlg, "GcMultiRowEx1").Rows.Cast(Of Row).Single(Function(r) CStr(r.Cells("GcTextBoxCellExMessageCd").Value) = "I00001")
                 SetCells(row, "GcTextBoxCellExMessage", "試験で登録されました。")
                 Click(dlg, "ButtonFunctionExSaveDataAndSaveToBinary")
-                Assert.That(script.Codes, [Is].EqualTo({"C00103", "I00004"}))
+                Click(dlg, "ButtonFunctionEx4")                                         '編集取消
+                Assert.That(MyMessage.MessageTable.Select("MessageCd = 'I00001'")(0)("Message"), [Is].EqualTo("試験で登録されました。"))
+                Click(dlg, "ButtonFunctionExSaveDataAndSaveToBinary2")                  '名前を付けて保存（書けない場所）
+                Assert.That(script.Codes.Take(3), [Is].EqualTo({"C00103", "I00004", "C00107"}))
+                Assert.That(script.Captions.Last(), [Does].Contain("エラー"))
             End Using
             MyMessage.GetMessageObject()
             Assert.That(MyMessage.MessageTable.Select("MessageCd = 'I00001'")(0)("Message"), [Is].EqualTo("試験で登録されました。"))
