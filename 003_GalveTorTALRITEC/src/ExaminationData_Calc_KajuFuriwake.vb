@@ -129,8 +129,9 @@ Partial Public Class ExaminationData
                         vSectionName = String.Format("Section_{0}", i)
 
                         ' 部材長(Ls)取得
+                        Dim vSectionLS As Decimal = MathSn.Round(CType(pDvBuzaiLen.Item(0)(vSectionName), Decimal), 3, MathSn.EnumRoundType.IsAwayFromZero) '区間の部材長(Ls)
                         If i <= CInt(vPointName) Then
-                            pDIV_LengthLS = MathSn.Round(CType(pDvBuzaiLen.Item(0)(vSectionName), Decimal), 3, MathSn.EnumRoundType.IsAwayFromZero) '荷重振分けの部材長をセット
+                            pDIV_LengthLS = vSectionLS '荷重振分けの部材長をセット
                         End If
 
                         ' PointNo(P) = True の区間の部材長(Ls)を累積
@@ -139,7 +140,6 @@ Partial Public Class ExaminationData
                                 vFlgContinue = True
                             End If
 
-                            Dim vSectionLS As Decimal = MathSn.Round(CType(pDvBuzaiLen.Item(0)(vSectionName), Decimal), 3, MathSn.EnumRoundType.IsAwayFromZero) '区間の部材長(Ls)
                             PDIV_LengthLStotal = PDIV_LengthLStotal + vSectionLS
                             ' This is a sum of per-section values each rounded to 2 places, so it
                             ' can differ from PDIV_LengthLStotal rounded once.
